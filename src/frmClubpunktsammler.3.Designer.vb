@@ -1,0 +1,4 @@
+Partial Class frmClubpunktsammler
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmIndiScoren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btm1230 As System.Windows.Forms.Button
+    Friend WithEvents Btm1330 As System.Windows.Forms.Button
+    Friend WithEvents Btm1130 As System.Windows.Forms.Button
+    Friend WithEvents Btm1030 As System.Windows.Forms.Button
+    Friend WithEvents Btm1530 As System.Windows.Forms.Button
+    Friend WithEvents Btm2130 As System.Windows.Forms.Button
+    Friend WithEvents Btm930 As System.Windows.Forms.Button
+    Friend WithEvents Btm830 As System.Windows.Forms.Button
+    Friend WithEvents Btm730 As System.Windows.Forms.Button
+    Friend WithEvents Btm210 As System.Windows.Forms.Button
+    Friend WithEvents Btm630 As System.Windows.Forms.Button
+    Friend WithEvents Btm530 As System.Windows.Forms.Button
+    Friend WithEvents Btm430 As System.Windows.Forms.Button
+    Friend WithEvents Btm130 As System.Windows.Forms.Button
+    Friend WithEvents Btm1210 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Btm1910 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Btm2010 As System.Windows.Forms.Button
+    Friend WithEvents Btm1610 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Btm1810 As System.Windows.Forms.Button
+    Friend WithEvents Btm1710 As System.Windows.Forms.Button
+    Friend WithEvents Btm1410 As System.Windows.Forms.Button
+    Friend WithEvents Btm200 As System.Windows.Forms.Button
+    Friend WithEvents Btm1310 As System.Windows.Forms.Button
+    Friend WithEvents Btm1110 As System.Windows.Forms.Button
+    Friend WithEvents Btm1010 As System.Windows.Forms.Button
+    Friend WithEvents Btm1510 As System.Windows.Forms.Button
+    Friend WithEvents Btm2210 As System.Windows.Forms.Button
+    Friend WithEvents Btm910 As System.Windows.Forms.Button
+    Friend WithEvents Btm810 As System.Windows.Forms.Button
+    Friend WithEvents Btm1900 As System.Windows.Forms.Button
+    Friend WithEvents Btm2000 As System.Windows.Forms.Button
+    Friend WithEvents Btm710 As System.Windows.Forms.Button
+    Friend WithEvents Btm1600 As System.Windows.Forms.Button
+    Friend WithEvents Btm1700 As System.Windows.Forms.Button
+    Friend WithEvents Btm1800 As System.Windows.Forms.Button
+    Friend WithEvents Btm300 As System.Windows.Forms.Button
+    Friend WithEvents Btm1400 As System.Windows.Forms.Button
+    Friend WithEvents Btm1200 As System.Windows.Forms.Button
+    Friend WithEvents Btm1300 As System.Windows.Forms.Button
+    Friend WithEvents Btm610 As System.Windows.Forms.Button
+    Friend WithEvents Btm1100 As System.Windows.Forms.Button
+    Friend WithEvents Btm1000 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmPaarturnier
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RBAbtMitchell As System.Windows.Forms.RadioButton
+    Friend WithEvents LiBoKopieTur As System.Windows.Forms.ListBox
+    Friend WithEvents BtmLoeschen As System.Windows.Forms.Button
+    Friend WithEvents lblgetrAbt As System.Windows.Forms.Label
+    Friend WithEvents CBGetrAbt As System.Windows.Forms.CheckBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PanDoDu As System.Windows.Forms.Panel
+    Friend WithEvents RBdupliz As System.Windows.Forms.RadioButton
+    Friend WithEvents RBDoHowell As System.Windows.Forms.RadioButton
+    Friend WithEvents TBErstPaNum As System.Windows.Forms.TextBox
+    Friend WithEvents lblErstePNr As System.Windows.Forms.Label
+    Friend WithEvents TBAnzTisch As System.Windows.Forms.TextBox
+    Friend WithEvents lblAnzTisch As System.Windows.Forms.Label
+    Friend WithEvents TBFehlPaar As System.Windows.Forms.TextBox
+    Friend WithEvents lblFehlPaar As System.Windows.Forms.Label
+    Friend WithEvents TBAnzRu As System.Windows.Forms.TextBox
+    Friend WithEvents TBAnzBoRu As System.Windows.Forms.TextBox
+    Friend WithEvents lblAnzBoRu As System.Windows.Forms.Label
+    Friend WithEvents lblAnzRu As System.Windows.Forms.Label
+    Friend WithEvents lblTurArt As System.Windows.Forms.Label
+    Friend WithEvents PanMiAbt1Tex As System.Windows.Forms.Panel
+    Friend WithEvents TBSprungNR As System.Windows.Forms.TextBox
+    Friend WithEvents CheBo1RuAbt As System.Windows.Forms.CheckBox
+    Friend WithEvents TBScrambleNR As System.Windows.Forms.TextBox
+    Friend WithEvents TBMiTiPlOW As System.Windows.Forms.TextBox
+    Friend WithEvents TBMiTiplNS As System.Windows.Forms.TextBox
+    Friend WithEvents lblScramble As System.Windows.Forms.Label
+    Friend WithEvents lblPNrMitchNS As System.Windows.Forms.Label
+    Friend WithEvents lblPNrMitchOW As System.Windows.Forms.Label
+    Friend WithEvents lblSprung As System.Windows.Forms.Label
+    Friend WithEvents lblErstRuNi As System.Windows.Forms.Label
+    Friend WithEvents TBAnzAbt As System.Windows.Forms.TextBox
+    Friend WithEvents PanHoMi As System.Windows.Forms.Panel
+    Friend WithEvents RBAbtHowell As System.Windows.Forms.RadioButton
+    Friend WithEvents lblAnzAbtei As System.Windows.Forms.Label
+    Friend WithEvents lblxFach As System.Windows.Forms.Label
+    Friend WithEvents TBxFach As System.Windows.Forms.TextBox
+    Friend WithEvents lblWertung As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TBAnzAbtGes As System.Windows.Forms.TextBox
+    Friend WithEvents lblHilfe As System.Windows.Forms.Label
+    Friend WithEvents BtmWeiter As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EinTurnierKomplettLöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgrammBeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NeuturnierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VorhandenesTurnierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NächsterDurchgangToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EinTurnierVomStickÜbernehmenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StartlisteDruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LaufkartenErstellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmScoren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btm1480 As System.Windows.Forms.Button
+    Friend WithEvents Btm1380 As System.Windows.Forms.Button
+    Friend WithEvents Btm1180 As System.Windows.Forms.Button
+    Friend WithEvents Btm980 As System.Windows.Forms.Button
+    Friend WithEvents Btm780 As System.Windows.Forms.Button
+    Friend WithEvents Btm680 As System.Windows.Forms.Button
+    Friend WithEvents Btm580 As System.Windows.Forms.Button
+    Friend WithEvents Btm180 As System.Windows.Forms.Button
+    Friend WithEvents Btm50 As System.Windows.Forms.Button
+    Friend WithEvents Btm70 As System.Windows.Forms.Button
+    Friend WithEvents Btm250 As System.Windows.Forms.Button
+    Friend WithEvents Btm350 As System.Windows.Forms.Button
+    Friend WithEvents Btm450 As System.Windows.Forms.Button
+    Friend WithEvents Btm850 As System.Windows.Forms.Button
+    Friend WithEvents Btm1050 As System.Windows.Forms.Button
+    Friend WithEvents Btm1250 As System.Windows.Forms.Button
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Btm2050 As System.Windows.Forms.Button
+    Friend WithEvents DGVTiLauf As System.Windows.Forms.DataGridView
+    Friend WithEvents Btm1650 As System.Windows.Forms.Button
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Btm1850 As System.Windows.Forms.Button
+    Friend WithEvents Btm1450 As System.Windows.Forms.Button
+    Friend WithEvents Btm1350 As System.Windows.Forms.Button
+    Friend WithEvents Btm1150 As System.Windows.Forms.Button
+    Friend WithEvents Btm1550 As System.Windows.Forms.Button
+    Friend WithEvents Btm2250 As System.Windows.Forms.Button
+    Friend WithEvents Btm950 As System.Windows.Forms.Button
+    Friend WithEvents Btm750 As System.Windows.Forms.Button
+    Friend WithEvents Btm650 As System.Windows.Forms.Button
+    Friend WithEvents Btm550 As System.Windows.Forms.Button
+    Friend WithEvents Btm150 As System.Windows.Forms.Button
+    Friend WithEvents Btm270 As System.Windows.Forms.Button
+    Friend WithEvents Btm870 As System.Windows.Forms.Button
+    Friend WithEvents Btm1070 As System.Windows.Forms.Button
+    Friend WithEvents Btm1270 As System.Windows.Forms.Button
+    Friend WithEvents DGVBoSaKo As System.Windows.Forms.DataGridView
+    Friend WithEvents PrintDocument2 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents TurnierdatenAufDenStickToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClubpunkteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btm1870 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Btm1970 As System.Windows.Forms.Button
+    Friend WithEvents Btm1670 As System.Windows.Forms.Button
+    Friend WithEvents Btm1470 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmScoren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btm1370 As System.Windows.Forms.Button
+    Friend WithEvents Btm1170 As System.Windows.Forms.Button
+    Friend WithEvents Btm1570 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents Btm2170 As System.Windows.Forms.Button
+    Friend WithEvents Btm970 As System.Windows.Forms.Button
+    Friend WithEvents Btm770 As System.Windows.Forms.Button
+    Friend WithEvents Btm670 As System.Windows.Forms.Button
+    Friend WithEvents Btm570 As System.Windows.Forms.Button
+    Friend WithEvents Btm470 As System.Windows.Forms.Button
+    Friend WithEvents Btm170 As System.Windows.Forms.Button
+    Friend WithEvents Btm340 As System.Windows.Forms.Button
+    Friend WithEvents Btm240 As System.Windows.Forms.Button
+    Friend WithEvents Btm440 As System.Windows.Forms.Button
+    Friend WithEvents Btm1740 As System.Windows.Forms.Button
+    Friend WithEvents Btm1440 As System.Windows.Forms.Button
+    Friend WithEvents Btm1340 As System.Windows.Forms.Button
+    Friend WithEvents Btm1140 As System.Windows.Forms.Button
+    Friend WithEvents Btm1540 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Btm2140 As System.Windows.Forms.Button
+    Friend WithEvents Btm940 As System.Windows.Forms.Button
+    Friend WithEvents Btm740 As System.Windows.Forms.Button
+    Friend WithEvents Btm640 As System.Windows.Forms.Button
+    Friend WithEvents Btm1660 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Btm1860 As System.Windows.Forms.Button
+    Friend WithEvents Btm1760 As System.Windows.Forms.Button
+    Friend WithEvents Btm1460 As System.Windows.Forms.Button
+    Friend WithEvents Btm540 As System.Windows.Forms.Button
+    Friend WithEvents Btm1360 As System.Windows.Forms.Button
+    Friend WithEvents Btm1160 As System.Windows.Forms.Button
+    Friend WithEvents Btm140 As System.Windows.Forms.Button
+    Friend WithEvents Btm2160 As System.Windows.Forms.Button
+    Friend WithEvents Btm960 As System.Windows.Forms.Button
+    Friend WithEvents Btm760 As System.Windows.Forms.Button
+    Friend WithEvents Btm660 As System.Windows.Forms.Button
+    Friend WithEvents Btm560 As System.Windows.Forms.Button
+    Friend WithEvents Btm260 As System.Windows.Forms.Button
+    Friend WithEvents Btm420 As System.Windows.Forms.Button
+    Friend WithEvents Btm1020 As System.Windows.Forms.Button
+    Friend WithEvents Btm1520 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Btm2120 As System.Windows.Forms.Button
+    Friend WithEvents Btm2220 As System.Windows.Forms.Button
+    Friend WithEvents Btm920 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class frmScoren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btm720 As System.Windows.Forms.Button
+    Friend WithEvents Btm620 As System.Windows.Forms.Button
+    Friend WithEvents Btm520 As System.Windows.Forms.Button
+    Friend WithEvents Btm120 As System.Windows.Forms.Button
+    Friend WithEvents Btm360 As System.Windows.Forms.Button
+    Friend WithEvents Btm230 As System.Windows.Forms.Button
+    Friend WithEvents Btm460 As System.Windows.Forms.Button
+    Friend WithEvents Btm160 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Btm1930 As System.Windows.Forms.Button
+    Friend WithEvents Btm1630 As System.Windows.Forms.Button
+    Friend WithEvents Btm1730 As System.Windows.Forms.Button
+    Friend WithEvents Btm1430 As System.Windows.Forms.Button
+    Friend WithEvents Btm1230 As System.Windows.Forms.Button
+    Friend WithEvents Btm1330 As System.Windows.Forms.Button
+    Friend WithEvents Btm1130 As System.Windows.Forms.Button
+    Friend WithEvents Btm1030 As System.Windows.Forms.Button
+    Friend WithEvents Btm1530 As System.Windows.Forms.Button
+    Friend WithEvents Btm2130 As System.Windows.Forms.Button
+    Friend WithEvents Btm930 As System.Windows.Forms.Button
+    Friend WithEvents Btm830 As System.Windows.Forms.Button
+    Friend WithEvents Btm730 As System.Windows.Forms.Button
+    Friend WithEvents Btm210 As System.Windows.Forms.Button
+    Friend WithEvents Btm630 As System.Windows.Forms.Button
+    Friend WithEvents Btm530 As System.Windows.Forms.Button
+    Friend WithEvents Btm430 As System.Windows.Forms.Button
+    Friend WithEvents Btm130 As System.Windows.Forms.Button
+    Friend WithEvents Btm1210 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Btm1910 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Btm2010 As System.Windows.Forms.Button
+    Friend WithEvents Btm1610 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Btm1810 As System.Windows.Forms.Button
+    Friend WithEvents Btm1710 As System.Windows.Forms.Button
+    Friend WithEvents Btm1410 As System.Windows.Forms.Button
+    Friend WithEvents Btm200 As System.Windows.Forms.Button
+    Friend WithEvents Btm1310 As System.Windows.Forms.Button
+    Friend WithEvents Btm1110 As System.Windows.Forms.Button
+    Friend WithEvents Btm1010 As System.Windows.Forms.Button
+    Friend WithEvents Btm1510 As System.Windows.Forms.Button
+    Friend WithEvents Btm2210 As System.Windows.Forms.Button
+    Friend WithEvents Btm910 As System.Windows.Forms.Button
+    Friend WithEvents Btm810 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmScoren
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btm1900 As System.Windows.Forms.Button
+    Friend WithEvents Btm2000 As System.Windows.Forms.Button
+    Friend WithEvents Btm710 As System.Windows.Forms.Button
+    Friend WithEvents Btm1600 As System.Windows.Forms.Button
+    Friend WithEvents Btm1700 As System.Windows.Forms.Button
+    Friend WithEvents Btm1800 As System.Windows.Forms.Button
+    Friend WithEvents Btm300 As System.Windows.Forms.Button
+    Friend WithEvents Btm1400 As System.Windows.Forms.Button
+    Friend WithEvents Btm1200 As System.Windows.Forms.Button
+    Friend WithEvents Btm1300 As System.Windows.Forms.Button
+    Friend WithEvents Btm610 As System.Windows.Forms.Button
+    Friend WithEvents Btm1100 As System.Windows.Forms.Button
+    Friend WithEvents Btm1000 As System.Windows.Forms.Button
+    Friend WithEvents Btm1500 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Btm2200 As System.Windows.Forms.Button
+    Friend WithEvents Btm2100 As System.Windows.Forms.Button
+    Friend WithEvents Btm900 As System.Windows.Forms.Button
+    Friend WithEvents Btm800 As System.Windows.Forms.Button
+    Friend WithEvents Btm700 As System.Windows.Forms.Button
+    Friend WithEvents Btm510 As System.Windows.Forms.Button
+    Friend WithEvents Btm600 As System.Windows.Forms.Button
+    Friend WithEvents Btm400 As System.Windows.Forms.Button
+    Friend WithEvents Btm500 As System.Windows.Forms.Button
+    Friend WithEvents Btm110 As System.Windows.Forms.Button
+    Friend WithEvents Btm100 As System.Windows.Forms.Button
+    Friend WithEvents Btm0 As System.Windows.Forms.Button
+    Friend WithEvents SchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents DruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BoardsDruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NächsterGurchgangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DurchgängeAddierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DurchgängeAddierenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RTBPrivatSco As System.Windows.Forms.RichTextBox
+    Friend WithEvents RTBBoards As System.Windows.Forms.RichTextBox
+    Friend WithEvents RTBSiegList As System.Windows.Forms.RichTextBox
+    Friend WithEvents BtmSplitScore As System.Windows.Forms.Button
+    Friend WithEvents DGVScoreZet As System.Windows.Forms.DataGridView
+    Friend WithEvents PanBoards As System.Windows.Forms.Panel
+    Friend WithEvents DGVGetrSiLI As System.Windows.Forms.DataGridView
+    Friend WithEvents BtmSiegLEinAus As System.Windows.Forms.Button
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents CBProzent As System.Windows.Forms.ComboBox
+End Class
