@@ -41,8 +41,8 @@ Public Class frmStart
             'Standardisierung
             TBClubname.Text = "Musterclub Beispielstadt"
             ClubNum = "226"
-            CheBoHinweis.Checked = True
             LW = "C:\"
+            CheBoHinweis.Checked = True
             Call ClubnameUndHinweisSichern()
         End If
 

@@ -1,0 +1,3 @@
+Public Class frmIndividual
+
+End Class
