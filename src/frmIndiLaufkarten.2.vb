@@ -34,4 +34,38 @@ Partial Public Class frmIndiLaufkarten
 
     End Sub
 
+    ''' <summary>
+    ''' Baut LK aus Spielern und Runden der Auswahl und holt den Tischlauf dazu nach SpiNum.
+    ''' </summary>
+    Sub TischLaufNachRundenSortiertIndi()
+        LK = "I" & CInt(lblAnzSpieler.Text) & CInt(lblAnzRunden.Text)
+        SpiNum = IndiTischlauf.TischlaufErstellen(LK)
+    End Sub
+
+    ''' <summary>
+    ''' Schreibt die Spieler, die in der ersten Runde aussetzen, nach te() und zeigt sie an; ihre
+    ''' Laufkarten druckt "nach Tischen" nach den Tischseiten.
+    ''' </summary>
+    Sub AussetzenErstLetzt()
+        TischLaufNachRundenSortiertIndi()
+        ReDim te(dx - 1)
+        Dim k As Integer = 0
+        For Spieler = 1 To CInt(lblAnzSpieler.Text)
+            Dim Sitzt As Boolean = False
+            For i As Integer = 0 To SpiNum.Length / 7 - 1
+                For j = 2 To 5
+                    If SpiNum(i, 0) = 1 And SpiNum(i, j) = Spieler Then Sitzt = True
+                Next
+            Next
+            If Not Sitzt Then
+                te(k) = Spieler
+                k = k + 1
+            End If
+        Next
+        lblLaukartHinw.Text = "In der 1. Runde setzen aus: " & String.Join(", ", te)
+        lblLaufkartHinw2.Text = "Ihre Laufkarten folgen den Tischen."
+        lblLaukartHinw.Visible = True
+        lblLaufkartHinw2.Visible = True
+    End Sub
+
 End Class

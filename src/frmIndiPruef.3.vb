@@ -158,4 +158,8 @@ NaechsterSpieler:
         Next pru
     End Sub
 
+    Sub TischLaufNachRundenSortiertIndi()
+        SpiNum = IndiTischlauf.TischlaufErstellen(LK)
+    End Sub
+
 End Class

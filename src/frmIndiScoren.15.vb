@@ -213,4 +213,12 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
+    ''' <summary>
+    ''' Baut LK aus Spielern und Runden von frmIndividual und holt den Tischlauf nach SpiNum.
+    ''' </summary>
+    Sub TischLaufNachRundenSortiertIndi()
+        LK = "I" & CInt(frmIndividual.TBAnzSpi.Text) & CInt(frmIndividual.TBAnzRu.Text)
+        SpiNum = IndiTischlauf.TischlaufErstellen(LK)
+    End Sub
+
 End Class
