@@ -18,7 +18,7 @@ Public Module IndiTischlauf
         "54:1-3,5-6,14,19,22-23,30-32,35-36,38,40,42-46,49-51,53-54;55:1-6,9-10,13-15,17-19,22-25,30-32,35-36,38,40,42-55"
     Dim Fertig As New Dictionary(Of String, Integer(,))
     Dim Typ(,), Gew(,), Pa(), Ge(), Bo(,), Basis(), Versatz() As Integer
-    Dim Ru, Ti, KS, Kosten, PaMax, GeMax As Integer
+    Dim Ru, Ti, KS, Kosten, PaMax, GeMax, Grenze As Integer
 
     ''' <summary>LK = "I" &amp; Spieler &amp; Runden, z. B. "I87" oder "I1010".</summary>
     Public Function TischlaufErstellen(ByVal LK As String) As Integer(,)
@@ -26,6 +26,7 @@ Public Module IndiTischlauf
         Dim Spi As Integer = If(LK.Length = 3, Mid(LK, 2, 1), Mid(LK, 2, 2))
         Ru = If(LK.Length = 3, Mid(LK, 3), Mid(LK, 4))
         Ti = Spi \ 4
+        Grenze = If(Spi = 12, 3, 2)
         Dim Aus As Integer = Spi Mod 4, Ketten As Integer = Spi \ Ru
         Dim Nummer As New List(Of Integer)
         For Each Eintrag In Split(Aussetzer, ";")
@@ -124,8 +125,8 @@ Public Module IndiTischlauf
     End Function
 
     ' Gibt Tisch t den Satzversatz v und liefert den alten. Mehr als zwei Tische sollen nicht
-    ' denselben Satz spielen, außer bei drei Tischen: für 12 Spieler in 11 Runden gibt es sonst
-    ' keinen Lauf, in dem jeder jeden einmal als Partner hat.
+    ' denselben Satz spielen, außer bei 12 Spielern: in 11 Runden gibt es sonst keinen Lauf, in
+    ' dem jeder jeden einmal als Partner hat.
     Function Versetzen(ByVal t As Integer, ByVal v As Integer) As Integer
         Dim Alt As Integer = Versatz(t)
         Kosten = Kosten - 3 * Teilen()
@@ -141,7 +142,7 @@ Public Module IndiTischlauf
         Teilen = 0
         For Each v In Versatz
             Anzahl(v) += 1
-            If Anzahl(v) > If(Ti = 3, 3, 2) Then Teilen = Teilen + 1
+            If Anzahl(v) > Grenze Then Teilen = Teilen + 1
         Next
     End Function
 

@@ -47,6 +47,8 @@ Public Class IndiTischlaufTests
                 Assert.All(Enumerable.Range(1, Ru), Sub(b) Assert.Equal(Ti, Satz(b)))
                 Assert.Equal(Ru * Ti, Satz.Sum())
                 Assert.True(Bo.Cast(Of Integer).Max() <= 1, Eintrag)
+                ' Höchstens zwei Tische einer Runde teilen einen Satz (12 Spieler: alle drei).
+                Assert.True(Enumerable.Range(0, Ru * Ti).GroupBy(Function(z) L(z, 0) * 100 + L(z, 6)).Max(Function(g) g.Count()) <= If(Spi = 12, 3, 2), Eintrag)
                 ' Partner und Gegner so gleich wie möglich: höchstens der aufgerundete Durchschnitt
                 ' (21 und 26 Spieler: der Lauf läßt als Gegner nur zweimal zu).
                 Dim Paare As Double = Spi * (Spi - 1) / 2
