@@ -80,10 +80,10 @@ Public Class frmIndiBoarddruck
 
         For b = 1 To GesBoard
             BNr = "Board" & b
-            Dim Dat As New System.IO.FileInfo("C:\Alles Bridge\Turnier\" & TurNam & "\" & BNr & ".bri")
+            Dim Dat As New System.IO.FileInfo(LW & "Alles Bridge 2.0\Turnier\" & TurNam & "\" & BNr & ".bri")
             If Dat.Exists = True Then
 
-                Dim st As New System.IO.FileStream("C:\Alles Bridge\Turnier\" & TurNam & "\" & BNr & ".bri", System.IO.FileMode.Open, System.IO.FileAccess.Read)
+                Dim st As New System.IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TurNam & "\" & BNr & ".bri", System.IO.FileMode.Open, System.IO.FileAccess.Read)
                 Dim brBoard As New System.IO.BinaryReader(st)
                 xy = brBoard.ReadInt32()
 
@@ -99,12 +99,17 @@ Public Class frmIndiBoarddruck
 
                 For cd = 0 To xy - 1
                     For ce = 0 To 6
-                        DGVBoard1.Rows(cd).Cells(ce).Value = brBoard.ReadString()
+                        ' Columns 1, 2, 4 and 5 are Int32 in the board file, the others strings.
+                        If ce = 1 Or ce = 2 Or ce = 4 Or ce = 5 Then
+                            DGVBoard1.Rows(cd).Cells(ce).Value = brBoard.ReadInt32()
+                        Else
+                            DGVBoard1.Rows(cd).Cells(ce).Value = brBoard.ReadString()
+                        End If
                         If ce = 3 Then
                             ' An empty ScoreNS marks the board Aqua as missing a score and stops
                             ' reading that board at once. Boards without a file keep the white set
                             ' above.
-                            If DGVBoard1.Rows(cd).Cells(3).Value = Nothing Then
+                            If DGVBoard1.Rows(cd).Cells(3).Value = Nothing Or DGVBoard1.Rows(cd).Cells(3).Value = "leer" Then
                                 ' Item(b - 1) works only because the panel holds just the board
                                 ' buttons, added in order 1 to GesBoard.
                                 PanBoards.Controls.Item(b - 1).BackColor = Color.Aqua

@@ -102,7 +102,7 @@ Partial Public Class frmIndiScoren
 
             ' When only tournament data is chosen, the CP steps are skipped, but the standings are
             ' still saved and published.
-            If frmPaarturnier.RBNurTurdat.Checked Then
+            If frmIndividual.RBNurTurdat.Checked Then
 
             Else
                 CPEinfügen()

@@ -91,7 +91,7 @@ Partial Public Class frmIndiScoren
         frmIndiSonderpunkte.Show()
     End Sub
 
-    Private Sub BtmSplitScore_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub BtmSplitScore_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtmSplitScore.Click
         If BtmBoAbLeg.BackColor = Color.DarkSlateGray Then
             MsgBox("Es ist kein Board vorhanden", vbCritical)
             Exit Sub

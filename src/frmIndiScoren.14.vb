@@ -75,11 +75,11 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub ClubpunkteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClubpunkteToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClubpunkteToolStripMenuItem.Click
         frmClubpunktsammler.Show()
     End Sub
 
-    Private Sub DruckenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DruckenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DruckenToolStripMenuItem.Click
         ' Printing is allowed only when the label reads exactly "Siegerliste Endstand".
         If lblSiegStand.Text <> "Siegerliste Endstand" Then
             MsgBox(" Siegerliste ist unvollständig oder nicht vorhanden", vbCritical)

@@ -1,11 +1,11 @@
 Partial Public Class frmIndiScoren
     Inherits System.Windows.Forms.Form
 
-    Private Sub BoardsDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub BoardsDruckenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BoardsDruckenToolStripMenuItem.Click
         frmIndiBoarddruck.Show()
     End Sub
 
-    Private Sub PrivatscoreToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PrivatscoreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrivatscoreToolStripMenuItem.Click
         frmIndiPrivatscore.Show()
     End Sub
 
@@ -13,7 +13,7 @@ Partial Public Class frmIndiScoren
     ''' Copies the current tournament's folder to the first ready drive, tried in the order I:, H:,
     ''' G:, F:, E:. Once a ready drive is found, the later letters are not tried.
     ''' </summary>
-    Private Sub TurnierdatenAufDenStickToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub TurnierdatenAufDenStickToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TurnierdatenAufDenStickToolStripMenuItem.Click
         ' The folder name comes from the tournament name field. If that field is empty, the source
         ' is the Turnier folder itself and the target becomes the root of the drive.
         Dim dir As New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text)

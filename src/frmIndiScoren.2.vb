@@ -5,7 +5,7 @@ Partial Public Class frmIndiScoren
     ''' Close closes only this form. It raises FormClosing first, and a handler there can cancel the
     ''' close, leaving the form open.
     ''' </summary>
-    Private Sub SchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchließenToolStripMenuItem.Click
         Me.Close()
     End Sub
 
@@ -14,7 +14,7 @@ Partial Public Class frmIndiScoren
     ''' any open form, Finally blocks and Dispose calls do not run, and anything held only in this
     ''' form's controls, such as scores typed into the grid, is discarded.
     ''' </summary>
-    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BeendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeendenToolStripMenuItem.Click
         End
     End Sub
 

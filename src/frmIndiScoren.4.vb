@@ -223,7 +223,7 @@ Partial Public Class frmIndiScoren
 #End Region
 
 #Region "100er '1050"
-    Private Sub Btm1050_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1050_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1050.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1050"
             ScoreEintrag()
@@ -234,7 +234,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm1080_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1080_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1080.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1080"
             ScoreEintrag()
@@ -245,7 +245,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm1070_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1070_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1070.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1070"
             ScoreEintrag()
@@ -256,7 +256,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm1090_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1090_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1090.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1090"
             ScoreEintrag()
@@ -349,7 +349,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1120_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1120_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1120.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "     1120"
             ScoreEintrag()
@@ -379,7 +379,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1150_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1150_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1150.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1150"
             ScoreEintrag()
@@ -409,7 +409,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1180_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1180_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1180.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1180"
             ScoreEintrag()
@@ -419,7 +419,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1190_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1190_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1190.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1190"
             ScoreEintrag()
@@ -462,7 +462,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1250_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1250_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1250.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1250"
             ScoreEintrag()
@@ -472,7 +472,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1270_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1270_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1270.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1270"
             ScoreEintrag()
@@ -482,7 +482,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1280_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1280_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1280.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1280"
             ScoreEintrag()
@@ -492,7 +492,7 @@ Partial Public Class frmIndiScoren
             ScoreEintrag()
         End If
     End Sub
-    Private Sub Btm1290_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1290_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1290.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1290"
             ScoreEintrag()
@@ -505,7 +505,7 @@ Partial Public Class frmIndiScoren
 #End Region
 
 #Region "Andere"
-    Private Sub Btm150_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm150_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm150.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "150"
             ScoreEintrag()
@@ -532,7 +532,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm50_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm50_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm50.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "50"
             ScoreEintrag()
@@ -584,7 +584,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1450_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1450_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1450.MouseDown
 
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1450"
@@ -635,7 +635,7 @@ Partial Public Class frmIndiScoren
 #End Region
 
 #Region "5er"
-    Private Sub Btm1390_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1390_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1390.MouseDown
 
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1390"
@@ -689,7 +689,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1350_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1350_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1350.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1350"
             ScoreEintrag()
@@ -701,7 +701,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1380_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1380_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1380.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1380"
             ScoreEintrag()
@@ -752,7 +752,7 @@ Partial Public Class frmIndiScoren
 
 #Region "6er"
 
-    Private Sub Btm1490_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1490_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1490.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1490"
             ScoreEintrag()
@@ -765,7 +765,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm1480_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1480_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1480.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1480"
             ScoreEintrag()
@@ -842,7 +842,7 @@ Partial Public Class frmIndiScoren
 
         End If
     End Sub
-    Private Sub Btm1550_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1550_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1550.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1550"
             ScoreEintrag()

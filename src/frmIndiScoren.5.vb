@@ -84,7 +84,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1650_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1650_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1650.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1650"
             ScoreEintrag()
@@ -110,7 +110,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1670_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1670_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1670.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1670"
             ScoreEintrag()
@@ -123,7 +123,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1680_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1680_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1680.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1680"
             ScoreEintrag()
@@ -136,7 +136,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1690_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1690_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1690.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1690"
             ScoreEintrag()
@@ -227,7 +227,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1790_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1790_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1790.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1790"
             ScoreEintrag()
@@ -240,7 +240,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm180_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm180_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm180.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "180"
             ScoreEintrag()
@@ -283,7 +283,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1850_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1850_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1850.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1850"
             ScoreEintrag()
@@ -313,7 +313,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1870_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1870_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1870.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1870"
             ScoreEintrag()
@@ -326,7 +326,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1880_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1880_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1880.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1880"
             ScoreEintrag()
@@ -339,7 +339,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm190_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm190_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm190.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "190"
             ScoreEintrag()
@@ -399,7 +399,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm1970_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm1970_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm1970.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "1970"
             ScoreEintrag()
@@ -460,7 +460,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm2050_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm2050_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm2050.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "2050"
             ScoreEintrag()
@@ -473,7 +473,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm2090_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm2090_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm2090.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "2090"
             ScoreEintrag()
@@ -632,7 +632,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm2250_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm2250_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm2250.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "2250"
             ScoreEintrag()
@@ -645,7 +645,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm2290_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm2290_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm2290.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "2290"
             ScoreEintrag()
@@ -684,7 +684,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm250_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm250_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm250.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "250"
             ScoreEintrag()
@@ -710,7 +710,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm270_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm270_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm270.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "270"
             ScoreEintrag()
@@ -723,7 +723,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm280_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm280_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm280.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "280"
             ScoreEintrag()
@@ -736,7 +736,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm290_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm290_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm290.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "290"
             ScoreEintrag()
@@ -779,7 +779,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm350_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm350_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm350.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "350"
             ScoreEintrag()
@@ -805,7 +805,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm380_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm380_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm380.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "380"
             ScoreEintrag()
@@ -870,7 +870,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm450_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm450_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm450.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "450"
             ScoreEintrag()
@@ -909,7 +909,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm480_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm480_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm480.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "480"
             ScoreEintrag()
@@ -922,7 +922,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm490_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm490_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm490.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "490"
             ScoreEintrag()
@@ -1000,7 +1000,7 @@ Partial Public Class frmIndiScoren
 
     End Sub
 
-    Private Sub Btm550_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm550_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Btm550.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "550"
             ScoreEintrag()

@@ -19,7 +19,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm580_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm580_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm580.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "580"
             ScoreEintrag()
@@ -32,7 +32,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm590_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm590_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm590.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "590"
             ScoreEintrag()
@@ -110,7 +110,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm650_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm650_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm650.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "650"
             ScoreEintrag()
@@ -149,7 +149,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm680_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm680_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm680.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "680"
             ScoreEintrag()
@@ -162,7 +162,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm690_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm690_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm690.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "690"
             ScoreEintrag()
@@ -179,7 +179,7 @@ Partial Public Class frmIndiScoren
     ''' Same pattern for the two-digit scores 70, 80 and 90. The value is written whole, so no
     ''' trailing zero is added.
     ''' </summary>
-    Private Sub Btm70_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm70_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm70.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "70"
             ScoreEintrag()
@@ -256,7 +256,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm750_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm750_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm750.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "750"
             ScoreEintrag()
@@ -295,7 +295,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm780_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm780_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm780.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "780"
             ScoreEintrag()
@@ -308,7 +308,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm790_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm790_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm790.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "790"
             ScoreEintrag()
@@ -321,7 +321,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm80_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm80_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm80.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "80"
             ScoreEintrag()
@@ -373,7 +373,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm850_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm850_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm850.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "850"
             ScoreEintrag()
@@ -386,7 +386,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm870_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm870_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm870.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "870"
             ScoreEintrag()
@@ -399,7 +399,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm880_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm880_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm880.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "880"
             ScoreEintrag()
@@ -412,7 +412,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm890_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm890_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm890.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "890"
             ScoreEintrag()
@@ -425,7 +425,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm90_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm90_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm90.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "90"
             ScoreEintrag()
@@ -503,7 +503,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm950_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm950_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm950.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "950"
             ScoreEintrag()
@@ -542,7 +542,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm980_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm980_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm980.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "980"
             ScoreEintrag()
@@ -555,7 +555,7 @@ Partial Public Class frmIndiScoren
         End If
     End Sub
 
-    Private Sub Btm990_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Btm990_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Btm990.MouseDown
         If e.Button = MouseButtons.Left Then
             TBScoNS.Text = "990"
             ScoreEintrag()
@@ -573,47 +573,47 @@ Partial Public Class frmIndiScoren
     ''' from the plus and minus buttons, so a score of 420 is keyed as 4 and 2. Focus goes back to
     ''' the text box because clicking the button took it.
     ''' </summary>
-    Private Sub BtmEins_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmEins_Click(sender As System.Object, e As System.EventArgs) Handles BtmEins.Click
         TBScoNS.Text = TBScoNS.Text & "1"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmZwei_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmZwei_Click(sender As System.Object, e As System.EventArgs) Handles BtmZwei.Click
         TBScoNS.Text = TBScoNS.Text & "2"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub Btmdrei_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Btmdrei_Click(sender As System.Object, e As System.EventArgs) Handles Btmdrei.Click
         TBScoNS.Text = TBScoNS.Text & "3"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmVier_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmVier_Click(sender As System.Object, e As System.EventArgs) Handles BtmVier.Click
         TBScoNS.Text = TBScoNS.Text & "4"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmFünf_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmFünf_Click(sender As System.Object, e As System.EventArgs) Handles BtmFünf.Click
         TBScoNS.Text = TBScoNS.Text & "5"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmSechs_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmSechs_Click(sender As System.Object, e As System.EventArgs) Handles BtmSechs.Click
         TBScoNS.Text = TBScoNS.Text & "6"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmSieben_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmSieben_Click(sender As System.Object, e As System.EventArgs) Handles BtmSieben.Click
         TBScoNS.Text = TBScoNS.Text & "7"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmAcht_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmAcht_Click(sender As System.Object, e As System.EventArgs) Handles BtmAcht.Click
         TBScoNS.Text = TBScoNS.Text & "8"
         TBScoNS.Focus()
     End Sub
 
-    Private Sub BtmNeun_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmNeun_Click(sender As System.Object, e As System.EventArgs) Handles BtmNeun.Click
         TBScoNS.Text = TBScoNS.Text & "9"
         TBScoNS.Focus()
     End Sub
@@ -622,7 +622,7 @@ Partial Public Class frmIndiScoren
     ''' A typed zero is kept, so keying 4, 2 and 0 and then Plus stores "4200" once the trailing
     ''' zero is added.
     ''' </summary>
-    Private Sub BtmNull_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub BtmNull_Click(sender As System.Object, e As System.EventArgs) Handles BtmNull.Click
         TBScoNS.Text = TBScoNS.Text & "0"
         TBScoNS.Focus()
     End Sub

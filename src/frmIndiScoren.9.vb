@@ -310,9 +310,9 @@ Weiter2:
             Next
 
             ' And binds tighter than Or, so this is "nothing filled" or "exactly one filled while
-            ' the missing-pair box on frmPaarturnier is not empty". SpaLeer stays 0 throughout, so
+            ' the missing-player box on frmIndividual is not empty". SpaLeer stays 0 throughout, so
             ' only SpaVol decides.
-            If SpaVol + SpaLeer = 0 Or SpaVol + SpaLeer = 1 And My.Forms.frmPaarturnier.TBFehlPaar.Text <> Nothing Then ' => Alles leer
+            If SpaVol + SpaLeer = 0 Or SpaVol + SpaLeer = 1 And My.Forms.frmIndividual.TBFehlPaar.Text <> Nothing Then ' => Alles leer
                 PanBoards.Controls.Item(BrNr - 1).BackColor = DarkOrange 'orange
             ElseIf SpaVol > 0 And SpaVol + SpaLeer < DGVScoreZet.RowCount - 1 Then
                 PanBoards.Controls.Item(BrNr - 1).BackColor = LightSkyBlue 'Hellblau' nur teilweise EingeTeilnehmer sind vorhanden.
@@ -323,7 +323,7 @@ Weiter2:
         Next BrNr
     End Sub
 
-    Private Sub DGVScoreZet_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+    Private Sub DGVScoreZet_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DGVScoreZet.CellMouseClick
         ZN = e.RowIndex
 
         ' markierte Zeilen nicht einfärben

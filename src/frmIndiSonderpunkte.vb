@@ -51,8 +51,8 @@ Public Class frmIndiSonderpunkte
             Next z
             st = New System.IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\Siegerliste.bri", System.IO.FileMode.OpenOrCreate, System.IO.FileAccess.Write)
             Bw = New System.IO.BinaryWriter(st)
-            Bw.Write(frmIndividual.TBIndiTurNam.Text)
             Bw.Write(frmIndiScoren.DGVSiegliste.RowCount - 1)
+            Bw.Write(frmIndiScoren.lbl50Proz.Text)
             For h = 0 To frmIndiScoren.DGVSiegliste.RowCount - 1
                 For i = 0 To 12
                     pruf = CStr(frmIndiScoren.DGVSiegliste.Rows(h).Cells(i).Value)
