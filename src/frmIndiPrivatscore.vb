@@ -14,6 +14,8 @@ Public Class frmIndiPrivatscore
             Dim Html As String = IO.File.ReadAllText(Datei)
             Html = Replace(Replace(Replace(Html, "</tr>", vbCrLf), "</th>", vbTab), "</td>", vbTab)
             Html = Replace(Replace(Html, "</h2>", vbCrLf & vbCrLf), "</table>", vbCrLf)
+            ' PrivatscoresHTML schreibt &nbsp auch ohne Semikolon.
+            Html = Replace(Replace(Html, "&nbsp;", " "), "&nbsp", " ")
             TBPrivatSco.Text = Net.WebUtility.HtmlDecode(System.Text.RegularExpressions.Regex.Replace(Html, "<[^>]*>", ""))
         Else
             TBPrivatSco.Text = "Es gibt noch keine Privatscores für dieses Turnier." & vbCrLf & "Sie entstehen mit der Siegerliste Endstand."

@@ -199,6 +199,8 @@ Public Class frmIndividual
                 End If
             Next k
         End If
+        ' Ein Gast bekommt den Platzhalter XXXXX statt einer DBV ID.
+        If DBVID1 = Nothing Then DBVID1 = "XXXXX"
         DGVStartliste.Rows.Add(DGVStartliste.RowCount, Trim(CBNam.Text), DBVID1)
         CBNam.Text = Nothing
         CBNam.Focus()
@@ -239,7 +241,8 @@ Public Class frmIndividual
     ''' <summary>
     ''' Legt den Turnierordner an und schreibt Turnierdaten.bri (Spieler, Clubpunkte-Faktor, Runden,
     ''' Boards pro Runde) und, außer bei "nur Spielernummern", Startliste.bri (Anzahl, dann je
-    ''' Spieler Nr., Name und DBV ID, "leer" für ein leeres Feld).
+    ''' Spieler Nr., Name und DBV ID; XXXXX für eine fehlende DBV ID, die Clubpunktliste braucht
+    ''' eine).
     ''' </summary>
     Sub TurnierdatenSichern()
         System.IO.Directory.CreateDirectory(LW & "Alles Bridge 2.0\Turnier\" & TBIndiTurNam.Text)
@@ -257,7 +260,7 @@ Public Class frmIndividual
         For q = 0 To DGVStartliste.RowCount - 2
             For z = 0 To 2
                 Dim pruf As String = CStr(DGVStartliste.Rows(q).Cells(z).Value)
-                If pruf = Nothing Then pruf = "leer"
+                If pruf = Nothing Then pruf = If(z = 2, "XXXXX", "leer")
                 Bw.Write(pruf)
             Next
         Next
