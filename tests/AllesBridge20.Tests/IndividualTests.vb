@@ -1,0 +1,82 @@
+''' <summary>Individual tournament: setup in frmIndividual, scoring in frmIndiScoren.</summary>
+Public Class IndividualTests
+    ''' <summary>A member list "Club" with seven members, as frmMitglieder saves it.</summary>
+    Private Shared Sub Mitgliederliste()
+        Dim Ordner = Datei("C:\Alles Bridge 2.0\Listen\Mitglieder\")
+        Directory.CreateDirectory(Ordner)
+        Using w As New BinaryWriter(File.Create(Ordner & "Aktuell.bri"))
+            w.Write("Club")
+        End Using
+        Using w As New BinaryWriter(File.Create(Ordner & "Club.bri"))
+            w.Write(7)
+            For i = 1 To 7
+                w.Write(i) : w.Write(If(i Mod 2 = 1, "Frau", "Herr")) : w.Write("Name" & i) : w.Write("Vor" & i) : w.Write("0100" & i)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>frmIndividual with an 8-player tournament of seven members and a guest, then Weiter.</summary>
+    Private Shared Function Eingerichtet() As frmIndiScoren
+        NeuerDatenordner()
+        Mitgliederliste()
+        Startfenster()
+        Dim f = Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual
+        Aufrufen(f, "frmIndividual_Load", f, EventArgs.Empty)
+        Aufrufen(f, "NeuturnierToolStripMenuItem_Click", f, EventArgs.Empty)
+        f.CBSpiRu.SelectedItem = "8 Spieler, 7 Runden"
+        For i = 1 To 8
+            f.CBNam.Text = If(i = 8, "Herr Otto Gast", If(i Mod 2 = 1, "Frau", "Herr") & " Vor" & i & " Name" & i)
+            Aufrufen(f, "CBNam_KeyDown", f.CBNam, New KeyEventArgs(Keys.Enter))
+        Next
+        Aufrufen(f, "BtmWeiter_Click", f.BtmWeiter, EventArgs.Empty)
+        Return Alles_Bridge_2._0.My.MyProject.Forms.frmIndiScoren
+    End Function
+
+    <Fact>
+    Sub Einrichtung_schreibt_Turnierdaten_und_Startliste_die_das_Scoren_liest()
+        Dim s = Eingerichtet()
+        Dim f = Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual
+        Try
+            Dim Ordner = Datei("C:\Alles Bridge 2.0\Turnier\" & f.TBIndiTurNam.Text & "\")
+            Assert.StartsWith("Indi ", f.TBIndiTurNam.Text)
+            Using r As New BinaryReader(File.OpenRead(Ordner & "Turnierdaten.bri"))
+                Assert.Equal({"8", "1", "7", "3"}, {r.ReadString(), r.ReadString(), r.ReadString(), r.ReadString()})
+            End Using
+            Using r As New BinaryReader(File.OpenRead(Ordner & "Startliste.bri"))
+                Assert.Equal(8, r.ReadInt32())
+                Assert.Equal({"1", "Frau Vor1 Name1", "01001"}, {r.ReadString(), r.ReadString(), r.ReadString()})
+            End Using
+            Assert.False(f.Visible)
+            Assert.Equal(21, s.PanBoards.Controls.Count)
+            Assert.True(File.Exists(Ordner & "Board21.bri"))
+            Assert.Equal({"Frau Name1", "Herr Gast"}, {s.DGVSiegliste.Rows(0).Cells(2).Value, s.DGVSiegliste.Rows(7).Cells(2).Value})
+            Assert.Equal("XXXXX", s.DGVSiegliste.Rows(7).Cells(8).Value)
+        Finally
+            s.Dispose()
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Scores_eines_Boards_geben_Matchpunkte_und_Zwischenstand()
+        Dim s = Eingerichtet()
+        Try
+            s.Button_click(s.PanBoards.Controls(0), EventArgs.Empty)
+            Dim Z = s.DGVScoreZet
+            Assert.Equal(3, Z.RowCount)
+            ' +50 für die erste Zeile, -150 für die zweite, über die Knöpfe der Scoretafel.
+            Aufrufen(s.Btm50, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            Aufrufen(s.Btm150, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+            Assert.Equal({"50", "-150"}, {Trim(Z.Rows(0).Cells(3).Value), Trim(Z.Rows(1).Cells(3).Value)})
+            Dim Sieger = {CInt(Z.Rows(0).Cells(1).Value), CInt(Z.Rows(0).Cells(2).Value), CInt(Z.Rows(1).Cells(4).Value), CInt(Z.Rows(1).Cells(5).Value)}
+            For Each Zeile As DataGridViewRow In s.DGVSiegliste.Rows
+                If Zeile.IsNewRow Then Continue For
+                Assert.Equal(If(Sieger.Contains(CInt(Zeile.Cells(1).Value)), 2, 0), CDbl(Zeile.Cells(3).Value))
+            Next
+            Assert.Contains(CInt(s.DGVSiegliste.Rows(0).Cells(1).Value), Sieger)
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
+End Class
