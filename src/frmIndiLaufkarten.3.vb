@@ -218,37 +218,39 @@ NaechsteRunde:
     ''' <summary>
     ''' Vier Laufkarten je Seite, zwei nebeneinander und zwei darunter, jede wie PrintDocument1 sie
     ''' druckt: DGVLaufkart mit lblNummer und die Raster 1 bis 3 mit lblNummer1 bis 3. Leere Raster
-    ''' bleiben frei. Eine Karte braucht etwa 370 x 590; auf einer kleiner gemessenen Seite (Mono
-    ''' mißt in Punkten) wird sie verkleinert.
+    ''' bleiben frei. Eine Karte braucht etwa 370 x 590; auf einer kleineren Seite wird sie
+    ''' verkleinert.
     ''' </summary>
     Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
-        Dim text10 As Font = New Font("Arial", 10, FontStyle.Regular)
-        Dim Text14y As Font = New Font("Arial", 14, FontStyle.Regular)
-        Dim text20 As Font = New Font("Arial", 20, FontStyle.Bold)
         Dim Graf As Graphics = e.Graphics
+        Dim Seite As RectangleF = Graf.VisibleClipBounds
+        ' Mono meldet beim Drucken keinen sichtbaren Bereich und zeichnet in Punkten (1/72 Zoll).
+        If Seite.Width = 0 Then Seite = New RectangleF(0, 0, e.PageBounds.Width * 0.72, e.PageBounds.Height * 0.72)
+        Dim f As Single = Math.Min(1, Math.Min(Seite.Width / 2 / 370, Seite.Height / 2 / 590))
+        Dim text10 As Font = New Font("Arial", 10 * f, FontStyle.Regular)
+        Dim Text14y As Font = New Font("Arial", 14 * f, FontStyle.Regular)
+        Dim text20 As Font = New Font("Arial", 20 * f, FontStyle.Bold)
         Dim Karten() As DataGridView = {DGVLaufkart, DGVLaufKart1, DGVLaufKart2, DGVLaufKart3}
         Dim Nummern() As Label = {lblNummer, lblNummer1, lblNummer2, lblNummer3}
-        Dim Fak As Single = Math.Min(1, Math.Min(e.PageBounds.Width / 2 / 370, e.PageBounds.Height / 2 / 590))
         For k = 0 To 3
             If Karten(k).RowCount < 2 Then Continue For
-            Graf.ResetTransform()
-            Graf.TranslateTransform((k Mod 2) * e.PageBounds.Width / 2, (k \ 2) * e.PageBounds.Height / 2)
-            Graf.ScaleTransform(Fak, Fak)
-            Graf.DrawString("Laufkarte" & "  " & "Individualturnier", text10, Brushes.Black, 105, 10)
-            Graf.DrawString(lblAnzSpieler.Text & "  Spieler/innen  " & lblAnzRunden.Text & " Runden  " & TBAnzBoRu.Text & " Boards/Runde", text10, Brushes.Black, 45, 25)
-            Graf.DrawString("Spieler/in Nr.", Text14y, Brushes.Black, 50, 54)
-            Graf.DrawString(Nummern(k).Text, text20, Brushes.Black, 180, 47)
-            Graf.DrawString("Runde" & " Tisch " & " " & "wo" & "     " & "mit" & "     " & "Gegner" & "   " & "Boards" & "      " & "B-Tausch", text10, Brushes.Black, 10, 86)
-            Graf.DrawString("_____________________________________________", text10, Brushes.Black, 10, 88)
-            Dim y As Single = 114
+            Dim x As Single = (k Mod 2) * Seite.Width / 2
+            Dim y As Single = (k \ 2) * Seite.Height / 2
+            Graf.DrawString("Laufkarte" & "  " & "Individualturnier", text10, Brushes.Black, x + 105 * f, y + 10 * f)
+            Graf.DrawString(lblAnzSpieler.Text & "  Spieler/innen  " & lblAnzRunden.Text & " Runden  " & TBAnzBoRu.Text & " Boards/Runde", text10, Brushes.Black, x + 45 * f, y + 25 * f)
+            Graf.DrawString("Spieler/in Nr.", Text14y, Brushes.Black, x + 50 * f, y + 54 * f)
+            Graf.DrawString(Nummern(k).Text, text20, Brushes.Black, x + 180 * f, y + 47 * f)
+            Graf.DrawString("Runde" & " Tisch " & " " & "wo" & "     " & "mit" & "     " & "Gegner" & "   " & "Boards" & "      " & "B-Tausch", text10, Brushes.Black, x + 10 * f, y + 86 * f)
+            Graf.DrawString("_____________________________________________", text10, Brushes.Black, x + 10 * f, y + 88 * f)
+            y = y + 114 * f
             For Zeile = 0 To Karten(k).RowCount - 1
                 Dim Spalten() As Single = {22, 60, 92, 135, 170, 230, 305}
                 For Spalte = 0 To 6
-                    Graf.DrawString(Karten(k).Rows(Zeile).Cells(Spalte).Value, text10, Brushes.Black, Spalten(Spalte), y)
+                    Graf.DrawString(Karten(k).Rows(Zeile).Cells(Spalte).Value, text10, Brushes.Black, x + Spalten(Spalte) * f, y)
                 Next
                 If Zeile = Karten(k).RowCount - 1 Then Exit For
-                Graf.DrawString("____________________________________________", text10, Brushes.Black, 10, y + 11)
-                y = y + 35
+                Graf.DrawString("____________________________________________", text10, Brushes.Black, x + 10 * f, y + 11 * f)
+                y = y + 35 * f
             Next
         Next
     End Sub
