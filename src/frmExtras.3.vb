@@ -1,6 +1,402 @@
 Partial Public Class frmExtras
     Inherits System.Windows.Forms.Form
 
+    Private Sub Btm1_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm1.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "1 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "1 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "1 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "1 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm1.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm2_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm2.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "2 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "2 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "2 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "2 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm2.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm3_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm3.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "3 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "3 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "3 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "3 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm3.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm4_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm4.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "4 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "4 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "4 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "4 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm4.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm5_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm5.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "5 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "5 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "5 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "5 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm5.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm6_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm6.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "6 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "6 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "6 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "6 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm6.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm7_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm7.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "7 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "7 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "7 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "7 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm7.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm8_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm8.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "8 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "8 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "8 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "8 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm8.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm9_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm9.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "9 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "9 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "9 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "9 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm9.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm10_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm10.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "10 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "10 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "10 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "10 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm10.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm11_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm11.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "11 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "11 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "11 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "11 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm11.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm12_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm12.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoPi &= "12 "
+            ca = NoPi
+            KartensymboleInReihe()
+            lblNordPik.Text = ca
+        ElseIf RBOst.Checked Then
+            OsPi &= "12 "
+            ca = OsPi
+            KartensymboleInReihe()
+            lblOstPik.Text = ca
+        ElseIf RBSued.Checked Then
+            SuPi &= "12 "
+            ca = SuPi
+            KartensymboleInReihe()
+            lblSüdPik.Text = ca
+        ElseIf RBWest.Checked Then
+            WePi &= "12 "
+            ca = WePi
+            KartensymboleInReihe()
+            lblWestPik.Text = ca
+        End If
+
+        Btm12.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
     ''' <summary>
     ''' Deals card 13 to the checked seat's Pik list. It is the only Pik card in this file: 14 to 26
     ''' go to Coeur, 27 to 39 to Karo, and 40 and 41 to Treff. The Handles clause ties the method to
@@ -1083,6 +1479,369 @@ Partial Public Class frmExtras
 
 
         Btm41.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm42_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm42.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "42 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "42 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "42 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "42 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm42.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm43_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm43.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "43 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "43 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "43 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "43 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm43.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm44_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm44.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "44 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "44 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "44 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "44 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm44.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm45_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm45.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "45 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "45 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "45 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "45 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm45.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm46_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm46.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "46 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "46 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "46 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "46 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm46.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm47_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm47.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "47 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "47 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "47 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "47 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm47.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm48_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm48.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "48 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "48 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "48 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "48 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm48.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm49_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm49.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "49 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "49 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "49 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "49 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm49.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm50_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm50.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "50 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "50 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "50 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "50 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm50.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm51_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm51.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "51 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "51 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "51 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "51 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm51.Visible = False
+
+        PrüfenoballeKartenverteiltsind()
+
+    End Sub
+
+    Private Sub Btm52_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btm52.Click
+        PrüfenoballeKartenverteiltsind()
+
+        If abc = 1 Then : Exit Sub : End If
+
+        If RBNord.Checked Then
+            NoTr &= "52 "
+            ca = NoTr
+            KartensymboleInReihe()
+            lblNordTreff.Text = ca
+        ElseIf RBOst.Checked Then
+            OsTr &= "52 "
+            ca = OsTr
+            KartensymboleInReihe()
+            lblOstTreff.Text = ca
+        ElseIf RBSued.Checked Then
+            SuTr &= "52 "
+            ca = SuTr
+            KartensymboleInReihe()
+            lblSüdTreff.Text = ca
+        ElseIf RBWest.Checked Then
+            WeTr &= "52 "
+            ca = WeTr
+            KartensymboleInReihe()
+            lblWestTreff.Text = ca
+        End If
+
+        Btm52.Visible = False
 
         PrüfenoballeKartenverteiltsind()
 
