@@ -78,6 +78,7 @@ Partial Class frmBoarderstellen
         Me.Controls.Add(Me.TBAnzBo)
         Me.Controls.Add(Me.BtmErstellen)
         Me.Name = "frmBoarderstellen"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Boardserie erstellen"
         Me.ResumeLayout(False)
         Me.PerformLayout()

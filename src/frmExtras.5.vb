@@ -134,7 +134,8 @@ Partial Public Class frmExtras
                 PanBoard.Controls(a - 1).BackColor = Color.White
             End If
         Next
-        LiBoBoards.Visible = True
+        LiBoBoards.Visible = LiBoBoards.Items.Count > 0
+        LiBoBoards.BringToFront()
     End Sub
 
     Private Sub LiBoBoards_Click(sender As Object, e As EventArgs) Handles LiBoBoards.Click
@@ -255,7 +256,11 @@ Partial Public Class frmExtras
     Private Sub LiBoHTML_Click(sender As Object, e As EventArgs) Handles LiBoHTML.Click
         If LiBoHTML.SelectedItem Is Nothing Then Exit Sub
         LiBoHTML.Visible = False
-        Process.Start(LW & "Alles Bridge 2.0\Boards\" & dirnam & "\" & LiBoHTML.SelectedItem)
+        Try
+            Process.Start(LW & "Alles Bridge 2.0\Boards\" & dirnam & "\" & LiBoHTML.SelectedItem)
+        Catch ex As Exception
+            MsgBox("Die Datei " & LiBoHTML.SelectedItem & " konnte nicht geöffnet werden.", MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     ''' <summary>
@@ -432,7 +437,7 @@ Partial Public Class frmExtras
         myGraphics.DrawString(dirnam & "   Board " & TBBoaNr.Text, Drucken, Brushes.Black, 50, 40)
         myGraphics.DrawString("Teiler: " & lblTei1.Text & "     Gefahr: " & lblGef1.Text, stdDruck, Brushes.Black, 50, 75)
         Dim Sitze() As String = {"Nord", "West", "Ost", "Süd"}
-        Dim PosX() As Single = {300, 80, 520, 300}
+        Dim PosX() As Single = {230, 50, 410, 230}
         Dim PosY() As Single = {110, 260, 260, 410}
         For i = 0 To 3
             myGraphics.DrawString(Sitze(i), Drucken, Brushes.Black, PosX(i), PosY(i))
@@ -443,16 +448,18 @@ Partial Public Class frmExtras
         Next
         Dim Zeile As Single = 560
         Dim Spalten() As Integer = {0, 1, 2, 3, 5, 6, 7}
-        Dim SpaltX() As Single = {60, 125, 215, 290, 370, 440, 530}
-        If DGVScoreZet.RowCount > 1 Then
-            myGraphics.DrawString("Spieler  Kontrakt  Ergebnis  Ausspiel  P-Nr NS  Score NS  P-Nr OW", stdDruck, Brushes.Black, 50, Zeile)
-            For Z = 0 To DGVScoreZet.RowCount - 2
-                Zeile += 22
-                For S = 0 To 6
+        Dim SpaltX() As Single = {40, 100, 175, 245, 315, 385, 460}
+        Dim Kopf() As String = {"Spieler", "Kontrakt", "Ergebnis", "Ausspiel", "P-Nr NS", "Score NS", "P-Nr OW"}
+        For Z = -1 To DGVScoreZet.RowCount - 2
+            For S = 0 To 6
+                If Z = -1 Then
+                    myGraphics.DrawString(Kopf(S), stdDruck, Brushes.Black, SpaltX(S), Zeile)
+                Else
                     myGraphics.DrawString(CStr(DGVScoreZet.Rows(Z).Cells(Spalten(S)).Value), stdDruck, Brushes.Black, SpaltX(S), Zeile)
-                Next
+                End If
             Next
-        End If
+            Zeile += 22
+        Next
     End Sub
 
     ''' <summary>
@@ -467,7 +474,7 @@ Partial Public Class frmExtras
         For Each Eintrag In LiBoBoards.Items
             LiBoBoLoesch.Items.Add(Eintrag)
         Next
-        LiBoBoLoesch.Items.Add("Serie " & dirnam)
+        LiBoBoLoesch.Items.Add("Ganze Serie " & dirnam)
         LiBoBoLoesch.Visible = True
         LiBoBoLoesch.BringToFront()
     End Sub
@@ -478,7 +485,7 @@ Partial Public Class frmExtras
         LiBoBoLoesch.Visible = False
         antwort = MsgBox(pruf & " löschen?", MsgBoxStyle.YesNo)
         If antwort <> MsgBoxResult.Yes Then Exit Sub
-        If pruf.StartsWith("Serie ") Then
+        If pruf.StartsWith("Ganze Serie ") Then
             subdir.Delete(True)
             dirnam = Nothing
             Nrx = 0

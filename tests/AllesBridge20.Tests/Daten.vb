@@ -34,3 +34,25 @@ Module Daten
         Return Path.Combine(Directory.GetCurrentDirectory(), programmPfad.Replace("\", "/"))
     End Function
 End Module
+
+''' <summary>Message boxes during an action: each is answered with its first button (Yes or OK) as a user would; their texts are returned.</summary>
+Module Meldungen
+    Function Beantworten(aktion As Action) As List(Of String)
+        Dim texte As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name <> "MessageBoxForm" Then Continue For
+                                   texte.Add(String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                   f.Controls.OfType(Of Button)().First().PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            aktion()
+        Finally
+            t.Stop()
+        End Try
+        Return texte
+    End Function
+End Module
