@@ -353,4 +353,15 @@ Partial Public Class frmBridgemate
         conn.Close()
     End Sub
 
+    'Der Tischlauf zum Schlüssel BS wird in Tisch eingetragen (Runde, Tisch, NS, OW, Boardsatz; nach Tischen sortiert).
+    Sub TischlaufNachTischenSortiert()
+        Dim Lauf(,) As Integer = PaarTischlauf.TischlaufErstellen(BS)
+        ReDim Tisch(Lauf.GetUpperBound(0), 4)
+        For i = 0 To Lauf.GetUpperBound(0)
+            For j = 0 To 4
+                Tisch(i, j) = Lauf(i, j)
+            Next
+        Next
+    End Sub
+
 End Class

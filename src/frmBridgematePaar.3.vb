@@ -309,4 +309,9 @@ Partial Public Class frmBridgematePaar
 
 #End Region
 
+    'Der Tischlauf zum Schlüssel BS wird in Tisch eingetragen (Runde, Tisch, NS, OW, Boardsatz; nach Tischen sortiert).
+    Sub TischlaufNachTischenSortiert()
+        Tisch = PaarTischlauf.TischlaufErstellen(BS)
+    End Sub
+
 End Class

@@ -443,4 +443,9 @@ Partial Public Class frmScoren
 
     End Sub
 
+    'Der Tischlauf zum Schlüssel BS wird in Tisch eingetragen (Runde, Tisch, NS, OW, Boardsatz; nach Tischen sortiert).
+    Sub TischlaufNachTischenSortiert()
+        Tisch = PaarTischlauf.TischlaufErstellen(BS)
+    End Sub
+
 End Class
