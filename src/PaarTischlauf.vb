@@ -1,14 +1,15 @@
 'Tischlauf der Paarturniere: aus dem Schlüssel BS = "BS" & Tische & Runden & Durchgang ("1" oder "2") werden für jeden Tisch
 'und jede Runde die Runde, der Tisch, das NS-Paar, das OW-Paar und der Boardsatz bestimmt (nach Tischen sortiert).
-'Mitchell (nicht mehr Runden als Tische): NS bleiben sitzen, OW wandern einen Tisch hoch, die Boards einen Tisch runter;
+'Mitchell (weniger Runden als Tische, bei ungerader Tischzahl auch gleich viele): NS bleiben sitzen, OW wandern einen Tisch hoch, die Boards einen Tisch runter;
 'bei gerader Tischzahl springen die OW-Paare nach der Hälfte der Tische einen Tisch weiter.
 'Howell (mehr Runden als Tische): jedes Paar trifft jedes andere höchstens einmal, spielt jeden Boardsatz einmal und in jeder
-'Runde spielt jeder Tisch einen anderen Satz. Der zweite Durchgang setzt die Runden des ersten fort.
+'Runde spielt jeder Tisch einen anderen Satz. Der zweite Durchgang ("2") setzt die Runden des ersten fort: gleicher Lauf,
+'Runden AnzRu + 1 bis 2 * AnzRu.
 Module PaarTischlauf
 
     Private AnzTi, AnzRu, AnzFest, Knoten As Integer
-    Private Belegt(), Diff(), Satz(), Spalte(), Gegner(,), Gespielt(,), Gesetzt(,) As Boolean
-    Private SatzRunde(,) As Integer
+    Private Belegt(), Diff(), Spalte(), Gegner(,), Gespielt(,), Gesetzt(,) As Boolean
+    Private Satz(), SatzRunde(,) As Integer
     Private Paare As List(Of Integer())
 
     Function TischlaufErstellen(ByVal BS As String) As Integer(,)
@@ -35,36 +36,36 @@ Module PaarTischlauf
             Return Lauf
         End If
 
-        'Howell zyklisch: die erste Runde wird gesucht, jede weitere Runde ist die vorige mit allen wandernden Paaren und
-        'Boardsätzen um eins weiter; AnzFest Paare bleiben an ihrem Tisch sitzen.
+        'Howell: zuerst zyklisch (die erste Runde wird gesucht, jede weitere Runde ist die vorige mit allen wandernden Paaren und
+        'Boardsätzen um eins weiter; AnzFest Paare bleiben an ihrem Tisch sitzen), sonst Runde für Runde. Wo es nicht anders geht
+        '(3 Tische mit 5 Runden, 8 mit 9, 12 mit 13), teilen sich Tische einer Runde einen Boardsatz, so wenige wie möglich.
         AnzFest = 2 * AnzTi - AnzRu
-        ReDim Belegt(AnzRu - 1), Diff(AnzRu - 1), Satz(AnzRu - 1), Spalte(AnzRu - 1)
-        Paare = New List(Of Integer())
-        Knoten = 0
-        If ZyklischSuchen(0) Then
-            For Ti = 1 To AnzTi
-                Dim P() As Integer = Paare(Ti - 1)
-                For Ru = 1 To AnzRu
-                    If P(1) < 0 Then
-                        Eintragen(Lauf, Ti, Ru, Ru0, AnzRu - P(1), (P(0) + Ru - 1) Mod AnzRu + 1, (P(2) + Ru - 1) Mod AnzRu + 1)
-                    Else
-                        Eintragen(Lauf, Ti, Ru, Ru0, (P(0) + Ru - 1) Mod AnzRu + 1, (P(1) + Ru - 1) Mod AnzRu + 1, (P(2) + Ru - 1) Mod AnzRu + 1)
-                    End If
-                Next
-            Next
-            Return Lauf
-        End If
-
-        'Gibt es keinen zyklischen Lauf, wird Runde für Runde gesucht; wo es nicht anders geht (3 Tische, 5 Runden), teilen sich
-        'Tische einer Runde einen Boardsatz, so wenige wie möglich.
         For Teilen = 0 To AnzTi * AnzRu
+            ReDim Belegt(AnzRu - 1), Diff(AnzRu - 1), Satz(AnzRu - 1), Spalte(AnzRu - 1)
+            Paare = New List(Of Integer())
+            Knoten = 0
+            If Teilen < 2 AndAlso ZyklischSuchen(0, Teilen) Then
+                For Ti = 1 To AnzTi
+                    Dim P() As Integer = Paare(Ti - 1)
+                    For Ru = 1 To AnzRu
+                        If P(1) < 0 Then
+                            Eintragen(Lauf, Ti, Ru, Ru0, AnzRu - P(1), (P(0) + Ru - 1) Mod AnzRu + 1, (P(2) + Ru - 1) Mod AnzRu + 1)
+                        Else
+                            Eintragen(Lauf, Ti, Ru, Ru0, (P(0) + Ru - 1) Mod AnzRu + 1, (P(1) + Ru - 1) Mod AnzRu + 1, (P(2) + Ru - 1) Mod AnzRu + 1)
+                        End If
+                    Next
+                Next
+                Return Lauf
+            End If
             ReDim Gegner(2 * AnzTi - 1, 2 * AnzTi - 1), Gespielt(2 * AnzTi - 1, AnzRu - 1), Gesetzt(AnzRu - 1, 2 * AnzTi - 1), SatzRunde(AnzRu - 1, AnzRu - 1)
             Paare = New List(Of Integer())
             Knoten = 0
-            If RundenSuchen(0, Teilen) Then Exit For
-        Next
-        For k = 0 To Paare.Count - 1
-            Eintragen(Lauf, k Mod AnzTi + 1, Paare(k)(0) + 1, Ru0, Paare(k)(1) + 1, Paare(k)(2) + 1, Paare(k)(3) + 1)
+            If RundenSuchen(0, Teilen) Then
+                For k = 0 To Paare.Count - 1
+                    Eintragen(Lauf, k Mod AnzTi + 1, Paare(k)(0) + 1, Ru0, Paare(k)(1) + 1, Paare(k)(2) + 1, Paare(k)(3) + 1)
+                Next
+                Return Lauf
+            End If
         Next
         Return Lauf
     End Function
@@ -80,10 +81,11 @@ Module PaarTischlauf
 
     'Paare() der ersten Runde: {wanderndes Paar, Gegner (kleiner 0: festes Paar), Boardsatz}; die Paare treffen sich in Runde r
     'als a + r und b + r an Satz c + r. Diff: schon vergebene Abstände zweier wandernder Paare, Spalte: a - c muss für alle
-    'wandernden Paare verschieden sein, damit jedes Paar jeden Satz genau einmal spielt.
-    Private Function ZyklischSuchen(ByVal Fest As Integer) As Boolean
+    'wandernden Paare verschieden sein, damit jedes Paar jeden Satz genau einmal spielt; Teilen: wie oft ein Satz noch ein
+    'zweites Mal vergeben werden darf.
+    Private Function ZyklischSuchen(ByVal Fest As Integer, ByVal Teilen As Integer) As Boolean
         Knoten += 1
-        If Knoten > 200000 Then Return False
+        If Knoten > 50000 Then Return False
         Dim a As Integer = Array.IndexOf(Belegt, False)
         If a < 0 Then Return Fest = AnzFest
         Belegt(a) = True
@@ -93,14 +95,15 @@ Module PaarTischlauf
                 For c = 0 To AnzRu - 1
                     Dim sa As Integer = (a - c + AnzRu) Mod AnzRu
                     Dim sb As Integer = (b - c + AnzRu) Mod AnzRu
-                    If Not Satz(c) AndAlso Not Spalte(sa) AndAlso (b < 0 OrElse Not Spalte(sb)) Then
-                        Satz(c) = True
+                    Dim t As Integer = If(Satz(c) > 0, 1, 0)
+                    If t <= Teilen AndAlso Not Spalte(sa) AndAlso (b < 0 OrElse Not Spalte(sb)) Then
+                        Satz(c) += 1
                         Spalte(sa) = True
                         If b >= 0 Then Spalte(sb) = True
                         Paare.Add({a, If(b < 0, -1 - Fest, b), c})
-                        If ZyklischSuchen(If(b < 0, Fest + 1, Fest)) Then Return True
+                        If ZyklischSuchen(If(b < 0, Fest + 1, Fest), Teilen - t) Then Return True
                         Paare.RemoveAt(Paare.Count - 1)
-                        Satz(c) = False
+                        Satz(c) -= 1
                         Spalte(sa) = False
                         If b >= 0 Then Spalte(sb) = False
                     End If
@@ -116,7 +119,7 @@ Module PaarTischlauf
     'vergeben werden darf.
     Private Function RundenSuchen(ByVal Ru As Integer, ByVal Teilen As Integer) As Boolean
         Knoten += 1
-        If Knoten > 200000 Then Return False
+        If Knoten > 50000 Then Return False
         If Ru = AnzRu Then Return True
         Dim a As Integer = 0
         Do While a < 2 * AnzTi AndAlso Gesetzt(Ru, a)
