@@ -123,4 +123,126 @@ Partial Public Class frmLaufkartenPaar
         DGVLaufkart.Visible = True
         PanDruck.Visible = True
     End Sub
+    'Die Laufkarte LKNum (und in der 2. Abteilung LKNum2) wird aus dem Tischlauf erstellt.
+    Sub LaufkartenErstellenErsteUndZweiteAbteilung()
+        If Not IsNumeric(TBAnzBoRu.Text) Then
+            MsgBox("Die Anzahl Boards pro Runde muss eine Zahl sein!", vbCritical)
+            TBAnzBoRu.Focus()
+            Exit Sub
+        End If
+        LaufkarteFuellen(DGVTiLauf, DGVLaufkart, LKNum)
+        lblLKNum1.Text = LKNum
+        If InStr(lblTurnier.Text, "2 Abt") Then
+            LaufkarteFuellen(DGVTiLauf2, DGVLaufKartAbt2, LKNum2)
+            lblLKNum2.Text = LKNum2
+        End If
+    End Sub
+
+    'Runde für Runde die Zeile des Tischlaufs, in der das Paar Nr als NS oder OW sitzt; Tausch: ein anderer Tisch, der in
+    'derselben Runde denselben Boardsatz spielt.
+    Sub LaufkarteFuellen(ByVal DGVTi As DataGridView, ByVal DGVKarte As DataGridView, ByVal Nr As Integer)
+        Dim AnzBo As Integer = CInt(TBAnzBoRu.Text)
+        Dim Tausch As String
+        DGVKarte.Rows.Clear()
+        For Ru = 1 To 2 * CInt(DGVMöglTur.CurrentRow.Cells(2).Value)
+            For i = 0 To DGVTi.RowCount - 2
+                If DGVTi.Rows(i).Cells(4).Value = Ru And (DGVTi.Rows(i).Cells(0).Value = Nr Or DGVTi.Rows(i).Cells(1).Value = Nr) Then
+                    Tausch = Nothing
+                    For j = 0 To DGVTi.RowCount - 2
+                        If j <> i And DGVTi.Rows(j).Cells(4).Value = Ru And DGVTi.Rows(j).Cells(2).Value = DGVTi.Rows(i).Cells(2).Value Then
+                            Tausch = "m.Ti." & DGVTi.Rows(j).Cells(3).Value
+                        End If
+                    Next
+                    If DGVTi.Rows(i).Cells(0).Value = Nr Then
+                        DGVKarte.Rows.Add(Ru, DGVTi.Rows(i).Cells(3).Value, "NS", DGVTi.Rows(i).Cells(1).Value, (DGVTi.Rows(i).Cells(2).Value - 1) * AnzBo + 1 & "-" & DGVTi.Rows(i).Cells(2).Value * AnzBo, Tausch)
+                    Else
+                        DGVKarte.Rows.Add(Ru, DGVTi.Rows(i).Cells(3).Value, "OW", DGVTi.Rows(i).Cells(0).Value, (DGVTi.Rows(i).Cells(2).Value - 1) * AnzBo + 1 & "-" & DGVTi.Rows(i).Cells(2).Value * AnzBo, Tausch)
+                    End If
+                End If
+            Next
+        Next
+    End Sub
+
+    'Die Liste der Turniere wird wieder angezeigt.
+    Private Sub lblMöglTur_Click(sender As Object, e As EventArgs) Handles lblMöglTur.Click
+        DGVMöglTur.Visible = True
+    End Sub
+
+    'Die angezeigte Laufkarte (und die der 2. Abteilung) wird gedruckt.
+    Private Sub BtmEinzDruck_Click(sender As Object, e As EventArgs) Handles BtmEinzDruck.Click
+        PrintDocument1.DefaultPageSettings.Landscape = True
+        PrintDocument1.Print()
+        If InStr(lblTurnier.Text, "2 Abt") Then
+            PrintDocument2.DefaultPageSettings.Landscape = True
+            PrintDocument2.Print()
+        End If
+    End Sub
+
+    'Alle Laufkarten werden gedruckt, vier auf einer Seite, danach wird wieder die angezeigte Laufkarte erstellt.
+    Private Sub BtmAllDruck_Click(sender As Object, e As EventArgs) Handles BtmAllDruck.Click
+        Dim Gezeigt As Integer = LKNum
+        LKNr = CInt(TBErstLKNum.Text)
+        LKNr2 = LKNr + CInt(DGVMöglTur.CurrentRow.Cells(1).Value) - 1
+        PrintDocument3.DefaultPageSettings.Landscape = True
+        PrintDocument3.Print()
+        If InStr(lblTurnier.Text, "2 Abt") Then
+            LKNr = CInt(TBErstLKNum.Text)
+            PrintDocument4.DefaultPageSettings.Landscape = True
+            PrintDocument4.Print()
+        End If
+        LKNum = Gezeigt
+        LKNum2 = Gezeigt + 100
+        LaufkartenErstellenErsteUndZweiteAbteilung()
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        LaufkarteDrucken(e.Graphics, DGVLaufkart, LKNum, 10)
+    End Sub
+
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        LaufkarteDrucken(e.Graphics, DGVLaufKartAbt2, LKNum2, 10)
+    End Sub
+
+    Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
+        AlleLaufkartenSeite(e, DGVLaufkart, 0)
+    End Sub
+
+    Private Sub PrintDocument4_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument4.PrintPage
+        AlleLaufkartenSeite(e, DGVLaufKartAbt2, 100)
+    End Sub
+
+    'Eine Seite mit bis zu vier Laufkarten ab LKNr; weitere Seiten, bis LKNr2 gedruckt ist.
+    Sub AlleLaufkartenSeite(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal DGVKarte As DataGridView, ByVal Abt As Integer)
+        For AnzDruKa = 0 To 3
+            LKNum = LKNr
+            LKNum2 = LKNr + 100
+            LaufkartenErstellenErsteUndZweiteAbteilung()
+            LaufkarteDrucken(e.Graphics, DGVKarte, LKNr + Abt, 10 + 285 * AnzDruKa)
+            LKNr += 1
+            If LKNr > LKNr2 Then Exit For
+        Next
+        e.HasMorePages = LKNr <= LKNr2
+    End Sub
+
+    'Eine Laufkarte wird ab der Spalte x gedruckt.
+    Sub LaufkarteDrucken(ByVal gr As Graphics, ByVal DGVKarte As DataGridView, ByVal Nr As Integer, ByVal x As Single)
+        fnt = New Font("Arial", 10, FontStyle.Regular)
+        fnt1 = New Font("Arial", 14, FontStyle.Regular)
+        fnt2 = New Font("Arial", 20, FontStyle.Bold)
+        fnt3 = New Font("Arial", 8, FontStyle.Regular)
+        gr.DrawString("Laufkarte Paarturnier - " & lblTurnier.Text, fnt3, Brushes.Black, x, 10)
+        gr.DrawString(lblAnzTi.Text & "  " & lblAnzPa.Text & "  " & lblAnzRun.Text & "  " & TBAnzBoRu.Text & " Boards/Runde", fnt3, Brushes.Black, x, 25)
+        gr.DrawString("Paar Nr.", fnt1, Brushes.Black, x + 40, 54)
+        gr.DrawString(Nr, fnt2, Brushes.Black, x + 130, 47)
+        gr.DrawString("Runde  Tisch   wo   Gegner   Boards    Tausch", fnt, Brushes.Black, x, 86)
+        gr.DrawString("_____________________________________", fnt, Brushes.Black, x, 88)
+        ypos = 114
+        For Zeile = 0 To DGVKarte.RowCount - 2
+            For Spalte = 0 To 5
+                gr.DrawString(CStr(DGVKarte.Rows(Zeile).Cells(Spalte).Value), fnt, Brushes.Black, x + {12, 55, 90, 130, 170, 225}(Spalte), ypos)
+            Next
+            gr.DrawString("_____________________________________", fnt, Brushes.Black, x, ypos + 11)
+            ypos += 35
+        Next
+    End Sub
 End Class
