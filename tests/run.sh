@@ -10,6 +10,8 @@ if [ -z "$DISPLAY" ]; then
     sleep 1
 fi
 sh "$here/stubs/printer.sh"
+# BMPro where Mono looks for it (the template Brimat1.mdb is built by the tests' setup)
+install -D -m 755 "$here/stubs/BMPro.sh" "/Bridgemate Pro/BMPro.exe" || echo "BMPro-Stand-in nicht installiert" >&2
 settings="$(mktemp --suffix=.runsettings)"
 cat > "$settings" <<XML
 <RunSettings><RunConfiguration><DisableParallelization>true</DisableParallelization>

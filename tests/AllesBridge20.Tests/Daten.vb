@@ -2,11 +2,14 @@ Imports System.Reflection
 
 ''' <summary>Test helpers: a fresh data folder as the working directory, and calls of a form's private handlers.</summary>
 Module Daten
-    ''' <summary>Makes an empty data folder with "C:\Alles Bridge 2.0" in it and makes it the working directory.</summary>
+    ''' <summary>Makes an empty data folder with "C:\Alles Bridge 2.0" in it and makes it the working directory;
+    ''' the Bridgemate template Brimat1.mdb in it is built from stubs/Brimat1.sql with sqlite3.</summary>
     Function NeuerDatenordner() As String
         Dim d = Path.Combine(Path.GetTempPath(), "abtest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Path.Combine(d, "C:", "Alles Bridge 2.0"))
         Directory.SetCurrentDirectory(d)
+        Dim schema = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/Brimat1.sql"))
+        Diagnostics.Process.Start("sqlite3", """C:/Alles Bridge 2.0/Brimat1.mdb"" "".read '" & schema & "'""").WaitForExit()
         Return d
     End Function
 
