@@ -2,8 +2,9 @@
 # Stand-in for the Bridgemate devices at the tables: writes into a .bws what they would send to
 # BMPro, for the rounds and boards that its RoundData holds.
 #   sh stubs/bridgemates.sh DATEI.bws [LETZTE_RUNDE]
-# - PlayerNumbers: the players' names per seat N, S, E, W of every table (seating of round 1),
-#   Updated = $BM_UPDATED (default 0).
+# - PlayerNumbers: the players per seat N, S, E, W of every table (seating of round 1): the
+#   members of PlayerNames in turn (number and name), then made-up names; Updated = $BM_UPDATED
+#   (default 0).
 # - ReceivedData: one result per table, round and board (up to LETZTE_RUNDE, default all): the
 #   declarer's seat [NS/EW], the contract ("4 S", "3 NT x", "PASS") and the result ("=", "+1", "-2").
 #   The results follow from board, table and round, so a movement always gets the same results.
@@ -19,11 +20,14 @@ WITH vorname(i, n) AS (VALUES (0,'Anna'),(1,'Bernd'),(2,'Clara'),(3,'Dieter'),(4
         (12,'Klein'),(13,'Wolf'),(14,'Neumann'),(15,'Schwarz'),(16,'Braun'),(17,'Zimmermann'),
         (18,'Krüger'),(19,'Hartmann')),
     sitz(r, d) AS (VALUES (0,'N'),(1,'S'),(2,'E'),(3,'W')),
-    platz AS (SELECT DISTINCT [Section] AS s, [Table] AS t, d, r, (([Section] - 1) * 60 + ([Table] - 1) * 4 + r) AS k
-        FROM RoundData, sitz WHERE Round = 1)
+    tisch AS (SELECT DISTINCT [Section] AS s, [Table] AS t FROM RoundData WHERE Round = 1),
+    platz AS (SELECT s, t, d, ROW_NUMBER() OVER (ORDER BY s, t, r) - 1 AS k FROM tisch, sitz),
+    mitglied AS (SELECT ID, Name, ROW_NUMBER() OVER (ORDER BY ID) - 1 AS k FROM PlayerNames)
 INSERT INTO PlayerNumbers ([Section], [Table], Direction, Number, Name, Updated, TimeLog, Processed)
-SELECT s, t, d, CAST(1000 + k AS TEXT), vorname.n || ' ' || nachname.n, ${BM_UPDATED:-0}, datetime('now'), 0
-FROM platz JOIN vorname ON vorname.i = k % 10 JOIN nachname ON nachname.i = (k / 10 + k) % 20
+SELECT s, t, d, COALESCE(mitglied.ID, 1000 + platz.k), COALESCE(mitglied.Name, vorname.n || ' ' || nachname.n),
+    ${BM_UPDATED:-0}, datetime('now'), 0
+FROM platz JOIN vorname ON vorname.i = platz.k % 10 JOIN nachname ON nachname.i = (platz.k / 10 + platz.k) % 20
+    LEFT JOIN mitglied ON mitglied.k = platz.k
 WHERE NOT EXISTS (SELECT 1 FROM PlayerNumbers p WHERE p.[Section] = s AND p.[Table] = t AND p.Direction = d);
 
 WITH RECURSIVE spiel(s, t, r, ns, ew, b, hoch) AS (
