@@ -303,7 +303,7 @@ Partial Public Class frmPaarturnier
             End If
 
             For e = 0 To DGVScoreZet.RowCount - 2
-                If pruf3(9) = "leer" Then
+                If pruf3(9) = "leer" Or pruf3(9) = "0" Then
                 Else
                     ' From row zae4 on, columns 1 and 3 swap. With zae4 = 2, rows 0 and 1 stay as
                     ' they are and the later rows swap.

@@ -14,9 +14,9 @@ Partial Public Class frmPaarturnier
         If Dat.Exists = True Then                                                                                                                                                                         'Wenn es die Datei giebt
             ' StaPa is set to 2 (results mode) before the scoring window is shown.
             StaPa = 2                                                                                              'Status weiss als nser man dass ein Ergebnis geöffnet werden soll
-            ' The scoring window is shown before this window closes.
+            ' The scoring window reads this window's fields, so this window is hidden, not closed.
             frmScoren.Show()                                                                                                                                                                              'soll das "scoren-set-kontort" aufgemacht werden
-            Me.Close()                                                                                                                                                                                    'Dieses Fenster schliessen
+            Me.Hide()                                                                                                                                                                                     'Dieses Fenster verstecken
         Else                                                                                                                                                                                              'wenn es sie aber nicht giebt
             MsgBox("Für dieses Turnier sind keine Ergebnisse vorhanden!", vbCritical)                                                                                                                     'soll eine Fehlermeldung erscheinen
         End If

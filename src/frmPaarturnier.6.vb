@@ -552,38 +552,76 @@ Partial Public Class frmPaarturnier
             MsgBox("Es ist keine Startliste vorhanden", MsgBoxStyle.Critical)
             Exit Sub
         End If
+        'Startliste nach Paar-Nr., Spielerliste nach Namen und, wenn eingegeben, die Turnierdaten
         kontr = 0
         PrintDocument1.Print()
+        cdru = 0
+        PrintDocument2.Print()
+        If IsNumeric(TBAnzTisch.Text) Then
+            ddru = 0
+            PrintDocument3.Print()
+        End If
     End Sub
 
-    ''' <summary>The start list: club name, tournament name, then pair number, names and DBV IDs, 40 pairs a page.</summary>
-    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim f As Graphics = e.Graphics
+    ''' <summary>
+    ''' Prints club name and title, then the rows from index Nr on in the given columns; Nr moves
+    ''' on, and HasMorePages is set while rows are left.
+    ''' </summary>
+    Sub ListeDrucken(ByVal e As Printing.PrintPageEventArgs, ByVal Titel As String, ByVal Zeilen As List(Of String()), ByVal Spalten() As Single, ByRef Nr As Integer)
         Dim font12 As New Font("Arial", 11, FontStyle.Regular)
         Dim fontHead As New Font("Arial", 14, FontStyle.Bold)
-        Dim y As Single = 90
+        Dim y As Single = 100
         st = New IO.FileStream(LW & "Alles Bridge 2.0\Einstellungen.bri", IO.FileMode.Open, IO.FileAccess.Read)
         Br = New IO.BinaryReader(st)
         Clubname = Br.ReadString()
         Br.Close()
-        f.DrawString(Clubname, fontHead, Brushes.Black, 60, 30)
-        f.DrawString("Startliste:  " & TBTurNam.Text, fontHead, Brushes.Black, 60, 55)
-        f.DrawString("P-Nr   Paarnamen                                                              ID 1         ID 2", font12, Brushes.Black, 60, y)
-        f.DrawString("____________________________________________________________________", font12, Brushes.Black, 60, y + 2)
-        y += 28
-        Do While kontr <= DGVStartPaare.RowCount - 2
-            f.DrawString(CStr(DGVStartPaare.Rows(kontr).Cells(0).Value), font12, Brushes.Black, 65, y)
-            f.DrawString(CStr(DGVStartPaare.Rows(kontr).Cells(1).Value), font12, Brushes.Black, 110, y)
-            f.DrawString(CStr(DGVStartPaare.Rows(kontr).Cells(2).Value), font12, Brushes.Black, 560, y)
-            f.DrawString(CStr(DGVStartPaare.Rows(kontr).Cells(3).Value), font12, Brushes.Black, 650, y)
+        e.Graphics.DrawString(Clubname, fontHead, Brushes.Black, 60, 30)
+        e.Graphics.DrawString(Titel, fontHead, Brushes.Black, 60, 55)
+        Do While Nr < Zeilen.Count
+            For i As Integer = 0 To Zeilen(Nr).Length - 1
+                e.Graphics.DrawString(Zeilen(Nr)(i), font12, Brushes.Black, Spalten(i), y)
+            Next
             y += 24
-            kontr += 1
-            If y > 1080 And kontr <= DGVStartPaare.RowCount - 2 Then
+            Nr += 1
+            If y > 1060 And Nr < Zeilen.Count Then
                 e.HasMorePages = True
                 Exit Sub
             End If
         Loop
         e.HasMorePages = False
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Zeilen As New List(Of String()) From {New String() {"P-Nr", "Paarnamen", "ID 1", "ID 2"}}
+        For i As Integer = 0 To DGVStartPaare.RowCount - 2
+            Zeilen.Add({CStr(DGVStartPaare.Rows(i).Cells(0).Value), CStr(DGVStartPaare.Rows(i).Cells(1).Value), CStr(DGVStartPaare.Rows(i).Cells(2).Value), CStr(DGVStartPaare.Rows(i).Cells(3).Value)})
+        Next
+        ListeDrucken(e, "Startliste:  " & TBTurNam.Text, Zeilen, {60, 110, 470, 540}, kontr)
+    End Sub
+
+    Private Sub PrintDocument2_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
+        'jeder Spieler mit seiner Paar-Nr., nach Namen sortiert
+        Dim Spieler As New List(Of String())
+        For i As Integer = 0 To DGVStartPaare.RowCount - 2
+            For Each Name As String In Split(CStr(DGVStartPaare.Rows(i).Cells(1).Value), " - ")
+                Spieler.Add({Name, CStr(DGVStartPaare.Rows(i).Cells(0).Value)})
+            Next
+        Next
+        Dim Zeilen As New List(Of String()) From {New String() {"Name", "P-Nr"}}
+        Zeilen.AddRange(Spieler.OrderBy(Function(z) Mid(z(0), InStr(z(0), " ") + 1)))
+        ListeDrucken(e, "Spielerliste:  " & TBTurNam.Text, Zeilen, {60, 400}, cdru)
+    End Sub
+
+    Private Sub PrintDocument3_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
+        Dim Zeilen As New List(Of String()) From {
+            New String() {"Abteilung", TBAnzAbt.Text & " von " & TBAnzAbtGes.Text},
+            New String() {"Movement", If(RBAbtHowell.Checked, "Howell", "Mitchell")},
+            New String() {"Wertung", TBxFach.Text & "-fach"},
+            New String() {"Anzahl Tische", TBAnzTisch.Text},
+            New String() {"Anzahl Runden", TBAnzRu.Text},
+            New String() {"Anzahl Boards pro Runde", TBAnzBoRu.Text},
+            New String() {"Fehlendes Paar", TBFehlPaar.Text}}
+        ListeDrucken(e, "Turnierdaten:  " & TBTurNam.Text, Zeilen, {60, 300}, ddru)
     End Sub
 #End Region
 
