@@ -101,8 +101,8 @@ Partial Public Class frmJahresdurchschnitt
                 Bw.Write(TBJahr.Text)
                 Bw.Close()
                 Dat = New FileInfo(LW & "Alles Bridge 2.0\Listen\ProzPlatzList\Prozent" & TBJahr.Text & ".bri")
-                ' Without a percentage file for the year, nothing is loaded or listed, even if a
-                ' places file exists.
+                ' Without a percentage file for the year, nothing is loaded, even if a places
+                ' file exists; the tournament list is shown either way.
                 If Dat.Exists = True Then
                     ProzentelisteEinlesen()
                     Dim Diro1 As DirectoryInfo
@@ -125,6 +125,7 @@ Partial Public Class frmJahresdurchschnitt
                     ' not remain.
                     ListeDerTurniereErstellenUndEinblenden()
                 Else
+                    ListeDerTurniereErstellenUndEinblenden()
                 End If
             Else
             End If

@@ -171,7 +171,7 @@ Partial Public Class frmJahresdurchschnitt
             Next
             For dm = 1 To DGVLimit.RowCount - 1
                 DGVLimit.Rows(dm).Cells(0).Value = CStr(dm) & "."
-                If dm > 1 Then If DGVLimit.Rows(dm).Cells(3).Value = DGVLimit.Rows(dm - 1).Cells(3).Value Then DGVLimit.Rows(dm).Cells(0).Value = DGVLimit.Rows(dm - 1).Cells(0).Value
+                If dm > 1 Then If DGVLimit.Rows(dm).Cells(4).Value = DGVLimit.Rows(dm - 1).Cells(4).Value Then DGVLimit.Rows(dm).Cells(0).Value = DGVLimit.Rows(dm - 1).Cells(0).Value
             Next
             DGVLimit.Rows(DGVLimit.RowCount - 1).Height = 1
             DGVMitGliNam.Visible = False
