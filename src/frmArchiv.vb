@@ -284,16 +284,16 @@ Public Class frmArchiv
                 ' Listet alle Datein in einem Verzeichnis
                 Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\" & LiBoSichListen.SelectedItem.ToString)
                 For Each dir In Diro.GetFiles()
-                    ' The items are FileInfo/DirectoryInfo objects; the click handler treats their
-                    ' ToString as the bare name.
-                    LiBoTurzurck.Items.Add(dir)
+                    ' The items are the bare names, which the click handler joins to the paths
+                    ' (ToString of a FileInfo/DirectoryInfo is the full path under Mono).
+                    LiBoTurzurck.Items.Add(dir.Name)
                 Next
             Else
                 Dim dir As DirectoryInfo
                 ' Listet alle Datein in einem Verzeichnis
                 Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\" & LiBoSichListen.SelectedItem.ToString)
                 For Each dir In Diro.GetDirectories()
-                    LiBoTurzurck.Items.Add(dir)
+                    LiBoTurzurck.Items.Add(dir.Name)
                 Next
             End If
             LiBoTurzurck.Visible = True
