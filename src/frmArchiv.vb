@@ -23,6 +23,9 @@ Public Class frmArchiv
         ' LW is put directly in front of "Alles Bridge 2.0\", so it must end with a path
         ' separator.
         LW = frmStart.LW
+        ' The club point lists' folder is scanned when a name box is left; it exists only once the
+        ' club point window has been opened.
+        System.IO.Directory.CreateDirectory(LW & "Alles Bridge 2.0\Listen\Clubpunktsammler")
 
         TBTurSich.Text = "Turniersicherung" & Today.Year
         TBCPSich.Text = "CPListensicherung" & Today.Year

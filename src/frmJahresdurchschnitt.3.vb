@@ -11,7 +11,7 @@ Partial Public Class frmJahresdurchschnitt
 
         ' RowCount - 2 leaves out the last row, which is shrunk to 1 pixel below.
         For am = 0 To DGVPlätze.RowCount - 2
-            DGVPlätze.Rows(am).Cells(3).Value = Nothing
+            DGVPlätze.Rows(am).Cells(3).Value = 0
             For bm = 4 To DGVPlätze.Columns.Count - 1
                 If DGVPlätze.Rows(am).Cells(bm).Value <> Nothing Then DGVPlätze.Rows(am).Cells(3).Value += 1
             Next
