@@ -7,8 +7,8 @@ Partial Public Class frmScoren
     ''' </summary>
     Sub NullMPPruefen()
         For i As Integer = 0 To DGVScoreZet.RowCount - 1
-            If DGVScoreZet.Rows(i).Cells(0).Value = "leer" Then DGVScoreZet.Rows(i).Cells(0).Value = Nothing
-            If DGVScoreZet.Rows(i).Cells(4).Value = "leer" Then DGVScoreZet.Rows(i).Cells(4).Value = Nothing
+            If CStr(DGVScoreZet.Rows(i).Cells(0).Value) = "leer" Then DGVScoreZet.Rows(i).Cells(0).Value = Nothing
+            If CStr(DGVScoreZet.Rows(i).Cells(4).Value) = "leer" Then DGVScoreZet.Rows(i).Cells(4).Value = Nothing
             ' Both cells empty: the row stays empty, and the rounding below skips it because both
             ' are Nothing.
             If DGVScoreZet.Rows(i).Cells(0).Value = Nothing And DGVScoreZet.Rows(i).Cells(4).Value = Nothing Then

@@ -345,7 +345,7 @@ Partial Public Class frmScoren
                             DGVTiLaufRunden.Rows.Clear()
                         Next
 
-                    ElseIf bf = 2 And pruf1(1) = 2 And pruf2(3) = True Then
+                    ElseIf pruf2(3) = True Then
                         If pruf2(3) = True Then MitchellBoardsGemaeßAbteilungErstellenAlle()
 
 

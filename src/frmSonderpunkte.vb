@@ -12,7 +12,7 @@ Public Class frmSonderpunkte
     Dim sonder, Abtson, Abtson1, Abtson2, Abtson3 As Integer
     Public LW As String
     Private Sub frmSonderpunkte_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        LW = frmPaarturnier.LW
+        LW = frmScoren.LW
         TBPaarNr.Focus()
     End Sub
 
@@ -64,21 +64,21 @@ Public Class frmSonderpunkte
                     Exit For
                 End If
             Next
-            st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmPaarturnier.TBTurNam.Text & "\Siegerliste.bri", FileMode.OpenOrCreate, FileAccess.Write)
+            st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmScoren.Turnam & "\Siegerliste.bri", FileMode.OpenOrCreate, FileAccess.Write)
             Bw = New BinaryWriter(st)
-            ' The file holds the tournament name, a row count, then 14 strings per row.
-            Bw.Write(frmPaarturnier.TBTurNam.Text)
+            ' The file holds a row count, then 14 strings per row, as frmScoren reads it.
             Bw.Write(frmScoren.DGVSiegliste.RowCount - 1)
-            For i = 0 To (frmScoren.DGVSiegliste.RowCount - 1)
+            For i = 0 To (frmScoren.DGVSiegliste.RowCount - 2)
                 For j = 0 To 13
                     ' A null cell cannot be written as a string, so "leer" stands in for it and is
                     ' cleared again right after writing.
                     If frmScoren.DGVSiegliste.Rows(i).Cells(j).Value = Nothing Then frmScoren.DGVSiegliste.Rows(i).Cells(j).Value = "leer"
-                    Bw.Write(frmScoren.DGVSiegliste.Rows(i).Cells(j).Value)
+                    Bw.Write(CStr(frmScoren.DGVSiegliste.Rows(i).Cells(j).Value))
                     If CStr(frmScoren.DGVSiegliste.Rows(i).Cells(j).Value) = "leer" Then frmScoren.DGVSiegliste.Rows(i).Cells(j).Value = Nothing
                 Next j
             Next i
             Bw.Close()
+            frmScoren.SiegerlisteSpaltenSichern()
         End If
     End Sub
 

@@ -1,0 +1,84 @@
+''' <summary>Pair scoring (frmScoren): matchpoints of a board, the ranking with a sit-out upgrade, the saved ranking.</summary>
+Public Class ScorenTests
+    ''' <summary>A scoring window for the tournament "Test" in a fresh data folder, without its Load.</summary>
+    Private Function Scoring() As frmScoren
+        NeuerDatenordner()
+        Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Test"))
+        Dim f As New frmScoren()
+        f.LW = "C:\"
+        f.Turnam = "Test"
+        f.GetType().GetField("dfDat", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, "Test")
+        Return f
+    End Function
+
+    ''' <summary>Scores the rows (NS pair, score, OW pair) as one board and returns "NS/OW" matchpoints per row.</summary>
+    Private Function Board(f As frmScoren, ParamArray zeilen() As Object) As String()
+        f.DGVScoreZet.Rows.Clear()
+        For i = 0 To zeilen.Length - 1 Step 3
+            f.DGVScoreZet.Rows.Add(Nothing, zeilen(i), zeilen(i + 1), zeilen(i + 2), Nothing)
+        Next
+        Aufrufen(f, "Boardscoren")
+        Return Enumerable.Range(0, f.DGVScoreZet.RowCount - 1).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray()
+    End Function
+
+    <Fact>
+    Sub Matchpunkte_mit_Gleichstand()
+        Using f = Scoring()
+            Assert.Equal({"6/0,0", "3/3", "3/3", "0,0/6"}, Board(f, 1, "100", 6, 2, "50", 7, 3, "50", 8, 4, "-200", 9))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Matchpunkte_mit_fehlendem_Paar_auf_die_volle_Zahl_hochgerechnet()
+        Using f = Scoring()
+            ' three results against each other (top 4), raised by 4/3 to the top of 6
+            Assert.Equal({"5,3/0,7", "/", "2,7/3,3", "0,7/5,3"}, Board(f, 1, "200", 6, 2, "Paar fehlt", 7, 3, "100", 8, 4, "-50", 9))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Splitscore_NS_aus_dem_ersten_OW_aus_dem_zweiten_Score()
+        Using f = Scoring()
+            Assert.Equal({"4/4", "6/0,0", "2/2", "0,0/6"}, Board(f, 1, "100&-100", 6, 2, "200", 7, 3, "50", 8, 4, "-200", 9))
+            Assert.Equal("100&-100", f.DGVScoreZet.Rows(0).Cells(2).Value)
+        End Using
+    End Sub
+    ''' <summary>Writes Board(nr).bri in the layout frmScoren reads: count, then NS-MP, NS pair, score, OW pair, OW-MP.</summary>
+    Private Sub BoardDatei(nr As Integer, ParamArray zeilen() As Object)
+        Using w As New BinaryWriter(File.Create(Datei("C:\Alles Bridge 2.0\Turnier\Test\Board" & nr & ".bri")))
+            w.Write(zeilen.Length \ 5)
+            For i = 0 To zeilen.Length - 1
+                If i Mod 5 = 1 Or i Mod 5 = 3 Then w.Write(CInt(zeilen(i))) Else w.Write(CStr(zeilen(i)))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Siegerliste_mit_Aufwertung_Sonderpunkten_und_Prozent_gesichert_und_gelesen()
+        Using f = Scoring()
+            BoardDatei(1, "4", 1, "100", 4, "0", "0", 2, "-100", 5, "4", "2", 3, "50", 6, "2")
+            BoardDatei(2, "2", 1, "200", 5, "0", "0", 2, "-50", 4, "2")
+            f.GesBoard = 2
+            For b = 1 To 2
+                f.PanBoards.Controls.Add(New Button With {.BackColor = Drawing.Color.White})
+            Next
+            For p = 1 To 6
+                f.DGVSiegliste.Rows.Add(Nothing, p, "Paar " & p, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, If(p = 3 Or p = 6, "1", Nothing), If(p = 2, "0,5", Nothing), Nothing, Nothing)
+            Next
+            Aufrufen(f, "SiegerlisteMitFertigenBoardsErstellen")
+            Aufrufen(f, "SiegerlisteSortMitRang")
+            Dim zeile = Function(r As Integer) String.Join(" ", Enumerable.Range(0, 7).Select(Function(c) CStr(f.DGVSiegliste.Rows(r).Cells(c).Value)))
+            Assert.Equal("1. 1 Paar 1 6  6 100", zeile(0))
+            Assert.Equal({"3 Paar 3 2 2 4 66,67", "5 Paar 5 4  4 66,67", "6 Paar 6 2 2 4 66,67"}, Enumerable.Range(1, 3).Select(Function(r) zeile(r).Substring(3)).OrderBy(Function(z) z).ToArray())
+            Assert.Equal("5. 4 Paar 4 2  2 33,33", zeile(4))
+            Assert.Equal("6. 2 Paar 2 0  0,5 8,33", zeile(5))
+
+            Aufrufen(f, "SiegerlisteSichern")
+            f.DGVSiegliste.Rows.Clear()
+            Aufrufen(f, "SiegerlisteAusDerDateiAuslesen")
+            Assert.Equal(7, f.DGVSiegliste.RowCount)
+            Assert.Equal("1. 1 Paar 1 6  6 100", zeile(0))
+            Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
+        End Using
+    End Sub
+End Class
