@@ -140,7 +140,7 @@ Partial Public Class frmJahresdurchschnitt
         Dim Font As New Font("Arial", 10, FontStyle.Regular)
         Dim FontHead As New Font("Arial", 14, FontStyle.Bold)
         Dim f As Graphics = e.Graphics
-        Dim xSp() As Single = {60, 120, 220, 440, 560}
+        Dim xSp() As Single = {60, 120, 220, 380, 500}
         ypos = 40
         ' Only the first page carries the club name (the first string in Einstellungen.bri) and the
         ' title.
@@ -155,7 +155,7 @@ Partial Public Class frmJahresdurchschnitt
         For sp = 0 To 4
             f.DrawString(DGVJaDru.Columns(sp).HeaderText, Font, Brushes.Black, xSp(sp), ypos)
         Next
-        f.DrawLine(Pens.Black, 60, ypos + 18, 620, ypos + 18)
+        f.DrawLine(Pens.Black, 60, ypos + 18, 560, ypos + 18)
         ypos += 25
         Do While dz < DGVJaDru.RowCount - 1
             For sp = 0 To 4
