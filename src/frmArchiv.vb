@@ -23,6 +23,9 @@ Public Class frmArchiv
         ' LW is put directly in front of "Alles Bridge 2.0\", so it must end with a path
         ' separator.
         LW = frmStart.LW
+        ' The club point lists' folder is scanned when a name box is left; it exists only once the
+        ' club point window has been opened.
+        System.IO.Directory.CreateDirectory(LW & "Alles Bridge 2.0\Listen\Clubpunktsammler")
 
         TBTurSich.Text = "Turniersicherung" & Today.Year
         TBCPSich.Text = "CPListensicherung" & Today.Year
@@ -284,16 +287,16 @@ Public Class frmArchiv
                 ' Listet alle Datein in einem Verzeichnis
                 Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\" & LiBoSichListen.SelectedItem.ToString)
                 For Each dir In Diro.GetFiles()
-                    ' The items are FileInfo/DirectoryInfo objects; the click handler treats their
-                    ' ToString as the bare name.
-                    LiBoTurzurck.Items.Add(dir)
+                    ' The items are the bare names, which the click handler joins to the paths
+                    ' (ToString of a FileInfo/DirectoryInfo is the full path under Mono).
+                    LiBoTurzurck.Items.Add(dir.Name)
                 Next
             Else
                 Dim dir As DirectoryInfo
                 ' Listet alle Datein in einem Verzeichnis
                 Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\" & LiBoSichListen.SelectedItem.ToString)
                 For Each dir In Diro.GetDirectories()
-                    LiBoTurzurck.Items.Add(dir)
+                    LiBoTurzurck.Items.Add(dir.Name)
                 Next
             End If
             LiBoTurzurck.Visible = True
