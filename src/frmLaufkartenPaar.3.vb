@@ -178,7 +178,7 @@ Partial Public Class frmLaufkartenPaar
         End If
     End Sub
 
-    'Alle Laufkarten werden gedruckt, vier auf einer Seite, danach wird wieder die angezeigte Laufkarte erstellt.
+    'Alle Laufkarten werden gedruckt, drei auf einer Seite, danach wird wieder die angezeigte Laufkarte erstellt.
     Private Sub BtmAllDruck_Click(sender As Object, e As EventArgs) Handles BtmAllDruck.Click
         Dim Gezeigt As Integer = LKNum
         LKNr = CInt(TBErstLKNum.Text)
@@ -211,13 +211,13 @@ Partial Public Class frmLaufkartenPaar
         AlleLaufkartenSeite(e, DGVLaufKartAbt2, 100)
     End Sub
 
-    'Eine Seite mit bis zu vier Laufkarten ab LKNr; weitere Seiten, bis LKNr2 gedruckt ist.
+    'Eine Seite mit bis zu drei Laufkarten ab LKNr; weitere Seiten, bis LKNr2 gedruckt ist.
     Sub AlleLaufkartenSeite(ByVal e As System.Drawing.Printing.PrintPageEventArgs, ByVal DGVKarte As DataGridView, ByVal Abt As Integer)
-        For AnzDruKa = 0 To 3
+        For AnzDruKa = 0 To 2
             LKNum = LKNr
             LKNum2 = LKNr + 100
             LaufkartenErstellenErsteUndZweiteAbteilung()
-            LaufkarteDrucken(e.Graphics, DGVKarte, LKNr + Abt, 10 + 285 * AnzDruKa)
+            LaufkarteDrucken(e.Graphics, DGVKarte, LKNr + Abt, 10 + 275 * AnzDruKa)
             LKNr += 1
             If LKNr > LKNr2 Then Exit For
         Next
@@ -234,15 +234,17 @@ Partial Public Class frmLaufkartenPaar
         gr.DrawString(lblAnzTi.Text & "  " & lblAnzPa.Text & "  " & lblAnzRun.Text & "  " & TBAnzBoRu.Text & " Boards/Runde", fnt3, Brushes.Black, x, 25)
         gr.DrawString("Paar Nr.", fnt1, Brushes.Black, x + 40, 54)
         gr.DrawString(Nr, fnt2, Brushes.Black, x + 130, 47)
-        gr.DrawString("Runde  Tisch   wo   Gegner   Boards    Tausch", fnt, Brushes.Black, x, 86)
-        gr.DrawString("_____________________________________", fnt, Brushes.Black, x, 88)
+        For Spalte = 0 To 5
+            gr.DrawString(DGVKarte.Columns(Spalte).HeaderText, fnt, Brushes.Black, x + {0, 45, 85, 110, 155, 205}(Spalte), 86)
+        Next
+        gr.DrawString("__________________________________", fnt, Brushes.Black, x, 88)
         ypos = 114
         For Zeile = 0 To DGVKarte.RowCount - 2
             For Spalte = 0 To 5
-                gr.DrawString(CStr(DGVKarte.Rows(Zeile).Cells(Spalte).Value), fnt, Brushes.Black, x + {12, 55, 90, 130, 170, 225}(Spalte), ypos)
+                gr.DrawString(CStr(DGVKarte.Rows(Zeile).Cells(Spalte).Value), fnt, Brushes.Black, x + {12, 50, 85, 120, 155, 205}(Spalte), ypos)
             Next
-            gr.DrawString("_____________________________________", fnt, Brushes.Black, x, ypos + 11)
-            ypos += 35
+            gr.DrawString("__________________________________", fnt, Brushes.Black, x, ypos + 11)
+            ypos += 30
         Next
     End Sub
 End Class
