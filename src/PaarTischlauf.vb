@@ -7,7 +7,7 @@
 'Runden AnzRu + 1 bis 2 * AnzRu.
 Module PaarTischlauf
 
-    Private AnzTi, AnzRu, AnzFest, Knoten As Integer
+    Private AnzTi, AnzRu, AnzFest, Knoten, Grenze As Integer
     Private Belegt(), Diff(), Spalte(), Gegner(,), Gespielt(,), Gesetzt(,) As Boolean
     Private Satz(), SatzRunde(,) As Integer
     Private Paare As List(Of Integer())
@@ -44,6 +44,7 @@ Module PaarTischlauf
             ReDim Belegt(AnzRu - 1), Diff(AnzRu - 1), Satz(AnzRu - 1), Spalte(AnzRu - 1)
             Paare = New List(Of Integer())
             Knoten = 0
+            Grenze = If(Teilen = 0, 3000000, 50000)
             If Teilen < 2 AndAlso ZyklischSuchen(0, Teilen) Then
                 For Ti = 1 To AnzTi
                     Dim P() As Integer = Paare(Ti - 1)
@@ -60,6 +61,7 @@ Module PaarTischlauf
             ReDim Gegner(2 * AnzTi - 1, 2 * AnzTi - 1), Gespielt(2 * AnzTi - 1, AnzRu - 1), Gesetzt(AnzRu - 1, 2 * AnzTi - 1), SatzRunde(AnzRu - 1, AnzRu - 1)
             Paare = New List(Of Integer())
             Knoten = 0
+            Grenze = 50000
             If RundenSuchen(0, Teilen) Then
                 For k = 0 To Paare.Count - 1
                     Eintragen(Lauf, k Mod AnzTi + 1, Paare(k)(0) + 1, Ru0, Paare(k)(1) + 1, Paare(k)(2) + 1, Paare(k)(3) + 1)
@@ -85,7 +87,7 @@ Module PaarTischlauf
     'zweites Mal vergeben werden darf.
     Private Function ZyklischSuchen(ByVal Fest As Integer, ByVal Teilen As Integer) As Boolean
         Knoten += 1
-        If Knoten > 50000 Then Return False
+        If Knoten > Grenze Then Return False
         Dim a As Integer = Array.IndexOf(Belegt, False)
         If a < 0 Then Return Fest = AnzFest
         Belegt(a) = True
@@ -119,7 +121,7 @@ Module PaarTischlauf
     'vergeben werden darf.
     Private Function RundenSuchen(ByVal Ru As Integer, ByVal Teilen As Integer) As Boolean
         Knoten += 1
-        If Knoten > 50000 Then Return False
+        If Knoten > Grenze Then Return False
         If Ru = AnzRu Then Return True
         Dim a As Integer = 0
         Do While a < 2 * AnzTi AndAlso Gesetzt(Ru, a)
