@@ -36,9 +36,34 @@ Module PaarTischlauf
             Return Lauf
         End If
 
+        'Eine Runde mehr als Tische bei gerader Tischzahl: die Runden 1 bis AnzTi gehen aus der ersten hervor, beide Paargruppen
+        '(1 bis AnzTi und AnzTi + 1 bis 2 * AnzTi) und die Boardsätze um eins weiter; in der letzten Runde spielt Paar g gegen
+        'Paar AnzTi + y0 + g an Satz g, der letzte Satz liegt in jeder Runde an einem Tisch.
+        If AnzRu = AnzTi + 1 And AnzTi Mod 2 = 0 Then
+            For y0 = 0 To AnzTi - 1
+                ReDim Belegt(2 * AnzTi - 1), Diff(3 * AnzTi - 1), Satz(AnzTi - 1), Spalte(2 * AnzTi - 1)
+                Spalte(0) = True
+                Spalte(AnzTi + y0) = True
+                Diff(2 * AnzTi + y0) = True
+                Paare = New List(Of Integer())
+                Knoten = 0
+                Grenze = 3000000
+                If RotierendSuchen(True) Then
+                    For g = 0 To AnzTi - 1
+                        Eintragen(Lauf, g + 1, AnzRu, Ru0, g + 1, AnzTi + (y0 + g) Mod AnzTi + 1, g + 1)
+                        For j = 0 To AnzTi - 1
+                            Dim P() As Integer = Paare(j)
+                            Eintragen(Lauf, j + 1, g + 1, Ru0, (P(0) \ AnzTi) * AnzTi + (P(0) + g) Mod AnzTi + 1, (P(1) \ AnzTi) * AnzTi + (P(1) + g) Mod AnzTi + 1, If(P(2) < 0, AnzRu, (P(2) + g) Mod AnzTi + 1))
+                        Next
+                    Next
+                    Return Lauf
+                End If
+            Next
+        End If
+
         'Howell: zuerst zyklisch (die erste Runde wird gesucht, jede weitere Runde ist die vorige mit allen wandernden Paaren und
         'Boardsätzen um eins weiter; AnzFest Paare bleiben an ihrem Tisch sitzen), sonst Runde für Runde. Wo es nicht anders geht
-        '(3 Tische mit 5 Runden, 8 mit 9, 12 mit 13), teilen sich Tische einer Runde einen Boardsatz, so wenige wie möglich.
+        '(3 Tische mit 5 Runden), teilen sich Tische einer Runde einen Boardsatz, so wenige wie möglich.
         AnzFest = 2 * AnzTi - AnzRu
         For Teilen = 0 To AnzTi * AnzRu
             ReDim Belegt(AnzRu - 1), Diff(AnzRu - 1), Satz(AnzRu - 1), Spalte(AnzRu - 1)
@@ -111,6 +136,44 @@ Module PaarTischlauf
                     End If
                 Next
                 If b >= 0 Then Belegt(b) = False : Diff(b - a) = False : Diff(AnzRu - b + a) = False
+            End If
+        Next
+        Belegt(a) = False
+        Return False
+    End Function
+
+    'Paare() der ersten Runde: {Paar, Gegner, Satz (kleiner 0: der letzte Satz)}; die Paare der zweiten Gruppe wandern in
+    'ihrer Gruppe. Diff: vergebene Abstände in einer Gruppe (0 bis 2 * AnzTi - 1) und zwischen den Gruppen (ab 2 * AnzTi).
+    Private Function RotierendSuchen(ByVal SatzFrei As Boolean) As Boolean
+        Knoten += 1
+        If Knoten > Grenze Then Return False
+        Dim a As Integer = Array.IndexOf(Belegt, False)
+        If a < 0 Then Return Not SatzFrei
+        Belegt(a) = True
+        For b = a + 1 To 2 * AnzTi - 1
+            Dim d As Integer = (b - a + 2 * AnzTi) Mod AnzTi
+            Dim Rein As Boolean = b < AnzTi Or a >= AnzTi
+            Dim d1 As Integer = If(Rein, (a \ AnzTi) * AnzTi + d, 2 * AnzTi + d)
+            Dim d2 As Integer = If(Rein, (a \ AnzTi) * AnzTi + (AnzTi - d) Mod AnzTi, d1)
+            If Not Belegt(b) AndAlso Not Diff(d1) AndAlso Not (Rein And 2 * d = AnzTi) Then
+                Belegt(b) = True : Diff(d1) = True : Diff(d2) = True
+                If Not Rein And SatzFrei Then
+                    Paare.Add({a, b, -1})
+                    If RotierendSuchen(False) Then Return True
+                    Paare.RemoveAt(Paare.Count - 1)
+                End If
+                For c = 0 To AnzTi - 1
+                    Dim sa As Integer = (a \ AnzTi) * AnzTi + (a - c + AnzTi) Mod AnzTi
+                    Dim sb As Integer = (b \ AnzTi) * AnzTi + (b - c + AnzTi) Mod AnzTi
+                    If Satz(c) = 0 AndAlso Not Spalte(sa) AndAlso Not Spalte(sb) Then
+                        Satz(c) = 1 : Spalte(sa) = True : Spalte(sb) = True
+                        Paare.Add({a, b, c})
+                        If RotierendSuchen(SatzFrei) Then Return True
+                        Paare.RemoveAt(Paare.Count - 1)
+                        Satz(c) = 0 : Spalte(sa) = False : Spalte(sb) = False
+                    End If
+                Next
+                Belegt(b) = False : Diff(d1) = False : Diff(d2) = False
             End If
         Next
         Belegt(a) = False
