@@ -345,7 +345,7 @@ Partial Public Class frmScoren
                             DGVTiLaufRunden.Rows.Clear()
                         Next
 
-                    ElseIf bf = 2 And pruf1(1) = 2 And pruf2(3) = True Then
+                    ElseIf pruf2(3) = True Then
                         If pruf2(3) = True Then MitchellBoardsGemaeßAbteilungErstellenAlle()
 
 
@@ -441,6 +441,11 @@ Partial Public Class frmScoren
             End If
         End If
 
+    End Sub
+
+    'Der Tischlauf zum Schlüssel BS wird in Tisch eingetragen (Runde, Tisch, NS, OW, Boardsatz; nach Tischen sortiert).
+    Sub TischlaufNachTischenSortiert()
+        Tisch = PaarTischlauf.TischlaufErstellen(BS)
     End Sub
 
 End Class
