@@ -284,18 +284,17 @@ Partial Public Class frmExtras
         LiBoTurnier.Visible = False
         lblTurniername.Text = LiBoTurnier.SelectedItem
         DGVScoreZet.Rows.Clear()
+        Dim Tabelle As New DataTable
         Using conn As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & LW & "Alles Bridge 2.0\Datenbank\" & LiBoTurnier.SelectedItem & ".bws")
-            conn.Open()
-            Using cmd As New OleDb.OleDbCommand("SELECT [NS/EW], [Contract], [Result], [LeadCard], [PairNS], [PairEW] FROM [ReceivedData] WHERE [Board] = ?", conn)
-                cmd.Parameters.AddWithValue("?", Nrx)
-                Using Leser = cmd.ExecuteReader()
-                    While Leser.Read()
-                        w = DGVScoreZet.Rows.Add(Replace(CStr(Leser(0)), "E", "O"), CStr(Leser(1)), CStr(Leser(2)), CStr(Leser(3)), Nothing, CStr(Leser(4)), Nothing, CStr(Leser(5)))
-                        ScoreZeileAuswerten()
-                    End While
-                End Using
-            End Using
+            Dim Abfrage As New OleDb.OleDbDataAdapter
+            Abfrage.SelectCommand = New OleDb.OleDbCommand("SELECT [NS/EW], [Contract], [Result], [LeadCard], [PairNS], [PairEW] FROM [ReceivedData] WHERE [Board] = ?", conn)
+            Abfrage.SelectCommand.Parameters.AddWithValue("?", Nrx)
+            Abfrage.Fill(Tabelle)
         End Using
+        For Each Zeile As DataRow In Tabelle.Rows
+            w = DGVScoreZet.Rows.Add(Replace(Zeile(0).ToString, "E", "O"), Zeile(1).ToString, Zeile(2).ToString, Zeile(3).ToString, Nothing, Zeile(4).ToString, Nothing, Zeile(5).ToString)
+            ScoreZeileAuswerten()
+        Next
     End Sub
 
     Private Sub DGVScoreZet_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVScoreZet.CellClick
