@@ -857,6 +857,7 @@ Partial Class frmlayout
         DataGridViewCellStyle9.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DGVBoBegZet.RowsDefaultCellStyle = DataGridViewCellStyle9
+        Me.DGVBoBegZet.RowTemplate.Height = 30
         Me.DGVBoBegZet.Size = New System.Drawing.Size(403, 423)
         Me.DGVBoBegZet.TabIndex = 498
         Me.DGVBoBegZet.Visible = False
