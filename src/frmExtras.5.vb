@@ -39,7 +39,7 @@ Partial Public Class frmExtras
         End If
         cc = NoPi & NoCo & NoKa & NoTr & OsPi & OsCo & OsKa & OsTr & SuPi & SuCo & SuKa & SuTr & WePi & WeCo & WeKa & WeTr
         If Len(cc) - Len(Replace(cc, " ", "")) = 52 Then
-            If dirnam = Nothing Then
+            If dirnam = Nothing Or Nrx = 0 Then
                 MsgBox("Alle 52 Karten sind verteilt.")
             Else
                 antwort = MsgBox("Alle 52 Karten sind verteilt. Soll das Board " & Nrx & " gesichert werden?", MsgBoxStyle.YesNo)
