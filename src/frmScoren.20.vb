@@ -218,7 +218,12 @@ Partial Public Class frmScoren
 
     Private Sub PrivatscoreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrivatscoreToolStripMenuItem.Click
         PrivatscoresHTML()
-        Process.Start(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Privatscore.html")
+        Try
+            ' Shows the page in the default browser; without one the place of the file is named.
+            Process.Start(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Privatscore.html")
+        Catch ex As Exception
+            MsgBox("Die Privatscores sind gespeichert in" & vbCrLf & LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Privatscore.html", MsgBoxStyle.Information)
+        End Try
     End Sub
 
     Private Sub TurnierdatenAufDenStickToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TurnierdatenAufDenStickToolStripMenuItem.Click
