@@ -11,7 +11,7 @@ Partial Public Class frmJahresdurchschnitt
 
         ' RowCount - 2 leaves out the last row, which is shrunk to 1 pixel below.
         For am = 0 To DGVPlätze.RowCount - 2
-            DGVPlätze.Rows(am).Cells(3).Value = Nothing
+            DGVPlätze.Rows(am).Cells(3).Value = 0
             For bm = 4 To DGVPlätze.Columns.Count - 1
                 If DGVPlätze.Rows(am).Cells(bm).Value <> Nothing Then DGVPlätze.Rows(am).Cells(3).Value += 1
             Next
@@ -171,7 +171,7 @@ Partial Public Class frmJahresdurchschnitt
             Next
             For dm = 1 To DGVLimit.RowCount - 1
                 DGVLimit.Rows(dm).Cells(0).Value = CStr(dm) & "."
-                If dm > 1 Then If DGVLimit.Rows(dm).Cells(3).Value = DGVLimit.Rows(dm - 1).Cells(3).Value Then DGVLimit.Rows(dm).Cells(0).Value = DGVLimit.Rows(dm - 1).Cells(0).Value
+                If dm > 1 Then If DGVLimit.Rows(dm).Cells(4).Value = DGVLimit.Rows(dm - 1).Cells(4).Value Then DGVLimit.Rows(dm).Cells(0).Value = DGVLimit.Rows(dm - 1).Cells(0).Value
             Next
             DGVLimit.Rows(DGVLimit.RowCount - 1).Height = 1
             DGVMitGliNam.Visible = False
