@@ -81,4 +81,35 @@ Public Class ScorenTests
             Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
         End Using
     End Sub
+    <Fact>
+    Sub Board_eines_Mitchellturniers_eingeben_gibt_Matchpunkte_und_Siegerliste()
+        NeuerDatenordner()
+        Startfenster()
+        Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier = Nothing
+        Alles_Bridge_2._0.My.MyProject.Forms.frmBridgematePaar = Nothing
+        Dim p = Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier
+        p.LW = "C:\"
+        p.TBTurNam.Text = "Mitchell"
+        Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Mitchell"))
+        p.RBAbtMitchell.Checked = True
+        For Each t In {p.TBAnzAbt, p.TBAnzAbtGes, p.TBxFach, p.TBMiTiplNS}
+            t.Text = "1"
+        Next
+        p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = "4"
+        Aufrufen(p, "Turnierdatensichern")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Assert.Equal(6, f.PanBoards.Controls.Count)
+            Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
+            For Each score In {"42", "45", "-5"}
+                f.TBScoNS.Text = score
+                Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
+            Next
+            Assert.Equal({"2/2", "4/0,0", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
+            Assert.Equal("Siegerliste nach  1  Boards", f.lblSiegStand.Text)
+            Dim paar3 = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "3")
+            Assert.Equal("4 4 100", CStr(paar3.Cells(3).Value) & " " & CStr(paar3.Cells(5).Value) & " " & CStr(paar3.Cells(6).Value))
+            Assert.True(paar3.Index < 2)
+        End Using
+    End Sub
 End Class
