@@ -37,6 +37,14 @@ Public Class ScorenTests
     End Sub
 
     <Fact>
+    Sub Fouled_Board_gibt_der_Paragraphen_Zeile_60_Prozent_und_rechnet_die_anderen_hoch()
+        Using f = Scoring()
+            Assert.Equal({"6/6", "0,2/9,8", "2,6/7,4", "5/5", "7,4/2,6", "9,8/0,2"},
+                         Board(f, 1, "§620", 7, 2, "100", 8, 3, "200", 9, 4, "300", 10, 5, "400", 11, 6, "500", 12))
+        End Using
+    End Sub
+
+    <Fact>
     Sub Splitscore_NS_aus_dem_ersten_OW_aus_dem_zweiten_Score()
         Using f = Scoring()
             Assert.Equal({"4/4", "6/0,0", "2/2", "0,0/6"}, Board(f, 1, "100&-100", 6, 2, "200", 7, 3, "50", 8, 4, "-200", 9))
