@@ -78,6 +78,9 @@ Partial Public Class frmScoren
             Else
                 SiegerlisteAusDerDateiAuslesen()
             End If
+            ' The sit-out, special-point and 60/40 columns are needed before the boards below are
+            ' scored again, since scoring saves those columns.
+            SiegerlisteSpaltenAuslesen()
             HowellMitchellBoardButtonsAuflisten()
             ' The last grid row is never written to or read from a file, so it is shrunk to 1
             ' pixel.

@@ -89,8 +89,8 @@ Public Class ScorenTests
             Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
         End Using
     End Sub
-    <Fact>
-    Sub Board_eines_Mitchellturniers_eingeben_gibt_Matchpunkte_und_Siegerliste()
+    ''' <summary>A single-section Mitchell of 3 tables, 3 rounds of 2 boards set up through the pair window's own writer.</summary>
+    Private Sub Mitchellturnier(fehlendesPaar As String)
         NeuerDatenordner()
         Startfenster()
         Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier = Nothing
@@ -103,21 +103,44 @@ Public Class ScorenTests
         For Each t In {p.TBAnzAbt, p.TBAnzAbtGes, p.TBxFach, p.TBMiTiplNS}
             t.Text = "1"
         Next
-        p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = "4"
+        p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = "4" : p.TBFehlPaar.Text = fehlendesPaar
         Aufrufen(p, "Turnierdatensichern")
+    End Sub
+
+    ''' <summary>Opens board 1 and enters the scores through the score box.</summary>
+    Private Sub Board1Eingeben(f As frmScoren, ParamArray scores() As String)
+        Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
+        For Each score In scores
+            f.TBScoNS.Text = score
+            Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
+        Next
+    End Sub
+
+    <Fact>
+    Sub Board_eines_Mitchellturniers_eingeben_gibt_Matchpunkte_und_Siegerliste()
+        Mitchellturnier("")
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
             Assert.Equal(6, f.PanBoards.Controls.Count)
-            Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
-            For Each score In {"42", "45", "-5"}
-                f.TBScoNS.Text = score
-                Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
-            Next
+            Board1Eingeben(f, "42", "45", "-5")
             Assert.Equal({"2/2", "4/0,0", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
             Assert.Equal("Siegerliste nach  1  Boards", f.lblSiegStand.Text)
             Dim paar3 = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "3")
             Assert.Equal("4 4 100", CStr(paar3.Cells(3).Value) & " " & CStr(paar3.Cells(5).Value) & " " & CStr(paar3.Cells(6).Value))
             Assert.True(paar3.Index < 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Wieder_geoeffnet_behalten_die_aussetzenden_Paare_ihre_Aufwertung()
+        Mitchellturnier("6")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Board1Eingeben(f, "42", "45")
+        End Using
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Assert.Equal({"1:1", "2:1", "3:1", "4:", "5:"}, f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().Take(5).Select(Function(r) CStr(r.Cells(1).Value) & ":" & CStr(r.Cells(10).Value)).OrderBy(Function(z) z).ToArray())
         End Using
     End Sub
 End Class
