@@ -232,20 +232,24 @@ Partial Public Class frm2DGAddieren
         Br.Close()
 
         g.DrawString(OrgNam, fontB, Brushes.Black, 155, 30)
-        g.DrawString("Gesamtliste " & lblList1Info.Text & " + " & lblList2Info.Text, fontBeNN, Brushes.Black, 50, 80)
-        g.DrawString(lblProz50ges.Text, fontR, Brushes.Black, 480, 109)
-        g.DrawString("Platz P-Nr     Namen                                              1. DG      2. DG       Ges.         %       CP", fontR, Brushes.Black, x, y)
-        g.DrawString("______________________________________________________________________________", fontR, Brushes.Black, x, y)
+        g.DrawString("Gesamtliste", fontBeNN, Brushes.Black, 50, 80)
+        g.DrawString(lblList1Info.Text & " + " & lblList2Info.Text & "     " & lblProz50ges.Text, fontR, Brushes.Black, 50, 105)
+        ' Die Spalten passen auch auf eine in Punkten gemessene Seite
         stringformat.Alignment = StringAlignment.Far
+        g.DrawString("Platz P-Nr     Namen", fontR, Brushes.Black, x, y)
+        For s = 0 To 4
+            g.DrawString({"1. DG", "2. DG", "Ges.", "%", "CP"}(s), fontR, Brushes.Black, x + {300, 360, 420, 475, 515}(s), y, stringformat)
+        Next
+        g.DrawString("_______________________________________________________", fontR, Brushes.Black, x, y)
         For l As Integer = 0 To DGVGesList.RowCount - 2
             g.DrawString(CStr(DGVGesList.Rows(l).Cells(0).Value), fontR, Brushes.Black, x + 5, y + 30)
             g.DrawString(CStr(DGVGesList.Rows(l).Cells(1).Value), fontR, Brushes.Black, x + 45, y + 30)
             g.DrawString(CStr(DGVGesList.Rows(l).Cells(2).Value), fontR, Brushes.Black, x + 90, y + 30)
             For s = 3 To 5
-                If DGVGesList.Rows(l).Cells(s).Value <> Nothing Then g.DrawString(FormatNumber(DGVGesList.Rows(l).Cells(s).Value, 1), fontR, Brushes.Black, x + 370 + (s - 3) * 80, y + 30, stringformat)
+                If DGVGesList.Rows(l).Cells(s).Value <> Nothing Then g.DrawString(FormatNumber(DGVGesList.Rows(l).Cells(s).Value, 1), fontR, Brushes.Black, x + 300 + (s - 3) * 60, y + 30, stringformat)
             Next
-            g.DrawString(FormatNumber(DGVGesList.Rows(l).Cells(6).Value, 2), fontR, Brushes.Black, x + 610, y + 30, stringformat)
-            g.DrawString(CStr(DGVGesList.Rows(l).Cells(7).Value), fontR, Brushes.Black, x + 680, y + 30, stringformat)
+            g.DrawString(FormatNumber(DGVGesList.Rows(l).Cells(6).Value, 2), fontR, Brushes.Black, x + 475, y + 30, stringformat)
+            g.DrawString(CStr(DGVGesList.Rows(l).Cells(7).Value), fontR, Brushes.Black, x + 515, y + 30, stringformat)
             y = y + 30
             If DGVGesList.RowCount - 1 > 29 Then
                 y = y - 10

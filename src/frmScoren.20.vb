@@ -126,11 +126,16 @@ Partial Public Class frmScoren
 
         g.DrawString(OrgNam, fontB, Brushes.Black, 155, 30)
         g.DrawString(feld, fontBeNN, Brushes.Black, 50, 80)
-        g.DrawString(lbl50Proz.Text, fontR, Brushes.Black, 480, 109)
+        g.DrawString(lbl50Proz.Text, fontR, Brushes.Black, 330, 109)
 
-        ' Die getrennte Siegerliste: Überschriftzeilen (ohne Paar-Nr.) fett
-        g.DrawString("Platz P-Nr     Namen                                                                       Pkte         %       CP", fontR, Brushes.Black, x, y)
-        g.DrawString("______________________________________________________________________", fontR, Brushes.Black, x, y)
+        ' Die getrennte Siegerliste: Überschriftzeilen (ohne Paar-Nr.) fett; die Spalten passen
+        ' auch auf eine in Punkten gemessene Seite
+        stringformat.Alignment = StringAlignment.Far
+        g.DrawString("Platz P-Nr     Namen", fontR, Brushes.Black, x, y)
+        g.DrawString("Pkte", fontR, Brushes.Black, x + 390, y, stringformat)
+        g.DrawString("%", fontR, Brushes.Black, x + 450, y, stringformat)
+        g.DrawString("CP", fontR, Brushes.Black, x + 510, y, stringformat)
+        g.DrawString("_______________________________________________________", fontR, Brushes.Black, x, y)
         For l As Integer = 0 To DGVGetrSiLI.RowCount - 2
             If DGVGetrSiLI.Rows(l).Cells(1).Value = Nothing Then
                 g.DrawString(CStr(DGVGetrSiLI.Rows(l).Cells(2).Value), fontBeNN, Brushes.Black, x + 90, y + 30)
@@ -138,21 +143,16 @@ Partial Public Class frmScoren
                 g.DrawString(CStr(DGVGetrSiLI.Rows(l).Cells(0).Value), fontR, Brushes.Black, x + 5, y + 30)
                 g.DrawString(CStr(DGVGetrSiLI.Rows(l).Cells(1).Value), fontR, Brushes.Black, x + 45, y + 30)
                 g.DrawString(CStr(DGVGetrSiLI.Rows(l).Cells(2).Value), fontR, Brushes.Black, x + 90, y + 30)
-                stringformat = New StringFormat
-                stringformat.Alignment = StringAlignment.Far
-                g.DrawString(FormatNumber(DGVGetrSiLI.Rows(l).Cells(5).Value, 1), fontR, Brushes.Black, x + 530, y + 30, stringformat)
-                stringformat.Dispose()
-                g.DrawString(FormatNumber(DGVGetrSiLI.Rows(l).Cells(6).Value, 2), fontR, Brushes.Black, x + 547, y + 30)
-                stringformat = New StringFormat
-                stringformat.Alignment = StringAlignment.Far
-                g.DrawString(CStr(DGVGetrSiLI.Rows(l).Cells(7).Value), fontR, Brushes.Black, x + 630, y + 30, stringformat)
-                stringformat.Dispose()
+                g.DrawString(FormatNumber(DGVGetrSiLI.Rows(l).Cells(5).Value, 1), fontR, Brushes.Black, x + 390, y + 30, stringformat)
+                g.DrawString(FormatNumber(DGVGetrSiLI.Rows(l).Cells(6).Value, 2), fontR, Brushes.Black, x + 450, y + 30, stringformat)
+                g.DrawString(CStr(DGVGetrSiLI.Rows(l).Cells(7).Value), fontR, Brushes.Black, x + 510, y + 30, stringformat)
             End If
             y = y + 30
             If DGVGetrSiLI.RowCount - 1 > 29 Then
                 y = y - 10
             End If
         Next
+        stringformat.Dispose()
         TBScoNS.Focus()
     End Sub
 
