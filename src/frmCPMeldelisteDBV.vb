@@ -213,6 +213,9 @@ Public Class frmCPMeldelisteDBV
                     Next kont1
                     Br.Close()
                 End If        'hier endet die erste prufung ob die Liste gespeichert wurde
+            Else
+                ' Liste 1: der Zeitraum beginnt mit dem ersten Turnier dieser Liste (so wie oben in Liste 1)
+                prudiff = DGVCPList.Rows(0).Cells(6).Value
             End If    'hier endet die zweite und wichtige prüfung, nur wenn die 2te, 3te usw. abgespeichert werden soll--    
             ' The period text is first day + year + " - " + last day + year. It also becomes part
             ' of both saved file names, so it must be valid in a file name.
@@ -336,6 +339,11 @@ Public Class frmCPMeldelisteDBV
                 Bw.Write(pruf)
             Next
         Next
+        Bw.Close()
+        ' Der Meldezeitraum der letzten Meldung, die nächste Meldeliste beginnt mit dessen Ende
+        st = New FileStream(LW & "Alles Bridge 2.0\Listen\Clubpunktsammler\DBVMeldung\LetzteMeldeliste.bri", FileMode.Create, FileAccess.Write)
+        Bw = New BinaryWriter(st)
+        Bw.Write(TBMeldeZR.Text)
         Bw.Close()
         DieMeldeListeInHTMLKonvertieren()
         MsgBox("Die Meldeliste wurde erfolgreich gesichert und in HTML konvertiert", MsgBoxStyle.Critical)

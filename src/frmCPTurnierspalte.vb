@@ -217,7 +217,7 @@ Public Class frmCPTurnierspalte
         Next
         frmClubpunktsammler.CPDateiUndNamenSichern()
 
-        If frmClubpunktsammler.DGVCPList.ColumnCount > 7 Then
+        If frmClubpunktsammler.DGVCPList.ColumnCount > 6 Then
             frmClubpunktsammler.CPSpaltenSumCPUndCPSumNachEinreichung()
         End If
         frmClubpunktsammler.CPSummeUndSummeNachEinreichungBildenUAnhängen()

@@ -249,6 +249,40 @@ Partial Public Class frmClubpunktsammler
 
     End Sub
 
+    Public Sub EineNeueSpalteAnhaengen()
+        ' Eine Turnierspalte an DGVCPList anhängen (wie in frmCPMeldelisteDBV)
+        DGVCPList.Columns.Add("SpiTag", "Datum AnzTi x-fach")
+        Dim coli As Integer = DGVCPList.ColumnCount - 1
+        DGVCPList.Columns(coli).Width = 40
+        DGVCPList.ColumnHeadersDefaultCellStyle.WrapMode = DataGridViewTriState.[True]
+        DGVCPList.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DGVCPList.Columns(coli).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        DGVCPList.Columns(coli).SortMode = DataGridViewColumnSortMode.Programmatic
+    End Sub
+
+    ''' <summary>
+    ''' Runs after a tournament column and the two sum columns are added. With 15 tournament columns
+    ''' the list is full: the next list number starts with the same collectors and no tournament
+    ''' columns, and each collector's "Summe seit Einr" goes into column 4 (CP seit Einreich).
+    ''' </summary>
+    Public Sub PrüfenObDieCPSammlerlisteVollIst()
+        ' 6 feste Spalten + Turnierspalten + 2 Summenspalten
+        If DGVCPList.ColumnCount - 8 < 15 Then Exit Sub
+        For z = 4 To DGVCPList.RowCount - 2 Step 2
+            DGVCPList.Rows(z).Cells(4).Value = DGVCPList.Rows(z).Cells(DGVCPList.ColumnCount - 1).Value
+        Next z
+        TBListennr.Text = CInt(TBListennr.Text) + 1
+        TurnierspaltenEntfernen()
+        CPDateiUndNamenSichern()
+    End Sub
+
+    Sub TurnierspaltenEntfernen()
+        ' Alle Turnier- und Summenspalten entfernen, die 6 festen Spalten bleiben
+        Do While DGVCPList.ColumnCount > 6
+            DGVCPList.Columns.RemoveAt(6)
+        Loop
+    End Sub
+
     ''' <summary>
     ''' Fills the two sum columns for rows marked "CP"; blank or zero totals leave the cell empty.
     ''' </summary>
@@ -343,10 +377,8 @@ Partial Public Class frmClubpunktsammler
 
             ' neue String AktDa deklarieren und als ContentName für die Vergleiche beschicken und anpassen  
             Dim AktDa As String
-            ' Mid is 1-based, so this drops the first 28 characters of the full path. AktDa is
-            ' just the folder name only when LW & "Alles Bridge 2.0\Turnier\" is 28 characters
-            ' long, e.g. LW = "C:\" gives 3 + 25 = 28.
-            AktDa = Mid(DI.FullName, 29)  ' bei erstenm Durchlauf ist AktDa also "Paare.2017.Herbst"  
+            ' AktDa is the folder name, e.g. "Paar 2026.12.10. - Do".
+            AktDa = DI.Name
 
             Dim DaSplitArray() As String
 
@@ -437,6 +469,7 @@ Partial Public Class frmClubpunktsammler
         lblVornam.Visible = False
         CheBoErstMG.Visible = False
         BtmSamuebnehm.Visible = False
+        DGVMitGlied.Visible = False
     End Sub
 
     Public Sub EingabefelderNeutral()

@@ -131,6 +131,8 @@ Public Class frmMitglieder
         ' e.g. "C:\".
         LW = frmStart.LW
         DGVMitGlied.Rows.Clear()
+        ' Der Ordner der Listen muss schon vor der ersten Sicherung vorhanden sein
+        Directory.CreateDirectory(LW & "Alles Bridge 2.0\Listen\Mitglieder")
         Dat = New FileInfo(LW & "Alles Bridge 2.0\Listen\Mitglieder\Aktuell.bri")
         If Dat.Exists = True Then
             st = New FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\Aktuell.bri", FileMode.Open, FileAccess.Read)
