@@ -176,4 +176,23 @@ Public Class ClubpunkteTests
         Assert.Equal(" 10.12." & j & " - 17.12." & j, m.TBMeldeZR.Text)
         Assert.Equal({Nothing, "45678", "5"}, {CStr(m.DGVMeldeListe.Rows(0).Cells(3).Value), CStr(m.DGVMeldeListe.Rows(2).Cells(0).Value), CStr(m.DGVMeldeListe.Rows(2).Cells(3).Value)})
     End Sub
+
+    <Fact>
+    Sub Eine_vorhandene_Liste_oeffnen_und_die_geoeffnete_loeschen()
+        Dim f = Sammlerliste()
+        Aufnehmen(f, 0)
+        f.TBEinreichjahr.Text = "2030"
+        Aufnehmen(f, 1)
+        Aufrufen(f, "EineVorhandeneClubpunktsammlerlisteÖffnenToolStripMenuItem_Click", f, EventArgs.Empty)
+        Dim jahr = Mid(Today, 7)
+        Assert.Equal({"CP-Sammler" & jahr & "1", "CP-Sammler20301"}, f.LiBoCPListen.Items.Cast(Of String)().OrderBy(Function(x) x <> "CP-Sammler" & jahr & "1"))
+        f.LiBoCPListen.SelectedItem = "CP-Sammler" & jahr & "1"
+        Aufrufen(f, "LiBoCPListen_Click", f.LiBoCPListen, EventArgs.Empty)
+        Assert.Equal({jahr, "Becker", "6"}, {f.TBEinreichjahr.Text, Zelle(f, 4, 1), CStr(f.DGVCPList.RowCount)})
+        Aufrufen(f, "EineCPSammlerlisteLöschenToolStripMenuItem_Click", f, EventArgs.Empty)
+        f.LiBoLoeschList.SelectedItem = "CP-Sammler" & jahr & "1"
+        MitMeldungen(Sub() Aufrufen(f, "LiBoLoeschList_Click", f.LiBoLoeschList, EventArgs.Empty))
+        Dim ordner = Datei("C:\Alles Bridge 2.0\Listen\Clubpunktsammler\")
+        Assert.Equal({"CP-Sammler20301.bri", "TurSich.bri"}, Directory.GetFiles(ordner).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(d) d))
+    End Sub
 End Class
