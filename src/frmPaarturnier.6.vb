@@ -115,46 +115,45 @@ Partial Public Class frmPaarturnier
 #End Region
 
 #Region "Eingabe der Turnierdaten"
-    Private Sub TBAnzAbt_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbt.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzAbt.Text) AndAlso TBAnzAbt.Text >= 1 And TBAnzAbt.Text <= 3 Then
-                TBAnzAbtGes.Focus()
-            Else
-                TBAnzAbt.Text = Nothing
-                TBAnzAbt.Focus()
-            End If
+    ''' <summary>
+    ''' Enter in a tournament-data field: a valid entry goes on to the next field, an invalid one is
+    ''' emptied and keeps the focus. Missing pair, first pair number, jump and scramble round may
+    ''' stay empty.
+    ''' </summary>
+    Private Sub Turnierdatenfeld_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbt.KeyDown, TBAnzAbtGes.KeyDown, TBxFach.KeyDown, TBAnzTisch.KeyDown, TBAnzRu.KeyDown, TBAnzBoRu.KeyDown, _
+            TBFehlPaar.KeyDown, TBErstPaNum.KeyDown, TBMiTiplNS.KeyDown, TBMiTiPlOW.KeyDown, TBSprungNR.KeyDown, TBScrambleNR.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Dim Feld As TextBox = sender
+        Dim ok As Boolean
+        Select Case Feld.Name
+            Case "TBAnzAbt"
+                ok = IsNumeric(Feld.Text) AndAlso Feld.Text >= 1 AndAlso Feld.Text <= 3
+            Case "TBAnzAbtGes"
+                'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
+                ok = IsNumeric(Feld.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso Feld.Text >= CInt(TBAnzAbt.Text) AndAlso Feld.Text <= 3
+            Case "TBxFach", "TBMiTiplNS", "TBMiTiPlOW"
+                ok = IsNumeric(Feld.Text)
+            Case "TBAnzTisch", "TBAnzRu", "TBAnzBoRu"
+                ok = IsNumeric(Feld.Text) AndAlso Feld.Text > 0
+            Case Else
+                ok = Feld.Text = Nothing OrElse IsNumeric(Feld.Text)
+        End Select
+        If Not ok Then
+            Feld.Text = Nothing
+            Feld.Focus()
+            Exit Sub
         End If
-    End Sub
-
-    Private Sub TBAnzAbtGes_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbtGes.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
-            If IsNumeric(TBAnzAbtGes.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso TBAnzAbtGes.Text >= CInt(TBAnzAbt.Text) And TBAnzAbtGes.Text <= 3 Then
+        Select Case Feld.Name
+            Case "TBAnzAbt"
+                TBAnzAbtGes.Focus()
+            Case "TBAnzAbtGes"
                 PanDoDu.Visible = RBAbtHowell.Checked And TBAnzAbtGes.Text > 1
                 lblErstePNr.Visible = TBAnzAbtGes.Text > 1 And RBdupliz.Checked
                 TBErstPaNum.Visible = lblErstePNr.Visible
                 TBxFach.Focus()
-            Else
-                TBAnzAbtGes.Text = Nothing
-                TBAnzAbtGes.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBxFach_KeyDown(sender As Object, e As KeyEventArgs) Handles TBxFach.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBxFach.Text) Then
+            Case "TBxFach"
                 TBAnzTisch.Focus()
-            Else
-                TBxFach.Text = Nothing
-                TBxFach.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBAnzTisch_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzTisch.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzTisch.Text) AndAlso TBAnzTisch.Text > 0 Then
+            Case "TBAnzTisch"
                 'passen Startpaare und Tischzahl in einer Abteilung nicht zusammen, wird gefragt
                 If DGVStartPaare.RowCount > 1 And TBAnzAbtGes.Text = "1" And DGVStartPaare.RowCount - 1 <> TBAnzTisch.Text * 2 Then
                     PanTiAusw.Visible = True
@@ -162,106 +161,25 @@ Partial Public Class frmPaarturnier
                 Else
                     TBAnzRu.Focus()
                 End If
-            Else
-                TBAnzTisch.Text = Nothing
-                TBAnzTisch.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBAnzRu_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzRu.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzRu.Text) AndAlso TBAnzRu.Text > 0 Then
+            Case "TBAnzRu"
                 TBAnzBoRu.Focus()
-            Else
-                TBAnzRu.Text = Nothing
-                TBAnzRu.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBAnzBoRu_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzBoRu.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzBoRu.Text) AndAlso TBAnzBoRu.Text > 0 Then
+            Case "TBAnzBoRu"
                 TBFehlPaar.Focus()
-            Else
-                TBAnzBoRu.Text = Nothing
-                TBAnzBoRu.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBFehlPaar_KeyDown(sender As Object, e As KeyEventArgs) Handles TBFehlPaar.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            'ein Fehlpaar ist nicht immer vorhanden, das leere Feld geht weiter
-            If TBFehlPaar.Text <> Nothing And Not IsNumeric(TBFehlPaar.Text) Then
-                TBFehlPaar.Text = Nothing
-                TBFehlPaar.Focus()
-            ElseIf TBErstPaNum.Visible Then
-                TBErstPaNum.Focus()
-            ElseIf RBAbtMitchell.Checked Then
-                TBMiTiplNS.Focus()
-            Else
-                BtmWeiter.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBErstPaNum_KeyDown(sender As Object, e As KeyEventArgs) Handles TBErstPaNum.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If TBErstPaNum.Text <> Nothing And Not IsNumeric(TBErstPaNum.Text) Then
-                TBErstPaNum.Text = Nothing
-                TBErstPaNum.Focus()
-            ElseIf RBAbtMitchell.Checked Then
-                TBMiTiplNS.Focus()
-            Else
-                BtmWeiter.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBMiTiplNS_KeyDown(sender As Object, e As KeyEventArgs) Handles TBMiTiplNS.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBMiTiplNS.Text) Then
+            Case "TBMiTiplNS"
                 TBMiTiPlOW.Focus()
-            Else
-                TBMiTiplNS.Text = Nothing
-                TBMiTiplNS.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBMiTiPlOW_KeyDown(sender As Object, e As KeyEventArgs) Handles TBMiTiPlOW.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBMiTiPlOW.Text) Then
+            Case "TBMiTiPlOW"
                 TBSprungNR.Focus()
-            Else
-                TBMiTiPlOW.Text = Nothing
-                TBMiTiPlOW.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBSprungNR_KeyDown(sender As Object, e As KeyEventArgs) Handles TBSprungNR.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If TBSprungNR.Text <> Nothing And Not IsNumeric(TBSprungNR.Text) Then
-                TBSprungNR.Text = Nothing
-                TBSprungNR.Focus()
-            Else
+            Case "TBSprungNR"
                 TBScrambleNR.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBScrambleNR_KeyDown(sender As Object, e As KeyEventArgs) Handles TBScrambleNR.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If TBScrambleNR.Text <> Nothing And Not IsNumeric(TBScrambleNR.Text) Then
-                TBScrambleNR.Text = Nothing
-                TBScrambleNR.Focus()
-            Else
-                BtmWeiter.Focus()
-            End If
-        End If
+            Case Else
+                If Feld Is TBFehlPaar And TBErstPaNum.Visible Then
+                    TBErstPaNum.Focus()
+                ElseIf Feld IsNot TBScrambleNR And RBAbtMitchell.Checked Then
+                    TBMiTiplNS.Focus()
+                Else
+                    BtmWeiter.Focus()
+                End If
+        End Select
     End Sub
 
     Private Sub RBAbtHowell_CheckedChanged(sender As Object, e As EventArgs) Handles RBAbtHowell.CheckedChanged
@@ -324,7 +242,7 @@ Partial Public Class frmPaarturnier
                 Exit Sub
             End If
         Next
-        If TurKontNeu <> 1 Then
+        If TurKontNeu <> 1 And TurKontEin <> Nothing Then
             'vorhandenes Turnier: geänderte Turnierdaten machen vorhandene Boards ungültig
             KontrollzeichenErstellen()
             If TurKontEin <> TurKontAus Then
@@ -487,11 +405,12 @@ Partial Public Class frmPaarturnier
         antwort = MsgBox("Soll das Turnier " & LiBoLöOrdner.SelectedItem & " mit allen Daten wirklich gelöscht werden?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical)
         If antwort = MsgBoxResult.Yes Then
             IO.Directory.Delete(LW & "Alles Bridge 2.0\Turnier\" & LiBoLöOrdner.SelectedItem, True)
-            IO.File.Delete(LW & "Alles Bridge 2.0\Datenbank\" & LiBoLöOrdner.SelectedItem & ".bws")
+            If IO.File.Exists(LW & "Alles Bridge 2.0\Datenbank\" & LiBoLöOrdner.SelectedItem & ".bws") Then IO.File.Delete(LW & "Alles Bridge 2.0\Datenbank\" & LiBoLöOrdner.SelectedItem & ".bws")
             If TBTurNam.Text = LiBoLöOrdner.SelectedItem Then
                 AllePaarEingabefelderleeren()
                 AlleTurnierDatenFelderLeeren()
                 TurNam = Nothing
+                TurKontEin = Nothing
             End If
         End If
     End Sub
