@@ -101,21 +101,21 @@ Public Class PaarturnierTests
     End Sub
 
     <Fact>
-    Sub Turnierdaten_und_Startpaare_in_der_Reihenfolge_ihrer_Leser_gesichert()
+    Sub Turnierdaten_und_Startpaare_gesichert_und_vom_Scoren_gelesen()
         Dim f = Paarturnier()
         Eingeben(f, "Paar Daten")
         Aufrufen(f, "Turnierdatensichern")
-        ' die Reihenfolge der Leser: 2 Strings, 4 Booleans, 10 Strings, 2 Booleans
-        Using r As New BinaryReader(File.OpenRead(Datei(Ordner & "Paar Daten\Turnierdaten1.bri")))
-            Assert.Equal({"1", "1"}, {r.ReadString(), r.ReadString()})
-            Assert.Equal({True, False, True, False}, Enumerable.Range(0, 4).Select(Function(i) r.ReadBoolean()).ToArray())
-            Assert.Equal({"1", "2", "3", "4", "4", "leer", "leer", "leer", "leer", "leer"}, Enumerable.Range(0, 10).Select(Function(i) r.ReadString()).ToArray())
-            Assert.Equal({False, False}, {r.ReadBoolean(), r.ReadBoolean()})
-            Assert.Equal(r.BaseStream.Length, r.BaseStream.Position)
-        End Using
-        Using r As New BinaryReader(File.OpenRead(Datei(Ordner & "Paar Daten\Startpaare.bri")))
-            Assert.Equal(3, r.ReadInt32())
-            Assert.Equal({"1", "Frau Albers - Herr Becker", "10001", "10002"}, {r.ReadString(), r.ReadString(), r.ReadString(), r.ReadString()})
+        Using d As New frmScoren()
+            d.LW = "C:\"
+            d.GetType().GetField("dfDat", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(d, "Paar Daten")
+            d.SiegerlistenErsterstellung()
+            Assert.Equal({"1", "1"}, Feld(d, "pruf1"))
+            Assert.Equal({True, False, True, False}, Feld(d, "pruf2"))
+            Assert.Equal({"1", "2", "3", "4", "4", "leer", "leer", "leer", "leer", "leer"}, Feld(d, "pruf3"))
+            Assert.Equal({False, False}, Feld(d, "pruf4"))
+            Assert.Equal(4, d.DGVSiegliste.RowCount)
+            Assert.Equal({"1", "Frau Albers - Herr Becker", "10001", "10002"}, {1, 2, 8, 9}.Select(Function(i) CStr(d.DGVSiegliste.Rows(0).Cells(i).Value)))
+            Assert.Equal({"3", "Frau Gast - Herr Besuch", Nothing, Nothing}, {1, 2, 8, 9}.Select(Function(i) CStr(d.DGVSiegliste.Rows(2).Cells(i).Value)))
         End Using
     End Sub
 
