@@ -82,10 +82,11 @@ Partial Public Class frmBridgemate
             Next
 
             '*so nach einem Kurs, Boardrotation, es muss ja nur einer am Turnier teilnehmen
-            bf = 1                                                                          'zuerst wird die erste Sektionsdatei ausgelesen
-            ' From here on the arrays hold the first file's values again, so every section pass
-            ' builds its round data from section 1's settings.
+            bf = Sektion                                                                    'die Sektionsdatei auslesen
             NurTurnierdatenAuslesen()
+            anzAbt = Sektion
+            anzTi = pruf3(1)
+            anzBoRu = pruf3(3)
             For Zeile = 1 To Pruf1(1)                                                       'zeilenweise
 
                 ' The fixed-board flag is tested first, so it wins when the Mitchell flag is set
@@ -93,14 +94,16 @@ Partial Public Class frmBridgemate
                 If pruf2(2) = True Then                                                     'Boards fix, also Lauf für einen Round-Robin
                     BS = "BS" & pruf3(1) & pruf3(2) & "1"
                     TischlaufNachTischenSortiert()
-                    For Zaehler = 1 To CDbl(pruf3(2)) * CDbl(pruf3(3))
+                    For Zaehler = 1 To CDbl(pruf3(1)) * CDbl(pruf3(2))
                         Using cmd As New OleDbCommand("INSERT INTO [RoundData] ([Section],[Table],[Round],[NSPair],[EWPair],[LowBoard],[HighBoard],[CustomBoards]) VALUES (@par1,@par2,@par3,@par4,@par5,@par6,@par7,@par8)", conn)
                             With cmd.Parameters
                                 .Add("@par1", OleDbType.Integer).Value = anzAbt                  'Section
                                 .Add("@par2", OleDbType.Integer).Value = Tisch(Zaehler - 1, 1)   'Table
                                 .Add("@par3", OleDbType.Integer).Value = Tisch(Zaehler - 1, 0)   'Round
-                                .Add("@par4", OleDbType.Integer).Value = Tisch(Zaehler - 1, 2)   'NSPair
-                                .Add("@par5", OleDbType.Integer).Value = Tisch(Zaehler - 1, 3)   'EWPair
+                                ' Pair numbers start at the section's first pair number, as in
+                                ' its board files.
+                                .Add("@par4", OleDbType.Integer).Value = Tisch(Zaehler - 1, 2) + Math.Max(CInt(pruf3(5)), 1) - 1   'NSPair
+                                .Add("@par5", OleDbType.Integer).Value = Tisch(Zaehler - 1, 3) + Math.Max(CInt(pruf3(5)), 1) - 1   'EWPair
                                 ' Board set n covers boards n*k-k+1 to n*k, where k is the number
                                 ' of boards per round. Example: set 3 with 4 boards per round
                                 ' gives boards 9 to 12.
@@ -143,7 +146,7 @@ Partial Public Class frmBridgemate
                         Dim EWPair As Integer = EWHo
                         For Zaehler = 1 To pruf3(1)
                             EWPair = EWHo + Zaehler - 1
-                            Dim Boards As Integer = (Zaehler * CDbl(pruf3(2)) - CDbl(pruf3(3)) + 1)
+                            Dim Boards As Integer = (Zaehler * CDbl(pruf3(3)) - CDbl(pruf3(3)) + 1)
                             For Zaehler2 = 1 To pruf3(2)
                                 Using cmd As New OleDbCommand("INSERT INTO [RoundData] ([Section],[Table],[Round],[NSPair],[EWPair],[LowBoard],[HighBoard],[CustomBoards]) VALUES (@par1,@par2,@par3,@par4,@par5,@par6,@par7,@par8)", conn)
                                     With cmd.Parameters
@@ -171,9 +174,9 @@ Partial Public Class frmBridgemate
                                 ' tables and EWHo 8 give EWTi 14, so EW pair 8 is followed by 14.
                                 If EWPair < EWHo Then EWPair = EWTi
                                 ' Boards advance one set per round and wrap to 1 after the last
-                                ' set, which ends at rounds times boards per round.
+                                ' set, which ends at tables times boards per round.
                                 Boards = (Boards + pruf3(3))
-                                If Boards > (pruf3(2) * pruf3(3)) Then Boards = 1
+                                If Boards > (pruf3(1) * pruf3(3)) Then Boards = 1
                             Next Zaehler2
                             ' Only NSPair carries over to the next table; EWPair is set again from
                             ' EWHo at the top of the loop.
@@ -279,10 +282,8 @@ Partial Public Class frmBridgemate
                                 End Using
                                 EWPair = EWPair - 1
                                 If EWPair < EWHo Then EWPair = EWTi
-                                ' A "leer" field is stored as "0", which is not empty, so for such
-                                ' a field this test holds in every round. When it holds, the EW
-                                ' pair moves two places per round instead of one.
-                                If pruf3(8) <> Nothing And Zaehler2 > pruf3(8) Then
+                                ' After the jump round the EW pair moves one table further, once.
+                                If pruf3(8) <> 0 And Zaehler2 = pruf3(8) Then
                                     EWPair = EWPair - 1
                                     If EWPair < EWHo Then EWPair = EWTi
                                 End If
@@ -293,6 +294,7 @@ Partial Public Class frmBridgemate
                             EWPair = EWPair - 1
                             If EWPair < EWHo Then EWPair = EWTi
                         Next Zaehler
+                        Exit For
                     End If
                 End If
             Next Zeile

@@ -355,7 +355,7 @@ Partial Public Class frmPaarturnier
         If conn.State = ConnectionState.Closed Then
             conn.Open()
         End If
-        For i As Integer = 0 To DGVMitglieder.RowCount - 3
+        For i As Integer = 0 To DGVMitglieder.RowCount - 2
             ' OLE DB parameters are positional; the names @par1 to @par3 are only labels, so the
             ' Add order must match the order in VALUES.
             Dim Befehl As New OleDbCommand("INSERT INTO [PlayerNames] " & _
