@@ -1,0 +1,344 @@
+Partial Public Class frmBridgemate
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Reads Board(bbx).bri of the tournament and puts the NS score of each row's result from the
+    ''' devices (ReceivedData: declarer, contract, result) into column 2.
+    ''' </summary>
+    Public Sub ScoresInDieBoardsUebertragen()
+        abx = bbx
+        DGVScoreZet.Rows.Clear()
+        Dim Anzahl, Zeile, Spalte, PaarNS, PaarOW As Integer
+        st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmPaarturnier.TBTurNam.Text & "\Board" & abx & ".bri", IO.FileMode.Open, IO.FileAccess.Read)
+        Br = New IO.BinaryReader(st)
+        Anzahl = Br.ReadInt32()
+        For Zeile = 0 To Anzahl - 1
+            DGVScoreZet.Rows.Add()
+            For Spalte = 0 To 4
+                If Spalte = 1 Or Spalte = 3 Then
+                    DGVScoreZet.Rows(Zeile).Cells(Spalte).Value = Br.ReadInt32()
+                Else
+                    pruf = Br.ReadString()
+                    If pruf = "leer" Then pruf = Nothing
+                    DGVScoreZet.Rows(Zeile).Cells(Spalte).Value = pruf
+                End If
+            Next
+        Next
+        Br.Close()
+        conn = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0; Data Source=" & LW & "Alles Bridge 2.0\Datenbank\" & frmPaarturnier.TBTurNam.Text & ".bws")
+        For Zeile = 0 To Anzahl - 1
+            PaarNS = CInt(DGVScoreZet.Rows(Zeile).Cells(1).Value)
+            PaarOW = CInt(DGVScoreZet.Rows(Zeile).Cells(3).Value)
+            If conn.State = ConnectionState.Closed Then conn.Open()
+            Using cmdRichtung As New OleDb.OleDbCommand("SELECT [NS/EW]  FROM [ReceivedData] WHERE [Board]= ? AND [PairNS] = ? AND [PairEW] = ? ", conn)
+                With cmdRichtung.Parameters
+                    .AddWithValue("?", abx)
+                    .AddWithValue("?", PaarNS)
+                    .AddWithValue("?", PaarOW)
+                End With
+                erg = CStr(cmdRichtung.ExecuteScalar())
+            End Using
+            Using cmdKontrakt As New OleDb.OleDbCommand("SELECT [Contract]  FROM [ReceivedData] WHERE [Board]= ? AND [PairNS] = ? AND [PairEW] = ? ", conn)
+                With cmdKontrakt.Parameters
+                    .AddWithValue("?", abx)
+                    .AddWithValue("?", PaarNS)
+                    .AddWithValue("?", PaarOW)
+                End With
+                erge = CStr(cmdKontrakt.ExecuteScalar())
+            End Using
+            Using cmdErgebnis As New OleDb.OleDbCommand("SELECT [Result]  FROM [ReceivedData] WHERE [Board]= ? AND [PairNS] = ? AND [PairEW] = ? ", conn)
+                With cmdErgebnis.Parameters
+                    .AddWithValue("?", abx)
+                    .AddWithValue("?", PaarNS)
+                    .AddWithValue("?", PaarOW)
+                End With
+                erge1 = CStr(cmdErgebnis.ExecuteScalar())
+            End Using
+            ' A board not yet played at this table has no result and keeps its empty score.
+            If erge <> Nothing Then
+                DasErgebnisAuswerten()
+                DGVScoreZet.Rows(Zeile).Cells(2).Value = ScNS
+            End If
+        Next
+        conn.Close()
+    End Sub
+
+    Sub DasErgebnisAuswerten()
+
+        Dim bb, bd, bc, ba As Integer
+
+        Dim Nrx As Integer = bbx
+        'Eintragung der Kontrakte von 16 Spielen, enthaltend die günstigen bzw. ungünstigen, eine mehrfache oder einfache Verfehlung und die Durchschnitte
+        If Nrx >= 1 And Nrx <= 16 Then
+            bc = Nrx                                                                    'Ost
+        ElseIf Nrx >= 17 And Nrx <= 32 Then
+            bc = Nrx - 16                                                              'Süd
+        ElseIf Nrx >= 33 And Nrx <= 48 Then
+            bc = Nrx - 32                                                              'West
+        ElseIf Nrx >= 49 And Nrx <= 64 Then
+            bc = Nrx - 48                                                              'Nord
+        ElseIf Nrx >= 65 And Nrx <= 80 Then
+            bc = Nrx - 64                                                              'Nord-Süd
+        End If
+
+        'eingestellte Doubletten des Spieles auswerten 
+        If erge = "PASS" Then
+            ScNS = "0"
+        Else
+            If InStr(erge1, "-") Then
+                'Doubletten zum Minuskontrakt
+                If (erg = "N" Or erg = "S") And (bc = 1 Or bc = 3 Or bc = 6 Or bc = 8 Or bc = 9 Or bc = 11 Or bc = 14 Or bc = 16) Then
+                    If Mid(erge, 5, 2) = "xx" Then
+                        If CInt(Mid(erge1, 2)) = 1 Then
+                            bb = 200
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
+                            bb = 600
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
+                            bb = 1000
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
+                            ' Non-vulnerable doubled undertricks cost 100, 300, 500, then 300 more
+                            ' for each further trick; redoubled costs twice that. For example, 5
+                            ' down doubled gives 500 + 2 * 300 = 1100.
+                            bb = 1000 + ((CDbl(Mid(erge1, 2)) - 3) * 600)
+                            GoTo MinusAusgabe
+                        End If
+                    ElseIf Mid(erge, 5, 1) = "x" Then
+                        If CInt(Mid(erge1, 2)) = 1 Then
+                            bb = 100
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
+                            bb = 300
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
+                            bb = 500
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
+                            bb = 500 + ((CDbl(Mid(erge1, 2)) - 3) * 300)
+                            GoTo MinusAusgabe
+                        End If
+                    End If
+                    bb = CInt(Mid(erge1, 2)) * 50
+                    GoTo MinusAusgabe
+                    'Doubletten zum Plus kontrakt
+                ElseIf (erg = "N" Or erg = "S") And (bc = 2 Or bc = 4 Or bc = 5 Or bc = 7 Or bc = 10 Or bc = 12 Or bc = 13 Or bc = 15) Then
+                    If Mid(erge, 5, 2) = "xx" Then
+                        ' Vulnerable doubled undertricks follow n * 300 - 100: 200, 500, 800 and
+                        ' so on. Redoubled follows n * 600 - 200: 400, 1000, 1600.
+                        bb = CInt(Mid(erge1, 2)) * 600 - 200
+                        GoTo MinusAusgabe
+                    ElseIf Mid(erge, 5, 1) = "x" Then
+                        bb = CInt(Mid(erge1, 2)) * 300 - 100
+                        GoTo MinusAusgabe
+                    End If
+                    bb = CDbl(Mid(erge1, 2)) * 100
+                    GoTo MinusAusgabe
+                ElseIf (erg = "E" Or erg = "W") And (bc = 1 Or bc = 2 Or bc = 5 Or bc = 8 Or bc = 11 Or bc = 12 Or bc = 14 Or bc = 15) Then
+                    If Mid(erge, 5, 2) = "xx" Then
+                        If CInt(Mid(erge1, 2)) = 1 Then
+                            bb = 200
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
+                            bb = 600
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
+                            bb = 1000
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
+                            bb = 1000 + ((CDbl(Mid(erge1, 2)) - 3) * 600)
+                            GoTo MinusAusgabe
+                        End If
+                    ElseIf Mid(erge, 5, 1) = "x" Then
+                        If CInt(Mid(erge1, 2)) = 1 Then
+                            bb = 100
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
+                            bb = 300
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
+                            bb = 500
+                            GoTo MinusAusgabe
+                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
+                            bb = 500 + ((CDbl(Mid(erge1, 2)) - 3) * 300)
+                            GoTo MinusAusgabe
+                        End If
+                    End If
+                    bb = CInt(Mid(erge1, 2)) * 50
+                    GoTo MinusAusgabe
+                ElseIf (erg = "E" Or erg = "W") And (bc = 3 Or bc = 4 Or bc = 6 Or bc = 7 Or bc = 9 Or bc = 10 Or bc = 13 Or bc = 16) Then
+                    If Mid(erge, 5, 2) = "xx" Then
+                        bb = CInt(Mid(erge1, 2)) * 600 - 200
+                        GoTo MinusAusgabe
+                    ElseIf Mid(erge, 5, 1) = "x" Then
+                        bb = CInt(Mid(erge1, 2)) * 300 - 100
+                        GoTo MinusAusgabe
+                    End If
+                    bb = CDbl(Mid(erge1, 2)) * 100
+                    GoTo MinusAusgabe
+                End If
+            End If
+
+            'Auswerten bei Doublette auf den Plus - Kontrakt - Start
+            If erge1.StartsWith("=") Or erge1.StartsWith("+") Then 'Auswerten des Durchschnitten
+                If Mid(erge, 3, 1) = "N" Then
+                    ' Trick score before doubling: notrump is 40 for the first trick and 30 for
+                    ' each further one, majors 30 and minors 20. ba keeps the undoubled overtrick
+                    ' value for later.
+                    bb = CDbl(Mid(erge, 1, 1)) * 30 + 10
+                    ba = 30
+                ElseIf Mid(erge, 3, 1) = "S" Or Mid(erge, 3, 1) = "H" Then
+                    bb = CDbl(Mid(erge, 1, 1)) * 30
+                    ba = 30
+                ElseIf Mid(erge, 3, 1) = "D" Or Mid(erge, 3, 1) = "C" Then
+                    bb = CDbl(Mid(erge, 1, 1)) * 20
+                    ba = 20
+                End If
+
+                If Mid(erge, 5, 2) = "xx" Then
+                    bb *= 4
+                ElseIf Mid(erge, 5, 1) = "x" Then
+                    bb *= 2
+                End If
+
+                ' A doubled trick score below 100 is a partscore: 50 bonus plus 50 for the double
+                ' (100) or 100 for the redouble (150). For example, 2S undoubled +1 gives 60 + 50
+                ' + 30 = 140.
+                If bb < 100 Then
+                    If Mid(erge, 5, 2) = "xx" Then
+                        bb += 150
+                        bb += CInt(Mid(erge1, 2)) * 200
+                        ba = 200
+                    ElseIf Mid(erge, 5, 1) = "x" Then
+                        bb += 100
+                        If Mid(erge1, 1, 1) = "=" Then
+                        Else
+                            bb += CInt(Mid(erge1, 2)) * 100
+                        End If
+                        ba = 100
+                    Else
+                        If Mid(erge1, 1, 1) = "=" Then
+                            bb += 50
+                        Else
+                            bb += 50 + (CInt(Mid(erge1, 2)) * ba)
+                        End If
+                    End If
+                ElseIf bb >= 100 Then
+                    ' Game bonus is 300 non-vulnerable and 500 vulnerable. Small slam adds 500 or
+                    ' 750, grand slam 1000 or 1500. Doubling adds 50 and redoubling 100. For
+                    ' example, 4S vulnerable +1 gives 120 + 500 + 30 = 650.
+                    If (erg = "N" Or erg = "S") And (bc = 1 Or bc = 3 Or bc = 6 Or bc = 8 Or bc = 9 Or bc = 11 Or bc = 14 Or bc = 16) Then
+                        If Mid(erge, 5, 2) = "xx" Then
+                            ba = 200
+                            bb += 100
+                        ElseIf Mid(erge, 5, 1) = "x" Then
+                            ba = 100
+                            bb += 50
+                        End If
+                        bb += 300
+                        If CDbl(Mid(erge, 1, 1)) = 6 Then
+                            bb += 500
+                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
+                            bb += 1000
+                            ' A grand slam can take no overtricks, so the overtrick step is
+                            ' skipped.
+                            GoTo PlusAusgabe
+                        End If
+
+                    ElseIf (erg = "E" Or erg = "W") And (bc = 1 Or bc = 2 Or bc = 5 Or bc = 8 Or bc = 11 Or bc = 12 Or bc = 14 Or bc = 15) Then
+                        If Mid(erge, 5, 2) = "xx" Then
+                            ba = 200
+                            bb += 100
+                        ElseIf Mid(erge, 5, 1) = "x" Then
+                            ba = 100
+                            bb += 50
+                        End If
+                        bb += 300
+                        If CDbl(Mid(erge, 1, 1)) = 6 Then
+                            bb += 500
+                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
+                            bb += 1000
+                            GoTo PlusAusgabe
+                        End If
+
+                    ElseIf (erg = "N" Or erg = "S") And (bc = 2 Or bc = 4 Or bc = 5 Or bc = 7 Or bc = 10 Or bc = 12 Or bc = 13 Or bc = 15) Then
+                        pruf = Mid(erge, 5, 2)
+                        If Mid(erge, 5, 2) = "xx" Then
+                            ba = 400
+                            bb += 100
+                        ElseIf Mid(erge, 5, 1) = "x" Then
+                            ba = 200
+                            bb += 50
+                        End If
+                        bb += 500
+                        If CDbl(Mid(erge, 1, 1)) = 6 Then
+                            bb += 750
+                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
+                            bb += 1500
+                            GoTo PlusAusgabe
+                        End If
+                    ElseIf (erg = "E" Or erg = "W") And (bc = 3 Or bc = 4 Or bc = 6 Or bc = 7 Or bc = 9 Or bc = 10 Or bc = 13 Or bc = 16) Then
+                        If Mid(erge, 5, 2) = "xx" Then
+                            ba = 400
+                            bb += 100
+                        ElseIf Mid(erge, 5, 1) = "x" Then
+                            ba = 200
+                            bb += 50
+                        End If
+                        bb += 500
+                        If CDbl(Mid(erge, 1, 1)) = 6 Then
+                            bb += 750
+                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
+                            bb += 1500
+                            GoTo PlusAusgabe
+                        End If
+                    End If
+                    ' Overtricks are added at ba per trick. Mid(erge1, 1) returns the whole result
+                    ' string, so only an exact "=" skips the addition. bd is never set in this
+                    ' method and adds 0.
+                    If bb < 100 Then
+                        If Mid(erge1, 1) = "=" Then
+                        Else
+                            bb += CInt(Mid(erge1, 2)) * ba
+                        End If
+                        bb += bd
+                    Else
+                        bb += bd
+                        If Mid(erge1, 1) = "=" Then
+                        Else
+                            bb += CInt(Mid(erge1, 2)) * ba
+                        End If
+                    End If
+                End If
+            End If
+
+            'Auswerten bei Doublette auf den Plus - Kontrakt - Ende
+
+PlusAusgabe:
+            ' ScNS is always the North-South view. A contract made by East-West is shown as a
+            ' negative, with the leading spaces kept for display.
+            If erg = "N" Or erg = "S" Then
+                ScNS = bb
+            ElseIf erg = "E" Or erg = "W" Then
+                ScNS = "   - " & bb
+            Else
+' Reached only by jumps from the undertrick branches, or by falling through with an unknown
+' declarer. A declarer going down gives the points to the other side.
+MinusAusgabe:
+                If erg = "N" Or erg = "S" Then
+                    ScNS = "   - " & bb
+                ElseIf erg = "E" Or erg = "W" Then
+                    ScNS = bb
+                Else
+                    If bb = 0 Then
+                        ScNS = Nothing
+                    End If
+                End If
+            End If
+        End If
+
+    End Sub
+
+
+End Class
