@@ -111,6 +111,7 @@ Partial Public Class frmPaarturnier
         KontrollzeichenErstellen()
         TurKontEin = TurKontAus
         TurKontNeu = 0
+        BtmBMDatVorh.Visible = IO.File.Exists(LW & "Alles Bridge 2.0\Datenbank\" & TurNam & ".bws")
     End Sub
 #End Region
 
@@ -223,6 +224,8 @@ Partial Public Class frmPaarturnier
             TBTurNam.Focus()
             Exit Sub
         End If
+        'nach den Turnierdaten geht es weiter zur Scoreeingabe oder zu Bridgemate
+        BtmBridgemate.Visible = True
         'Vorschlag für eine Abteilung: Tische aus der Zahl der Startpaare
         If TBAnzAbt.Text = Nothing Then TBAnzAbt.Text = 1
         If TBAnzAbtGes.Text = Nothing Then TBAnzAbtGes.Text = 1
