@@ -29,8 +29,8 @@ Partial Public Class frmPaarturnier
     ''' <summary>
     ''' Writes Turnierdaten(section).bri in the order NurTurnierdatenAuslesen reads it (2 strings,
     ''' 4 booleans, 10 strings, 2 booleans; "leer" for an empty field), Startpaare.bri (Int32 count,
-    ''' then pair number, names and both DBV IDs as strings) and, for Mitchell, the section's board
-    ''' sets in Abt(section).
+    ''' then pair number, names and both DBV IDs as strings) and the section's board
+    ''' sets in Abt(section) (Mitchell, or Howell by the pair movement).
     ''' </summary>
     Public Sub Turnierdatensichern()
         bf = CInt(TBAnzAbt.Text)
@@ -66,7 +66,21 @@ Partial Public Class frmPaarturnier
         End If
         'Boardsätze der Abteilung
         NurTurnierdatenAuslesen()
-        If RBAbtMitchell.Checked Then MitchellBoardsGemaeßAbteilungErstellenAlle()
+        If RBAbtMitchell.Checked Then
+            MitchellBoardsGemaeßAbteilungErstellenAlle()
+        Else
+            'Howell: jeder Boardsatz mit den Paaren, die ihn laut Tischlauf spielen, ohne das Fehlpaar
+            Tisch = PaarTischlauf.TischlaufErstellen("BS" & pruf3(1) & pruf3(2) & "1")
+            For Bod = 1 To CInt(pruf3(2))
+                DGVScoreZet.Rows.Clear()
+                For i As Integer = 0 To Tisch.GetUpperBound(0)
+                    por1 = Tisch(i, 2) + Math.Max(CInt(pruf3(5)), 1) - 1
+                    por2 = Tisch(i, 3) + Math.Max(CInt(pruf3(5)), 1) - 1
+                    If Tisch(i, 4) = Bod And por1 <> CInt(pruf3(4)) And por2 <> CInt(pruf3(4)) Then DGVScoreZet.Rows.Add(Nothing, por1, Nothing, por2, Nothing)
+                Next
+                BoardsaetzeGemaeßAbteilungsichern()
+            Next
+        End If
     End Sub
 
     ''' <summary>

@@ -144,6 +144,7 @@ Public Class PaarturnierTests
         Assert.False(f.Visible)
         Assert.False(f.IsDisposed)
         Assert.True(Alles_Bridge_2._0.My.MyProject.Forms.frmScoren.Visible)
+        Assert.Contains("Paar Weiter - 2 Tische - 3 Runden", Alles_Bridge_2._0.My.MyProject.Forms.frmScoren.Text)
         Alles_Bridge_2._0.My.MyProject.Forms.frmScoren = Nothing
     End Sub
 
