@@ -8,7 +8,7 @@ Partial Public Class frmBridgemate
         st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmPaarturnier.TBTurNam.Text & "\Board" & SichBo & ".bri", FileMode.OpenOrCreate, FileAccess.Write)
         Bw = New BinaryWriter(st)
         Bw.Write(DGVScoreZet.RowCount - 1)
-        For i As Integer = 0 To DGVScoreZet.RowCount - 1
+        For i As Integer = 0 To DGVScoreZet.RowCount - 2
             For j As Integer = 0 To 4
                 If j = 1 Or j = 3 Then
                     Bw.Write(DGVScoreZet.Rows(i).Cells(j).Value)
