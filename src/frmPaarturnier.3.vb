@@ -120,7 +120,7 @@ Partial Public Class frmPaarturnier
             'Vars
             DGVMitglieder.Rows.Clear()
             'alle Mitglieder in DGVMitglieder
-            For i As Integer = 0 To DGVTurMGlied.RowCount - 1
+            For i As Integer = 0 To DGVTurMGlied.RowCount - 2
                 ' Display name is column 1 plus a blank plus column 2; column 4 is copied as the
                 ' third value and is later written as StrID.
                 DGVMitglieder.Rows.Add(Nothing, DGVTurMGlied.Rows(i).Cells(1).Value + " " + DGVTurMGlied.Rows(i).Cells(2).Value, DGVTurMGlied.Rows(i).Cells(4).Value)

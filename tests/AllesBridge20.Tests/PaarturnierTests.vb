@@ -50,6 +50,7 @@ Public Class PaarturnierTests
     ''' <summary>Three pairs through the entry fields and the tournament data of one Howell section.</summary>
     Sub Eingeben(f As frmPaarturnier, name As String)
         f.TBTurNam.Text = name
+        f.GetType().GetField("TurNam", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, name)
         Directory.CreateDirectory(Datei(Ordner & name))
         For Each p In {({"1", "Albers_Frau", "Becker_Herr"}), ({"2", "Claasen_Frau", "Dietz_Herr"})}
             f.TBPaarNr.Text = p(0) : f.CBNam1.Text = p(1)
