@@ -102,6 +102,8 @@ Partial Public Class frmPaarturnier
                     ' test is only 5 when the first prompt already deleted the .bws file; either
                     ' way test is 0 after this line.
                     If test = 5 Then test = 0 Else IO.File.Delete(LW & "Alles Bridge 2.0\Datenbank\" & TBTurNam.Text & ".bws")
+                    'die gelöschten Boardsätze der Abteilungen neu schreiben
+                    Turnierdatensichern()
                 End If
             End If
 

@@ -89,6 +89,7 @@ Partial Public Class frmPaarturnier
     ''' </summary>
     Sub TurnierdatenInDieFelder()
         NurTurnierdatenAuslesen()
+        If Not Dat.Exists Then Exit Sub
         TBAnzAbt.Text = pruf1(0)
         TBAnzAbtGes.Text = pruf1(1)
         RBdupliz.Checked = pruf2(0)
