@@ -102,6 +102,8 @@ Partial Public Class frmPaarturnier
                     ' test is only 5 when the first prompt already deleted the .bws file; either
                     ' way test is 0 after this line.
                     If test = 5 Then test = 0 Else IO.File.Delete(LW & "Alles Bridge 2.0\Datenbank\" & TBTurNam.Text & ".bws")
+                    'die gelöschten Boardsätze der Abteilungen neu schreiben
+                    Turnierdatensichern()
                 End If
             End If
 
@@ -120,7 +122,7 @@ Partial Public Class frmPaarturnier
             'Vars
             DGVMitglieder.Rows.Clear()
             'alle Mitglieder in DGVMitglieder
-            For i As Integer = 0 To DGVTurMGlied.RowCount - 1
+            For i As Integer = 0 To DGVTurMGlied.RowCount - 2
                 ' Display name is column 1 plus a blank plus column 2; column 4 is copied as the
                 ' third value and is later written as StrID.
                 DGVMitglieder.Rows.Add(Nothing, DGVTurMGlied.Rows(i).Cells(1).Value + " " + DGVTurMGlied.Rows(i).Cells(2).Value, DGVTurMGlied.Rows(i).Cells(4).Value)
@@ -355,7 +357,7 @@ Partial Public Class frmPaarturnier
         If conn.State = ConnectionState.Closed Then
             conn.Open()
         End If
-        For i As Integer = 0 To DGVMitglieder.RowCount - 3
+        For i As Integer = 0 To DGVMitglieder.RowCount - 2
             ' OLE DB parameters are positional; the names @par1 to @par3 are only labels, so the
             ' Add order must match the order in VALUES.
             Dim Befehl As New OleDbCommand("INSERT INTO [PlayerNames] " & _
