@@ -160,6 +160,8 @@ Partial Public Class frmBridgematePaar
                 If pruf3(5) = "leer" Or pruf3(5) = Nothing Then
                     pruf3(5) = 1
                 End If
+                BS = "BS" & pruf3(1) & pruf3(2) & "1"
+                TischlaufNachTischenSortiert()
                 For k = 1 To CInt(pruf3(1)) * CInt(pruf3(2))
                     Using roundA As New OleDb.OleDbCommand("INSERT INTO [RoundData] ([Section],[Table],[Round],[NSPair],[EWPair],[LowBoard],[HighBoard],[CustomBoards]) VALUES (@par1,@par2,@par3,@par4,@par5,@par6,@par7,@par8)", conn)
                         With roundA.Parameters

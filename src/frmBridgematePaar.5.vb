@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class frmBridgematePaar
     Inherits System.Windows.Forms.Form
 
-    Private Sub BtmScoreErgebnisse_Click(sender As Object, e As EventArgs)
+    Private Sub BtmScoreErgebnisse_Click(sender As Object, e As EventArgs) Handles BtmScoreErgebnisse.Click
         Dim BoardNr As Integer
         ' A blank text box also equals Nothing in VB string comparison, so an empty name is caught
         ' here.
@@ -53,7 +53,7 @@ Partial Public Class frmBridgematePaar
         Bw = New BinaryWriter(st)
         Bw.Write(DGVSiegliste.RowCount - 1)
         Dim Zeile, Spalte As Integer
-        For Zeile = 0 To DGVSiegliste.RowCount - 1
+        For Zeile = 0 To DGVSiegliste.RowCount - 2
             For Spalte = 0 To 13
                 ' Empty cells are written as "leer" and set back to Nothing afterwards, so the
                 ' grid still shows them empty.

@@ -1,0 +1,63 @@
+''' <summary>Pair tournament with Bridgemate (frmBridgematePaar): the tournament into the .bws, the results back into the boards.</summary>
+Public Class BridgematePaarTests
+    Const Bws = "C:\Alles Bridge 2.0\Datenbank\Paar Test.bws"
+
+    ''' <summary>A Howell of 3 tables, 5 rounds and 2 boards a round, sent to the Bridgemates with the form's button.</summary>
+    Private Function HowellAnBridgemate() As frmBridgematePaar
+        NeuerDatenordner()
+        Startfenster()
+        Dim f As New frmBridgematePaar()
+        f.LW = "C:\"
+        f.TBTurNam.Text = "Paar Test"
+        Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Paar Test"))
+        f.TBAnzAbt.Text = "1"
+        f.TBAnzAbtGes.Text = "1"
+        f.TBxFach.Text = "1"
+        f.TBAnzTisch.Text = "3"
+        f.TBAnzRu.Text = "5"
+        f.TBAnzBoRu.Text = "2"
+        f.RBAbtHowell.Checked = True
+        Aufrufen(f, "BtmBridgemate_Click", f.BtmBridgemate, EventArgs.Empty)
+        Return f
+    End Function
+
+    ''' <summary>What sqlite3 answers to a query on the .bws.</summary>
+    Private Function Sql(abfrage As String) As String
+        Dim p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("sqlite3", """" & Datei(Bws) & """ """ & abfrage & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim antwort = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return antwort.Trim()
+    End Function
+
+    <Fact>
+    Sub Howell_kommt_mit_allen_Runden_in_die_Datenbank()
+        HowellAnBridgemate()
+        Assert.Equal("1|A|3", Sql("SELECT ID, Letter, Tables FROM Section"))
+        Assert.Equal("3", Sql("SELECT count(*) FROM Tables"))
+        Assert.Equal("15", Sql("SELECT count(*) FROM RoundData"))
+        'jede Runde spielen alle 6 Paare, jedes Paar trifft jedes andere einmal, jeder Tisch spielt 2 Boards
+        Assert.Equal("6", Sql("SELECT DISTINCT (SELECT count(*) FROM (SELECT NSPair FROM RoundData x WHERE x.Round = r.Round UNION SELECT EWPair FROM RoundData x WHERE x.Round = r.Round)) FROM RoundData r"))
+        Assert.Equal("15", Sql("SELECT count(DISTINCT min(NSPair, EWPair) || '-' || max(NSPair, EWPair)) FROM RoundData"))
+        Assert.Equal("1", Sql("SELECT DISTINCT HighBoard - LowBoard FROM RoundData"))
+    End Sub
+
+    <Fact>
+    Sub Ergebnisse_der_Bridgemates_kommen_in_den_Scorezettel()
+        Dim f = HowellAnBridgemate()
+        Dim Geraete = Diagnostics.Process.Start("sh", """" & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/bridgemates.sh")) & """ """ & Datei(Bws) & """")
+        Geraete.WaitForExit()
+        Dim Paare = Sql("SELECT NSPair, EWPair FROM RoundData WHERE LowBoard = 1 LIMIT 1").Split("|"c)
+        Sql("UPDATE ReceivedData SET [NS/EW] = 'S', Contract = '3 NT x', Result = '=' WHERE Board = 1")
+        Sql("UPDATE ReceivedData SET [NS/EW] = 'N', Contract = '4 S', Result = '+1' WHERE Board = 1 AND PairNS = " & Paare(0))
+        GetType(frmBridgematePaar).GetField("bbx", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(f, 1)
+        f.ScoresInDieBoardsUebertragen()
+        For Each Zeile As DataGridViewRow In f.DGVScoreZet.Rows
+            If CStr(Zeile.Cells(1).Value) = Paare(0) Then
+                Assert.Equal(Paare(1), CStr(Zeile.Cells(3).Value))
+                Assert.Equal("450", CStr(Zeile.Cells(2).Value))
+            ElseIf Not Zeile.IsNewRow Then
+                Assert.Equal("550", CStr(Zeile.Cells(2).Value))
+            End If
+        Next
+    End Sub
+End Class
