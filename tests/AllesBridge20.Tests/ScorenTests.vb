@@ -37,6 +37,14 @@ Public Class ScorenTests
     End Sub
 
     <Fact>
+    Sub Fouled_Board_gibt_der_Paragraphen_Zeile_60_Prozent_und_rechnet_die_anderen_hoch()
+        Using f = Scoring()
+            Assert.Equal({"6/6", "0,2/9,8", "2,6/7,4", "5/5", "7,4/2,6", "9,8/0,2"},
+                         Board(f, 1, "§620", 7, 2, "100", 8, 3, "200", 9, 4, "300", 10, 5, "400", 11, 6, "500", 12))
+        End Using
+    End Sub
+
+    <Fact>
     Sub Splitscore_NS_aus_dem_ersten_OW_aus_dem_zweiten_Score()
         Using f = Scoring()
             Assert.Equal({"4/4", "6/0,0", "2/2", "0,0/6"}, Board(f, 1, "100&-100", 6, 2, "200", 7, 3, "50", 8, 4, "-200", 9))
@@ -79,6 +87,60 @@ Public Class ScorenTests
             Assert.Equal(7, f.DGVSiegliste.RowCount)
             Assert.Equal("1. 1 Paar 1 6  6 100", zeile(0))
             Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
+        End Using
+    End Sub
+    ''' <summary>A single-section Mitchell of 3 tables, 3 rounds of 2 boards set up through the pair window's own writer.</summary>
+    Private Sub Mitchellturnier(fehlendesPaar As String)
+        NeuerDatenordner()
+        Startfenster()
+        Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier = Nothing
+        Alles_Bridge_2._0.My.MyProject.Forms.frmBridgematePaar = Nothing
+        Dim p = Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier
+        p.LW = "C:\"
+        p.TBTurNam.Text = "Mitchell"
+        Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Mitchell"))
+        p.RBAbtMitchell.Checked = True
+        For Each t In {p.TBAnzAbt, p.TBAnzAbtGes, p.TBxFach, p.TBMiTiplNS}
+            t.Text = "1"
+        Next
+        p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = "4" : p.TBFehlPaar.Text = fehlendesPaar
+        Aufrufen(p, "Turnierdatensichern")
+    End Sub
+
+    ''' <summary>Opens board 1 and enters the scores through the score box.</summary>
+    Private Sub Board1Eingeben(f As frmScoren, ParamArray scores() As String)
+        Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
+        For Each score In scores
+            f.TBScoNS.Text = score
+            Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
+        Next
+    End Sub
+
+    <Fact>
+    Sub Board_eines_Mitchellturniers_eingeben_gibt_Matchpunkte_und_Siegerliste()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Assert.Equal(6, f.PanBoards.Controls.Count)
+            Board1Eingeben(f, "42", "45", "-5")
+            Assert.Equal({"2/2", "4/0,0", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
+            Assert.Equal("Siegerliste nach  1  Boards", f.lblSiegStand.Text)
+            Dim paar3 = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "3")
+            Assert.Equal("4 4 100", CStr(paar3.Cells(3).Value) & " " & CStr(paar3.Cells(5).Value) & " " & CStr(paar3.Cells(6).Value))
+            Assert.True(paar3.Index < 2)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Wieder_geoeffnet_behalten_die_aussetzenden_Paare_ihre_Aufwertung()
+        Mitchellturnier("6")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Board1Eingeben(f, "42", "45")
+        End Using
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Assert.Equal({"1:1", "2:1", "3:1", "4:", "5:"}, f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().Take(5).Select(Function(r) CStr(r.Cells(1).Value) & ":" & CStr(r.Cells(10).Value)).OrderBy(Function(z) z).ToArray())
         End Using
     End Sub
 End Class
