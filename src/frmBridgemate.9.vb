@@ -67,6 +67,9 @@ Partial Public Class frmBridgemate
 
         Dim bb, bd, bc, ba As Integer
 
+        ' The double marks are read at position 5, as in "4 S x"; "3 NT x" becomes "3 N x" so that
+        ' a doubled notrump contract is read the same way.
+        erge = Replace(erge, "NT", "N")
         Dim Nrx As Integer = bbx
         'Eintragung der Kontrakte von 16 Spielen, enthaltend die günstigen bzw. ungünstigen, eine mehrfache oder einfache Verfehlung und die Durchschnitte
         If Nrx >= 1 And Nrx <= 16 Then

@@ -8,6 +8,9 @@ Partial Public Class frmlayout
         Dim Vorhand As Integer
         Dim NSpunkte As Integer
 
+        ' The double marks are read at position 5, as in "4 S x"; "3 NT x" becomes "3 N x" so that
+        ' a doubled notrump contract is read the same way.
+        erge = Replace(erge, "NT", "N")
         Nrx = bbx
 
         ' Board numbers repeat their vulnerability every 16 boards, so each range is folded onto 1
