@@ -114,12 +114,12 @@ Public Module IndiTischlauf
 
     ' Die Runden zählen zyklisch weiter; bei 9 Runden rechnen sie in zwei Stellen zur Basis 3, denn
     ' zyklisch mit 9 gibt es keinen Lauf, in dem jeder jeden einmal als Partner hat.
-    Function Plus(ByVal a As Integer, ByVal b As Integer) As Integer
+    Private Function Plus(ByVal a As Integer, ByVal b As Integer) As Integer
         If Ru = 9 Then Return ((a \ 3 + b \ 3) Mod 3) * 3 + (a + b) Mod 3
         Return (a + b) Mod Ru
     End Function
 
-    Function Neg(ByVal a As Integer) As Integer
+    Private Function Neg(ByVal a As Integer) As Integer
         If Ru = 9 Then Return ((3 - a \ 3) Mod 3) * 3 + (3 - a Mod 3) Mod 3
         Return (Ru - a) Mod Ru
     End Function
@@ -127,7 +127,7 @@ Public Module IndiTischlauf
     ' Gibt Tisch t den Satzversatz v und liefert den alten. Mehr als zwei Tische sollen nicht
     ' denselben Satz spielen, außer bei 12 Spielern: in 11 Runden gibt es sonst keinen Lauf, in
     ' dem jeder jeden einmal als Partner hat.
-    Function Versetzen(ByVal t As Integer, ByVal v As Integer) As Integer
+    Private Function Versetzen(ByVal t As Integer, ByVal v As Integer) As Integer
         Dim Alt As Integer = Versatz(t)
         Kosten = Kosten - 3 * Teilen()
         TischZaehlen(t, -1)
@@ -137,7 +137,7 @@ Public Module IndiTischlauf
         Return Alt
     End Function
 
-    Function Teilen() As Integer
+    Private Function Teilen() As Integer
         Dim Anzahl(Ru) As Integer
         Teilen = 0
         For Each v In Versatz
@@ -146,7 +146,7 @@ Public Module IndiTischlauf
         Next
     End Function
 
-    Sub Tauschen(ByVal a As Integer, ByVal b As Integer, ByVal Ganz As Boolean)
+    Private Sub Tauschen(ByVal a As Integer, ByVal b As Integer, ByVal Ganz As Boolean)
         For j = 0 To If(Ganz, 3, 0)
             Dim x As Integer = If(Ganz, (a \ 4) * 4 + j, a), y As Integer = If(Ganz, (b \ 4) * 4 + j, b)
             TischZaehlen(x \ 4, -1)
@@ -160,7 +160,7 @@ Public Module IndiTischlauf
     ' Zählt einen Tisch der ersten Runde hinzu (d = 1) oder heraus (d = -1) und führt die
     ' Überschreitungen mit. Ein Kettenspieler spielt in allen Runden verschiedene Sätze, wenn
     ' Abstand minus Satzversatz in seiner Kette nur einmal vorkommt.
-    Sub TischZaehlen(ByVal t As Integer, ByVal d As Integer)
+    Private Sub TischZaehlen(ByVal t As Integer, ByVal d As Integer)
         Dim n As Integer = Basis(4 * t), s As Integer = Basis(4 * t + 1)
         Dim o As Integer = Basis(4 * t + 2), w As Integer = Basis(4 * t + 3)
         Zaehlen(Pa, n, s, d, PaMax) : Zaehlen(Pa, o, w, d, PaMax)
@@ -175,7 +175,7 @@ Public Module IndiTischlauf
         Next
     End Sub
 
-    Sub Zaehlen(ByVal Feld() As Integer, ByVal x As Integer, ByVal y As Integer, ByVal d As Integer, ByVal Max As Integer)
+    Private Sub Zaehlen(ByVal Feld() As Integer, ByVal x As Integer, ByVal y As Integer, ByVal d As Integer, ByVal Max As Integer)
         Dim i As Integer = Typ(Math.Min(x, y), Math.Max(x, y))
         Kosten = Kosten - Math.Max(0, Feld(i) - Max)
         Feld(i) = Feld(i) + d * Gew(Math.Min(x, y), Math.Max(x, y))
