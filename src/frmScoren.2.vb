@@ -94,6 +94,9 @@ Partial Public Class frmScoren
             ElseIf RBMi = True Then
                 GesAnzBo = anzTi * anzBoRu
             End If
+            ' The boards are read in and scored with cell editing off (with it on, Mono fails to
+            ' clear the rows of the shown grid); the grid is editable again afterwards.
+            DGVScoreZet.EditMode = DataGridViewEditMode.EditProgrammatically
             For bx = 1 To GesAnzBo
                 DGVScoreZet.Rows.Clear()
                 bbx = bx
@@ -152,6 +155,7 @@ Partial Public Class frmScoren
                 End If
             Next
             DGVScoreZet.Rows.Clear()
+            DGVScoreZet.EditMode = DataGridViewEditMode.EditOnEnter
             '
             SiegerlisteMitFertigenBoardsErstellen()
             SiegerlisteSpaltenAuslesen()

@@ -60,4 +60,36 @@ Public Class BridgematePaarTests
             End If
         Next
     End Sub
+
+    <Fact>
+    Sub Ergebnisse_abrufen_oeffnet_das_Scoren_mit_den_Boards()
+        NeuerDatenordner()
+        Startfenster()
+        Dim Fehler As New List(Of Exception)
+        Dim Melden As Threading.ThreadExceptionEventHandler = Sub(o, e) Fehler.Add(e.Exception)
+        AddHandler Application.ThreadException, Melden
+        Try
+            Dim f = Alles_Bridge_2._0.My.MyProject.Forms.frmBridgematePaar
+            Meldungen.Beantworten(Sub() f.Show())
+            f.LW = "C:\"
+            f.TBTurNam.Text = "Paar Test"
+            Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Paar Test"))
+            f.TBAnzAbt.Text = "1"
+            f.TBAnzAbtGes.Text = "1"
+            f.TBxFach.Text = "1"
+            f.TBAnzTisch.Text = "3"
+            f.TBAnzRu.Text = "5"
+            f.TBAnzBoRu.Text = "2"
+            f.RBAbtHowell.Checked = True
+            Aufrufen(f, "BtmBridgemate_Click", f.BtmBridgemate, EventArgs.Empty)
+            Diagnostics.Process.Start("sh", """" & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/bridgemates.sh")) & """ """ & Datei(Bws) & """").WaitForExit()
+            Meldungen.Beantworten(Sub() Aufrufen(f, "BtmScoreErgebnisse_Click", f.BtmScoreErgebnisse, EventArgs.Empty))
+            Assert.Empty(Fehler)
+            Assert.True(Alles_Bridge_2._0.My.MyProject.Forms.frmScoren.Visible)
+        Finally
+            RemoveHandler Application.ThreadException, Melden
+            Alles_Bridge_2._0.My.MyProject.Forms.frmScoren = Nothing
+            Alles_Bridge_2._0.My.MyProject.Forms.frmBridgematePaar = Nothing
+        End Try
+    End Sub
 End Class
