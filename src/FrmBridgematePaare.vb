@@ -81,8 +81,8 @@ Partial Public Class frmBridgematePaar
     Public test As Integer
     Public StaPa As Integer
     Public gertiza As Integer
-    Private abx, bbx, cbx, Nrx As Integer
-    Private erg, erg1, erg2, erg3, erge, erge1, ScNS, ergeb2, ergeb3, ergeb4, ergeb5 As String
+    Friend abx, bbx, cbx, Nrx As Integer
+    Friend erg, erg1, erg2, erg3, erge, erge1, ScNS, ergeb2, ergeb3, ergeb4, ergeb5 As String
     Private spsc As String
     Private SichBo As String
     Private pro As String

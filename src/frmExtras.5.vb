@@ -1,8 +1,6 @@
 Partial Public Class frmExtras
     Inherits System.Windows.Forms.Form
 
-    Dim erg, erge, erge1, ScNS As String
-    Dim bbx As Integer
     ''' <summary>
     ''' The parts of the traveller line being entered: level, strain letter and "x"/"xx" of the
     ''' contract, the sign of the result and the suit of the lead.
@@ -411,14 +409,18 @@ Partial Public Class frmExtras
     ''' out); the NS score goes to column 6.
     ''' </summary>
     Sub ScoreZeileAuswerten()
-        erg = Replace(DGVScoreZet.Rows(w).Cells(0).Value, "O", "E")
-        erge = DGVScoreZet.Rows(w).Cells(1).Value
-        erge1 = DGVScoreZet.Rows(w).Cells(2).Value
-        ScNS = Nothing
-        If erge = "PASS" Or (erg <> Nothing And IsNumeric(Mid(erge, 1, 1)) And Mid(erge, 3, 1) <> "" And erge1 <> Nothing) Then
-            bbx = Nrx
-            DasErgebnisAuswerten()
-        End If
+        Dim ScNS As String = Nothing
+        ' The author's scoring routine of frmlayout: bbx, erg, erge and erge1 in, the NS score in ScNS.
+        With frmlayout
+            .erg = Replace(DGVScoreZet.Rows(w).Cells(0).Value, "O", "E")
+            .erge = DGVScoreZet.Rows(w).Cells(1).Value
+            .erge1 = DGVScoreZet.Rows(w).Cells(2).Value
+            If .erge = "PASS" Or (.erg <> Nothing And IsNumeric(Mid(.erge, 1, 1)) And Mid(.erge, 3, 1) <> "" And .erge1 <> Nothing) Then
+                .bbx = Nrx
+                .DasErgebnisAuswerten()
+                ScNS = .ScNS
+            End If
+        End With
         DGVScoreZet.Rows(w).Cells(6).Value = ScNS
     End Sub
 
@@ -498,278 +500,6 @@ Partial Public Class frmExtras
             If CInt(Mid(pruf, 7)) = Nrx Then BoardAufrufen()
             BoardsAuflisten()
         End If
-    End Sub
-
-    ''' <summary>
-    ''' The author's scoring as in frmlayout and frmTestrechner: bbx, erg, erge and erge1 in, the
-    ''' NS score text in ScNS.
-    ''' </summary>
-    Sub DasErgebnisAuswerten()
-
-        Dim MatPkt As Integer
-        Dim Punkte As Integer
-        Dim Vorhand As Integer
-        Dim NSpunkte As Integer
-
-        Nrx = bbx
-
-        If Nrx >= 1 And Nrx <= 16 Then
-            Vorhand = Nrx
-        ElseIf Nrx >= 17 And Nrx <= 32 Then
-            Vorhand = Nrx - 16
-        ElseIf Nrx >= 33 And Nrx <= 48 Then
-            Vorhand = Nrx - 32
-        ElseIf Nrx >= 49 And Nrx <= 64 Then
-            Vorhand = Nrx - 48
-        ElseIf Nrx >= 65 And Nrx <= 80 Then
-            Vorhand = Nrx - 64
-        End If
-
-        If erge = "PASS" Then
-            ScNS = 0
-        Else
-            If InStr(erge1, "-") Then
-                If (erg = "N" Or erg = "S") And (Vorhand = 1 Or Vorhand = 3 Or Vorhand = 6 Or Vorhand = 8 Or Vorhand = 9 Or Vorhand = 11 Or Vorhand = 14 Or Vorhand = 16) Then
-                    If Mid(erge, 5, 2) = "xx" Then
-                        If CInt(Mid(erge1, 2)) = 1 Then
-                            Punkte = 200
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
-                            Punkte = 600
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
-                            Punkte = 1000
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
-                            Punkte = 1000 + CInt((CDbl(Mid(erge1, 2)) - 3) * 600)
-                            GoTo e
-                        End If
-                    End If
-                    If Mid(erge, 5, 1) = "x" Then
-                        If CInt(Mid(erge1, 2)) = 1 Then
-                            Punkte = 100
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
-                            Punkte = 300
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
-                            Punkte = 500
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
-                            Punkte = 500 + CInt((CDbl(Mid(erge1, 2)) - 3) * 300)
-                            GoTo e
-                        End If
-                    End If
-                    Punkte = CInt(Mid(erge1, 2)) * 50
-                    GoTo e
-                End If
-                If (erg = "N" Or erg = "S") And (Vorhand = 2 Or Vorhand = 4 Or Vorhand = 5 Or Vorhand = 7 Or Vorhand = 10 Or Vorhand = 12 Or Vorhand = 13 Or Vorhand = 15) Then
-                    If Mid(erge, 5, 2) = "xx" Then
-                        Punkte = CInt(Mid(erge1, 2)) * 600 - 200
-                    ElseIf Mid(erge, 5, 1) = "x" Then
-                        Punkte = CInt(Mid(erge1, 2)) * 300 - 100
-                    Else
-                        Punkte = CDbl(Mid(erge1, 2)) * 100
-                    End If
-                    GoTo e
-                End If
-                If (erg = "E" Or erg = "W") And (Vorhand = 1 Or Vorhand = 2 Or Vorhand = 5 Or Vorhand = 8 Or Vorhand = 11 Or Vorhand = 12 Or Vorhand = 14 Or Vorhand = 15) Then
-                    If Mid(erge, 5, 2) = "xx" Then
-                        If CInt(Mid(erge1, 2)) = 1 Then
-                            Punkte = 200
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
-                            Punkte = 600
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
-                            Punkte = 1000
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
-                            Punkte = 1000 + CInt((CDbl(Mid(erge1, 2)) - 3) * 600)
-                            GoTo e
-                        End If
-                    End If
-                    If Mid(erge, 5, 1) = "x" Then
-                        If CInt(Mid(erge1, 2)) = 1 Then
-                            Punkte = 100
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 2 Then
-                            Punkte = 300
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) = 3 Then
-                            Punkte = 500
-                            GoTo e
-                        ElseIf CInt(Mid(erge1, 2)) > 3 Then
-                            Punkte = 500 + CInt((CDbl(Mid(erge1, 2)) - 3) * 300)
-                            GoTo e
-                        End If
-                    End If
-                    Punkte = CInt(Mid(erge1, 2)) * 50
-                    GoTo e
-                End If
-                If (erg = "E" Or erg = "W") And (Vorhand = 3 Or Vorhand = 4 Or Vorhand = 6 Or Vorhand = 7 Or Vorhand = 9 Or Vorhand = 10 Or Vorhand = 13 Or Vorhand = 16) Then
-                    If Mid(erge, 5, 2) = "xx" Then
-                        Punkte = CInt(Mid(erge1, 2)) * 600 - 200
-                    ElseIf Mid(erge, 5, 1) = "x" Then
-                        Punkte = CInt(Mid(erge1, 2)) * 300 - 100
-                    Else
-                        Punkte = CDbl(Mid(erge1, 2)) * 100
-                    End If
-                    GoTo e
-                End If
-            End If
-            If erge1.StartsWith("=") Or erge1.StartsWith("+") Then
-                If Mid(erge, 3, 1) = "N" Then
-                    Punkte = (CDbl(Mid(erge, 1, 1)) * 30) + 10
-                    MatPkt = 30
-                ElseIf Mid(erge, 3, 1) = "S" Or Mid(erge, 3, 1) = "H" Then
-                    Punkte = CDbl(Mid(erge, 1, 1)) * 30
-                    MatPkt = 30
-                ElseIf Mid(erge, 3, 1) = "D" Or Mid(erge, 3, 1) = "C" Then
-                    Punkte = CDbl(Mid(erge, 1, 1)) * 20
-                    MatPkt = 20
-                Else
-                End If
-                If Mid(erge, 5, 2) = "xx" Then
-                    Punkte = Punkte * 4
-                ElseIf Mid(erge, 5, 1) = "x" Then
-                    Punkte = Punkte * 2
-                Else
-                End If
-
-                If Punkte < 100 Then
-                    If Mid(erge, 5, 2) = "xx" Then
-                        Punkte = Punkte + 150
-                        Punkte = Punkte + (CInt(Mid(erge1, 2)) * 200)
-                        MatPkt = 200
-                    ElseIf Mid(erge, 5, 1) = "x" Then
-                        Punkte = Punkte + 100
-                        If Mid(erge1, 1, 1) = "=" Then
-
-                        Else
-                            Punkte = Punkte + (CInt(Mid(erge1, 2)) * 100)
-                        End If
-                        MatPkt = 100
-
-                    Else
-                        If Mid(erge1, 1, 1) = "=" Then
-                            Punkte = Punkte + 50
-                        Else
-                            Punkte = Punkte + 50
-                            Punkte = Punkte + (CInt(Mid(erge1, 2)) * MatPkt)
-                        End If
-                    End If
-                    GoTo e1
-                ElseIf Punkte >= 100 Then
-                    If (erg = "N" Or erg = "S") And (Vorhand = 1 Or Vorhand = 3 Or Vorhand = 6 Or Vorhand = 8 Or Vorhand = 9 Or Vorhand = 11 Or Vorhand = 14 Or Vorhand = 16) Then
-                        If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 200
-                            Punkte = Punkte + 100
-                        ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 100
-                            Punkte = Punkte + 50
-                        End If
-                        Punkte = Punkte + 300
-                        If CDbl(Mid(erge, 1, 1)) = 6 Then
-                            Punkte = Punkte + 500
-                            GoTo a
-                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
-                            Punkte = Punkte + 1000
-                            GoTo e1
-                        Else
-                            GoTo a
-                        End If
-
-                    ElseIf (erg = "E" Or erg = "W") And (Vorhand = 1 Or Vorhand = 2 Or Vorhand = 5 Or Vorhand = 8 Or Vorhand = 11 Or Vorhand = 12 Or Vorhand = 14 Or Vorhand = 15) Then
-                        If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 200
-                            Punkte = Punkte + 100
-                        ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 100
-                            Punkte = Punkte + 50
-                        End If
-                        Punkte = Punkte + 300
-                        If CDbl(Mid(erge, 1, 1)) = 6 Then
-                            Punkte = Punkte + 500
-                            GoTo a
-                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
-                            Punkte = Punkte + 1000
-                            GoTo e1
-                        Else
-                            GoTo a
-                        End If
-                    ElseIf (erg = "N" Or erg = "S") And (Vorhand = 2 Or Vorhand = 4 Or Vorhand = 5 Or Vorhand = 7 Or Vorhand = 10 Or Vorhand = 12 Or Vorhand = 13 Or Vorhand = 15) Then
-                        pruf = Mid(erge, 5, 2)
-                        If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 400
-                            Punkte = Punkte + 100
-                        ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 200
-                            Punkte = Punkte + 50
-                        End If
-                        Punkte = Punkte + 500
-                        If CDbl(Mid(erge, 1, 1)) = 6 Then
-                            Punkte = Punkte + 750
-                            GoTo a
-                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
-                            Punkte = Punkte + 1500
-                            GoTo e1
-                        Else
-                            GoTo a
-                        End If
-                    ElseIf (erg = "E" Or erg = "W") And (Vorhand = 3 Or Vorhand = 4 Or Vorhand = 6 Or Vorhand = 7 Or Vorhand = 9 Or Vorhand = 10 Or Vorhand = 13 Or Vorhand = 16) Then
-                        If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 400
-                            Punkte = Punkte + 100
-                        ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 200
-                            Punkte = Punkte + 50
-                        End If
-                        Punkte = Punkte + 500
-                        If CDbl(Mid(erge, 1, 1)) = 6 Then
-                            Punkte = Punkte + 750
-                            GoTo a
-                        ElseIf CDbl(Mid(erge, 1, 1)) = 7 Then
-                            Punkte = Punkte + 1500
-                            GoTo e1
-                        Else
-                            GoTo a
-                        End If
-                    End If
-                ElseIf Punkte < 100 Then
-                    If Mid(erge1, 1) = "=" Then
-                    Else
-                        Punkte = Punkte + (CInt(Mid(erge1, 2)) * MatPkt)
-                    End If
-                    Punkte = Punkte + NSpunkte
-                    GoTo e1
-                End If
-a:
-                Punkte = Punkte + NSpunkte
-                If Mid(erge1, 1) = "=" Then
-                    GoTo e1
-                Else
-                    Punkte = Punkte + (CInt(Mid(erge1, 2)) * MatPkt)
-                End If
-            End If
-e1:
-            If erg = "N" Or erg = "S" Then
-                ScNS = CStr(Punkte)
-                Exit Sub
-            ElseIf erg = "E" Or erg = "W" Then
-                ScNS = "   - " & Punkte
-                Exit Sub
-            End If
-e:
-            If erg = "N" Or erg = "S" Then
-                ScNS = "   - " & CStr(Punkte)
-            ElseIf erg = "E" Or erg = "W" Then
-                ScNS = CStr(Punkte)
-            ElseIf Punkte = 0 Then
-                ScNS = Nothing
-            End If
-        End If
-
     End Sub
 
 End Class

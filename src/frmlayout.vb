@@ -66,14 +66,14 @@ Partial Public Class frmlayout
     Dim pruf As String
     Dim TurMitgliedList As String
     Dim antwort As MsgBoxResult
-    Dim TurNam, Clubname, dfDat, ScNS As String
-    Dim erg, erge, erge1 As String
+    Friend TurNam, Clubname, dfDat, ScNS As String
+    Friend erg, erge, erge1 As String
     Dim BoNr As Button
     Dim bon As Integer
     Dim n As Integer
     Dim BNr As Integer
     Dim abx As Integer
-    Dim bbx As Integer
+    Friend bbx As Integer
     Dim nx As Integer
     Dim ox As Integer
     Dim Nrx As Integer
