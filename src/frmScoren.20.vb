@@ -227,112 +227,23 @@ Partial Public Class frmScoren
     End Sub
 
     Private Sub TurnierdatenAufDenStickToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TurnierdatenAufDenStickToolStripMenuItem.Click
-        Dim dir As New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & dfDat)
-        Dim di As New System.IO.DriveInfo("I:\")
-        If di.IsReady Then
-            Dim file As System.IO.FileInfo
-            Dim files() As System.IO.FileInfo
-            IO.Directory.CreateDirectory("I:\" & dfDat)
-            files = dir.GetFiles()
-            For Each file In files
-
-                IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, "I:\" & dfDat & "\" & file.Name)
-
-            Next file
-            Diro = New IO.DirectoryInfo("I:\" & dfDat)
-            If Diro.Exists Then
-                MsgBox("Die Daten wurden erfolgreich übertragen", MsgBoxStyle.Exclamation)
-            Else
-                MsgBox("Es ist ein Fehler aufgetreten, die Daten wurden nicht kopiert", MsgBoxStyle.Critical)
-            End If
-
-        Else
-            di = New System.IO.DriveInfo("H:\")
-            If di.IsReady Then
-                Dim file As System.IO.FileInfo
-                Dim files() As System.IO.FileInfo
-                IO.Directory.CreateDirectory("H:\" & dfDat)
-                files = dir.GetFiles()
-                For Each file In files
-
-                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, "H:\" & dfDat & "\" & file.Name)
-
+        ' The first stick found on I:, H:, G:, F: or E: gets a copy of the tournament's folder.
+        For Each Stick In {"I:\", "H:\", "G:\", "F:\", "E:\"}
+            If New System.IO.DriveInfo(Stick).IsReady Then
+                IO.Directory.CreateDirectory(Stick & dfDat)
+                For Each file In New IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & dfDat).GetFiles()
+                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, Stick & dfDat & "\" & file.Name)
                 Next file
-                Diro = New IO.DirectoryInfo("H:\" & dfDat)
+                Diro = New IO.DirectoryInfo(Stick & dfDat)
                 If Diro.Exists Then
                     MsgBox("Die Daten wurden erfolgreich übertragen", MsgBoxStyle.Exclamation)
                 Else
                     MsgBox("Es ist ein Fehler aufgetreten, die Daten wurden nicht kopiert", MsgBoxStyle.Critical)
                 End If
-
-            Else
-
-                di = New System.IO.DriveInfo("G:\")
-                If di.IsReady Then
-                    Dim file As System.IO.FileInfo
-                    Dim files() As System.IO.FileInfo
-                    IO.Directory.CreateDirectory("G:\" & dfDat)
-                    files = dir.GetFiles()
-                    For Each file In files
-
-                        IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, "G:\" & dfDat & "\" & file.Name)
-
-                    Next file
-                    Diro = New IO.DirectoryInfo("G:\" & dfDat)
-                    If Diro.Exists Then
-                        MsgBox("Die Daten wurden erfolgreich übertragen", MsgBoxStyle.Exclamation)
-                    Else
-                        MsgBox("Es ist ein Fehler aufgetreten, die Daten wurden nicht kopiert", MsgBoxStyle.Critical)
-                    End If
-
-                Else
-
-                    di = New System.IO.DriveInfo("F:\")
-                    If di.IsReady Then
-                        Dim file As System.IO.FileInfo
-                        Dim files() As System.IO.FileInfo
-                        IO.Directory.CreateDirectory("F:\" & dfDat)
-                        files = dir.GetFiles()
-                        For Each file In files
-
-                            IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, "F:\" & dfDat & "\" & file.Name)
-
-                        Next file
-                        Diro = New IO.DirectoryInfo("F:\" & dfDat)
-                        If Diro.Exists Then
-                            MsgBox("Die Daten wurden erfolgreich übertragen", MsgBoxStyle.Exclamation)
-                        Else
-                            MsgBox("Es ist ein Fehler aufgetreten, die Daten wurden nicht kopiert", MsgBoxStyle.Critical)
-                        End If
-
-                    Else
-                        di = New System.IO.DriveInfo("E:\")
-                        If di.IsReady Then
-                            Dim file As System.IO.FileInfo
-                            Dim files() As System.IO.FileInfo
-                            IO.Directory.CreateDirectory("E:\" & dfDat)
-                            files = dir.GetFiles()
-                            For Each file In files
-
-                                IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, "E:\" & dfDat & "\" & file.Name)
-
-                            Next file
-                            Diro = New IO.DirectoryInfo("E:\" & dfDat)
-                            If Diro.Exists Then
-                                MsgBox("Die Daten wurden erfolgreich übertragen", MsgBoxStyle.Exclamation)
-                            Else
-                                MsgBox("Es ist ein Fehler aufgetreten, die Daten wurden nicht kopiert", MsgBoxStyle.Critical)
-                            End If
-
-                        Else
-
-                            MsgBox("Es ist kein Stick vorhanden", MsgBoxStyle.Critical)
-                        End If
-
-                    End If
-                End If
+                Exit Sub
             End If
-        End If
+        Next
+        MsgBox("Es ist kein Stick vorhanden", MsgBoxStyle.Critical)
     End Sub
 
 End Class
