@@ -11,7 +11,6 @@ Partial Public Class frmIndiScoren
     Private Sub BtmBoAbLeg_Click(sender As System.Object, e As System.EventArgs) Handles BtmBoAbLeg.Click
         FertigeBoardsZaehlen()
 
-        DGVScoreZet.Rows.Clear()                  'Score der letzten Ablage löschen
         '''''''''''''' Boardanzahl  '''''''''''
 
         st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\Board1.bri", FileMode.Open, FileAccess.Read)
@@ -129,6 +128,7 @@ Partial Public Class frmIndiScoren
             End If
         End If
 
+        DGVScoreZet.Rows.Clear()                  'Score der letzten Ablage löschen
 #End Region
 
         'Endstand bei Spielen für die Big 2 -Meisterschaft 

@@ -79,4 +79,22 @@ Public Class IndividualTests
             Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Sub Board_ablegen_behaelt_das_gescorte_Board_in_der_Siegerliste()
+        Dim s = Eingerichtet()
+        Try
+            For Each Bo In {0, 1}
+                s.Button_click(s.PanBoards.Controls(Bo), EventArgs.Empty)
+                Aufrufen(s.Btm50, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+                Aufrufen(s.Btm150, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 0, 0, 0))
+                Aufrufen(s.BtmBoAbLeg, "OnClick", EventArgs.Empty)
+            Next
+            ' Zwei Boards mit je 8 Punkten (Top 2, vier Spieler erhalten 2).
+            Assert.Equal(16.0, s.DGVSiegliste.Rows.Cast(Of DataGridViewRow).Sum(Function(Zeile) CDbl(Zeile.Cells(3).Value)))
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
 End Class
