@@ -16,7 +16,7 @@ Partial Public Class frmIndiScoren
         ' Boards repeat in a cycle of 16, so each block of 16 is shifted back onto 1 to 16. Board
         ' 37 gives 37 - 32 = 5 and gets the colours of board 5. A session longer than 80 boards
         ' needs one more Case here for each further block of 16.
-        Select Case Nrx
+        Select Case CInt(Nrx)
             Case 1 To 16
                 GefNr = Nrx
             Case 17 To 32

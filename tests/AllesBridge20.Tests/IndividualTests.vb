@@ -97,4 +97,17 @@ Public Class IndividualTests
             Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Sub Board_2_fragt_bei_420_fuer_NS_in_Gefahr_nach()
+        Dim s = Eingerichtet()
+        Try
+            s.Button_click(s.PanBoards.Controls(1), EventArgs.Empty)
+            Dim Texte = Meldungen.Beantworten(Sub() Aufrufen(s.Btm420, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+            Assert.Contains(Texte, Function(t) t.Contains("Ungewöhnlicher Score"))
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
 End Class
