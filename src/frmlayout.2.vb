@@ -7,6 +7,7 @@ Partial Public Class frmlayout
         Dim Punkte As Integer
         Dim Vorhand As Integer
         Dim NSpunkte As Integer
+        Dim Gefahr As Integer = 1
 
         ' The double marks are read at position 5, as in "4 S x"; "3 NT x" becomes "3 N x" so that
         ' a doubled notrump contract is read the same way.
@@ -159,17 +160,19 @@ Partial Public Class frmlayout
 
                 ' A trick score below 100 is a part score. The 50 part-score bonus is added here,
                 ' together with the insult bonus when the contract was doubled or redoubled.
+                ' Doubled and redoubled overtricks count twice when the declarer is vulnerable.
                 If Punkte < 100 Then
+                    If (erg = "N" Or erg = "S") And (Vorhand = 2 Or Vorhand = 4 Or Vorhand = 5 Or Vorhand = 7 Or Vorhand = 10 Or Vorhand = 12 Or Vorhand = 13 Or Vorhand = 15) Or (erg = "E" Or erg = "W") And (Vorhand = 3 Or Vorhand = 4 Or Vorhand = 6 Or Vorhand = 7 Or Vorhand = 9 Or Vorhand = 10 Or Vorhand = 13 Or Vorhand = 16) Then Gefahr = 2
                     If Mid(erge, 5, 2) = "xx" Then
                         Punkte = Punkte + 150
-                        Punkte = Punkte + (CInt(Mid(erge1, 2)) * 200)
+                        If Mid(erge1, 1, 1) <> "=" Then Punkte = Punkte + (CInt(Mid(erge1, 2)) * 200 * Gefahr)
                         MatPkt = 200
                     ElseIf Mid(erge, 5, 1) = "x" Then
                         Punkte = Punkte + 100
                         If Mid(erge1, 1, 1) = "=" Then
 
                         Else
-                            Punkte = Punkte + (CInt(Mid(erge1, 2)) * 100)
+                            Punkte = Punkte + (CInt(Mid(erge1, 2)) * 100 * Gefahr)
                         End If
                         MatPkt = 100
 
