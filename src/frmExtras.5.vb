@@ -293,6 +293,7 @@ Partial Public Class frmExtras
             w = DGVScoreZet.Rows.Add(Replace(Zeile(0).ToString, "E", "O"), Zeile(1).ToString, Zeile(2).ToString, Zeile(3).ToString, Nothing, Zeile(4).ToString, Nothing, Zeile(5).ToString)
             ScoreZeileAuswerten()
         Next
+        w = DGVScoreZet.RowCount - 1
     End Sub
 
     Private Sub DGVScoreZet_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGVScoreZet.CellClick
@@ -312,11 +313,11 @@ Partial Public Class frmExtras
     End Sub
 
     ''' <summary>
-    ''' A seat starts a new line once the line in hand has a declarer and a contract.
+    ''' A seat starts a new line once the line in hand has a contract.
     ''' </summary>
     Private Sub lblSpieler_Click(sender As Object, e As EventArgs) Handles lblSpielerNord.Click, lblSpielerOst.Click, lblSpielerSued.Click, lblSpielerWest.Click
         ZeileBereitstellen()
-        If DGVScoreZet.Rows(w).Cells(0).Value <> Nothing And DGVScoreZet.Rows(w).Cells(1).Value <> Nothing Then
+        If DGVScoreZet.Rows(w).Cells(1).Value <> Nothing Then
             w = DGVScoreZet.Rows.Add()
         End If
         Stufe = "" : Farbe = "" : Kontra = "" : Vorzeichen = "" : AusFarbe = ""
@@ -361,6 +362,7 @@ Partial Public Class frmExtras
 
     Private Sub BtmKontraktRundpass_Click(sender As Object, e As EventArgs) Handles BtmKontraktRundpass.Click, BtmKontraktFehlt.Click, BtmKOntraktTL.Click
         ZeileBereitstellen()
+        If DGVScoreZet.Rows(w).Cells(1).Value <> Nothing Then w = DGVScoreZet.Rows.Add()
         If sender Is BtmKontraktRundpass Then
             DGVScoreZet.Rows(w).Cells(1).Value = "PASS"
         Else

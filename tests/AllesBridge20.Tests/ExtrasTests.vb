@@ -102,4 +102,45 @@ Public Class ExtrasTests
         z = f.DGVScoreZet.Rows(1).Cells
         Assert.Equal({"W", "3 N x", "-2", "300"}, {z(0).Value, z(1).Value, z(2).Value, z(6).Value})
     End Sub
+
+    <Fact>
+    Sub Kontrierte_Teilkontrakte_in_Gefahr_und_rekontriert_erfuellt()
+        Dim f = Extras()
+        f.Nrx = 2
+        Dim Zeile = Sub(farbe As Control, kontra As Control, ergebnis As Control)
+                        Aufrufen(f, "lblSpieler_Click", f.lblSpielerNord, EventArgs.Empty)
+                        Aufrufen(f, "lblKontrakt_Click", f.lblKontrakt1, EventArgs.Empty)
+                        Aufrufen(f, "lblKontraktFarbe_Click", farbe, EventArgs.Empty)
+                        Aufrufen(f, "BtmKontraktX_Click", kontra, EventArgs.Empty)
+                        If ergebnis Is f.BtmErgebnisIst Then
+                            Aufrufen(f, "BtmErgebnisIst_Click", ergebnis, EventArgs.Empty)
+                        Else
+                            Aufrufen(f, "BtmErgebnisPlus_Click", f.BtmErgebnisPlus, EventArgs.Empty)
+                            Aufrufen(f, "lblErgebnis_Click", ergebnis, EventArgs.Empty)
+                        End If
+                    End Sub
+        Zeile(f.lblKontraktPik, f.BtmKontraktX, f.lblErgebnis1)
+        Zeile(f.lblKontraktKaro, f.BtmKontraktXX, f.lblErgebnis1)
+        Zeile(f.lblKontraktTreff, f.BtmKontraktXX, f.BtmErgebnisIst)
+        Assert.Equal({"360", "630", "230"}, f.DGVScoreZet.Rows.Cast(Of DataGridViewRow).Take(3).Select(Function(r) r.Cells(6).Value))
+    End Sub
+
+    <Fact>
+    Sub Rundpass_nach_einer_gescorten_Zeile_beginnt_eine_neue()
+        Dim f = Extras()
+        f.Nrx = 1
+        Aufrufen(f, "lblSpieler_Click", f.lblSpielerNord, EventArgs.Empty)
+        Aufrufen(f, "lblKontrakt_Click", f.lblKontrakt1, EventArgs.Empty)
+        Aufrufen(f, "lblKontraktFarbe_Click", f.lblKontraktCoeur, EventArgs.Empty)
+        Aufrufen(f, "BtmKontraktX_Click", f.BtmKontraktX, EventArgs.Empty)
+        Aufrufen(f, "BtmErgebnisPlus_Click", f.BtmErgebnisPlus, EventArgs.Empty)
+        Aufrufen(f, "lblErgebnis_Click", f.lblErgebnis1, EventArgs.Empty)
+        Aufrufen(f, "BtmKontraktRundpass_Click", f.BtmKontraktRundpass, EventArgs.Empty)
+        Aufrufen(f, "lblSpieler_Click", f.lblSpielerOst, EventArgs.Empty)
+        Dim z = f.DGVScoreZet.Rows(0).Cells
+        Assert.Equal({"N", "1 H x", "+1", "260"}, {z(0).Value, z(1).Value, z(2).Value, z(6).Value})
+        z = f.DGVScoreZet.Rows(1).Cells
+        Assert.Equal({Nothing, "PASS", "0"}, {z(0).Value, z(1).Value, z(6).Value})
+        Assert.Equal("O", f.DGVScoreZet.Rows(2).Cells(0).Value)
+    End Sub
 End Class
