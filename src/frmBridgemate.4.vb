@@ -76,7 +76,14 @@ Partial Public Class frmBridgemate
    
 #Region "Initialisierung"
     Private Sub BtmScoreErgebnisse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtmScoreErgebnisse.Click
+        ErgebnisseInDieBoardsUebertragen()
+        frmScoren.Show()
+        Close()
+    End Sub
+
+    Public Sub ErgebnisseInDieBoardsUebertragen()
         'die Ergebnisse der Bridgemates in die Boards des Turniers übertragen
+        LW = frmStart.LW                                                        'Arbeitslaufwerk, auch ohne Load
         Diro = New DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & frmPaarturnier.TBTurNam.Text)
         For Each Datei As FileInfo In Diro.GetFiles("Board*.bri")
             bbx = CInt(Mid(Datei.Name, 6, Len(Datei.Name) - 9))
@@ -84,8 +91,6 @@ Partial Public Class frmBridgemate
             SichBo = CStr(bbx)
             BoardGemNrSichern()
         Next
-        frmScoren.Show()
-        Close()
     End Sub
 #End Region
 

@@ -10,10 +10,11 @@ Partial Public Class frmPaarturnier
         ' name looks for a file named only ".bws".
         Dat = New FileInfo(LW + "Alles Bridge 2.0\Datenbank\" + TBTurNam.Text + ".bws")                                                                                                                   'Pfad der Datei wird definiert
 
-        ' Only the file's existence is checked here; its contents are not read or validated.
+        ' Only the file's existence is checked here; its results are then brought into the boards.
         If Dat.Exists = True Then                                                                                                                                                                         'Wenn es die Datei giebt
             ' StaPa is set to 2 (results mode) before the scoring window is shown.
             StaPa = 2                                                                                              'Status weiss als nser man dass ein Ergebnis geöffnet werden soll
+            frmBridgemate.ErgebnisseInDieBoardsUebertragen()                                                      'die Ergebnisse der Bridgemates in die Boards übertragen (ohne Load)
             ' The scoring window reads this window's fields, so this window is hidden, not closed.
             frmScoren.Show()                                                                                                                                                                              'soll das "scoren-set-kontort" aufgemacht werden
             Me.Hide()                                                                                                                                                                                     'Dieses Fenster verstecken

@@ -58,4 +58,24 @@ Public Class BridgemateTests
         Next
         Alles_Bridge_2._0.My.MyProject.Forms.frmBridgemate = Nothing
     End Sub
+
+    <Fact>
+    Sub Vorhandene_Ergebnisse_abrufen_bringt_die_Ergebnisse_der_Geraete_in_die_Boards()
+        Dim bws = AnBridgemate("Paar BM Vorhanden", False, "3", "5", "2")
+        Alles_Bridge_2._0.My.MyProject.Forms.frmBridgemate = Nothing
+        Process.Start("sh", """" & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/bridgemates.sh")) & """ """ & bws & """").WaitForExit()
+        Dim f = Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier
+        Meldungen.Beantworten(Sub() Aufrufen(f, "BtmBMDatVorh_Click", f.BtmBMDatVorh, EventArgs.Empty))
+        Alles_Bridge_2._0.My.MyProject.Forms.frmScoren = Nothing
+        ' Board 9 (Runde 5): jede Zeile hat einen Score
+        Using r As New BinaryReader(File.OpenRead(Datei("C:\Alles Bridge 2.0\Turnier\Paar BM Vorhanden\Board9.bri")))
+            Dim zeilen = r.ReadInt32()
+            Assert.Equal(3, zeilen)
+            For z = 1 To zeilen
+                r.ReadString() : r.ReadInt32()
+                Assert.NotEqual("leer", r.ReadString())
+                r.ReadInt32() : r.ReadString()
+            Next
+        End Using
+    End Sub
 End Class
