@@ -373,6 +373,7 @@ Partial Public Class frmClubpunktsammler
         ' Directory mit den Turnieren benennen 
         Dim d As New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\")
         ' Inhalte aller directories erfassen und mit den neuen aus dem Verzeichniss ergänzen und die aktuelle Liste Sichern oder neue anlegen 
+        If d.Exists Then
         For Each DI As DirectoryInfo In d.GetDirectories
 
             ' neue String AktDa deklarieren und als ContentName für die Vergleiche beschicken und anpassen  
@@ -405,6 +406,7 @@ Partial Public Class frmClubpunktsammler
 
 2000:
         Next DI
+        End If
 
         ' der Liste nach Turniername sortieren  
         DGVTurList.Sort(DGVTurList.Columns(0), System.ComponentModel.ListSortDirection.Ascending)

@@ -115,6 +115,7 @@ Partial Public Class frmClubpunktsammler
         If DGVTurList.RowCount - 1 <= 1 Then
 
             Dim TurDIF As New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\")
+            If TurDIF.Exists Then
             For Each TurDIF In TurDIF.GetDirectories()
 
                 Dim TurnDIR As String = TurDIF.Name
@@ -147,6 +148,7 @@ Partial Public Class frmClubpunktsammler
 
 d:
             Next
+            End If
             ' Sorts by the tournament key and then hides the last row the same way as the player
             ' list.
             DGVTurList.Sort(DGVTurList.Columns(0), System.ComponentModel.ListSortDirection.Ascending)

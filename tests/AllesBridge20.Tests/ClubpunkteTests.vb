@@ -3,10 +3,10 @@ Imports Alles_Bridge_2._0.My
 ''' <summary>Club point lists (frmClubpunktsammler, frmCPTurnierspalte, frmCPMeldelisteDBV).</summary>
 Public Class ClubpunkteTests
     ''' <summary>A fresh data folder with a member list, and the collector list window loaded as the program opens it.</summary>
-    Private Function Sammlerliste() As frmClubpunktsammler
+    Private Function Sammlerliste(Optional turnierOrdner As Boolean = True) As frmClubpunktsammler
         NeuerDatenordner()
         Startfenster()
-        Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier"))
+        If turnierOrdner Then Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier"))
         Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Listen\Mitglieder"))
         Using w As New BinaryWriter(File.Create(Datei("C:\Alles Bridge 2.0\Listen\Mitglieder\Aktuell.bri")))
             w.Write("Club")
@@ -75,6 +75,14 @@ Public Class ClubpunkteTests
         f = Neu()
         Assert.Equal(9, f.DGVCPList.ColumnCount)
         Assert.Equal({"10", "5", "5", "15", "6"}, {Zelle(f, 4, 4), Zelle(f, 4, 6), Zelle(f, 4, 7), Zelle(f, 4, 8), Zelle(f, 6, 8)})
+    End Sub
+
+    <Fact>
+    Sub Ohne_Turnierordner_oeffnet_die_Liste_ohne_Turniere()
+        Dim f = Sammlerliste(False)
+        Aufnehmen(f, 0)
+        Assert.Equal(1, f.DGVTurList.RowCount)
+        Assert.Equal("Becker", Zelle(f, 4, 1))
     End Sub
 
     <Fact>
