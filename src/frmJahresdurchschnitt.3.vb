@@ -135,10 +135,10 @@ Partial Public Class frmJahresdurchschnitt
                 TBMinTur.Focus()
                 Exit Sub
             End If
-            ' Keeps columns 0 to 3 and rebuilds the rest, so the filter grid gets the same column
+            ' Keeps columns 0 to 4 and rebuilds the rest, so the filter grid gets the same column
             ' count as the percentage grid.
             If DGVLimit.Columns.Count - 1 > 4 Then
-                For zm = DGVLimit.ColumnCount - 1 To 4 Step -1
+                For zm = DGVLimit.ColumnCount - 1 To 5 Step -1
                     DGVLimit.Columns.RemoveAt(DGVLimit.ColumnCount - 1)
                 Next
             End If
@@ -148,7 +148,7 @@ Partial Public Class frmJahresdurchschnitt
             DGVLimit.Columns(DGVLimit.ColumnCount - 1).Width = 38
             DGVLimit.Columns(DGVLimit.ColumnCount - 1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
             DGVLimit.Columns(DGVLimit.ColumnCount - 1).SortMode = DataGridViewColumnSortMode.NotSortable
-            For bm = 5 To am
+            For bm = 6 To am
                 DGVLimit.Columns.Add("", "Datum")
                 DGVLimit.Columns(DGVLimit.ColumnCount - 1).Width = 38
                 DGVLimit.Columns(DGVLimit.ColumnCount - 1).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter

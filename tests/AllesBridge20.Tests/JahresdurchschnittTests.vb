@@ -60,4 +60,27 @@ Public Class JahresdurchschnittTests
             Assert.Equal("1. Schulz | 1. Kurz", Zeilen(f.DGVLimit, 1, 0, 2))
         End Using
     End Sub
+
+    <Fact>
+    Sub Gefilterte_Tabelle_hat_die_Koepfe_ueber_ihren_Spalten()
+        NeuerDatenordner()
+        Siegerliste("Paar 2026.03.12. - Do", {"1.", "Frau Meier - Herr Müller", "60"}, {"2.", "Herr Schulz - Frau Kurz", "40"})
+        Using f = Jahresliste("Paar 2026.03.12. - Do")
+            f.TBMinTur.Text = "1"
+            Aufrufen(f, "TBMinTur_KeyDown", f.TBMinTur, New KeyEventArgs(Keys.Enter))
+            Assert.Equal({"Durch- schnitt", "Anz Tur- niere", "Datum"}, {f.DGVLimit.Columns(4).HeaderText, f.DGVLimit.Columns(5).HeaderText, f.DGVLimit.Columns(6).HeaderText})
+            Assert.Equal(f.DGVMitGliNam.ColumnCount, f.DGVLimit.ColumnCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Enter_im_Jahr_liest_die_geladenen_Listen_nicht_noch_einmal_dazu()
+        NeuerDatenordner()
+        Siegerliste("Paar 2026.03.12. - Do", {"1.", "Frau Meier - Herr Müller", "60"}, {"2.", "Herr Schulz - Frau Kurz", "40"})
+        Using f = Jahresliste("Paar 2026.03.12. - Do")
+            Dim vorher = {f.DGVMitGliNam.ColumnCount, f.DGVMitGliNam.RowCount, f.DGVPlätze.ColumnCount, f.DGVPlätze.RowCount}
+            Aufrufen(f, "TBJahr_KeyDown", f.TBJahr, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(vorher, {f.DGVMitGliNam.ColumnCount, f.DGVMitGliNam.RowCount, f.DGVPlätze.ColumnCount, f.DGVPlätze.RowCount})
+        End Using
+    End Sub
 End Class
