@@ -74,7 +74,7 @@ Partial Public Class frmScoren
         Bww.Close()
 
 
-        DGVScoreZet.Rows.Clear()
+        ScoreZettelLeeren()
     End Sub
 
     ''' <summary>
@@ -106,7 +106,7 @@ Partial Public Class frmScoren
     ''' emptied again afterwards.
     ''' </summary>
     Public Sub ScorezettelDatenSuchen()
-        DGVScoreZet.Rows.Clear()
+        ScoreZettelLeeren()
         Dim str As String = "\Board" & CStr(Bod) & ".bri"
         Dim GesScoreZet As Integer
         st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & str, FileMode.Open, FileAccess.Read)
@@ -139,7 +139,7 @@ Partial Public Class frmScoren
             End If
         Next
         ScoBoNr = {Nothing, Nothing, Nothing, Nothing, Nothing}
-        DGVScoreZet.Rows.Clear()
+        ScoreZettelLeeren()
     End Sub
 
     ''' <summary>

@@ -4,7 +4,7 @@ Partial Public Class frmScoren
     Private Sub BtmBoAbLeg_Click(sender As System.Object, e As System.EventArgs) Handles BtmBoAbLeg.Click
         FertigeBoardsZaehlen()
 
-        DGVScoreZet.Rows.Clear()                  'Score der letzten Ablage löschen
+        ScoreZettelLeeren()                  'Score der letzten Ablage löschen
         st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Board1.bri", IO.FileMode.Open, IO.FileAccess.Read)
         Br = New IO.BinaryReader(st)
         Dim AnzPacBo As Integer = Br.ReadInt32

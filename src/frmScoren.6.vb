@@ -42,6 +42,15 @@ Partial Public Class frmScoren
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Empties the score grid after ending its cell edit: a finished board opened again leaves a cell in
+    ''' edit, and Mono then fails to clear the rows of the shown grid.
+    ''' </summary>
+    Sub ScoreZettelLeeren()
+        DGVScoreZet.CancelEdit()
+        DGVScoreZet.Rows.Clear()
+    End Sub
+
     Sub Button_click(sender As Object, e As System.EventArgs)
         BoNr.Text = sender.Text
         If DGVScoreZet.RowCount > 1 Then
@@ -49,7 +58,7 @@ Partial Public Class frmScoren
             SichBo = lblBoardNr.Text
             BoardGemNrSichern()
         End If
-        DGVScoreZet.Rows.Clear()
+        ScoreZettelLeeren()
         lblBoardNr.Text = BoNr.Text
         lblBoNrEing.Text = BoNr.Text
         SichBo = BoNr.Text

@@ -107,9 +107,9 @@ Public Class ScorenTests
         Aufrufen(p, "Turnierdatensichern")
     End Sub
 
-    ''' <summary>Opens board 1 and enters the scores through the score box.</summary>
-    Private Sub Board1Eingeben(f As frmScoren, ParamArray scores() As String)
-        Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
+    ''' <summary>Opens a board by its button and enters the scores through the score box.</summary>
+    Private Sub BoardEingeben(f As frmScoren, nr As Integer, ParamArray scores() As String)
+        Aufrufen(f, "Button_click", f.PanBoards.Controls(nr - 1), EventArgs.Empty)
         For Each score In scores
             f.TBScoNS.Text = score
             Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
@@ -122,7 +122,7 @@ Public Class ScorenTests
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
             Assert.Equal(6, f.PanBoards.Controls.Count)
-            Board1Eingeben(f, "42", "45", "-5")
+            BoardEingeben(f, 1, "42", "45", "-5")
             Assert.Equal({"2/2", "4/0,0", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
             Assert.Equal("Siegerliste nach  1  Boards", f.lblSiegStand.Text)
             Dim paar3 = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "3")
@@ -136,11 +136,26 @@ Public Class ScorenTests
         Mitchellturnier("6")
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
-            Board1Eingeben(f, "42", "45")
+            BoardEingeben(f, 1, "42", "45")
         End Using
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
             Assert.Equal({"1:1", "2:1", "3:1", "4:", "5:"}, f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().Take(5).Select(Function(r) CStr(r.Cells(1).Value) & ":" & CStr(r.Cells(10).Value)).OrderBy(Function(z) z).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Board_ablegen_nach_wieder_geoeffnetem_Board_gibt_den_Endstand()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            f.Show()
+            For b = 1 To 6
+                BoardEingeben(f, b, "0", "0", "0")
+            Next
+            BoardEingeben(f, 1)
+            BoardEingeben(f, 2)
+            Aufrufen(f, "BtmBoAbLeg_Click", f.BtmBoAbLeg, EventArgs.Empty)
+            Assert.Equal("Siegerliste Endstand", f.lblSiegStand.Text)
         End Using
     End Sub
 End Class
