@@ -171,12 +171,14 @@ IstHier:
     ''' <summary>
     ''' Builds the ranking from the finished (white) boards: each pair's matchpoints into "Punkte",
     ''' for pairs marked in "Aussetz" the upgrade of the boards they did not play into "Aufw.", then
-    ''' "Ges-P" with the special points ("SoPkt") and "%" of the summed tops of those boards.
+    ''' "Ges-P" with the special points ("SoPkt") and "%" of the summed tops of the boards the pair played
+    ''' (in a Howell and for a raised pair: of all finished boards).
     ''' </summary>
     Sub SiegerlisteMitFertigenBoardsErstellen()
         Dim Anzbo, Top, x, i, gespBo As Integer
         Dim B() As String
         Dim AnzGesp(DGVSiegliste.RowCount - 1) As Integer
+        Dim TopGesp(DGVSiegliste.RowCount - 1) As Integer
         Dim GesP As Decimal
 
         For i = 0 To DGVSiegliste.RowCount - 1
@@ -201,14 +203,14 @@ IstHier:
                     For i = 0 To DGVSiegliste.RowCount - 2
                         If CInt(B(1)) = DGVSiegliste.Rows(i).Cells(1).Value Then
                             DGVSiegliste.Rows(i).Cells(3).Value += CDec(B(0))
-                            If InStr(B(2), "Paar fehlt") = 0 Then AnzGesp(i) += 1
+                            If InStr(B(2), "Paar fehlt") = 0 Then AnzGesp(i) += 1 : TopGesp(i) += (Anzbo - 1) * 2
                             Exit For
                         End If
                     Next i
                     For i = 0 To DGVSiegliste.RowCount - 2
                         If CInt(B(3)) = DGVSiegliste.Rows(i).Cells(1).Value Then
                             DGVSiegliste.Rows(i).Cells(3).Value += CDec(B(4))
-                            If InStr(B(2), "Paar fehlt") = 0 Then AnzGesp(i) += 1
+                            If InStr(B(2), "Paar fehlt") = 0 Then AnzGesp(i) += 1 : TopGesp(i) += (Anzbo - 1) * 2
                             Exit For
                         End If
                     Next i
@@ -220,14 +222,16 @@ IstHier:
 
         For i = 0 To DGVSiegliste.RowCount - 2
             GesP = CDec(DGVSiegliste.Rows(i).Cells(3).Value)
+            If RBHo Then TopGesp(i) = Top
             ' Aufwertung: the points are raised to all finished boards for a pair that sat out
             If DGVSiegliste.Rows(i).Cells(10).Value <> Nothing And AnzGesp(i) > 0 And AnzGesp(i) < gespBo Then
                 DGVSiegliste.Rows(i).Cells(4).Value = Math.Round(GesP * gespBo / AnzGesp(i) - GesP, 1)
                 GesP += DGVSiegliste.Rows(i).Cells(4).Value
+                TopGesp(i) = Top
             End If
             If DGVSiegliste.Rows(i).Cells(11).Value <> Nothing Then GesP += CDec(DGVSiegliste.Rows(i).Cells(11).Value)
             DGVSiegliste.Rows(i).Cells(5).Value = Math.Round(GesP, 1)
-            If Top > 0 Then DGVSiegliste.Rows(i).Cells(6).Value = Math.Round(GesP * 100 / Top, 2)
+            If TopGesp(i) > 0 Then DGVSiegliste.Rows(i).Cells(6).Value = Math.Round(GesP * 100 / TopGesp(i), 2)
         Next
     End Sub
 End Class

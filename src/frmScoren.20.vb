@@ -12,7 +12,7 @@ Partial Public Class frmScoren
 
         If Bozaehl = GesBoard Then          ' wenn alle Boards gespielt sind
             lblSiegStand.Text = "Siegerliste Endstand"
-            lbl50Proz.Text = CStr((AnzPacBo - 1) * Bozaehl) & " Punkte = 50%"
+            lbl50Proz.Text = CStr((AnzPacBo - 1) * anzRu * anzBoRu) & " Punkte = 50%"
             lbl50Proz.Visible = True
 
             BtmBoAbLeg.BackColor = Color.DarkSlateGray

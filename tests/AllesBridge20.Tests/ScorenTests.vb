@@ -89,8 +89,8 @@ Public Class ScorenTests
             Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
         End Using
     End Sub
-    ''' <summary>A single-section Mitchell of 3 tables, 3 rounds of 2 boards set up through the pair window's own writer.</summary>
-    Private Sub Mitchellturnier(fehlendesPaar As String)
+    ''' <summary>A single-section Mitchell (3 tables, 3 rounds of 2 boards unless given) set up through the pair window's own writer.</summary>
+    Private Sub Mitchellturnier(fehlendesPaar As String, Optional tische As Integer = 3, Optional runden As Integer = 3)
         NeuerDatenordner()
         Startfenster()
         Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier = Nothing
@@ -103,7 +103,7 @@ Public Class ScorenTests
         For Each t In {p.TBAnzAbt, p.TBAnzAbtGes, p.TBxFach, p.TBMiTiplNS}
             t.Text = "1"
         Next
-        p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = "4" : p.TBFehlPaar.Text = fehlendesPaar
+        p.TBAnzTisch.Text = tische : p.TBAnzRu.Text = runden : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = tische + 1 : p.TBFehlPaar.Text = fehlendesPaar
         Aufrufen(p, "Turnierdatensichern")
     End Sub
 
@@ -156,6 +156,21 @@ Public Class ScorenTests
             BoardEingeben(f, 2)
             Aufrufen(f, "BtmBoAbLeg_Click", f.BtmBoAbLeg, EventArgs.Empty)
             Assert.Equal("Siegerliste Endstand", f.lblSiegStand.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Mitchell_mit_weniger_Runden_als_Tischen_misst_jedes_Paar_an_seinen_Boards()
+        ' 7 tables, 5 rounds of 2 boards: 14 boards, each played 5 times (top 8), each pair plays 10 (top 80)
+        Mitchellturnier("", 7, 5)
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            For b = 1 To 14
+                BoardEingeben(f, b, "0", "0", "0", "0", "0")
+            Next
+            Aufrufen(f, "BtmBoAbLeg_Click", f.BtmBoAbLeg, EventArgs.Empty)
+            Assert.Equal("40 Punkte = 50%", f.lbl50Proz.Text)
+            Assert.All(Enumerable.Range(0, 14).Select(Function(r) CStr(f.DGVSiegliste.Rows(r).Cells(5).Value) & " " & CStr(f.DGVSiegliste.Rows(r).Cells(6).Value)), Sub(z) Assert.Equal("40 50", z))
         End Using
     End Sub
 End Class
