@@ -137,6 +137,7 @@ Partial Public Class frmScoren
 
             If (TBScoNS.Text = "") And ((ZN > 0) And (ZN < DGVScoreZet.RowCount - 1)) And (DGVScoreZet.Rows(ZN).Cells(2).Value = "") Then
 
+                TBScoNS.Text = Trim(DGVScoreZet.Rows(ZN - 1).Cells(2).Value)
                 If TBScoNS.Text = "Paar fehlt" Then
                     Beep()
                     TBScoNS.Text = ""

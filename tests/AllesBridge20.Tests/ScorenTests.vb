@@ -145,6 +145,16 @@ Public Class ScorenTests
     End Sub
 
     <Fact>
+    Sub Enter_auf_leerem_Score_wiederholt_den_Score_darueber()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            BoardEingeben(f, 1, "42", "", "-5")
+            Assert.Equal({"3/1", "3/1", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Sub Board_ablegen_nach_wieder_geoeffnetem_Board_gibt_den_Endstand()
         Mitchellturnier("")
         Using f As New frmScoren()
