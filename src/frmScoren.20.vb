@@ -232,7 +232,7 @@ Partial Public Class frmScoren
             If New System.IO.DriveInfo(Stick).IsReady Then
                 IO.Directory.CreateDirectory(Stick & dfDat)
                 For Each file In New IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & dfDat).GetFiles()
-                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, Stick & dfDat & "\" & file.Name)
+                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, Stick & dfDat & "\" & file.Name, True)
                 Next file
                 Diro = New IO.DirectoryInfo(Stick & dfDat)
                 If Diro.Exists Then

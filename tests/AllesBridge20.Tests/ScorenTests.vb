@@ -183,4 +183,16 @@ Public Class ScorenTests
             Assert.All(Enumerable.Range(0, 14).Select(Function(r) CStr(f.DGVSiegliste.Rows(r).Cells(5).Value) & " " & CStr(f.DGVSiegliste.Rows(r).Cells(6).Value)), Sub(z) Assert.Equal("40 50", z))
         End Using
     End Sub
+
+    <Fact>
+    Sub Turnierdaten_zweimal_auf_den_Stick()
+        Mitchellturnier("")
+        Directory.CreateDirectory(Datei("I:"))
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            For i = 1 To 2
+                Assert.Equal("Die Daten wurden erfolgreich übertragen", Meldungen.Beantworten(Sub() f.TurnierdatenAufDenStickToolStripMenuItem.PerformClick()).Single().Trim())
+            Next
+        End Using
+    End Sub
 End Class
