@@ -4,7 +4,7 @@ Partial Public Class frmScoren
     Private Sub BtmBoAbLeg_Click(sender As System.Object, e As System.EventArgs) Handles BtmBoAbLeg.Click
         FertigeBoardsZaehlen()
 
-        DGVScoreZet.Rows.Clear()                  'Score der letzten Ablage löschen
+        ScoreZettelLeeren()                  'Score der letzten Ablage löschen
         st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Board1.bri", IO.FileMode.Open, IO.FileAccess.Read)
         Br = New IO.BinaryReader(st)
         Dim AnzPacBo As Integer = Br.ReadInt32
@@ -12,7 +12,7 @@ Partial Public Class frmScoren
 
         If Bozaehl = GesBoard Then          ' wenn alle Boards gespielt sind
             lblSiegStand.Text = "Siegerliste Endstand"
-            lbl50Proz.Text = CStr((AnzPacBo - 1) * Bozaehl) & " Punkte = 50%"
+            lbl50Proz.Text = CStr((AnzPacBo - 1) * anzRu * anzBoRu) & " Punkte = 50%"
             lbl50Proz.Visible = True
 
             BtmBoAbLeg.BackColor = Color.DarkSlateGray
@@ -232,7 +232,7 @@ Partial Public Class frmScoren
             If New System.IO.DriveInfo(Stick).IsReady Then
                 IO.Directory.CreateDirectory(Stick & dfDat)
                 For Each file In New IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & dfDat).GetFiles()
-                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, Stick & dfDat & "\" & file.Name)
+                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\" & file.Name, Stick & dfDat & "\" & file.Name, True)
                 Next file
                 Diro = New IO.DirectoryInfo(Stick & dfDat)
                 If Diro.Exists Then

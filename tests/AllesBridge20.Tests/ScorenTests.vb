@@ -89,8 +89,8 @@ Public Class ScorenTests
             Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
         End Using
     End Sub
-    ''' <summary>A single-section Mitchell of 3 tables, 3 rounds of 2 boards set up through the pair window's own writer.</summary>
-    Private Sub Mitchellturnier(fehlendesPaar As String)
+    ''' <summary>A single-section Mitchell (3 tables, 3 rounds of 2 boards unless given) set up through the pair window's own writer.</summary>
+    Private Sub Mitchellturnier(fehlendesPaar As String, Optional tische As Integer = 3, Optional runden As Integer = 3)
         NeuerDatenordner()
         Startfenster()
         Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier = Nothing
@@ -103,13 +103,13 @@ Public Class ScorenTests
         For Each t In {p.TBAnzAbt, p.TBAnzAbtGes, p.TBxFach, p.TBMiTiplNS}
             t.Text = "1"
         Next
-        p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = "4" : p.TBFehlPaar.Text = fehlendesPaar
+        p.TBAnzTisch.Text = tische : p.TBAnzRu.Text = runden : p.TBAnzBoRu.Text = "2" : p.TBMiTiPlOW.Text = tische + 1 : p.TBFehlPaar.Text = fehlendesPaar
         Aufrufen(p, "Turnierdatensichern")
     End Sub
 
-    ''' <summary>Opens board 1 and enters the scores through the score box.</summary>
-    Private Sub Board1Eingeben(f As frmScoren, ParamArray scores() As String)
-        Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
+    ''' <summary>Opens a board by its button and enters the scores through the score box.</summary>
+    Private Sub BoardEingeben(f As frmScoren, nr As Integer, ParamArray scores() As String)
+        Aufrufen(f, "Button_click", f.PanBoards.Controls(nr - 1), EventArgs.Empty)
         For Each score In scores
             f.TBScoNS.Text = score
             Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
@@ -122,7 +122,7 @@ Public Class ScorenTests
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
             Assert.Equal(6, f.PanBoards.Controls.Count)
-            Board1Eingeben(f, "42", "45", "-5")
+            BoardEingeben(f, 1, "42", "45", "-5")
             Assert.Equal({"2/2", "4/0,0", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
             Assert.Equal("Siegerliste nach  1  Boards", f.lblSiegStand.Text)
             Dim paar3 = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "3")
@@ -136,11 +136,63 @@ Public Class ScorenTests
         Mitchellturnier("6")
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
-            Board1Eingeben(f, "42", "45")
+            BoardEingeben(f, 1, "42", "45")
         End Using
         Using f As New frmScoren()
             Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
             Assert.Equal({"1:1", "2:1", "3:1", "4:", "5:"}, f.DGVSiegliste.Rows.Cast(Of DataGridViewRow)().Take(5).Select(Function(r) CStr(r.Cells(1).Value) & ":" & CStr(r.Cells(10).Value)).OrderBy(Function(z) z).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Enter_auf_leerem_Score_wiederholt_den_Score_darueber()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            BoardEingeben(f, 1, "42", "", "-5")
+            Assert.Equal({"3/1", "3/1", "0,0/4"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(f.DGVScoreZet.Rows(r).Cells(4).Value)).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Board_ablegen_nach_wieder_geoeffnetem_Board_gibt_den_Endstand()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            f.Show()
+            For b = 1 To 6
+                BoardEingeben(f, b, "0", "0", "0")
+            Next
+            BoardEingeben(f, 1)
+            BoardEingeben(f, 2)
+            Aufrufen(f, "BtmBoAbLeg_Click", f.BtmBoAbLeg, EventArgs.Empty)
+            Assert.Equal("Siegerliste Endstand", f.lblSiegStand.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Mitchell_mit_weniger_Runden_als_Tischen_misst_jedes_Paar_an_seinen_Boards()
+        ' 7 tables, 5 rounds of 2 boards: 14 boards, each played 5 times (top 8), each pair plays 10 (top 80)
+        Mitchellturnier("", 7, 5)
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            For b = 1 To 14
+                BoardEingeben(f, b, "0", "0", "0", "0", "0")
+            Next
+            Aufrufen(f, "BtmBoAbLeg_Click", f.BtmBoAbLeg, EventArgs.Empty)
+            Assert.Equal("40 Punkte = 50%", f.lbl50Proz.Text)
+            Assert.All(Enumerable.Range(0, 14).Select(Function(r) CStr(f.DGVSiegliste.Rows(r).Cells(5).Value) & " " & CStr(f.DGVSiegliste.Rows(r).Cells(6).Value)), Sub(z) Assert.Equal("40 50", z))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Turnierdaten_zweimal_auf_den_Stick()
+        Mitchellturnier("")
+        Directory.CreateDirectory(Datei("I:"))
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            For i = 1 To 2
+                Assert.Equal("Die Daten wurden erfolgreich übertragen", Meldungen.Beantworten(Sub() f.TurnierdatenAufDenStickToolStripMenuItem.PerformClick()).Single().Trim())
+            Next
         End Using
     End Sub
 End Class
