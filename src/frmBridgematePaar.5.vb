@@ -238,10 +238,12 @@ Partial Public Class frmBridgematePaar
 
     Public Sub NamenInDBVIDWandelnNS()
         Dim Zeile As Integer
+        ergeb2 = Nothing
+        ergeb3 = Nothing
         For Zeile = 0 To DGVTurMGlied.RowCount - 1
             ' Mid(erge, 6) drops the first five characters of the name before comparing, so a
             ' ten-character entry is matched on its last five. If no member row matches, ergeb2
-            ' keeps the value it held from an earlier pair.
+            ' stays empty.
             If DGVTurMGlied.Rows(Zeile).Cells(2).Value = Mid(erge, 6) Then
                 ergeb2 = CStr(DGVTurMGlied.Rows(Zeile).Cells(4).Value)
                 Exit For
@@ -257,6 +259,8 @@ Partial Public Class frmBridgematePaar
 
     Public Sub NamenInDBVIDWandelnOW()
         Dim Zeile As Integer
+        ergeb4 = Nothing
+        ergeb5 = Nothing
         For Zeile = 0 To DGVTurMGlied.RowCount - 1
             If DGVTurMGlied.Rows(Zeile).Cells(2).Value = Mid(erg, 6) Then
                 ergeb4 = CStr(DGVTurMGlied.Rows(Zeile).Cells(4).Value)

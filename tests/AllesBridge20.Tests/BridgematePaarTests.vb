@@ -92,4 +92,17 @@ Public Class BridgematePaarTests
             Alles_Bridge_2._0.My.MyProject.Forms.frmBridgematePaar = Nothing
         End Try
     End Sub
+
+    <Fact>
+    Sub Spieler_ausserhalb_der_Mitgliederliste_bekommen_nicht_die_IDs_des_Paares_davor()
+        Dim f = HowellAnBridgemate()
+        f.DGVTurMGlied.Rows.Add(1, "Frau", "Albers", Nothing, "11007")
+        f.DGVTurMGlied.Rows.Add(2, "Herr", "Becker", Nothing, "11008")
+        Sql("INSERT INTO PlayerNumbers ([Section], [Table], Direction, Name, Updated) VALUES (1, 1, 'S', 'Frau Albers', 0), (1, 1, 'N', 'Herr Becker', 0), (1, 2, 'S', 'Herr Gast', 0), (1, 2, 'N', 'Bernd Klein', 0)")
+        f.SiegerlistenErsterstellung()
+        f.StartpaareAusDerDatenbankAuslesen()
+        Dim Paar = Sql("SELECT NSPair FROM RoundData WHERE [Table] = 2 AND Round = 1")
+        Dim Zeile = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow).First(Function(z) CStr(z.Cells(1).Value) = Paar)
+        Assert.Equal({"Herr Gast - Bernd Klein", "leer", "leer"}, {2, 8, 9}.Select(Function(i) CStr(Zeile.Cells(i).Value)))
+    End Sub
 End Class
