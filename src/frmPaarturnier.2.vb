@@ -341,6 +341,7 @@ Partial Public Class frmPaarturnier
             Exit Sub
 
         End If
+        DBVID1 = Nothing
 
 
         If InStr(CBNam1.Text, "_") <> 0 Then

@@ -206,4 +206,18 @@ Public Class PaarturnierTests
         Assert.Equal("", f.TBAnzTisch.Text)
         Assert.False(f.PanTiAusw.Visible)
     End Sub
+
+    <Fact>
+    Sub Gastpaar_bekommt_nicht_die_DBV_ID_des_zuletzt_getippten_Mitglieds()
+        Dim f = Paarturnier()
+        Eingeben(f, "Paar Gast")
+        f.TBPaarNr.Text = "4"
+        For Each Name In {"Albers_Frau", "Frau Gast"}
+            f.CBNam1.Text = Name
+            Meldungen.Beantworten(Sub() Aufrufen(f, "CBNam1_Leave", f.CBNam1, EventArgs.Empty))
+        Next
+        f.CBNam2.Text = "Herr Fremd"
+        Aufrufen(f, "BtmGastAuf_Click", f.BtmGastAuf, EventArgs.Empty)
+        Assert.Equal({"Frau Gast - Herr Fremd", Nothing, Nothing}, {1, 2, 3}.Select(Function(i) CStr(f.DGVStartPaare.Rows(3).Cells(i).Value)))
+    End Sub
 End Class
