@@ -272,6 +272,10 @@ Partial Public Class frmPaarturnier
                 For Each Datei As IO.FileInfo In New IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & TBTurNam.Text).GetFiles("Board*")
                     IO.File.Delete(Datei.FullName)
                 Next
+                'auch der Ordner der Abteilung mit den alten Boards, Turnierdatensichern legt ihn neu an
+                For Each Ordner As IO.DirectoryInfo In New IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & TBTurNam.Text).GetDirectories("Abt" & TBAnzAbt.Text)
+                    Ordner.Delete(True)
+                Next
             End If
         End If
         Turnierdatensichern()

@@ -220,4 +220,21 @@ Public Class PaarturnierTests
         Aufrufen(f, "BtmGastAuf_Click", f.BtmGastAuf, EventArgs.Empty)
         Assert.Equal({"Frau Gast - Herr Fremd", Nothing, Nothing}, {1, 2, 3}.Select(Function(i) CStr(f.DGVStartPaare.Rows(3).Cells(i).Value)))
     End Sub
+
+    <Fact>
+    Sub Geaenderte_Turnierdaten_loeschen_auch_die_alten_Boards_der_Abteilung()
+        Dim f = Paarturnier()
+        Eingeben(f, "Paar Kleiner")
+        Aufrufen(f, "Turnierdatensichern")
+        f = Paarturnier(False)
+        Aufrufen(f, "VorhandenesTurnierToolStripMenuItem_Click", f, EventArgs.Empty)
+        f.LiBoTurniere.SelectedIndex = 0
+        Aufrufen(f, "LiBoTurniere_Click", f.LiBoTurniere, EventArgs.Empty)
+        Enter(f, "TBAnzBoRu", "2")
+        Antworten(DialogResult.Yes)
+        Aufrufen(f, "BtmWeiter_Click", f.BtmWeiter, EventArgs.Empty)
+        Assert.Equal(6, Directory.GetFiles(Datei(Ordner & "Paar Kleiner\Abt1"), "Board*").Length)
+        Assert.Equal(6, Directory.GetFiles(Datei(Ordner & "Paar Kleiner"), "Board*").Length)
+        Alles_Bridge_2._0.My.MyProject.Forms.frmScoren = Nothing
+    End Sub
 End Class
