@@ -35,10 +35,10 @@ Partial Public Class frmScoren
                 ' Über 60% bzw. unter 40%: die mit 60%/40% gutgeschriebenen Boards bekommen das eigene Ergebnis
                 If DGVSiegliste.Rows(y).Cells(12).Value <> Nothing AndAlso DGVSiegliste.Rows(y).Cells(6).Value > 60 Then
                     DGVSiegliste.Rows(y).Cells(5).Value += Math.Round(CDec(((DGVSiegliste.Rows(y).Cells(6).Value - 60) * (AnzPacBo - 1) * 2 * CInt(DGVSiegliste.Rows(y).Cells(12).Value)) / 100), 1)
-                    DGVSiegliste.Rows(y).Cells(6).Value = Math.Round((DGVSiegliste.Rows(y).Cells(5).Value * 50) / ((AnzPacBo - 1) * Bozaehl), 2)
+                    DGVSiegliste.Rows(y).Cells(6).Value = Math.Round((DGVSiegliste.Rows(y).Cells(5).Value * 50) / ((AnzPacBo - 1) * anzRu * anzBoRu), 2)
                 ElseIf DGVSiegliste.Rows(y).Cells(13).Value <> Nothing AndAlso DGVSiegliste.Rows(y).Cells(6).Value < 40 Then
                     DGVSiegliste.Rows(y).Cells(5).Value -= Math.Round(CDec(((40 - DGVSiegliste.Rows(y).Cells(6).Value) * (AnzPacBo - 1) * 2 * CInt(DGVSiegliste.Rows(y).Cells(13).Value)) / 100), 1)
-                    DGVSiegliste.Rows(y).Cells(6).Value = Math.Round((DGVSiegliste.Rows(y).Cells(5).Value * 50) / ((AnzPacBo - 1) * Bozaehl), 2)
+                    DGVSiegliste.Rows(y).Cells(6).Value = Math.Round((DGVSiegliste.Rows(y).Cells(5).Value * 50) / ((AnzPacBo - 1) * anzRu * anzBoRu), 2)
                 End If
             Next
 
