@@ -13,6 +13,21 @@ Public Class ExtrasTests
         Aufrufen(f, "Btm" & nr & "_Click1", f, EventArgs.Empty)
     End Sub
 
+    ''' <summary>Enters a traveller line with the buttons: seat, level, strain, double (or Nothing), then
+    ''' "=" (BtmErgebnisIst) or the sign button and the tricks.</summary>
+    Private Sub Zeile(f As frmExtras, sitz As Control, stufe As Control, farbe As Control, kontra As Control, vorzeichen As Control, Optional stiche As Control = Nothing)
+        Aufrufen(f, "lblSpieler_Click", sitz, EventArgs.Empty)
+        Aufrufen(f, "lblKontrakt_Click", stufe, EventArgs.Empty)
+        Aufrufen(f, "lblKontraktFarbe_Click", farbe, EventArgs.Empty)
+        If kontra IsNot Nothing Then Aufrufen(f, "BtmKontraktX_Click", kontra, EventArgs.Empty)
+        If vorzeichen Is f.BtmErgebnisIst Then
+            Aufrufen(f, "BtmErgebnisIst_Click", vorzeichen, EventArgs.Empty)
+        Else
+            Aufrufen(f, "BtmErgebnisPlus_Click", vorzeichen, EventArgs.Empty)
+            Aufrufen(f, "lblErgebnis_Click", stiche, EventArgs.Empty)
+        End If
+    End Sub
+
     <Fact>
     Sub Karten_stehen_je_Farbe_vom_Ass_zur_Zwei()
         Dim f = Extras()
@@ -84,21 +99,13 @@ Public Class ExtrasTests
     Sub Eine_Zeile_des_Begleitzettels_wird_gescort()
         Dim f = Extras()
         f.Nrx = 1
-        Aufrufen(f, "lblSpieler_Click", f.lblSpielerSued, EventArgs.Empty)
-        Aufrufen(f, "lblKontrakt_Click", f.lblKontrakt4, EventArgs.Empty)
-        Aufrufen(f, "lblKontraktFarbe_Click", f.lblKontraktPik, EventArgs.Empty)
-        Aufrufen(f, "BtmErgebnisIst_Click", f.BtmErgebnisIst, EventArgs.Empty)
+        Zeile(f, f.lblSpielerSued, f.lblKontrakt4, f.lblKontraktPik, Nothing, f.BtmErgebnisIst)
         Aufrufen(f, "lblAusspiel_Click", f.lblAusspielCoeur, EventArgs.Empty)
         Aufrufen(f, "lblAusspiel_Click", f.lblAusspielA, EventArgs.Empty)
         Dim z = f.DGVScoreZet.Rows(0).Cells
         Assert.Equal({"S", "4 S", "=", "Coeur A", "420"}, {z(0).Value, z(1).Value, z(2).Value, z(3).Value, z(6).Value})
         f.Nrx = 2
-        Aufrufen(f, "lblSpieler_Click", f.lblSpielerWest, EventArgs.Empty)
-        Aufrufen(f, "lblKontrakt_Click", f.lblKontrakt3, EventArgs.Empty)
-        Aufrufen(f, "lblKontraktFarbe_Click", f.lblKontraktSA, EventArgs.Empty)
-        Aufrufen(f, "BtmKontraktX_Click", f.BtmKontraktX, EventArgs.Empty)
-        Aufrufen(f, "BtmErgebnisPlus_Click", f.BtmErgebnisMinus, EventArgs.Empty)
-        Aufrufen(f, "lblErgebnis_Click", f.lblErgebnis2, EventArgs.Empty)
+        Zeile(f, f.lblSpielerWest, f.lblKontrakt3, f.lblKontraktSA, f.BtmKontraktX, f.BtmErgebnisMinus, f.lblErgebnis2)
         z = f.DGVScoreZet.Rows(1).Cells
         Assert.Equal({"W", "3 N x", "-2", "300"}, {z(0).Value, z(1).Value, z(2).Value, z(6).Value})
     End Sub
@@ -107,21 +114,9 @@ Public Class ExtrasTests
     Sub Kontrierte_Teilkontrakte_in_Gefahr_und_rekontriert_erfuellt()
         Dim f = Extras()
         f.Nrx = 2
-        Dim Zeile = Sub(farbe As Control, kontra As Control, ergebnis As Control)
-                        Aufrufen(f, "lblSpieler_Click", f.lblSpielerNord, EventArgs.Empty)
-                        Aufrufen(f, "lblKontrakt_Click", f.lblKontrakt1, EventArgs.Empty)
-                        Aufrufen(f, "lblKontraktFarbe_Click", farbe, EventArgs.Empty)
-                        Aufrufen(f, "BtmKontraktX_Click", kontra, EventArgs.Empty)
-                        If ergebnis Is f.BtmErgebnisIst Then
-                            Aufrufen(f, "BtmErgebnisIst_Click", ergebnis, EventArgs.Empty)
-                        Else
-                            Aufrufen(f, "BtmErgebnisPlus_Click", f.BtmErgebnisPlus, EventArgs.Empty)
-                            Aufrufen(f, "lblErgebnis_Click", ergebnis, EventArgs.Empty)
-                        End If
-                    End Sub
-        Zeile(f.lblKontraktPik, f.BtmKontraktX, f.lblErgebnis1)
-        Zeile(f.lblKontraktKaro, f.BtmKontraktXX, f.lblErgebnis1)
-        Zeile(f.lblKontraktTreff, f.BtmKontraktXX, f.BtmErgebnisIst)
+        Zeile(f, f.lblSpielerNord, f.lblKontrakt1, f.lblKontraktPik, f.BtmKontraktX, f.BtmErgebnisPlus, f.lblErgebnis1)
+        Zeile(f, f.lblSpielerNord, f.lblKontrakt1, f.lblKontraktKaro, f.BtmKontraktXX, f.BtmErgebnisPlus, f.lblErgebnis1)
+        Zeile(f, f.lblSpielerNord, f.lblKontrakt1, f.lblKontraktTreff, f.BtmKontraktXX, f.BtmErgebnisIst)
         Assert.Equal({"360", "630", "230"}, f.DGVScoreZet.Rows.Cast(Of DataGridViewRow).Take(3).Select(Function(r) r.Cells(6).Value))
     End Sub
 
@@ -129,12 +124,7 @@ Public Class ExtrasTests
     Sub Rundpass_nach_einer_gescorten_Zeile_beginnt_eine_neue()
         Dim f = Extras()
         f.Nrx = 1
-        Aufrufen(f, "lblSpieler_Click", f.lblSpielerNord, EventArgs.Empty)
-        Aufrufen(f, "lblKontrakt_Click", f.lblKontrakt1, EventArgs.Empty)
-        Aufrufen(f, "lblKontraktFarbe_Click", f.lblKontraktCoeur, EventArgs.Empty)
-        Aufrufen(f, "BtmKontraktX_Click", f.BtmKontraktX, EventArgs.Empty)
-        Aufrufen(f, "BtmErgebnisPlus_Click", f.BtmErgebnisPlus, EventArgs.Empty)
-        Aufrufen(f, "lblErgebnis_Click", f.lblErgebnis1, EventArgs.Empty)
+        Zeile(f, f.lblSpielerNord, f.lblKontrakt1, f.lblKontraktCoeur, f.BtmKontraktX, f.BtmErgebnisPlus, f.lblErgebnis1)
         Aufrufen(f, "BtmKontraktRundpass_Click", f.BtmKontraktRundpass, EventArgs.Empty)
         Aufrufen(f, "lblSpieler_Click", f.lblSpielerOst, EventArgs.Empty)
         Dim z = f.DGVScoreZet.Rows(0).Cells
