@@ -125,7 +125,7 @@ Partial Public Class frmJahresdurchschnitt
                 ' Input is checked only when Enter is pressed. The allowed minimum depends on how
                 ' many event columns exist.
                 If CInt(TBMinTur.Text) < 1 Or CInt(TBMinTur.Text) > DGVMitGliNam.Columns.Count - 6 Then
-                    MsgBox("Bitte geben Sie eine Zahl zwischen 1 und " & DGVMitGliNam.ColumnCount - 7 & " ein.", MsgBoxStyle.Critical)
+                    MsgBox("Bitte geben Sie eine Zahl zwischen 1 und " & DGVMitGliNam.ColumnCount - 6 & " ein.", MsgBoxStyle.Critical)
                     TBMinTur.Focus()
                     Exit Sub
                 End If

@@ -172,13 +172,13 @@ IstHier:
     ''' Builds the ranking from the finished (white) boards: each pair's matchpoints into "Punkte",
     ''' for pairs marked in "Aussetz" the upgrade of the boards they did not play into "Aufw.", then
     ''' "Ges-P" with the special points ("SoPkt") and "%" of the summed tops of the boards the pair played
-    ''' (in a Howell and for a raised pair: of all finished boards).
+    ''' (in a Howell: of all finished boards; a raised pair's top is raised with its points).
     ''' </summary>
     Sub SiegerlisteMitFertigenBoardsErstellen()
         Dim Anzbo, Top, x, i, gespBo As Integer
         Dim B() As String
         Dim AnzGesp(DGVSiegliste.RowCount - 1) As Integer
-        Dim TopGesp(DGVSiegliste.RowCount - 1) As Integer
+        Dim TopGesp(DGVSiegliste.RowCount - 1) As Decimal
         Dim GesP As Decimal
 
         For i = 0 To DGVSiegliste.RowCount - 1
@@ -220,15 +220,18 @@ IstHier:
             End If
         Next BrNr
 
+        ' The boards a pair without a sit-out played: in a Howell all finished boards, in a Mitchell
+        ' the most any pair played (fewer than all when it has fewer rounds than tables)
+        Dim Voll As Integer = If(RBHo, gespBo, AnzGesp.Max())
         For i = 0 To DGVSiegliste.RowCount - 2
             GesP = CDec(DGVSiegliste.Rows(i).Cells(3).Value)
-            If RBHo Then TopGesp(i) = Top
-            ' Aufwertung: the points are raised to all finished boards for a pair that sat out
-            If DGVSiegliste.Rows(i).Cells(10).Value <> Nothing And AnzGesp(i) > 0 And AnzGesp(i) < gespBo Then
-                DGVSiegliste.Rows(i).Cells(4).Value = Math.Round(GesP * gespBo / AnzGesp(i) - GesP, 1)
+            ' Aufwertung: a pair that sat out is raised to those boards, and its top with it
+            If DGVSiegliste.Rows(i).Cells(10).Value <> Nothing And AnzGesp(i) > 0 And AnzGesp(i) < Voll Then
+                DGVSiegliste.Rows(i).Cells(4).Value = Math.Round(GesP * Voll / AnzGesp(i) - GesP, 1)
                 GesP += DGVSiegliste.Rows(i).Cells(4).Value
-                TopGesp(i) = Top
+                TopGesp(i) = TopGesp(i) * Voll / AnzGesp(i)
             End If
+            If RBHo Then TopGesp(i) = Top
             If DGVSiegliste.Rows(i).Cells(11).Value <> Nothing Then GesP += CDec(DGVSiegliste.Rows(i).Cells(11).Value)
             DGVSiegliste.Rows(i).Cells(5).Value = Math.Round(GesP, 1)
             If TopGesp(i) > 0 Then DGVSiegliste.Rows(i).Cells(6).Value = Math.Round(GesP * 100 / TopGesp(i), 2)

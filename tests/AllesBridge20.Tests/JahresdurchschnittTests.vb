@@ -58,6 +58,8 @@ Public Class JahresdurchschnittTests
             f.TBMinTur.Text = "2"
             Aufrufen(f, "TBMinTur_KeyDown", f.TBMinTur, New KeyEventArgs(Keys.Enter))
             Assert.Equal("1. Schulz | 1. Kurz", Zeilen(f.DGVLimit, 1, 0, 2))
+            f.TBMinTur.Text = "3"
+            Assert.Equal("Bitte geben Sie eine Zahl zwischen 1 und 2 ein.", Meldungen.Beantworten(Sub() Aufrufen(f, "TBMinTur_KeyDown", f.TBMinTur, New KeyEventArgs(Keys.Enter))).Single().Trim())
         End Using
     End Sub
 

@@ -77,7 +77,7 @@ Public Class ScorenTests
             Aufrufen(f, "SiegerlisteSortMitRang")
             Dim zeile = Function(r As Integer) String.Join(" ", Enumerable.Range(0, 7).Select(Function(c) CStr(f.DGVSiegliste.Rows(r).Cells(c).Value)))
             Assert.Equal("1. 1 Paar 1 6  6 100", zeile(0))
-            Assert.Equal({"3 Paar 3 2 2 4 66,67", "5 Paar 5 4  4 66,67", "6 Paar 6 2 2 4 66,67"}, Enumerable.Range(1, 3).Select(Function(r) zeile(r).Substring(3)).OrderBy(Function(z) z).ToArray())
+            Assert.Equal({"3 Paar 3 2 2 4 50", "5 Paar 5 4  4 66,67", "6 Paar 6 2 2 4 50"}, Enumerable.Range(1, 3).Select(Function(r) zeile(r).Substring(3)).OrderBy(Function(z) z).ToArray())
             Assert.Equal("5. 4 Paar 4 2  2 33,33", zeile(4))
             Assert.Equal("6. 2 Paar 2 0  0,5 8,33", zeile(5))
 
@@ -193,6 +193,26 @@ Public Class ScorenTests
             For i = 1 To 2
                 Assert.Equal("Die Daten wurden erfolgreich übertragen", Meldungen.Beantworten(Sub() f.TurnierdatenAufDenStickToolStripMenuItem.PerformClick()).Single().Trim())
             Next
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Verkuerzter_Mitchell_wertet_ein_aussetzendes_Paar_auf_die_Boards_eines_vollen_Paars_auf()
+        ' 7 tables, 5 rounds of 2 boards, pair 14 missing: a full pair plays 10 boards (top 80), the NS
+        ' pairs that meet pair 14 play 8. Pair 6 tops its boards; pair 3 is second to it on boards 5, 6, 13
+        ' and 14 and tops its other four.
+        Mitchellturnier("14", 7, 5)
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Dim scores = {({"0", "0", "100", "0"}), ({"0", "0", "100", "0"}), ({"100", "0", "0", "0", "200"}), ({"0", "100", "0", "0"}),
+                          ({"0", "0", "100", "0", "0"}), ({"100", "0", "0", "0"}), ({"100", "0", "0", "50"})}
+            For b = 1 To 14
+                BoardEingeben(f, b, scores((b - 1) \ 2))
+            Next
+            Aufrufen(f, "BtmBoAbLeg_Click", f.BtmBoAbLeg, EventArgs.Empty)
+            Dim zeile = Function(r As Integer) String.Join(" ", {0, 1, 4, 5, 6}.Select(Function(c) CStr(f.DGVSiegliste.Rows(r).Cells(c).Value)))
+            ' pair 3: 53 points over 8 boards (top 64), raised to 10 boards: 66,2 of 80
+            Assert.Equal({"1. 6  76,0 95,0", "2. 3 13,2 66,2 82,75"}, {zeile(0), zeile(1)})
         End Using
     End Sub
 End Class
