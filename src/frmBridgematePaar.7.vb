@@ -297,149 +297,63 @@ Partial Public Class frmBridgematePaar
 #End Region
 
 #Region "Eingabe der Turnierdaten"
-    Private Sub TBAnzAbt_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbt.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzAbt.Text) AndAlso TBAnzAbt.Text >= 1 And TBAnzAbt.Text <= 3 Then
-                TBAnzAbtGes.Focus()
-            Else
-                TBAnzAbt.Text = Nothing
-                TBAnzAbt.Focus()
-            End If
+    Private Sub Turnierdatenfeld_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbt.KeyDown, TBAnzAbtGes.KeyDown, TBxFach.KeyDown, TBAnzTisch.KeyDown, TBAnzRu.KeyDown, TBAnzBoRu.KeyDown, _
+            TBFehlPaar.KeyDown, TBErstPaNum.KeyDown, TBMiTiplNS.KeyDown, TBMiTiPlOW.KeyDown, TBSprungNR.KeyDown, TBScrambleNR.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        Dim Feld As TextBox = sender
+        Dim ok As Boolean
+        Select Case Feld.Name
+            Case "TBAnzAbt"
+                ok = IsNumeric(Feld.Text) AndAlso Feld.Text >= 1 AndAlso Feld.Text <= 3
+            Case "TBAnzAbtGes"
+                'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
+                ok = IsNumeric(Feld.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso Feld.Text >= CInt(TBAnzAbt.Text) AndAlso Feld.Text <= 3
+            Case "TBxFach", "TBMiTiplNS", "TBMiTiPlOW"
+                ok = IsNumeric(Feld.Text)
+            Case "TBAnzTisch", "TBAnzRu", "TBAnzBoRu"
+                ok = IsNumeric(Feld.Text) AndAlso Feld.Text > 0
+            Case Else
+                'Fehlpaar, erste Paar-Nr., Sprung und Scramble sind nicht immer vorhanden, das leere Feld geht weiter
+                ok = Feld.Text = Nothing OrElse IsNumeric(Feld.Text)
+        End Select
+        If Not ok Then
+            Feld.Text = Nothing
+            Feld.Focus()
+            Exit Sub
         End If
-    End Sub
-
-    Private Sub TBAnzAbtGes_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbtGes.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
-            If IsNumeric(TBAnzAbtGes.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso TBAnzAbtGes.Text >= CInt(TBAnzAbt.Text) And TBAnzAbtGes.Text <= 3 Then
+        Select Case Feld.Name
+            Case "TBAnzAbt"
+                TBAnzAbtGes.Focus()
+            Case "TBAnzAbtGes"
                 PanDoDu.Visible = RBAbtHowell.Checked And TBAnzAbtGes.Text > 1
                 lblErstePNr.Visible = TBAnzAbtGes.Text > 1 And RBdupliz.Checked
                 TBErstPaNum.Visible = lblErstePNr.Visible
                 TBxFach.Focus()
-            Else
-                TBAnzAbtGes.Text = Nothing
-                TBAnzAbtGes.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBxFach_KeyDown(sender As Object, e As KeyEventArgs) Handles TBxFach.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBxFach.Text) Then
+            Case "TBxFach"
                 TBAnzTisch.Focus()
-            Else
-                TBxFach.Text = Nothing
-                TBxFach.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBAnzTisch_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzTisch.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzTisch.Text) AndAlso TBAnzTisch.Text > 0 Then
+            Case "TBAnzTisch"
                 'ungerade Tischzahl: das Mitchell der Datenbank ohne Relaistisch
                 If CInt(TBAnzTisch.Text) Mod 2 = 1 Then gertiza = 1 Else gertiza = 0
                 TBAnzRu.Focus()
-            Else
-                TBAnzTisch.Text = Nothing
-                TBAnzTisch.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBAnzRu_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzRu.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzRu.Text) AndAlso TBAnzRu.Text > 0 Then
+            Case "TBAnzRu"
                 TBAnzBoRu.Focus()
-            Else
-                TBAnzRu.Text = Nothing
-                TBAnzRu.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBAnzBoRu_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzBoRu.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBAnzBoRu.Text) AndAlso TBAnzBoRu.Text > 0 Then
+            Case "TBAnzBoRu"
                 TBFehlPaar.Focus()
-            Else
-                TBAnzBoRu.Text = Nothing
-                TBAnzBoRu.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBFehlPaar_KeyDown(sender As Object, e As KeyEventArgs) Handles TBFehlPaar.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            'ein Fehlpaar ist nicht immer vorhanden, das leere Feld geht weiter
-            If TBFehlPaar.Text <> Nothing And Not IsNumeric(TBFehlPaar.Text) Then
-                TBFehlPaar.Text = Nothing
-                TBFehlPaar.Focus()
-            ElseIf TBErstPaNum.Visible Then
-                TBErstPaNum.Focus()
-            ElseIf RBAbtMitchell.Checked Then
-                TBMiTiplNS.Focus()
-            Else
-                BtmBridgemate.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBErstPaNum_KeyDown(sender As Object, e As KeyEventArgs) Handles TBErstPaNum.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If TBErstPaNum.Text <> Nothing And Not IsNumeric(TBErstPaNum.Text) Then
-                TBErstPaNum.Text = Nothing
-                TBErstPaNum.Focus()
-            ElseIf RBAbtMitchell.Checked Then
-                TBMiTiplNS.Focus()
-            Else
-                BtmBridgemate.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBMiTiplNS_KeyDown(sender As Object, e As KeyEventArgs) Handles TBMiTiplNS.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBMiTiplNS.Text) Then
+            Case "TBMiTiplNS"
                 TBMiTiPlOW.Focus()
-            Else
-                TBMiTiplNS.Text = Nothing
-                TBMiTiplNS.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBMiTiPlOW_KeyDown(sender As Object, e As KeyEventArgs) Handles TBMiTiPlOW.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If IsNumeric(TBMiTiPlOW.Text) Then
+            Case "TBMiTiPlOW"
                 TBSprungNR.Focus()
-            Else
-                TBMiTiPlOW.Text = Nothing
-                TBMiTiPlOW.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBSprungNR_KeyDown(sender As Object, e As KeyEventArgs) Handles TBSprungNR.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If TBSprungNR.Text <> Nothing And Not IsNumeric(TBSprungNR.Text) Then
-                TBSprungNR.Text = Nothing
-                TBSprungNR.Focus()
-            Else
+            Case "TBSprungNR"
                 TBScrambleNR.Focus()
-            End If
-        End If
-    End Sub
-
-    Private Sub TBScrambleNR_KeyDown(sender As Object, e As KeyEventArgs) Handles TBScrambleNR.KeyDown
-        If e.KeyCode = Keys.Enter Then
-            If TBScrambleNR.Text <> Nothing And Not IsNumeric(TBScrambleNR.Text) Then
-                TBScrambleNR.Text = Nothing
-                TBScrambleNR.Focus()
-            Else
-                BtmBridgemate.Focus()
-            End If
-        End If
+            Case Else
+                If Feld Is TBFehlPaar And TBErstPaNum.Visible Then
+                    TBErstPaNum.Focus()
+                ElseIf Feld IsNot TBScrambleNR And RBAbtMitchell.Checked Then
+                    TBMiTiplNS.Focus()
+                Else
+                    BtmBridgemate.Focus()
+                End If
+        End Select
     End Sub
 
     Private Sub RBAbtHowell_CheckedChanged(sender As Object, e As EventArgs) Handles RBAbtHowell.CheckedChanged
