@@ -43,56 +43,16 @@ Partial Public Class frm2DGAddieren
         LiBoTur2.Visible = True
     End Sub
 
-    ''' <summary>
-    ''' Reads the saved ranking (Siegerliste.bri: Int32 count, 14 strings a row, "leer" for empty) of
-    ''' the tournament TurDG into the grid and returns its 50% mark: (results per board - 1) x boards.
-    ''' </summary>
-    Function SiegerlisteEinlesen(DGV As DataGridView) As Integer
-        Dim Anz, AnzPacBo, AnzBo As Integer
-        DGV.Rows.Clear()
-        st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TurDG & "\Siegerliste.bri", IO.FileMode.Open, IO.FileAccess.Read)
-        Br = New IO.BinaryReader(st)
-        Anz = Br.ReadInt32()
-        For i = 0 To Anz - 1
-            DGV.Rows.Add()
-            For j = 0 To 13
-                pruf = Br.ReadString()
-                If pruf = "leer" Then pruf = Nothing
-                DGV.Rows(i).Cells(j).Value = pruf
-            Next j
-        Next i
-        Br.Close()
-        st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TurDG & "\Board1.bri", IO.FileMode.Open, IO.FileAccess.Read)
-        Br = New IO.BinaryReader(st)
-        AnzPacBo = Br.ReadInt32()
-        Br.Close()
-        Do
-            AnzBo += 1
-        Loop While IO.File.Exists(LW & "Alles Bridge 2.0\Turnier\" & TurDG & "\Board" & AnzBo + 1 & ".bri")
-        DGV.Visible = True
-        Return (AnzPacBo - 1) * AnzBo
-    End Function
-
     Private Sub LiBoTurn1_Click(sender As Object, e As EventArgs) Handles LiBoTurn1.Click
         If LiBoTurn1.SelectedItem = Nothing Then Exit Sub
-        TurDG = LiBoTurn1.SelectedItem
-        Proz501neu = SiegerlisteEinlesen(DGV1Duga)
+        Proz501neu = SiegerlisteEinlesen(LW, LiBoTurn1, DGV1Duga, lblList1Info, lbl50Pro1)
         Proz501 = Proz501neu
-        lbl50Pro1.Text = Proz501 & " Punkte = 50%"
-        lbl50Pro1.Visible = True
-        lblList1Info.Text = TurDG
-        LiBoTurn1.Visible = False
     End Sub
 
     Private Sub LiBoTur2_Click(sender As Object, e As EventArgs) Handles LiBoTur2.Click
         If LiBoTur2.SelectedItem = Nothing Then Exit Sub
-        TurDG = LiBoTur2.SelectedItem
-        proz502neu = SiegerlisteEinlesen(DGV2Duga)
+        proz502neu = SiegerlisteEinlesen(LW, LiBoTur2, DGV2Duga, lblList2Info, lbl50Pro2)
         Proz502 = proz502neu
-        lbl50Pro2.Text = Proz502 & " Punkte = 50%"
-        lbl50Pro2.Visible = True
-        lblList2Info.Text = TurDG
-        LiBoTur2.Visible = False
     End Sub
 
     Private Sub ListeNeuAufrufenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ListeNeuAufrufenToolStripMenuItem.Click

@@ -29,55 +29,19 @@ Partial Public Class frm3DGAddieren
         Next
     End Sub
 
-    ''' <summary>
-    ''' Reads the saved ranking (Siegerliste.bri: Int32 count, 14 strings a row, "leer" for empty) of
-    ''' the tournament chosen in the list box into the grid; returns its 50% mark: (results per board
-    ''' - 1) x boards.
-    ''' </summary>
-    Function SiegerlisteEinlesen(LiBo As ListBox, DGV As DataGridView, lblTur As Label, lbl50 As Label) As Integer
-        Dim Anz, AnzPacBo, AnzBo As Integer
-        TurDG = LiBo.SelectedItem
-        DGV.Rows.Clear()
-        st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TurDG & "\Siegerliste.bri", IO.FileMode.Open, IO.FileAccess.Read)
-        Br = New IO.BinaryReader(st)
-        Anz = Br.ReadInt32()
-        For i = 0 To Anz - 1
-            DGV.Rows.Add()
-            For j = 0 To 13
-                pruf = Br.ReadString()
-                If pruf = "leer" Then pruf = Nothing
-                DGV.Rows(i).Cells(j).Value = pruf
-            Next j
-        Next i
-        Br.Close()
-        st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TurDG & "\Board1.bri", IO.FileMode.Open, IO.FileAccess.Read)
-        Br = New IO.BinaryReader(st)
-        AnzPacBo = Br.ReadInt32()
-        Br.Close()
-        Do
-            AnzBo += 1
-        Loop While IO.File.Exists(LW & "Alles Bridge 2.0\Turnier\" & TurDG & "\Board" & AnzBo + 1 & ".bri")
-        DGV.Visible = True
-        lblTur.Text = TurDG
-        lbl50.Text = (AnzPacBo - 1) * AnzBo & " Punkte = 50%"
-        lbl50.Visible = True
-        LiBo.Visible = False
-        Return (AnzPacBo - 1) * AnzBo
-    End Function
-
     Private Sub LiBoTurn1_Click(sender As Object, e As EventArgs) Handles LiBoTurn1.Click
         If LiBoTurn1.SelectedItem = Nothing Then Exit Sub
-        Proz501neu = SiegerlisteEinlesen(LiBoTurn1, DGV1Duga, lblTureins, lbl50Pro1)
+        Proz501neu = SiegerlisteEinlesen(LW, LiBoTurn1, DGV1Duga, lblTureins, lbl50Pro1)
     End Sub
 
     Private Sub LiBoTurn2_Click(sender As Object, e As EventArgs) Handles LiBoTurn2.Click
         If LiBoTurn2.SelectedItem = Nothing Then Exit Sub
-        proz502neu = SiegerlisteEinlesen(LiBoTurn2, DGV2Duga, lblTurzwei, lbl50Pro2)
+        proz502neu = SiegerlisteEinlesen(LW, LiBoTurn2, DGV2Duga, lblTurzwei, lbl50Pro2)
     End Sub
 
     Private Sub LiBoTurn3_Click(sender As Object, e As EventArgs) Handles LiBoTurn3.Click
         If LiBoTurn3.SelectedItem = Nothing Then Exit Sub
-        Proz503neu = SiegerlisteEinlesen(LiBoTurn3, DGV3Duga, lblTurdrei, lbl50Pro3)
+        Proz503neu = SiegerlisteEinlesen(LW, LiBoTurn3, DGV3Duga, lblTurdrei, lbl50Pro3)
     End Sub
 
     ''' <summary>
