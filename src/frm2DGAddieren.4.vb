@@ -104,7 +104,7 @@ Partial Public Class frm2DGAddieren
     ''' Weights a session: its total points and its 50% mark times a : b.
     ''' </summary>
     Sub DurchgangGewichten(DGV As DataGridView, TBa As TextBox, TBb As TextBox, ByRef Proz50 As String, lbl50 As Label)
-        If Not IsNumeric(TBa.Text) Or Not IsNumeric(TBb.Text) Then
+        If Not IsNumeric(TBa.Text) Or Not IsNumeric(TBb.Text) OrElse CInt(TBb.Text) = 0 Then
             MsgBox("Bitte für a und b ganze Zahlen eingeben", MsgBoxStyle.Critical)
             Exit Sub
         End If
@@ -157,7 +157,7 @@ Partial Public Class frm2DGAddieren
         lblProz50ges.Text = FünfzigProz & " Punkte = 50%"
         lblProz50ges.Visible = True
 
-        DGVGesList.Sort(DGVGesList.Columns(5), ComponentModel.ListSortDirection.Descending)
+        DGVGesList.Sort(New ZahlenspalteAbsteigend(5))
         For z = 0 To DGVGesList.RowCount - 2
             DGVGesList.Rows(z).Cells(0).Value = CStr(z + 1) & "."
             If z > 0 AndAlso DGVGesList.Rows(z - 1).Cells(5).Value = DGVGesList.Rows(z).Cells(5).Value Then

@@ -74,7 +74,7 @@ Partial Public Class frm3DGAddieren
             DGVGesList.Rows(z).Cells(7).Value = Math.Round(DGVGesList.Rows(z).Cells(6).Value * 50 / CDec(FünfzigProz), 2)
         Next
 
-        DGVGesList.Sort(DGVGesList.Columns(6), System.ComponentModel.ListSortDirection.Descending)
+        DGVGesList.Sort(New ZahlenspalteAbsteigend(6))
         For z = 0 To DGVGesList.RowCount - 2
             DGVGesList.Rows(z).Cells(0).Value = CStr(z + 1) & "."
             If z > 0 AndAlso DGVGesList.Rows(z - 1).Cells(6).Value = DGVGesList.Rows(z).Cells(6).Value Then

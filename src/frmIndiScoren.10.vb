@@ -86,7 +86,7 @@ Partial Public Class frmIndiScoren
 
             Dim sort As DataGridViewColumn = DGVSiegliste.Columns(5)
             ' Ranks are numbered after sorting by the corrected total, highest first.
-            DGVSiegliste.Sort(sort, System.ComponentModel.ListSortDirection.Descending)
+            DGVSiegliste.Sort(New ZahlenspalteAbsteigend(sort.Index))
 
             Dim x As Integer
             For x = 0 To DGVSiegliste.RowCount - 2

@@ -192,7 +192,7 @@ Weiter2:
     Sub SiegerlisteSortMitRang()
 
         'Sortiert die Siegerliste "Absteigend" nach Gesamtpunkte NAch dem Einlesen immer sortieren, da eingelesene Datei nicht sortiert ist.
-        DGVSiegliste.Sort(DGVSiegliste.Columns(3), ListSortDirection.Descending)
+        DGVSiegliste.Sort(New ZahlenspalteAbsteigend(3))
 
         'vergibt nach dem Sortieren Rangnummern in die Siegerliste
         For RangNr = 0 To DGVSiegliste.RowCount - 1

@@ -207,7 +207,7 @@ Partial Public Class frmJahresdurchschnitt
             ' A temporary 99.99 keeps the header row above the members when sorting descending by
             ' average. It is cleared again right after the sort.
             DGVMitGliNam.Rows(0).Cells(4).Value = 99.99
-            DGVMitGliNam.Sort(DGVMitGliNam.Columns(4), System.ComponentModel.ListSortDirection.Descending)
+            DGVMitGliNam.Sort(New ZahlenspalteAbsteigend(4))
             DGVMitGliNam.Rows(0).Cells(4).Value = Nothing
             DGVMitGliNam.Rows(0).Cells(5).Value = Nothing
             For am = 1 To DGVMitGliNam.RowCount - 1

@@ -81,7 +81,7 @@ Partial Public Class frmJahresdurchschnitt
         DurchschnittErmitteln()
         ' As after deleting a tournament: 99.99 keeps the date row on top of the sort by average.
         DGVMitGliNam.Rows(0).Cells(4).Value = 99.99
-        DGVMitGliNam.Sort(DGVMitGliNam.Columns(4), System.ComponentModel.ListSortDirection.Descending)
+        DGVMitGliNam.Sort(New ZahlenspalteAbsteigend(4))
         DGVMitGliNam.Rows(0).Cells(4).Value = Nothing
         DGVMitGliNam.Rows(0).Cells(5).Value = Nothing
         For am = 1 To DGVMitGliNam.RowCount - 1

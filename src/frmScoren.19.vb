@@ -90,7 +90,7 @@ IstHier:
     Sub SiegerlisteSortMitRang()
 
         'Sortiert die Siegerliste "Absteigend" nach Gesamtpunkte (Ges-P)
-        DGVSiegliste.Sort(DGVSiegliste.Columns(5), ComponentModel.ListSortDirection.Descending)
+        DGVSiegliste.Sort(New ZahlenspalteAbsteigend(5))
 
         'vergibt nach dem Sortieren Rangnummern in die Siegerliste
         For RangNr = 0 To DGVSiegliste.RowCount - 1

@@ -42,7 +42,7 @@ Partial Public Class frmScoren
                 End If
             Next
 
-            DGVSiegliste.Sort(DGVSiegliste.Columns(5), ComponentModel.ListSortDirection.Descending)
+            DGVSiegliste.Sort(New ZahlenspalteAbsteigend(5))
             For x = 0 To DGVSiegliste.RowCount - 2
                 DGVSiegliste.Rows(x).Cells(0).Value = CStr(x + 1) & "."
                 If x > 0 Then

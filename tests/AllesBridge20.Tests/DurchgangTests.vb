@@ -59,6 +59,9 @@ Public Class DurchgangTests
     Sub Ein_Durchgang_mit_a_zu_b_gewichtet()
         Using f = Addieren()
             f.TBa1Mul.Text = "1"
+            f.TBb1Div.Text = "0"
+            Assert.Equal(1, Beantworten(Sub() Aufrufen(f, "Btmok1_Click", f.Btmok1, EventArgs.Empty)).Count)
+            Assert.Equal("4 Punkte = 50%", f.lbl50Pro1.Text)
             f.TBb1Div.Text = "2"
             Aufrufen(f, "Btmok1_Click", f.Btmok1, EventArgs.Empty)
             Assert.Equal("2 Punkte = 50%", f.lbl50Pro1.Text)

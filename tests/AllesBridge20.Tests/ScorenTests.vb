@@ -89,6 +89,17 @@ Public Class ScorenTests
             Assert.Equal("0,5", f.DGVSiegliste.Rows(5).Cells(11).Value)
         End Using
     End Sub
+    <Fact>
+    Sub Siegerliste_ordnet_Gesamtpunkte_unter_einem_Punkt_Abstand_richtig()
+        Using f = Scoring()
+            For Each gesP In New Object() {18.6D, 19.3D, Nothing, 19D}
+                f.DGVSiegliste.Rows.Add(Nothing, Nothing, Nothing, Nothing, Nothing, gesP)
+            Next
+            Aufrufen(f, "SiegerlisteSortMitRang")
+            Assert.Equal({"1. 19,3", "2. 19", "3. 18,6", "4. "}, Enumerable.Range(0, 4).Select(Function(r) f.DGVSiegliste.Rows(r).Cells(0).Value & " " & CStr(f.DGVSiegliste.Rows(r).Cells(5).Value)).ToArray())
+        End Using
+    End Sub
+
     ''' <summary>A single-section Mitchell (3 tables, 3 rounds of 2 boards unless given) set up through the pair window's own writer.</summary>
     Private Sub Mitchellturnier(fehlendesPaar As String, Optional tische As Integer = 3, Optional runden As Integer = 3)
         NeuerDatenordner()
