@@ -104,12 +104,7 @@ Partial Public Class frmJahresdurchschnitt
                 ' Without a percentage file for the year, nothing is loaded, even if a places
                 ' file exists; the tournament list is shown either way.
                 If Dat.Exists = True Then
-                    If DGVMitGliNam.ColumnCount > 5 Then
-                        For zm = DGVMitGliNam.ColumnCount - 1 To 6 Step -1
-                            DGVMitGliNam.Columns.Remove(DGVMitGliNam.Columns(zm))
-                        Next
-                    End If
-                    DGVMitGliNam.Rows.Clear()
+                    ProzentelisteLeeren()
                     ProzentelisteEinlesen()
                     Dim Diro1 As DirectoryInfo
                     For Each Diro1 In Diro.GetDirectories
@@ -119,12 +114,7 @@ Partial Public Class frmJahresdurchschnitt
                     Next
                     Dat = New FileInfo(LW & "Alles Bridge 2.0\Listen\ProzPlatzList\Platz" & TBJahr.Text & ".bri")
                     If Dat.Exists = True Then
-                        If DGVPlätze.ColumnCount > 4 Then
-                            For am = DGVPlätze.ColumnCount - 1 To 4 Step -1
-                                DGVPlätze.Columns.Remove(DGVPlätze.Columns(am))
-                            Next
-                        End If
-                        DGVPlätze.Rows.Clear()
+                        PlaetzelisteLeeren()
                         PlaetzelisteEinlesen()
                         Dim Diro2 As DirectoryInfo
                         For Each Diro2 In Diro.GetDirectories

@@ -243,24 +243,31 @@ NaechsteSpalte:
 
     Private Sub NeueJahreslisteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeueJahreslisteToolStripMenuItem.Click
         TBJahr.Text = ""
-        ' Keeps the fixed columns 0 to 5 of the percentage grid and 0 to 3 of the place grid, and
-        ' removes the event columns.
+        ProzentelisteLeeren()
+        PlaetzelisteLeeren()
+
+        TBJahr.Text = Nothing
+        TBJahr.Focus()
+    End Sub
+
+    ''' <summary>Keeps the fixed columns 0 to 5 of the percentage grid and removes its event columns and rows.</summary>
+    Sub ProzentelisteLeeren()
         If DGVMitGliNam.ColumnCount > 5 Then
             For xm = DGVMitGliNam.ColumnCount - 1 To 6 Step -1
                 DGVMitGliNam.Columns.Remove(DGVMitGliNam.Columns(xm))
             Next
         End If
         DGVMitGliNam.Rows.Clear()
+    End Sub
 
+    ''' <summary>Keeps the fixed columns 0 to 3 of the place grid and removes its event columns and rows.</summary>
+    Sub PlaetzelisteLeeren()
         If DGVPlätze.ColumnCount > 4 Then
             For am = DGVPlätze.ColumnCount - 1 To 4 Step -1
                 DGVPlätze.Columns.Remove(DGVPlätze.Columns(am))
             Next
         End If
         DGVPlätze.Rows.Clear()
-
-        TBJahr.Text = Nothing
-        TBJahr.Focus()
     End Sub
 
     Private Sub VorhandeneListeÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VorhandeneListeÖffnenToolStripMenuItem.Click
@@ -285,25 +292,13 @@ NaechsteSpalte:
     End Sub
 
     Private Sub LiBoVorhList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LiBoVorhList.Click
-        Dim zm, am As Integer
         If LiBoVorhList.SelectedIndex < 0 Then
             LiBoVorhList.Visible = False
             Exit Sub
         End If
 
-        If DGVMitGliNam.ColumnCount > 5 Then
-            For zm = DGVMitGliNam.ColumnCount - 1 To 6 Step -1
-                DGVMitGliNam.Columns.Remove(DGVMitGliNam.Columns(zm))
-            Next
-        End If
-        DGVMitGliNam.Rows.Clear()
-
-        If DGVPlätze.ColumnCount > 4 Then
-            For am = DGVPlätze.ColumnCount - 1 To 4 Step -1
-                DGVPlätze.Columns.Remove(DGVPlätze.Columns(am))
-            Next
-        End If
-        DGVPlätze.Rows.Clear()
+        ProzentelisteLeeren()
+        PlaetzelisteLeeren()
 
         DGVMitGliNam.Visible = False
         ' "Prozent" is seven characters long, so from character 8 on, the rest is the year
