@@ -301,22 +301,7 @@ Partial Public Class frmBridgematePaar
             TBFehlPaar.KeyDown, TBErstPaNum.KeyDown, TBMiTiplNS.KeyDown, TBMiTiPlOW.KeyDown, TBSprungNR.KeyDown, TBScrambleNR.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         Dim Feld As TextBox = sender
-        Dim ok As Boolean
-        Select Case Feld.Name
-            Case "TBAnzAbt"
-                ok = IsNumeric(Feld.Text) AndAlso Feld.Text >= 1 AndAlso Feld.Text <= 3
-            Case "TBAnzAbtGes"
-                'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
-                ok = IsNumeric(Feld.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso Feld.Text >= CInt(TBAnzAbt.Text) AndAlso Feld.Text <= 3
-            Case "TBxFach", "TBMiTiplNS", "TBMiTiPlOW"
-                ok = IsNumeric(Feld.Text)
-            Case "TBAnzTisch", "TBAnzRu", "TBAnzBoRu"
-                ok = IsNumeric(Feld.Text) AndAlso Feld.Text > 0
-            Case Else
-                'Fehlpaar, erste Paar-Nr., Sprung und Scramble sind nicht immer vorhanden, das leere Feld geht weiter
-                ok = Feld.Text = Nothing OrElse IsNumeric(Feld.Text)
-        End Select
-        If Not ok Then
+        If Not frmPaarturnier.TurnierdatenfeldGueltig(Feld, TBAnzAbt) Then
             Feld.Text = Nothing
             Feld.Focus()
             Exit Sub

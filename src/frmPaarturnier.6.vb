@@ -132,29 +132,35 @@ Partial Public Class frmPaarturnier
 
 #Region "Eingabe der Turnierdaten"
     ''' <summary>
+    ''' Whether a tournament-data field holds a valid entry; the number of sections is checked against
+    ''' the section box TBAnzAbt. Missing pair, first pair number, jump and scramble round may stay empty.
+    ''' Used by the pair window and the Bridgemate pair window.
+    ''' </summary>
+    Shared Function TurnierdatenfeldGueltig(Feld As TextBox, TBAnzAbt As TextBox) As Boolean
+        Select Case Feld.Name
+            Case "TBAnzAbt"
+                Return IsNumeric(Feld.Text) AndAlso Feld.Text >= 1 AndAlso Feld.Text <= 3
+            Case "TBAnzAbtGes"
+                'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
+                Return IsNumeric(Feld.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso Feld.Text >= CInt(TBAnzAbt.Text) AndAlso Feld.Text <= 3
+            Case "TBxFach", "TBMiTiplNS", "TBMiTiPlOW"
+                Return IsNumeric(Feld.Text)
+            Case "TBAnzTisch", "TBAnzRu", "TBAnzBoRu"
+                Return IsNumeric(Feld.Text) AndAlso Feld.Text > 0
+            Case Else
+                Return Feld.Text = Nothing OrElse IsNumeric(Feld.Text)
+        End Select
+    End Function
+
+    ''' <summary>
     ''' Enter in a tournament-data field: a valid entry goes on to the next field, an invalid one is
-    ''' emptied and keeps the focus. Missing pair, first pair number, jump and scramble round may
-    ''' stay empty.
+    ''' emptied and keeps the focus.
     ''' </summary>
     Private Sub Turnierdatenfeld_KeyDown(sender As Object, e As KeyEventArgs) Handles TBAnzAbt.KeyDown, TBAnzAbtGes.KeyDown, TBxFach.KeyDown, TBAnzTisch.KeyDown, TBAnzRu.KeyDown, TBAnzBoRu.KeyDown, _
             TBFehlPaar.KeyDown, TBErstPaNum.KeyDown, TBMiTiplNS.KeyDown, TBMiTiPlOW.KeyDown, TBSprungNR.KeyDown, TBScrambleNR.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         Dim Feld As TextBox = sender
-        Dim ok As Boolean
-        Select Case Feld.Name
-            Case "TBAnzAbt"
-                ok = IsNumeric(Feld.Text) AndAlso Feld.Text >= 1 AndAlso Feld.Text <= 3
-            Case "TBAnzAbtGes"
-                'höchstens 3 Abteilungen, nicht weniger als die Nummer der Abteilung
-                ok = IsNumeric(Feld.Text) AndAlso IsNumeric(TBAnzAbt.Text) AndAlso Feld.Text >= CInt(TBAnzAbt.Text) AndAlso Feld.Text <= 3
-            Case "TBxFach", "TBMiTiplNS", "TBMiTiPlOW"
-                ok = IsNumeric(Feld.Text)
-            Case "TBAnzTisch", "TBAnzRu", "TBAnzBoRu"
-                ok = IsNumeric(Feld.Text) AndAlso Feld.Text > 0
-            Case Else
-                ok = Feld.Text = Nothing OrElse IsNumeric(Feld.Text)
-        End Select
-        If Not ok Then
+        If Not TurnierdatenfeldGueltig(Feld, TBAnzAbt) Then
             Feld.Text = Nothing
             Feld.Focus()
             Exit Sub
