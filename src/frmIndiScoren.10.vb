@@ -84,9 +84,8 @@ Partial Public Class frmIndiScoren
                 DGVSiegliste.Rows(y).Cells(6).Value = Round((DGVSiegliste.Rows(y).Cells(5).Value * 50) / ((AnzPacBo - 1) * Bozaehl), 2)
             Next
 
-            Dim sort As DataGridViewColumn = DGVSiegliste.Columns(5)
             ' Ranks are numbered after sorting by the corrected total, highest first.
-            DGVSiegliste.Sort(New ZahlenspalteAbsteigend(sort.Index))
+            DGVSiegliste.Sort(New ZahlenspalteAbsteigend(5))
 
             Dim x As Integer
             For x = 0 To DGVSiegliste.RowCount - 2
