@@ -60,8 +60,8 @@ Public Class frmArchiv
             TBTurSich.ForeColor = Color.Black
             ' Mid is 1-based, so starting at Length-3 yields the last four characters as the year:
             ' "Turniersicherung2025" (20 chars) gives Mid(..., 17) = "2025". With fewer than 4
-            ' characters the start drops below 1 and Mid raises an ArgumentException.
-            pruf = Mid(TBTurSich.Text, TBTurSich.Text.Length - 3)
+            ' characters the start is kept at 1, so the whole text is used.
+            pruf = Mid(TBTurSich.Text, Math.Max(1, TBTurSich.Text.Length - 3))
 
             ' Listet alle Datein in einem Verzeichnis
             Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\" & "Turnier")
@@ -83,7 +83,7 @@ Public Class frmArchiv
         Dim dir As DirectoryInfo
         LiBoTurnList.Items.Clear()
         TBTurSich.ForeColor = Color.Black
-        pruf = Mid(TBTurSich.Text, TBTurSich.Text.Length - 3)
+        pruf = Mid(TBTurSich.Text, Math.Max(1, TBTurSich.Text.Length - 3))
 
         ' Listet alle Datein in einem Verzeichnis
         Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\" & "Turnier")
@@ -105,7 +105,7 @@ Public Class frmArchiv
         If e.KeyCode = Keys.Enter Then
             Dim dir As FileInfo
             LiBoCPList.Items.Clear()
-            pruf = Mid(TBCPSich.Text, TBCPSich.Text.Length - 3)
+            pruf = Mid(TBCPSich.Text, Math.Max(1, TBCPSich.Text.Length - 3))
             TBCPSich.ForeColor = Color.Black
 
             ' Listet alle Datein in einem Verzeichnis
@@ -126,7 +126,7 @@ Public Class frmArchiv
 
         Dim dir As FileInfo
         LiBoCPList.Items.Clear()
-        pruf = Mid(TBCPSich.Text, TBCPSich.Text.Length - 3)
+        pruf = Mid(TBCPSich.Text, Math.Max(1, TBCPSich.Text.Length - 3))
         TBCPSich.ForeColor = Color.Black
 
         ' Listet alle Datein in einem Verzeichnis
@@ -311,7 +311,7 @@ Public Class frmArchiv
         Try
             ' The "CP" prefix of the item decides between moving a file and moving a folder.
             If LiBoTurzurck.SelectedItem.ToString.StartsWith("CP") Then
-                System.IO.File.Move(LW & "Alles Bridge 2.0\" & pruf & "\" & LiBoTurzurck.SelectedItem.ToString, _
+                System.IO.File.Move(LW & "Alles Bridge 2.0\" & pruf1 & "\" & LiBoTurzurck.SelectedItem.ToString, _
                                     LW & "Alles Bridge 2.0\Listen\Clubpunktsammler\" & LiBoTurzurck.SelectedItem.ToString)
                 LiBoCPList.Items.Add(LiBoTurzurck.SelectedItem.ToString)
                 LiBoTurzurck.Items.Remove(LiBoTurzurck.SelectedItem)
@@ -320,7 +320,7 @@ Public Class frmArchiv
                 ' is swallowed.
                 If LiBoTurzurck.Items.Count <= 0 Then System.IO.Directory.Delete(LW & "Alles Bridge 2.0\" & pruf1)
             Else
-                System.IO.Directory.Move(LW & "Alles Bridge 2.0\" & pruf & "\" & LiBoTurzurck.SelectedItem.ToString, _
+                System.IO.Directory.Move(LW & "Alles Bridge 2.0\" & pruf1 & "\" & LiBoTurzurck.SelectedItem.ToString, _
                                          LW & "Alles Bridge 2.0\Turnier\" & LiBoTurzurck.SelectedItem.ToString)
                 LiBoTurnList.Items.Add(LiBoTurzurck.SelectedItem.ToString)
                 LiBoTurzurck.Items.Remove(LiBoTurzurck.SelectedItem)
