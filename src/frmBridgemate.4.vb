@@ -37,8 +37,10 @@ Partial Public Class frmBridgemate
             ' The first string in Aktuell.bri names the list file to load.
             pruf = Br.ReadString
             Br.Close()
+        Else
+            pruf = ""
         End If
-        ' If Aktuell.bri is missing, pruf keeps whatever it held before.
+        ' If Aktuell.bri is missing, pruf is empty and no list is loaded.
         Dat = New FileInfo(LW & "Alles Bridge 2.0\Listen\Mitglieder\" & pruf & ".bri")
         If Dat.Exists Then
             Dim anzahl As Integer
