@@ -334,6 +334,15 @@ Partial Public Class frmBridgemate
                             DGVScoreZet.Rows(znr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
                             GoTo Ofzettelgeschrieben
                         End If
+                        If Val(xnaz) = Val(znaz) Then
+                            DGVScoreZet.Rows(xnr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
+                            DGVScoreZet.Rows(xnr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
+                            DGVScoreZet.Rows(ynr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
+                            DGVScoreZet.Rows(ynr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 70 / 100, 1)
+                            DGVScoreZet.Rows(znr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
+                            DGVScoreZet.Rows(znr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
+                            GoTo Ofzettelgeschrieben
+                        End If
 
                     End If
                     ' When x is highest and y and z are tied, the tied rows share 55/65, which is
@@ -422,7 +431,7 @@ Partial Public Class frmBridgemate
 
                         If Val(xnaz) < Val(znaz) Then
                             DGVScoreZet.Rows(xnr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
-                            DGVScoreZet.Rows(xnr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
+                            DGVScoreZet.Rows(xnr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 70 / 100, 1)
 
                             DGVScoreZet.Rows(ynr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
                             DGVScoreZet.Rows(ynr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
@@ -508,7 +517,7 @@ Ofzettelgeschrieben:
                         DGVScoreZet.Rows(i).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 60 / 100, 1)
                         DGVScoreZet.Rows(i).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 60 / 100, 1)
 
-                        GoTo ofzettelgeschrieben2die
+                        GoTo Ende
                     End If
                 Next
             End If
@@ -556,7 +565,7 @@ Ofzettelgeschrieben:
             If ofoze = 2 Then
                 For i = 0 To DGVScoreZet.RowCount - 1
                     For j = i + 1 To DGVScoreZet.RowCount - 1
-                        If InStr(DGVScoreZet.Rows(i).Cells(2).Value, "§") <> 0 Then
+                        If InStr(DGVScoreZet.Rows(i).Cells(2).Value, "§") <> 0 Or InStr(DGVScoreZet.Rows(j).Cells(2).Value, "§") <> 0 Then
                         Else
                             If Val(Mid(DGVScoreZet.Rows(i).Cells(2).Value, 2)) > Val(Mid(DGVScoreZet.Rows(j).Cells(2).Value, 2)) Then
                                 DGVScoreZet.Rows(i).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
@@ -564,7 +573,7 @@ Ofzettelgeschrieben:
 
                                 DGVScoreZet.Rows(j).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
                                 DGVScoreZet.Rows(j).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
-                                GoTo ofzettelgeschrieben2die
+                                GoTo Ende
                             End If
                             If Val(Mid(DGVScoreZet.Rows(i).Cells(2).Value, 2)) < Val(Mid(DGVScoreZet.Rows(j).Cells(2).Value, 2)) Then
                                 DGVScoreZet.Rows(i).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
@@ -572,7 +581,7 @@ Ofzettelgeschrieben:
 
                                 DGVScoreZet.Rows(j).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
                                 DGVScoreZet.Rows(j).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
-                                GoTo ofzettelgeschrieben2die
+                                GoTo Ende
                             End If
                             If Val(Mid(DGVScoreZet.Rows(i).Cells(2).Value, 2)) = Val(Mid(DGVScoreZet.Rows(j).Cells(2).Value, 2)) Then
                                 DGVScoreZet.Rows(i).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 60 / 100, 1)
@@ -580,7 +589,7 @@ Ofzettelgeschrieben:
 
                                 DGVScoreZet.Rows(j).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 60 / 100, 1)
                                 DGVScoreZet.Rows(j).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 60 / 100, 1)
-                                GoTo ofzettelgeschrieben2die
+                                GoTo Ende
                             End If
                         End If
                     Next
@@ -658,6 +667,15 @@ ofzettelvergleich2die:
 
                             DGVScoreZet.Rows(znr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 70 / 100, 1)
                             DGVScoreZet.Rows(znr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
+                            GoTo ofzettelgeschrieben2die
+                        End If
+                        If Val(xnaz) = Val(znaz) Then
+                            DGVScoreZet.Rows(xnr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
+                            DGVScoreZet.Rows(xnr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
+                            DGVScoreZet.Rows(ynr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
+                            DGVScoreZet.Rows(ynr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 70 / 100, 1)
+                            DGVScoreZet.Rows(znr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
+                            DGVScoreZet.Rows(znr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
                             GoTo ofzettelgeschrieben2die
                         End If
 
@@ -745,7 +763,7 @@ ofzettelvergleich2die:
 
                         If Val(xnaz) < Val(znaz) Then
                             DGVScoreZet.Rows(xnr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
-                            DGVScoreZet.Rows(xnr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 50 / 100, 1)
+                            DGVScoreZet.Rows(xnr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 70 / 100, 1)
 
                             DGVScoreZet.Rows(ynr).Cells(0).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 65 / 100, 1)
                             DGVScoreZet.Rows(ynr).Cells(4).Value = Math.Round((DGVScoreZet.RowCount - 2) * 2 * 55 / 100, 1)
