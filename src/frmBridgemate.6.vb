@@ -7,6 +7,7 @@ Partial Public Class frmBridgemate
         ' file's trailing bytes after the new data.
         st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmPaarturnier.TBTurNam.Text & "\Board" & SichBo & ".bri", FileMode.OpenOrCreate, FileAccess.Write)
         Bw = New BinaryWriter(st)
+        Try
         Bw.Write(DGVScoreZet.RowCount - 1)
         For i As Integer = 0 To DGVScoreZet.RowCount - 2
             For j As Integer = 0 To 4
@@ -22,12 +23,14 @@ Partial Public Class frmBridgemate
                         ' Nothing; "* 1" turns the cell text into a number before rounding to one
                         ' decimal.
                         If CStr(DGVScoreZet.Rows(i).Cells(j).Value) = "leer" Then DGVScoreZet.Rows(i).Cells(j).Value = Nothing
-                        DGVScoreZet.Rows(i).Cells(j).Value = Math.Round(DGVScoreZet.Rows(i).Cells(j).Value * 1, 1)
+                        If DGVScoreZet.Rows(i).Cells(j).Value <> Nothing Then DGVScoreZet.Rows(i).Cells(j).Value = Math.Round(DGVScoreZet.Rows(i).Cells(j).Value * 1, 1)
                     End If
                 End If
             Next
         Next
+        Finally
         Bw.Close()
+        End Try
     End Sub
     Public Sub NullMPPruefen()
         Dim ichHuellsen As Integer
