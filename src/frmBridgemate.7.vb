@@ -141,6 +141,7 @@ Partial Public Class frmBridgemate
             If pruf2(1) Then
                 For A = 1 To CInt(Pruf1(1))
                     bf = A
+                    NurTurnierdatenAuslesen()
 
                     If bf = 1 Then
 
@@ -152,8 +153,6 @@ Partial Public Class frmBridgemate
 
 
                         For iii = 0 To Tisch.Length / 5 - 1
-
-                            DGVTiLaufRunden.Rows.Add(Tisch(iii, 0), Tisch(iii, 1), ((Tisch(iii, 2) & pruf3(5)) - 1), ((Tisch(iii, 3) & pruf3(5)) - 1), Tisch(iii, 4)) ' Übertrag der Werte des Feldwertes an die DataGridViewKästchen
 
                             DGVTiLaufRunden.Rows.Add(Tisch(iii, 0), Tisch(iii, 1), ((Tisch(iii, 2) & pruf3(5)) - 1), ((Tisch(iii, 3) & pruf3(5)) - 1), Tisch(iii, 4)) ' Übertrag der Werte des Feldwertes an die DataGridViewKästchen
                         Next
@@ -192,8 +191,6 @@ Partial Public Class frmBridgemate
                         For iii = 0 To Tisch.Length / 5 - 1
 
                             DGVTiLaufRunden.Rows.Add(Tisch(iii, 0), Tisch(iii, 1), ((Tisch(iii, 2) & pruf3(5)) - 1), ((Tisch(iii, 3) & pruf3(5)) - 1), Tisch(iii, 4)) ' Übertrag der Werte des Feldwertes an die DataGridViewKästchen
-
-                            DGVTiLaufRunden.Rows.Add(Tisch(iii, 0), Tisch(iii, 1), ((Tisch(iii, 2) & pruf3(5)) - 1), ((Tisch(iii, 3) & pruf3(5)) - 1), Tisch(iii, 4)) ' Übertrag der Werte des Feldwertes an die DataGridViewKästchen
                         Next
 
                         For IZeile = 1 To CInt(pruf3(2))
@@ -211,7 +208,7 @@ Partial Public Class frmBridgemate
                             ' numeric. Otherwise no row is removed.
                             If IsNumeric(pruf3(4)) Then
 
-                                For jj = 0 To DGVScoreZet.RowCount - 1
+                                For jj = DGVScoreZet.RowCount - 1 To 0 Step -1
                                     If DGVScoreZet.Rows(jj).Cells(1).Value = pruf3(4) Then
 
                                         For iii = 0 To DGVSiegliste.RowCount - 1
