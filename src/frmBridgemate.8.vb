@@ -283,7 +283,7 @@ Partial Public Class frmBridgemate
             End If
 
 
-            For Abt = 0 To DGVScoreZet.RowCount - 2
+            For Abt = DGVScoreZet.RowCount - 2 To 0 Step -1
 
                 ' From row index pruf3(9) on, the pair and board columns swap. With 3, this starts
                 ' at the fourth row.
