@@ -54,7 +54,7 @@ Partial Public Class frmBridgematePaar
                         DGVScoreZet.Rows(row).Cells(3).Value = DGVScoreZet.Rows(row).Cells(1).Value + 100
                     End If
                 Next
-                For row2 = CInt(pruf3(1)) To CInt(pruf3(2)) - 1
+                For row2 = DGVScoreZet.RowCount - 2 To 0 Step -1
                     If DGVScoreZet.Rows(row2).Cells(1).Value = pruf3(4) Then
                         DGVScoreZet.Rows.Remove(DGVScoreZet.Rows(row2))
                     End If
@@ -95,13 +95,13 @@ Partial Public Class frmBridgematePaar
             If pruf2(1) Then 'für mehrere eigenverantwortliche Bereiche
                 For ti As Integer = 1 To CInt(Pruf1(1))
                     bf = ti
+                    NurTurnierdatenAuslesen()
                     If bf = 1 Then
                         BS = "BS" & pruf3(1) & pruf3(2) & "1"
                         TischlaufNachTischenSortiert()
                         DGVTiLaufRunden.Rows.Clear()
                         DGVTiLaufRunden.Rows.Clear()
                         For TiLa = 0 To (Tisch.Length / 5 - 1)
-                            DGVTiLaufRunden.Rows.Add(Tisch(TiLa, 0), Tisch(TiLa, 1), Tisch(TiLa, 2) + CInt(pruf3(5)) - 1, Tisch(TiLa, 3) + CInt(pruf3(5)) - 1, Tisch(TiLa, 4))
                             DGVTiLaufRunden.Rows.Add(Tisch(TiLa, 0), Tisch(TiLa, 1), Tisch(TiLa, 2) + CInt(pruf3(5)) - 1, Tisch(TiLa, 3) + CInt(pruf3(5)) - 1, Tisch(TiLa, 4))
                         Next
                         DGVScoreZet.Rows.Clear()
@@ -122,7 +122,6 @@ Partial Public Class frmBridgematePaar
                         DGVTiLaufRunden.Rows.Clear()
                         For TiLa = 0 To (Tisch.Length / 5 - 1)
                             DGVTiLaufRunden.Rows.Add(Tisch(TiLa, 0), Tisch(TiLa, 1), Tisch(TiLa, 2) + CInt(pruf3(5)) - 1, Tisch(TiLa, 3) + CInt(pruf3(5)) - 1, Tisch(TiLa, 4))
-                            DGVTiLaufRunden.Rows.Add(Tisch(TiLa, 0), Tisch(TiLa, 1), Tisch(TiLa, 2) + CInt(pruf3(5)) - 1, Tisch(TiLa, 3) + CInt(pruf3(5)) - 1, Tisch(TiLa, 4))
                         Next
                         For abt = 1 To CInt(pruf3(2))
                             DGVScoreZet.Rows.Clear()
@@ -133,7 +132,7 @@ Partial Public Class frmBridgematePaar
                             Next
                             ' Sit-out rows are only handled when pruf3(4) is a positive number.
                             If IsNumeric(pruf3(4)) And pruf3(4) > 0 Then
-                                For row = 0 To DGVScoreZet.RowCount - 1
+                                For row = DGVScoreZet.RowCount - 1 To 0 Step -1
                                     If DGVScoreZet.Rows(row).Cells(1).Value = pruf3(4) Then
                                         For row2 = 0 To DGVSiegliste.RowCount - 1
                                             If DGVSiegliste.Rows(row2).Cells(1).Value = DGVScoreZet.Rows(row).Cells(3).Value Then
@@ -149,8 +148,7 @@ Partial Public Class frmBridgematePaar
                                                 Exit For
                                             End If
                                         Next
-                                    End If
-                                    If DGVScoreZet.Rows(row).Cells(3).Value = pruf3(4) Then
+                                    ElseIf DGVScoreZet.Rows(row).Cells(3).Value = pruf3(4) Then
                                         For row2 = 0 To DGVSiegliste.RowCount - 1
                                             If DGVSiegliste.Rows(row2).Cells(1).Value = DGVScoreZet.Rows(row).Cells(1).Value Then
                                                 DGVScoreZet.Rows.Remove(DGVScoreZet.Rows(row))
