@@ -81,7 +81,7 @@ Partial Public Class frmBridgematePaar
     ''' <summary>
     ''' Writes Clients, Section, Tables and RoundData rows for every section into the tournament's
     ''' .bws database, then closes it and starts the scoring program. If a Mitchell section has
-    ''' fewer than 7 tables, it returns early: the connection stays open, the rows already inserted
+    ''' fewer than 7 tables, it returns early: the connection is closed, the rows already inserted
     ''' remain, and the program is not started.
     ''' </summary>
     Sub DatenInDieDatenbank()
@@ -206,6 +206,7 @@ Partial Public Class frmBridgematePaar
                 End If
                 If CInt(pruf3(1)) < 7 Then
                     MsgBox("Zu wenig Tische für ein Mitchell - Movement", MsgBoxStyle.Critical)
+                    conn.Close()
                     Exit Sub
                 End If
                 ' Plain Mitchell: each round the East-West pair moves to the next higher table and
@@ -396,10 +397,9 @@ Partial Public Class frmBridgematePaar
         conn.Close()
 
         pruf = TBTurNam.Text
-        ' The database argument is a fixed path on C:, while the rows were written under LW. Both
-        ' name the same file only when LW is "C:\". The inner quotes keep the path with spaces as
-        ' one argument.
-        Process.Start("C:\Bridgemate Pro\BMPro.exe", """C:\Alles Bridge 2.0\Datenbank\" & pruf & ".bws""")
+        ' The database argument is built from LW, so it names the file the rows were written to.
+        ' The inner quotes keep the path with spaces as one argument.
+        Process.Start("C:\Bridgemate Pro\BMPro.exe", """" & LW & "Alles Bridge 2.0\Datenbank\" & pruf & ".bws""")
         BtmBridgemate.BackColor = Color.DarkSlateGray
         BtmScoreErgebnisse.BackColor = Color.Red
     End Sub
