@@ -148,15 +148,20 @@ Partial Public Class frmBridgematePaar
                 ' (100) or 100 for the redouble (150). For example, 2S undoubled +1 gives 60 + 50
                 ' + 30 = 140.
                 If bb < 100 Then
+                    Dim vf As Integer = 1
+                    If ((erg = "N" Or erg = "S") And (bc = 2 Or bc = 4 Or bc = 5 Or bc = 7 Or bc = 10 Or bc = 12 Or bc = 13 Or bc = 15)) Or ((erg = "E" Or erg = "W") And (bc = 3 Or bc = 4 Or bc = 6 Or bc = 7 Or bc = 9 Or bc = 10 Or bc = 13 Or bc = 16)) Then vf = 2
                     If Mid(erge, 5, 2) = "xx" Then
                         bb += 150
-                        bb += CInt(Mid(erge1, 2)) * 200
+                        If Mid(erge1, 1, 1) = "=" Then
+                        Else
+                            bb += CInt(Mid(erge1, 2)) * 200 * vf
+                        End If
                         ba = 200
                     ElseIf Mid(erge, 5, 1) = "x" Then
                         bb += 100
                         If Mid(erge1, 1, 1) = "=" Then
                         Else
-                            bb += CInt(Mid(erge1, 2)) * 100
+                            bb += CInt(Mid(erge1, 2)) * 100 * vf
                         End If
                         ba = 100
                     Else
