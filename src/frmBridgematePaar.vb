@@ -225,7 +225,7 @@ Partial Public Class frmBridgematePaar
 
             ' The grid's last row is never saved, so counts use RowCount - 1 and indexes stop at
             ' RowCount - 2.
-            For BordNr = 0 To DGVScoreZet.RowCount - 2 'Übertragen
+            For BordNr = DGVScoreZet.RowCount - 2 To 0 Step -1 'Übertragen
                 ' Rows from index pruf3(9) on swap the pair numbers in cells 1 and 3; e.g.
                 ' pruf3(9) = 3 leaves rows 0 to 2 as built. The missing-pair check below tests
                 ' both cells, so the swap does not change what it finds.
