@@ -17,6 +17,7 @@ Public Class frmCPMeldelisteDBV
     Dim dat As FileInfo                     'für die Info ob das Verzeichnis schon vorhanden ist um es evtl. anzulegen
     Dim ord As DirectoryInfo                'für die Info ob das Verzeichnis schon vorhanden ist um es evtl. anzulegen
     Dim antwort As MsgBoxResult
+    Dim schliessenBestaetigt As Boolean     'True, wenn das Schließen im Menü schon bestätigt wurde
     Dim kontr, seiten, atc As Integer       ' Variable für das Ausdrucken der Meldeliste notwendig
 
     Private Sub SchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchließenToolStripMenuItem.Click
@@ -24,13 +25,12 @@ Public Class frmCPMeldelisteDBV
         If BtmListSich.Visible = False Then
             antwort = MsgBox("Die Meldeliste ist noch nicht gesichert!" & vbNewLine & vbLf &
                              "Trotzdem schließen?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
-            If antwort = vbYes Then
-                Me.Close()
+            If antwort = vbNo Then
                 Exit Sub
             End If
+            schliessenBestaetigt = True
         End If
-        ' Me.Close raises FormClosing, which asks the same question again while the button is
-        ' hidden.
+        ' Me.Close raises FormClosing, which skips the question once it was answered here.
         Me.Close()
     End Sub
 
@@ -45,7 +45,7 @@ Public Class frmCPMeldelisteDBV
     End Sub
 
     Private Sub frmCPMeldelisteDBV_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If BtmListSich.Visible = False Then
+        If BtmListSich.Visible = False And Not schliessenBestaetigt Then
             antwort = MsgBox("Die Meldeliste ist noch nicht gesichert!" & vbNewLine & vbLf &
                              "Trotzdem schließen?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
             If antwort = vbNo Then
@@ -217,6 +217,7 @@ Public Class frmCPMeldelisteDBV
                 ' Liste 1: der Zeitraum beginnt mit dem ersten Turnier dieser Liste (so wie oben in Liste 1)
                 prudiff = DGVCPList.Rows(0).Cells(6).Value
             End If    'hier endet die zweite und wichtige prüfung, nur wenn die 2te, 3te usw. abgespeichert werden soll--    
+            If prudiff = Nothing Then prudiff = DGVCPList.Rows(0).Cells(6).Value
             ' The period text is first day + year + " - " + last day + year. It also becomes part
             ' of both saved file names, so it must be valid in a file name.
             TBMeldeZR.Text = prudiff + frmClubpunktsammler.TBEinreichjahr.Text + " - " + frmClubpunktsammler.DGVCPList.Rows(0).Cells(DGVCPList.ColumnCount - 3).Value + frmClubpunktsammler.TBEinreichjahr.Text
@@ -323,7 +324,7 @@ Public Class frmCPMeldelisteDBV
         Dim kontj, kont As Integer
         ' File layout: club name, club number, Int32 row count, then five strings per row, with
         ' "leer" for empty cells.
-        st = New FileStream(LW & "Alles Bridge 2.0\Listen\Clubpunktsammler\DBVMeldung\Meldeliste" & TBMeldeZR.Text & ".bri", FileMode.OpenOrCreate, FileAccess.Write)
+        st = New FileStream(LW & "Alles Bridge 2.0\Listen\Clubpunktsammler\DBVMeldung\Meldeliste" & TBMeldeZR.Text & ".bri", FileMode.Create, FileAccess.Write)
         Bw = New BinaryWriter(st)
         Bw.Write(lblClubNam.Text)
         Bw.Write(lblClubNum.Text)
@@ -411,7 +412,7 @@ Public Class frmCPMeldelisteDBV
 
     Private Sub DruckenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DruckenToolStripMenuItem.Click
         'Neue Programmzeile zwecks ordnungsgemäßer Seitengröße----
-        seiten = CInt(Decimal.Divide(Math.Ceiling(Decimal.Multiply(DGVMeldeListe.RowCount - 1, 20)), 1120))
+        seiten = CInt(Math.Ceiling(Decimal.Divide(DGVMeldeListe.RowCount - 1, 50)))
         ' atc keeps its value across PrintPage calls, so each page continues with the next row. It
         ' is reset here before every print run.
         atc = 0
@@ -476,5 +477,9 @@ Public Class frmCPMeldelisteDBV
                 Exit Do
             End If
         Loop
+        Font.Dispose()
+        FontMeldeliste.Dispose()
+        FontFirmensatz.Dispose()
+        FontFirmenwort.Dispose()
     End Sub
 End Class
