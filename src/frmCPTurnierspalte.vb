@@ -138,6 +138,11 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Private Sub Btmuebernehm_Click(sender As Object, e As EventArgs) Handles Btmuebernehm.Click
+        If Not IsNumeric(TBIDDBV.Text) OrElse Not IsNumeric(TBPlatz.Text) OrElse InStr(TBPlatz.Text, ".") > 0 OrElse Not IsNumeric(TBCP.Text) Then
+            MsgBox("Der Eintrag ist nicht korrekt", MsgBoxStyle.Critical)
+            TBIDDBV.Focus()
+            Exit Sub
+        End If
         DGVCPPunkte.Rows.Add(TBIDDBV.Text, TBPlatz.Text & ".", TBCP.Text)
         SpalteUndSelektierung()
         Btmuebernehm.BackColor = Color.DarkSlateGray
@@ -246,7 +251,7 @@ Public Class frmCPTurnierspalte
         For AendSpaltr As Integer = 0 To DGVCPPunkte.RowCount - 1
             If DGVCPPunkte.Rows(AendSpaltr).Selected = True Then
                 TBIDDBV.Text = DGVCPPunkte.Rows(AendSpaltr).Cells(0).Value
-                TBPlatz.Text = Mid(DGVCPPunkte.Rows(AendSpaltr).Cells(1).Value, 1, 1)
+                TBPlatz.Text = Replace(DGVCPPunkte.Rows(AendSpaltr).Cells(1).Value, ".", "")
                 TBCP.Text = DGVCPPunkte.Rows(AendSpaltr).Cells(2).Value
                 DGVCPPunkte.Rows.Remove(DGVCPPunkte.Rows(AendSpaltr))
                 TBIDDBV.Focus()
