@@ -178,8 +178,9 @@ Partial Public Class frmClubpunktsammler
                 Call CPSummeUndSummeNachEinreichungBildenUAnhängen()
 
             Else
-                ' In this case the grid stays empty and the input fields stay hidden.
+                ' In this case a new list is started as at 3000.
                 MsgBox("Die Turnierliste existiert nicht!", vbCritical)
+                GoTo 3000
             End If
 
 
