@@ -20,7 +20,7 @@ Public Class frmEinstellungen
         LiBoLaufwerke.Items.Add("C:\")     'und wieder eintragen
 
         For Each di As DriveInfo In DriveInfo.GetDrives
-            If di.DriveType = DriveType.CDRom Then
+            If di.DriveType = DriveType.CDRom OrElse Not di.IsReady Then
                 Continue For
             Else
                 For Each dii As DirectoryInfo In di.RootDirectory.GetDirectories
@@ -67,9 +67,10 @@ Public Class frmEinstellungen
                 Next
             End If
         Next
-        ' LW = Nothing is also True for "", so with no folder found the box shows C:\ while LW
-        ' stays unset.
+        ' LW = Nothing is also True for "", so with no folder found the box shows C:\ and LW
+        ' is set to C:\ as well.
         If LW = Nothing Then
+            LW = "C:\"
             TBLaufwerk.Text = "C:\"
         End If
         TBClubname.Focus()
@@ -94,6 +95,7 @@ Public Class frmEinstellungen
             ' No or Cancel puts the old drive back into the box; nothing is moved or saved.
             If antwort = vbNo Or antwort = vbCancel Then
                 TBLaufwerk.Text = fals
+                LW = fals
                 Exit Sub
             End If
             If antwort = vbYes Then
@@ -123,6 +125,7 @@ Public Class frmEinstellungen
     ''' </summary>
     Sub ClubnameUndHinweisSichern()
         'Sichern der Clubdaten
+        IO.Directory.CreateDirectory(LW & "Alles Bridge 2.0")
 
         st = New FileStream(LW & "Alles Bridge 2.0\Einstellungen.bri", FileMode.OpenOrCreate, FileAccess.Write)
         ' OpenOrCreate keeps the old file length, so a shorter record leaves old bytes at the end;
