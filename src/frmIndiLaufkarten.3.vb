@@ -10,17 +10,21 @@ Partial Public Class frmIndiLaufkarten
         ' Lays out one 30 by 30 button per player, 30 pixels apart, starting a new row 34 pixels
         ' lower when the next button would pass the panel's right edge.
         Dim AnzButt As Integer = lblAnzSpieler.Text
+        For Each alt As Button In PanLauKa.Controls.OfType(Of Button)().ToList()
+            RemoveHandler alt.Click, AddressOf Button_click
+            alt.Dispose()
+        Next
         For i = Zeile To AnzButt
             LaKa = New Button
             With LaKa
                 .BackColor = Color.White
                 .ForeColor = Color.Black
                 .Text = i
+                .Width = 30
                 If x + .Width > PanLauKa.Width Then 'Wie breit das Panel ist
                     x = 10
                     y = y + 34
                 End If
-                .Width = 30
                 .Height = 30
                 .Top = y
                 .Left = x
@@ -213,6 +217,9 @@ NaechsteRunde:
             y = y + 35
 
         Next Zeile
+        Text14y.Dispose()
+        text10.Dispose()
+        text20.Dispose()
 
     End Sub
     ''' <summary>
@@ -253,6 +260,9 @@ NaechsteRunde:
                 y = y + 35 * f
             Next
         Next
+        Text14y.Dispose()
+        text10.Dispose()
+        text20.Dispose()
     End Sub
 #End Region
 
