@@ -252,7 +252,7 @@ Partial Public Class frmIndiScoren
                     ' A run only starts collecting when its first row has points. A tie among rows
                     ' without points still shares the rank in column 0, but no points.
                     If punkteiler = 0 Then
-                        If Me.DGVSiegliste.Rows(i).Cells(7).Value <> Nothing Then
+                        If Me.DGVSiegliste.Rows(i).Cells(7).Value <> Nothing AndAlso IsNumeric(Me.DGVSiegliste.Rows(i).Cells(7).Value) Then
                             stelle = i
                             zwischerspeicher = Me.DGVSiegliste.Rows(i).Cells(7).Value
                             ' Once a run has started, later tied rows are added even when they
