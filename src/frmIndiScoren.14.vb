@@ -4,6 +4,8 @@ Imports System.Drawing.Printing
 Partial Public Class frmIndiScoren
     Inherits System.Windows.Forms.Form
 
+    Private DruckZeile As Integer = 0
+
     Private Sub CBProzent_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBProzent.DropDownClosed
         ' The loops below stop before the grid's last row, so a count of 1 is treated as having no
         ' board at all.
@@ -43,7 +45,7 @@ Partial Public Class frmIndiScoren
             'NS
             If Splitter(1) = CInt("60") Then
                 For i = 0 To DGVSiegliste.RowCount - 2
-                    If DGVScoreZet.Rows(ZN).Cells(3).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
+                    If DGVScoreZet.Rows(ZN).Cells(4).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
                         DGVSiegliste.Rows(i).Cells(11).Value = "1"
                         Exit For
                     End If
@@ -51,7 +53,7 @@ Partial Public Class frmIndiScoren
             End If
             If Splitter(1) = CInt("40") Then
                 For j = 0 To DGVSiegliste.RowCount - 2
-                    If DGVScoreZet.Rows(ZN).Cells(3).Value = DGVSiegliste.Rows(j).Cells(1).Value Then
+                    If DGVScoreZet.Rows(ZN).Cells(4).Value = DGVSiegliste.Rows(j).Cells(1).Value Then
                         DGVSiegliste.Rows(j).Cells(12).Value = "1"
                         Exit For
                     End If
@@ -122,7 +124,7 @@ Partial Public Class frmIndiScoren
             ' The line is drawn at the header's own Y, so it underlines the header instead of
             ' starting a new row.
             g.DrawString("______________________________________________", f1, Brushes.Black, X, Z)
-            For Y = 0 To DGVSiegliste.RowCount - 2
+            For Y = DruckZeile To DGVSiegliste.RowCount - 2
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(0).Value, f1, Brushes.Black, X + 5, Z + 30)
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(1).Value, f1, Brushes.Black, X + 45, Z + 30)
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(2).Value, f1, Brushes.Black, X + 90, Z + 30)
@@ -138,19 +140,24 @@ Partial Public Class frmIndiScoren
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(7).Value, f1, Brushes.Black, X + 434, Z + 30, format)
                 format.Dispose()
 
-                ' Nothing sets HasMorePages, so every row goes on this one page. Above 29 players
+                ' Rows that would pass the bottom margin continue on a further page. Above 29 players
                 ' the row step drops from 30 to 20. With 30 players the last row sits at 740,
                 ' while 29 players at step 30 end at 1000.
                 Z = Z + 30
                 If DGVSiegliste.RowCount - 1 > 29 Then
                     Z = Z - 10
                 End If
+                If Y < DGVSiegliste.RowCount - 2 AndAlso Z + 30 + f1.GetHeight(g) > e.MarginBounds.Bottom Then
+                    DruckZeile = Y + 1
+                    e.HasMorePages = True
+                    Exit For
+                End If
             Next
             TBScoNS.Focus()
         ElseIf DGVSiegliste.Columns(4).Visible = True Then
             g.DrawString("Platz P-Nr     Namen                         gesp.-MP  Auss.-MP  ges.-MP       %       CP", f1, Brushes.Black, X, Z)
             g.DrawString("__________________________________________________", f1, Brushes.Black, X, Z)
-            For Y = 0 To DGVSiegliste.RowCount - 2
+            For Y = DruckZeile To DGVSiegliste.RowCount - 2
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(0).Value, f1, Brushes.Black, X + 5, Z + 30)
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(1).Value, f1, Brushes.Black, X + 45, Z + 30)
                 g.DrawString(DGVSiegliste.Rows(Y).Cells(2).Value, f1, Brushes.Black, X + 90, Z + 30)
@@ -171,7 +178,16 @@ Partial Public Class frmIndiScoren
                     Z = Z - 10
                 End If
                 TBScoNS.Focus()
+                If Y < DGVSiegliste.RowCount - 2 AndAlso Z + 30 + f1.GetHeight(g) > e.MarginBounds.Bottom Then
+                    DruckZeile = Y + 1
+                    e.HasMorePages = True
+                    Exit For
+                End If
             Next
         End If
+        If Not e.HasMorePages Then DruckZeile = 0
+        f.Dispose()
+        f1.Dispose()
+        f0.Dispose()
     End Sub
 End Class
