@@ -31,9 +31,9 @@ Partial Public Class frmIndiScoren
             files = dir.GetFiles()
             For Each file In files
 
-                ' This File.Copy overload does not overwrite. If a file of the same name is
-                ' already on the drive, it throws an IOException, which is not caught here.
-                IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "I:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name)
+                ' This File.Copy overload overwrites a file of the same name that is
+                ' already on the drive.
+                IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "I:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, True)
 
             Next file
             Diro = New IO.DirectoryInfo("I:\" & frmIndividual.TBIndiTurNam.Text)
@@ -53,7 +53,7 @@ Partial Public Class frmIndiScoren
                 files = dir.GetFiles()
                 For Each file In files
 
-                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "H:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name)
+                    IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "H:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, True)
 
                 Next file
                 Diro = New IO.DirectoryInfo("H:\" & frmIndividual.TBIndiTurNam.Text)
@@ -73,7 +73,7 @@ Partial Public Class frmIndiScoren
                     files = dir.GetFiles()
                     For Each file In files
 
-                        IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "G:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name)
+                        IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "G:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, True)
 
                     Next file
                     Diro = New IO.DirectoryInfo("G:\" & frmIndividual.TBIndiTurNam.Text)
@@ -93,7 +93,7 @@ Partial Public Class frmIndiScoren
                         files = dir.GetFiles()
                         For Each file In files
 
-                            IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "F:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name)
+                            IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "F:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, True)
 
                         Next file
                         Diro = New IO.DirectoryInfo("F:\" & frmIndividual.TBIndiTurNam.Text)
@@ -112,7 +112,7 @@ Partial Public Class frmIndiScoren
                             files = dir.GetFiles()
                             For Each file In files
 
-                                IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "E:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name)
+                                IO.File.Copy(LW & "Alles Bridge 2.0\Turnier\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, "E:\" & frmIndividual.TBIndiTurNam.Text & "\" & file.Name, True)
 
                             Next file
                             Diro = New IO.DirectoryInfo("E:\" & frmIndividual.TBIndiTurNam.Text)
