@@ -326,7 +326,7 @@ Partial Public Class frmIndiScoren
             Else
             End If
             If DGVScoreZet.Rows(NuMp).Cells(6).Value <> Nothing Then
-                DGVScoreZet.Rows(NuMp).Cells(4).Value = Math.Round(DGVScoreZet.Rows(NuMp).Cells(4).Value * 1, 1)
+                DGVScoreZet.Rows(NuMp).Cells(6).Value = Math.Round(DGVScoreZet.Rows(NuMp).Cells(6).Value * 1, 1)
             Else
             End If
         Next
