@@ -214,8 +214,10 @@ match:
                         Next
                     End If
                 Next
-' Credits the winners list, DGVSiegliste column 11, for marked rows whose score is high enough.
+' Hands on to prozi, which credits the winners list, DGVSiegliste column 11, for marked rows whose
+' score is high enough.
 sieg:
+                GoTo prozi
                 'Siegliste für die Boards ohne Score
                 For m = 0 To DGVScoreZet.RowCount - 2
                     If InStr(DGVScoreZet.Rows(m).Cells(3).Value, "§") Then
@@ -226,13 +228,13 @@ sieg:
                             If DGVSiegliste.Rows(siegi).Cells(1).Value = DGVScoreZet.Rows(m).Cells(1).Value And Math.Round(DGVScoreZet.Rows(m).Cells(0).Value) >= Math.Round(4.8) Then
                                 DGVSiegliste.Rows(siegi).Cells(11).Value = DGVSiegliste.Rows(siegi).Cells(11).Value + 1
                             End If
-                            If DGVSiegliste.Rows(siegi).Cells(1).Value = DGVScoreZet.Rows(m).Cells(3).Value And Math.Round(DGVScoreZet.Rows(m).Cells(6).Value) >= Math.Round(4.8) Then
+                            If DGVSiegliste.Rows(siegi).Cells(1).Value = DGVScoreZet.Rows(m).Cells(4).Value And Math.Round(DGVScoreZet.Rows(m).Cells(6).Value) >= Math.Round(4.8) Then
                                 DGVSiegliste.Rows(siegi).Cells(11).Value = DGVSiegliste.Rows(siegi).Cells(11).Value + 1
                             End If
                         Next
                     End If
                 Next
-                ' prozi rescales the unmarked rows and runs the winners-list credit loop again
+                ' prozi rescales the unmarked rows and runs the winners-list credit loop
                 ' before match.
                 GoTo prozi
             End If
