@@ -28,6 +28,16 @@ Public Class frmIndiSonderpunkte
                 MsgBox("Es sind keine Punkte eingegeben", Microsoft.VisualBasic.MsgBoxStyle.Information)
                 Exit Sub
             End If
+            If Not IsNumeric(lblPktAkt.Text) Then
+                MsgBox("Die Spieler/in-Nr. fehlt", Microsoft.VisualBasic.MsgBoxStyle.Critical)
+                TBSpiNr.Focus()
+                Exit Sub
+            End If
+            If Not IsNumeric(TBPunkte.Text) Then
+                MsgBox("Die eingegebenen Punkte sind keine Zahl", Microsoft.VisualBasic.MsgBoxStyle.Information)
+                TBPunkte.Focus()
+                Exit Sub
+            End If
             ' The label must already hold a number from the player lookup; VB adds the string and
             ' the decimal numerically, so "12" plus -3 gives "9". CDec throws on non-numeric
             ' input.
