@@ -107,7 +107,7 @@ Partial Public Class frmJahresdurchschnitt
                     ProzentelisteLeeren()
                     ProzentelisteEinlesen()
                     Dim Diro1 As DirectoryInfo
-                    For Each Diro1 In Diro.GetDirectories
+                    For Each Diro1 In If(Diro.Exists, Diro.GetDirectories, New DirectoryInfo() {})
                         If Diro1.Name.StartsWith("Paar") = True Then
                             LiBoSiegL.Items.Add(Diro1.Name)
                         End If
@@ -117,7 +117,7 @@ Partial Public Class frmJahresdurchschnitt
                         PlaetzelisteLeeren()
                         PlaetzelisteEinlesen()
                         Dim Diro2 As DirectoryInfo
-                        For Each Diro2 In Diro.GetDirectories
+                        For Each Diro2 In If(Diro.Exists, Diro.GetDirectories, New DirectoryInfo() {})
                             If Diro2.Name.StartsWith("Paar") = True Then
                                 LiBoSiegL.Items.Add(Diro2.Name)
                             End If
