@@ -3,7 +3,7 @@ Partial Public Class frmLaufkartenPaar
 
     Private Sub BtmOk_Click(sender As Object, e As EventArgs) Handles BtmOk.Click
         'Die TextBox für die Anzahl Boards soll gefüllt sein, die Beiden weiteren werden in diesem Panel gefüllt
-        If TBAnzBoRu.Text = Nothing Or TBErstLKNum.Text = Nothing Then
+        If TBAnzBoRu.Text = Nothing Or TBErstLKNum.Text = Nothing OrElse Not IsNumeric(TBErstLKNum.Text) Then
             MsgBox("Die Eingaben für Anzahl Boards und/oder 1.Laufkarte Nr. sind unvollständig", vbCritical)
             TBAnzBoRu.Focus()
             Exit Sub
@@ -62,6 +62,9 @@ Partial Public Class frmLaufkartenPaar
     End Sub
     Public Sub ButtonsFürLaufkarten()
         'Zu löschen alle Buttons im PanLauKa
+        Do While PanLauKa.Controls.Count > 0
+            PanLauKa.Controls(0).Dispose()
+        Loop
         PanLauKa.Controls.Clear()
         Dim x As Single = CSng(10) ' X-Position eines Buttons
         Dim y As Single = CSng(10) ' Y-Position eines Buttons
@@ -80,6 +83,8 @@ Partial Public Class frmLaufkartenPaar
                 ' The label is the first card number plus i - 1. With a first number of 1, the
                 ' labels run from 1 to n.
                 .Text = (i + CInt(TBErstLKNum.Text - 1))
+                .Width = 35
+                .Height = 35
 
                 'Wenn die Stelle erreicht wird, an der der Button nicht mehr reinpasst, soll
                 'er einfach atomatisch in die nächste Zeile wandern
@@ -89,8 +94,6 @@ Partial Public Class frmLaufkartenPaar
                     y += CSng(38) 'Position unter die Reihe drunter höher
                 End If
 
-                .Width = 35
-                .Height = 35
                 .Top = y ' Y-Position eines Buttons
                 .Left = x ' X-Position eines Buttons
                 .Visible = True
