@@ -271,6 +271,13 @@ Public Class frmMitglieder
                 CBAnrede.Focus()
                 Exit Sub
             End If
+            ' Moves a leading title behind the name with a comma. "Dr.Müller" becomes "Müller,Dr"
+            ' (Mid from position 4), and "Prof.Meier" becomes "Meier,Prof" (Mid from position 6).
+            If TBMitGliedName.Text.StartsWith("Dr.") Or TBMitGliedName.Text.StartsWith("Dr ") Then
+                TBMitGliedName.Text = Mid(TBMitGliedName.Text, 4) + ",Dr"
+            ElseIf TBMitGliedName.Text.StartsWith("Prof.") Or TBMitGliedName.Text.StartsWith("Prof ") Then
+                TBMitGliedName.Text = Mid(TBMitGliedName.Text, 6) + ",Prof"
+            End If
             ' A row counts as a duplicate only when both Name and Vorname match. Yes removes the
             ' old row so the new entry replaces it. No or Cancel leaves the grid and the input
             ' unchanged.
@@ -284,13 +291,6 @@ Public Class frmMitglieder
                     End If
                 End If
             Next f
-            ' Moves a leading title behind the name with a comma. "Dr.Müller" becomes "Müller,Dr"
-            ' (Mid from position 4), and "Prof.Meier" becomes "Meier,Prof" (Mid from position 6).
-            If TBMitGliedName.Text.StartsWith("Dr.") Or TBMitGliedName.Text.StartsWith("Dr ") Then
-                TBMitGliedName.Text = Mid(TBMitGliedName.Text, 4) + ",Dr"
-            ElseIf TBMitGliedName.Text.StartsWith("Prof.") Or TBMitGliedName.Text.StartsWith("Prof ") Then
-                TBMitGliedName.Text = Mid(TBMitGliedName.Text, 6) + ",Prof"
-            End If
             DGVMitGlied.Rows.Add(Nothing, CBAnrede.Text, TBMitGliedName.Text, TBMitGliedVorname.Text, TBDBVID.Text)
             DGVMitGlied.CurrentRow.Selected = False
             ' After every insert the rows are sorted by Name, renumbered from 1 and saved at once.
@@ -398,6 +398,7 @@ Public Class frmMitglieder
     End Sub
 
     Private Sub EineMigliederlisteAusAllesBridgeÜbernehmenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EineMigliederlisteAusAllesBridgeÜbernehmenToolStripMenuItem.Click
+        LiBoABList.Items.Clear()
         Diro = New DirectoryInfo("C:\Alles Bridge\Listen\Mitglieder")
 
         If Diro.Exists = True Then
@@ -431,8 +432,8 @@ Public Class frmMitglieder
     Private Sub LiBoABList_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LiBoABList.Click
         Dim LiName As String = LiBoABList.SelectedItem
 
-        ' Both no selection (-1) and index 0 close the list without loading.
-        If LiBoABList.SelectedIndex < 1 Then
+        ' No selection (-1) closes the list without loading.
+        If LiBoABList.SelectedIndex < 0 Then
             LiBoABList.Visible = False
             Exit Sub
         End If
@@ -466,7 +467,7 @@ Public Class frmMitglieder
         DGVMitGlied.Rows(DGVMitGlied.RowCount - 1).Height = 1
         ' The taken-over rows are only shown here. They are written to disk only when this list is
         ' next saved under this name.
-        TBListNam.Text = "Turniermitglieder"
+        TBListNam.Text = LiName
         LiBoABList.Visible = False
 
     End Sub
@@ -666,22 +667,24 @@ Public Class frmMitglieder
             y = y + 21
             zähl = zähl + 1
             If zähl > DGVMitGlied.RowCount - 1 Then
-                Exit Sub
+                Exit While
             End If
             ' HasMorePages = True makes PrintPage run again, and zähl keeps the next row across
             ' pages.
             If y > 1120 Then
                 seite = seite - 1
-                If seite <= 0 Then
+                If seite <= 0 And zähl >= DGVMitGlied.RowCount - 1 Then
                     e.HasMorePages = False
                     Exit While
                 End If
                 y = 30
                 e.HasMorePages = True
 
-                Exit Sub
+                Exit While
             End If
         End While
+        font12.Dispose()
+        fontHead.Dispose()
     End Sub
 
     Private Sub ListeLöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListeLöschenToolStripMenuItem.Click
@@ -716,6 +719,7 @@ Public Class frmMitglieder
 
     Private Sub LiBoLösch_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles LiBoLösch.SelectedIndexChanged
         If LiBoLösch.SelectedIndex < 1 Then LiBoLösch.Visible = False
+        If LiBoLösch.SelectedIndex < 0 Then Exit Sub
 
         antwort = MsgBox("Soll die Liste " + LiBoLösch.SelectedItem + " wirklich gelöscht werden?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: ")
         If antwort = 6 Then
