@@ -62,6 +62,7 @@ Partial Public Class frmPaarturnier
                 DGVTurMGlied.Rows.Clear()
                 st = New System.IO.FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\" & TurMitgliedList & ".bri", IO.FileMode.Open, IO.FileAccess.Read)
                 Br = New System.IO.BinaryReader(st)
+                Try
                 ' The file holds an Int32 record count, then for each record one Int32 and four
                 ' length-prefixed strings, which fill grid columns 0 to 4 in that order.
                 Dim Anz1 As Integer = Br.ReadInt32()
@@ -75,7 +76,9 @@ Partial Public Class frmPaarturnier
                     If DGVTurMGlied.Rows.Item(q).Cells(3).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(3).Value = Nothing
                     If DGVTurMGlied.Rows.Item(q).Cells(4).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(4).Value = Nothing
                 Next q
+                Finally
                 Br.Close()
+                End Try
                 lblHinweisMitGlListe.Text = "Die Mitgliederliste >" & TurMitgliedList & "< steht zur Verfügung"
                 lblHinweisMitGlListe.Visible = True
 
@@ -89,9 +92,11 @@ Partial Public Class frmPaarturnier
                 Next q
             Else
                 MsgBox("Es ist keine Mitgliederliste vorhanden", MsgBoxStyle.Critical)
+                test = 1
             End If
         Else
             MsgBox("Es ist keine Mitgliederliste vorhanden", MsgBoxStyle.Critical)
+            test = 1
         End If
 
     End Sub
