@@ -102,8 +102,16 @@ Partial Public Class frmPaarturnier
                     ' test is only 5 when the first prompt already deleted the .bws file; either
                     ' way test is 0 after this line.
                     If test = 5 Then test = 0 Else IO.File.Delete(LW & "Alles Bridge 2.0\Datenbank\" & TBTurNam.Text & ".bws")
-                    'die gelöschten Boardsätze der Abteilungen neu schreiben
-                    Turnierdatensichern()
+                    'die gelöschten Boardsätze aller Abteilungen aus ihren Turnierdaten neu schreiben
+                    Dim AbtAkt As Integer = CInt(TBAnzAbt.Text)
+                    For i As Integer = 1 To pruf1(1)
+                        bf = i
+                        TurnierdatenInDieFelder()
+                        Turnierdatensichern()
+                    Next
+                    'die Felder zeigen wieder die aktuelle Abteilung
+                    bf = AbtAkt
+                    TurnierdatenInDieFelder()
                 End If
             End If
 
