@@ -185,10 +185,13 @@ Partial Public Class frmScoren
                                 Boardscoren()
                                 GoTo ZB01
                             End If
-                        ElseIf FoBo90 = FoBo90a And FoBo90 = FoBo90re Then
+                        Else
                             DGVScoreZet.Rows(FoBoRe).Cells(2).Value = "60%60"
                             DGVScoreZet.Rows(NeReihung).Cells(2).Value = "60%60"
                             DGVScoreZet.Rows(Reihung).Cells(2).Value = "60%60"
+                            If FoBo90 < FoBo90a Then DGVScoreZet.Rows(FoBoRe).Cells(2).Value = "50%70"
+                            If FoBo90a < FoBo90 Then DGVScoreZet.Rows(NeReihung).Cells(2).Value = "50%70"
+                            If FoBo90re < FoBo90 Then DGVScoreZet.Rows(Reihung).Cells(2).Value = "50%70"
                             Boardscoren()
                             GoTo ZB01
                         End If
@@ -328,8 +331,8 @@ ZB02:
                         ' "%" or "fehlt" row. Example with 4 marked rows, 6 ranked rows and no "%"
                         ' or "fehlt" rows: a count of 10 gives (10 * 10 + 4) / 6 = 17.3, and its
                         ' partner 0 gives 4 / 6 = 0.7.
-                        DGVScoreZet.Rows(i).Cells(0).Value = Math.Round(((ReZa + NeReZa) * CDbl(NeReBo90_100(Test, 0)) + ReZa) / NeReZa, 1)
-                        DGVScoreZet.Rows(i).Cells(4).Value = Math.Round(((ReZa + NeReZa) * CDbl(NeReBo90_100(Test, 4)) + ReZa) / NeReZa, 1)
+                        DGVScoreZet.Rows(i).Cells(0).Value = Math.Round(((ReZa + Test2) * CDbl(NeReBo90_100(Test, 0)) + ReZa) / Test2, 1)
+                        DGVScoreZet.Rows(i).Cells(4).Value = Math.Round(((ReZa + Test2) * CDbl(NeReBo90_100(Test, 4)) + ReZa) / Test2, 1)
                         Test = Test + 1
                     End If
                 Next
