@@ -14,6 +14,9 @@ Partial Public Class frmScoren
         ' empty string, so the whole block is skipped and nothing is written.
         If CBProzent.SelectedItem <> "" Then
 
+            ' A split chosen earlier for this row first gives back its ranking flags.
+            ProzentFlagsZuruecksetzen()
+
             ' The item goes into Cells(2) of row ZN before any ranking flag is set, so it is
             ' stored even if the split below throws.
             DGVScoreZet.Rows(ZN).Cells(2).Value = CBProzent.SelectedItem
@@ -104,6 +107,7 @@ Partial Public Class frmScoren
 
         ' Only row ZN loses its Cells(2) value, which is where the dropdown stores the percentage
         ' item.
+        ProzentFlagsZuruecksetzen()
         DGVScoreZet.Rows(ZN).Cells(2).Value = Nothing
         Dim i As Integer
         ' Stops at RowCount - 2, so the last grid row keeps its columns 0 and 4. Every other row
@@ -124,6 +128,22 @@ Partial Public Class frmScoren
         ' Recolouring runs after the cells are emptied, and only when a board number is shown.
         DasBoardJeNachVollzEinfaerben()
         TBScoNS.Focus()
+    End Sub
+    ''' <summary>
+    ''' Takes back the ranking flags that the split now stored in row ZN set: a 60 in column 12
+    ''' and a 40 in column 13, the first part for the pair in Cells(1), the second for Cells(3).
+    ''' </summary>
+    Private Sub ProzentFlagsZuruecksetzen()
+        If InStr(DGVScoreZet.Rows(ZN).Cells(2).Value, "%") = 0 Then Exit Sub
+        Dim Alt() As String = Split(DGVScoreZet.Rows(ZN).Cells(2).Value, "%")
+        For k As Integer = 0 To DGVSiegliste.RowCount - 2
+            For s As Integer = 0 To 1
+                If DGVScoreZet.Rows(ZN).Cells(1 + 2 * s).Value = DGVSiegliste.Rows(k).Cells(1).Value Then
+                    If Val(Alt(s)) = 60 Then DGVSiegliste.Rows(k).Cells(12).Value = Nothing
+                    If Val(Alt(s)) = 40 Then DGVSiegliste.Rows(k).Cells(13).Value = Nothing
+                End If
+            Next s
+        Next k
     End Sub
     'KNÖPFE UNTER DEM TEXTFELD  
     Private Sub Btm0_MouseDown(sender As Object, e As MouseEventArgs) Handles Btm0.MouseDown
