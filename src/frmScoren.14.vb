@@ -31,6 +31,7 @@ Partial Public Class frmScoren
                 ' Opened read-only, so the file itself is never changed here.
                 st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Turnierdaten" & ddd & ".bri", FileMode.Open, FileAccess.Read)
                 Br = New BinaryReader(st)
+                Try
                 ' The fields are read in the exact order the file holds them. BinaryReader can
                 ' only move forward, so these two strings and the four booleans below must be
                 ' read, in this order, to reach CPEFa and PTi. Dropping or reordering any read
@@ -52,9 +53,11 @@ Partial Public Class frmScoren
                 ' tables give 11. A PTi that is not numeric makes CInt throw, and nothing is
                 ' written.
                 GesTisch += CInt(PTi)
+                Finally
                 ' Closing the BinaryReader also closes the FileStream under it, so st needs no
                 ' close of its own.
                 Br.Close()
+                End Try
                 ddd += 1
             Else
                 ' Reached as soon as a numbered file is missing. If not even Turnierdaten1 exists,
