@@ -16,20 +16,19 @@ Partial Public Class frmScoren
         '===================================================================================
         ' Speichern der Clupunkte nach der Formel von Mitchell
         '===================================================================================
-        Dim Anz As Integer = CInt(Math.Ceiling(DGVSiegliste.RowCount - 1) / 2) 'Berechung der Paarstellen in der NS-Wertung
+        Dim Anz As Integer = CInt(Math.Ceiling((DGVSiegliste.RowCount - 1) / 2)) 'Berechung der Paarstellen in der NS-Wertung
         ' Anz, set on the line above, is half of RowCount - 1 and is the number of pair places per
-        ' list. Math.Ceiling there acts on a whole number and changes nothing, so CInt does the
-        ' rounding of the halved value, and it rounds .5 to the even neighbour. For example, 16
-        ' rows give 15 / 2 = 7.5 and Anz 8, while 14 rows give 13 / 2 = 6.5 and Anz 6, which no
-        ' branch below handles. Fach also goes through CInt: empty or non-numeric text throws
-        ' InvalidCastException, and a fractional entry is rounded to a whole number before any
+        ' list. Math.Ceiling rounds the halved value up. For example, 16
+        ' rows give 15 / 2 = 7.5 and Anz 8, while 14 rows give 13 / 2 = 6.5 and Anz 7.
+        ' Fach goes through CDec: empty or non-numeric text throws
+        ' InvalidCastException, and a fractional entry is kept as it is for the
         ' multiplication.
-        Dim Fach As Integer = CInt(frmPaarturnier.TBxFach.Text)
+        Dim Fach As Decimal = CDec(frmPaarturnier.TBxFach.Text)
         '---------------
         If Anz = 7 Then
             ' The first list's places start at row 1 and are written whether or not a pair is
-            ' missing; only the second list moves. Because Fach is an Integer, each product is
-            ' already whole and Math.Ceiling leaves it unchanged. For example, Fach 2 gives 28, 18
+            ' missing; only the second list moves. Math.Ceiling rounds each product up to a
+            ' whole number. For example, Fach 2 gives 28, 18
             ' and 12 for places 1 to 3 here.
             DGVGetrSiLI.Rows(1).Cells(7).Value = Math.Ceiling(14 * Fach) 'Platz 1
             DGVGetrSiLI.Rows(2).Cells(7).Value = Math.Ceiling(9 * Fach) 'Platz 2
