@@ -273,5 +273,8 @@ Partial Public Class frmScoren
                 TBScoNS.Focus()
             Next
         End If
+        fontB.Dispose()
+        fontR.Dispose()
+        fontBeNN.Dispose()
     End Sub
 End Class
