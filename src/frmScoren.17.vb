@@ -34,7 +34,7 @@ Partial Public Class frmScoren
 
             ' Boards 1, 8, 11 and 14 have neither side vulnerable, so the declaring seat does not
             ' matter here.
-            If bbx = 1 Or bbx = 8 Or bbx = 11 Or bbx = 14 Then
+            If uz = 1 Or uz = 8 Or uz = 11 Or uz = 14 Then
                 ' The NT test comes first because in "3NTx" position 3 holds "T" and the double
                 ' marks start at 4. "xx" is tested before "x" because "xx" also starts with "x".
                 If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
@@ -101,7 +101,7 @@ Partial Public Class frmScoren
                     Zwisch = Mid(erge1, 2) * 50
                 End If
 
-            ElseIf bbx = 2 Or bbx = 5 Or bbx = 12 Or bbx = 15 Then
+            ElseIf uz = 2 Or uz = 5 Or uz = 12 Or uz = 15 Then
                 If erg = "N" Or erg = "S" Then
                     If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                         ' Redoubled, vulnerable: 600 per trick less 200; e.g. 2 down is 1000.
@@ -175,7 +175,7 @@ Partial Public Class frmScoren
                         Zwisch = Mid(erge1, 2) * 50
                     End If
                 End If
-            ElseIf bbx = 3 Or bbx = 6 Or bbx = 9 Or bbx = 16 Then
+            ElseIf uz = 3 Or uz = 6 Or uz = 9 Or uz = 16 Then
                 If erg = "E" Or erg = "W" Then
                     If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                         Zwisch = (CInt(Mid(erge1, 2)) * 600) - 200
@@ -245,7 +245,7 @@ Partial Public Class frmScoren
                         Zwisch = Mid(erge1, 2) * 50
                     End If
                 End If
-            ElseIf bbx = 4 Or bbx = 7 Or bbx = 10 Or bbx = 13 Then
+            ElseIf uz = 4 Or uz = 7 Or uz = 10 Or uz = 13 Then
                 If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                     Zwisch = (CInt(Mid(erge1, 2)) * 600) - 200
                 ElseIf Mid(erge, 2, 1) = "N" And Mid(erge, 4, 1) = "x" Then
@@ -316,7 +316,7 @@ Partial Public Class frmScoren
                 ' Doubled or redoubled overtricks are paid by vulnerability, not strain. Checking
                 ' "x" at position 3 or 4 covers both suit and NT contracts.
                 If Mid(erge1, 1, 1) = "+" And (Mid(erge, 3, 1) = "x" Or Mid(erge, 4, 1) = "x") Then
-                    If bbx = 1 Or bbx = 8 Or bbx = 11 Or bbx = 14 Then
+                    If uz = 1 Or uz = 8 Or uz = 11 Or uz = 14 Then
                         If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                             ' Not vulnerable: 100 per doubled overtrick and 200 per redoubled one.
                             Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 200)
@@ -327,7 +327,7 @@ Partial Public Class frmScoren
                         ElseIf Mid(erge, 3, 1) = "x" Then
                             Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 100)
                         End If
-                    ElseIf bbx = 2 Or bbx = 5 Or bbx = 12 Or bbx = 15 Then
+                    ElseIf uz = 2 Or uz = 5 Or uz = 12 Or uz = 15 Then
                         If erg = "N" Or erg = "S" Then
                             If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                                 ' Vulnerable: 200 per doubled overtrick and 400 per redoubled one.
@@ -350,7 +350,7 @@ Partial Public Class frmScoren
                                 Zwisch = Zwisch + (Mid(erge1, 2, 1) * 100)
                             End If
                         End If
-                    ElseIf bbx = 3 Or bbx = 6 Or bbx = 9 Or bbx = 16 Then
+                    ElseIf uz = 3 Or uz = 6 Or uz = 9 Or uz = 16 Then
                         If erg = "E" Or erg = "W" Then
                             If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                                 Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 400)
@@ -374,7 +374,7 @@ Partial Public Class frmScoren
                                 Zwisch = Zwisch + (Mid(erge1, 2, 1) * 100)
                             End If
                         End If
-                    ElseIf bbx = 4 Or bbx = 7 Or bbx = 10 Or bbx = 13 Then
+                    ElseIf uz = 4 Or uz = 7 Or uz = 10 Or uz = 13 Then
                         If erg = "N" Or erg = "S" Or erg = "E" Or erg = "W" Then
                             If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
                                 Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 400)
@@ -416,7 +416,7 @@ Partial Public Class frmScoren
                 ' Not vulnerable: the game bonus is 300, the small slam adds 500 and the grand
                 ' slam 1000. Example: 4S+1 gives 120 + 300 + 30 = 450, and 3NT= gives 100 + 300 =
                 ' 400.
-                If bbx = 1 Or bbx = 8 Or bbx = 11 Or bbx = 14 Then
+                If uz = 1 Or uz = 8 Or uz = 11 Or uz = 14 Then
                     Zwisch = Zwisch + (300 + b2)
                     ' Mid yields text, which is compared with the number 6 through implicit
                     ' conversion.
@@ -456,7 +456,7 @@ Partial Public Class frmScoren
                         End If
                     End If
                     ScNS = Zwisch
-                ElseIf bbx = 2 Or bbx = 5 Or bbx = 12 Or bbx = 15 Then
+                ElseIf uz = 2 Or uz = 5 Or uz = 12 Or uz = 15 Then
                     ' On these boards North-South are vulnerable: the game bonus is 500 and slams
                     ' add 750 or 1500; e.g. 4S= gives 120 + 500 = 620.
                     If erg = "N" Or erg = "S" Then
@@ -484,7 +484,7 @@ Partial Public Class frmScoren
                             ScNS = Zwisch
                             Exit Sub
                         ElseIf Mid(erge, 3, 1) = "x" And Mid(erge1, 1, 1) = "+" Then
-                            Zwisch = Zwisch + (Mid(erge1, 2, 1) * 100)
+                            Zwisch = Zwisch + (Mid(erge1, 2, 1) * 200)
                             ScNS = Zwisch
                             Exit Sub
                         ElseIf Mid(erge1, 1, 1) = "+" Then
@@ -496,18 +496,18 @@ Partial Public Class frmScoren
                         Exit Sub
                     ElseIf erg = "E" Or erg = "W" Then
                         If Mid(erge, 2, 1) = "N" And Mid(erge, 4, 2) = "xx" Then
-                            Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 200)
+                            Zwisch = Zwisch + (CInt(Val(Mid(erge1, 2))) * 200)
                             ' CInt accepts the leading spaces and the minus sign, so a negative
                             ' Integer is stored.
                             ScNS = CInt("   -" & Zwisch)
                         ElseIf Mid(erge, 2, 1) = "N" And Mid(erge, 4, 1) = "x" Then
-                            Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 100)
+                            Zwisch = Zwisch + (CInt(Val(Mid(erge1, 2))) * 100)
                             ScNS = CInt("   -" & Zwisch)
                         ElseIf Mid(erge, 3, 2) = "xx" Then
-                            Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 200)
+                            Zwisch = Zwisch + (CInt(Val(Mid(erge1, 2))) * 200)
                             ScNS = CInt("   -" & Zwisch)
                         ElseIf Mid(erge, 3, 1) = "x" Then
-                            Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * 100)
+                            Zwisch = Zwisch + (CInt(Val(Mid(erge1, 2))) * 100)
                             ScNS = CInt("   -" & Zwisch)
                         ElseIf Mid(erge1, 1, 1) = "+" Then
                             Zwisch = Zwisch + (CInt(Mid(erge1, 2)) * bz)
@@ -526,7 +526,7 @@ Partial Public Class frmScoren
                         ScNS = CInt("   -" & Zwisch)
                         Exit Sub
                     End If
-                ElseIf bbx = 3 Or bbx = 6 Or bbx = 9 Or bbx = 16 Then
+                ElseIf uz = 3 Or uz = 6 Or uz = 9 Or uz = 16 Then
                     ' On these boards East-West are vulnerable: the game bonus is 500 and slams
                     ' add 750 or 1500.
                     If erg = "E" Or erg = "W" Then
@@ -592,7 +592,7 @@ Partial Public Class frmScoren
                         ScNS = Zwisch
                         Exit Sub
                     End If
-                ElseIf bbx = 4 Or bbx = 7 Or bbx = 10 Or bbx = 13 Then
+                ElseIf uz = 4 Or uz = 7 Or uz = 10 Or uz = 13 Then
                     ' Both sides are vulnerable, so any declarer gets the vulnerable bonuses; e.g.
                     ' 6NT= gives 190 + 500 + 750 = 1440.
                     Zwisch = Zwisch + (500 + b2)
