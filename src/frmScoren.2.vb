@@ -217,6 +217,7 @@ Partial Public Class frmScoren
                     Else
                         bb = boAnz
                     End If
+                    pro = bb
                     bf = bf + 1
                 Loop Until bf > pruf1(1)
                 Diro = New System.IO.DirectoryInfo(LW & "Alles Bridge 2.0\Turnier\" & Turnam & "\Abt1")
