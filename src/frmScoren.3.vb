@@ -28,7 +28,7 @@ Partial Public Class frmScoren
                 ' Each table yields two rows: its North-South pair, then its East-West pair.
                 For p As Integer = 1 To pruf3(1)
 
-                    Using cmdg As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? ", conn)
+                    Using cmdg As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? AND [Section] = ? ", conn)
 
                         With cmdg.Parameters
                             .AddWithValue("?", p)
@@ -36,59 +36,67 @@ Partial Public Class frmScoren
                             ' Only names with Updated = True are read. A table without a match
                             ' leaves the name empty.
                             .AddWithValue("?", True)
+                            .AddWithValue("?", f)
                         End With
 
-                        ' If the query throws, erge1 keeps its value from the previous table. The
+                        ' If the query throws, erge1 is left empty. The
                         ' same holds for the other five lookups below.
                         Try
                             erge1 = cmdg.ExecuteScalar
                             cmdg.Dispose()
                         Catch ex As Exception
+                            erge1 = Nothing
                         End Try
                     End Using
 
-                    Using cmdgh As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? ", conn)
+                    Using cmdgh As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? AND [Section] = ? ", conn)
 
                         With cmdgh.Parameters
                             .AddWithValue("?", p)
                             .AddWithValue("?", "S")
                             .AddWithValue("?", True)
+                            .AddWithValue("?", f)
                         End With
 
                         Try
                             erge = cmdgh.ExecuteScalar
                             cmdgh.Dispose()
                         Catch ex As Exception
+                            erge = Nothing
                         End Try
                     End Using
 
-                    Using cmdgj As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? ", conn)
+                    Using cmdgj As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? AND [Section] = ? ", conn)
 
                         With cmdgj.Parameters
                             .AddWithValue("?", p)
                             .AddWithValue("?", "E")
                             .AddWithValue("?", True)
+                            .AddWithValue("?", f)
                         End With
 
                         Try
                             erg = cmdgj.ExecuteScalar
                             cmdgj.Dispose()
                         Catch ex As Exception
+                            erg = Nothing
                         End Try
                     End Using
 
-                    Using cmdgw As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? ", conn)
+                    Using cmdgw As New OleDbCommand("SELECT [Name] FROM [PlayerNumbers] " & "WHERE [Table]= ?  AND [Direction] = ? AND [Updated] = ? AND [Section] = ? ", conn)
 
                         With cmdgw.Parameters
                             .AddWithValue("?", p)
                             .AddWithValue("?", "W")
                             .AddWithValue("?", True)
+                            .AddWithValue("?", f)
                         End With
 
                         Try
                             erg1 = cmdgw.ExecuteScalar
                             cmdgw.Dispose()
                         Catch ex As Exception
+                            erg1 = Nothing
                         End Try
                     End Using
 
@@ -106,6 +114,7 @@ Partial Public Class frmScoren
                             erg2 = cmdg1.ExecuteScalar
                             cmdg1.Dispose()
                         Catch ex As Exception
+                            erg2 = Nothing
                         End Try
                     End Using
 
@@ -121,6 +130,7 @@ Partial Public Class frmScoren
                             erg3 = cmdg2.ExecuteScalar
                             cmdg2.Dispose()
                         Catch ex As Exception
+                            erg3 = Nothing
                         End Try
                     End Using
 
@@ -136,13 +146,19 @@ Partial Public Class frmScoren
             ' The last grid row is shrunk to a height of 1 pixel.
             Me.DGVSiegliste.Rows(Me.DGVSiegliste.RowCount - 1).Height = 1
 
-            ' Only the first row whose column 1 contains pruf3(4) as text is removed, and then the
-            ' method returns.
-            For f = 0 To Me.DGVSiegliste.RowCount - 1
-                If InStr(Me.DGVSiegliste.Rows(f).Cells(1).Value, pruf3(4)) = 0 Then
-                Else
-                    Me.DGVSiegliste.Rows.Remove(Me.DGVSiegliste.Rows(f))
-                    Exit Sub
+            ' For each section with a numeric pruf3(4), the first row whose column 1 equals it is
+            ' removed.
+            For pg As Integer = 1 To anzAbtges
+                bf = pg
+                NurTurnierdatenAuslesen()
+                If IsNumeric(pruf3(4)) = True Then
+                    For f = 0 To Me.DGVSiegliste.RowCount - 1
+                        If Convert.ToString(Me.DGVSiegliste.Rows(f).Cells(1).Value) <> Convert.ToString(pruf3(4)) Then
+                        Else
+                            Me.DGVSiegliste.Rows.Remove(Me.DGVSiegliste.Rows(f))
+                            Exit For
+                        End If
+                    Next
                 End If
             Next
         End If
@@ -192,6 +208,7 @@ Partial Public Class frmScoren
         ' "leer" stands for an empty cell.
         st = New System.IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Startpaare.bri", System.IO.FileMode.Open, System.IO.FileAccess.Read)
         Br = New System.IO.BinaryReader(st)
+        Try
         anzRow = Br.ReadInt32
         For f = 0 To anzRow - 1
 
@@ -221,7 +238,9 @@ Partial Public Class frmScoren
             Me.DGVSiegliste.Rows.Add(New Object() {Nothing, cel1, cel2, Nothing, Nothing, Nothing, Nothing, Nothing, cel3, cel4, Nothing, Nothing, Nothing, Nothing})
 
         Next
+        Finally
         Br.Close()
+        End Try
         ' When pruf2(2) is set, the button is hidden after the file has loaded.
         If pruf2(2) = True Then
             BtmGetrSieglist.Visible = False
