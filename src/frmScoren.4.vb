@@ -26,10 +26,10 @@ Partial Public Class frmScoren
             BS = "BS" + pruf3(1) + pruf3(2) + "1"
             TischlaufNachTischenSortiert()
             DGVTiLauf.Rows.Clear()
+            If pruf3(5) = "leer" Then pruf3(5) = 1
 
             ' Tisch has five columns, so Length / 5 is its row count. Columns 2 and 3 are shifted
-            ' by pruf3(5) - 1, so with pruf3(5) = 11 a value of 1 becomes 11. pruf3(5) must hold
-            ' numeric text here.
+            ' by pruf3(5) - 1, so with pruf3(5) = 11 a value of 1 becomes 11. "leer" counts as 1.
             For i As Integer = 0 To Tisch.Length / 5 - 1
                 DGVTiLauf.Rows.Add(Tisch(i, 0), Tisch(i, 1), Tisch(i, 2) + pruf3(5) - 1, Tisch(i, 3) + pruf3(5) - 1, Tisch(i, 4))
             Next
@@ -141,6 +141,8 @@ Partial Public Class frmScoren
             If pruf2(1) = True Then
                 For RW = 1 To CInt(pruf1(1))
                     bf = RW
+                    NurTurnierdatenAuslesen()
+                    If pruf3(5) = "leer" Then pruf3(5) = 1
 
                     If bf = 1 Then
                         BS = "BS" + pruf3(1) + pruf3(2) + "1"
@@ -197,6 +199,7 @@ Partial Public Class frmScoren
                             ' it.
                             If IsNumeric(pruf3(4)) = True Then
                                 For i = 0 To DGVScoreZet.RowCount - 1
+                                    If i > DGVScoreZet.RowCount - 1 Then Exit For
 
                                     If DGVScoreZet.Rows(i).Cells(1).Value = pruf3(4) Then
 
