@@ -277,7 +277,7 @@ Partial Public Class frmScoren
                 End If
             End If
             Dim p3 As Integer
-            For p3 = 0 To DGVScoreZet.RowCount - 2
+            For p3 = DGVScoreZet.RowCount - 2 To 0 Step -1
                 ' From row bodAbt on, the two pair numbers change places. A "leer" in pruf3(9)
                 ' turns this off.
                 If pruf3(9) = "leer" Then
@@ -368,10 +368,10 @@ Partial Public Class frmScoren
             If pruf2(2) = True Then
                 test = CInt(CDbl(pruf3(2)) * CDbl(pruf3(3)))
             Else
-                sum = CInt(CDbl(pruf3(1)) * CDbl(pruf3(3)))
+                test = CInt(CDbl(pruf3(1)) * CDbl(pruf3(3)))
             End If
-            ' GesBoard ends as the largest board count over all sections. Because test is a field,
-            ' a value from an earlier section or an earlier call still takes part.
+            ' GesBoard ends as the largest board count over all sections. Each section's count
+            ' goes through test before it is compared.
             If sum < test Then
                 sum = test
 
