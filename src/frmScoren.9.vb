@@ -345,6 +345,15 @@ A_2:
                                 DGVScoreZet.Rows(DreierBoard3Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
                                 GoTo A_3
                             End If
+                            If Val(DreierBoard1) = Val(DreierBoard3) Then
+                                DGVScoreZet.Rows(DreierBoard1Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                                DGVScoreZet.Rows(DreierBoard1Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
+                                DGVScoreZet.Rows(DreierBoard2Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
+                                DGVScoreZet.Rows(DreierBoard2Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
+                                DGVScoreZet.Rows(DreierBoard3Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                                DGVScoreZet.Rows(DreierBoard3Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
+                                GoTo A_3
+                            End If
                         End If
                         If Val(DreierBoard2) = Val(DreierBoard3) Then
                             DGVScoreZet.Rows(DreierBoard1Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
@@ -455,6 +464,9 @@ A_3:
                     End If
                 Next
 
+                ' Two § rows had their wins counted at A_2 already.
+                If BoardErsatzCaseTwoBoards = 2 Then GoTo Abschluss
+
                 ' At a top of 10 every three-§ substitute score is between 5.0 and 7.0, so
                 ' each one reaches the win threshold of Math.Round(4.8) = 5.
                 For Reihe = 0 To DGVScoreZet.RowCount - 2
@@ -492,7 +504,7 @@ A_4:
                         Else
                             DGVScoreZet.Rows(Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                             DGVScoreZet.Rows(Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
-                            GoTo A_1
+                            GoTo Abschluss
                         End If
                     Next
                 End If
@@ -535,12 +547,12 @@ A_4:
                     Next
                 End If
 
-                ' The first row without § is compared with the row directly below it. One
+                ' The first row without § is compared with the next row without §. One
                 ' comparison always holds, so only that single pair is set before the jump.
                 If BoardErsatzCaseOneBoard = 2 Then
                     For Reihe = 0 To DGVScoreZet.RowCount - 1
                         For y = Reihe + 1 To DGVScoreZet.RowCount - 1
-                            If InStr(DGVScoreZet.Rows(Reihe).Cells(2).Value, "§") Then
+                            If InStr(DGVScoreZet.Rows(Reihe).Cells(2).Value, "§") Or InStr(DGVScoreZet.Rows(y).Cells(2).Value, "§") Then
                             Else
                                 If Val(Mid(DGVScoreZet.Rows(Reihe).Cells(2).Value, 2)) > Val(Mid(DGVScoreZet.Rows(y).Cells(2).Value, 2)) Then
                                     'Der GrößereValue KOmmt in die Row Die drüber liegt!
@@ -635,6 +647,15 @@ Auswertung2:
                             DGVScoreZet.Rows(DreierBoard2Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
                             DGVScoreZet.Rows(DreierBoard3Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
                             DGVScoreZet.Rows(DreierBoard3Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
+                            GoTo A_1
+                        End If
+                        If Val(DreierBoard1) = Val(DreierBoard3) Then
+                            DGVScoreZet.Rows(DreierBoard1Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                            DGVScoreZet.Rows(DreierBoard1Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
+                            DGVScoreZet.Rows(DreierBoard2Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
+                            DGVScoreZet.Rows(DreierBoard2Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
+                            DGVScoreZet.Rows(DreierBoard3Reihe).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                            DGVScoreZet.Rows(DreierBoard3Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                             GoTo A_1
                         End If
                     End If
