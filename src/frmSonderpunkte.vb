@@ -47,8 +47,17 @@ Public Class frmSonderpunkte
                 MsgBox("Es sind keine Punkte eingegeben", MsgBoxStyle.Information)
                 Exit Sub
             End If
-            ' With a string on one side, + adds numerically, so "5" and -2 give 3. Text that is
-            ' not a number throws here.
+            If lblPktAkt.Text = "" Then
+                MsgBox("Die Paar-Nr. fehlt", MsgBoxStyle.Critical)
+                TBPaarNr.Focus()
+                Exit Sub
+            End If
+            If Not IsNumeric(TBPunkte.Text) Then
+                MsgBox("Die eingegebenen Punkte sind keine Zahl", MsgBoxStyle.Information)
+                TBPunkte.Focus()
+                Exit Sub
+            End If
+            ' With a string on one side, + adds numerically, so "5" and -2 give 3.
             lblPktAkt.Text += CDec(TBPunkte.Text)
             For i = 0 To frmScoren.DGVSiegliste.RowCount - 1
                 If frmScoren.DGVSiegliste.Rows(i).Cells(1).Value = TBPaarNr.Text Then
