@@ -125,6 +125,11 @@ fehler:
             End If
             ' The values are read again here because the row and the score use the text boxes as
             ' they are now.
+            If Not IsNumeric(TBBoNr.Text) Then
+                MsgBox("Fehler", MsgBoxStyle.Critical)
+                Me.TBBoNr.Focus()
+                Exit Sub
+            End If
             bbx = CInt(TBBoNr.Text) ' sichert die Boardnummer in bbx
             erg = Me.TBAlleinsp.Text  'sichert den Alleinspieler in erg
             erge = Me.TBKontrakt.Text
@@ -333,17 +338,18 @@ fehler:
             If SArr < 100 Then
                 ' Partscore: plus 50 for the partscore and 50 or 100 for making doubled or
                 ' redoubled. Example: 1Nx= gives 80 + 100 = 180. Doubled overtricks here are
-                ' always 100 or 200.
+                ' 100 or 200, twice that when the declarer is vulnerable.
+                Dim vul As Boolean = ((erg = "N" Or erg = "S") And (EArr = 2 Or EArr = 4 Or EArr = 5 Or EArr = 7 Or EArr = 10 Or EArr = 12 Or EArr = 13 Or EArr = 15)) Or ((erg = "E" Or erg = "W") And (EArr = 3 Or EArr = 4 Or EArr = 6 Or EArr = 7 Or EArr = 9 Or EArr = 10 Or EArr = 13 Or EArr = 16))
                 If Mid(erge, 5, 2) = "xx" Then
                     SArr = SArr + 150
                     If Mid(erge1, 1, 1) = "=" Then
-                    Else : SArr = SArr + (CInt(Mid(erge1, 2)) * 200)
+                    Else : SArr = SArr + (CInt(Mid(erge1, 2)) * If(vul, 400, 200))
                     End If
                     Y = 200
                 ElseIf Mid(erge, 5, 1) = "x" Then
                     SArr = SArr + 100
                     If Mid(erge1, 1, 1) = "=" Then
-                    Else : SArr = SArr + (CInt(Mid(erge1, 2)) * 100)
+                    Else : SArr = SArr + (CInt(Mid(erge1, 2)) * If(vul, 200, 100))
                     End If
                     Y = 100
                 Else
@@ -488,7 +494,7 @@ gross1:
         For I = 0 To DGVScorerechner.RowCount - 1
 
             If DGVScorerechner.Rows(I).Selected = True Then
-                antwort = MsgBox(" Wirklich löschen", MsgBoxStyle.Exclamation)
+                antwort = MsgBox(" Wirklich löschen", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkCancel)
                 If antwort = vbOK Then
                     DGVScorerechner.Rows.Remove(DGVScorerechner.Rows(I))
                     ' The file is rewritten at once so it stays the same as the table.
