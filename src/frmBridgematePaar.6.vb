@@ -294,6 +294,7 @@ MinusAusgabe:
         ' because it is joined directly.
         st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TBTurNam.Text & "\Board" & SichBo & ".bri", IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
         Bw = New IO.BinaryWriter(st)
+        Try
         ' RowCount - 1 leaves out the grid's last row, which is not saved. Readers must take this
         ' count first to know how many rows follow.
         Bw.Write(DGVScoreZet.RowCount - 1)
@@ -313,15 +314,17 @@ MinusAusgabe:
                     Bw.Write(CStr(DGVScoreZet.Rows(z).Cells(s).Value))
                     If s = 0 Or s = 4 Then
                         ' After writing, columns 0 and 4 drop the marker again and are rounded to
-                        ' one decimal. An empty cell then shows 0.
+                        ' one decimal. An empty cell stays empty.
                         If CStr(DGVScoreZet.Rows(z).Cells(s).Value) = "leer" Then DGVScoreZet.Rows(z).Cells(s).Value = Nothing
-                        DGVScoreZet.Rows(z).Cells(s).Value = Math.Round(DGVScoreZet.Rows(z).Cells(s).Value * 1, 1)
+                        If DGVScoreZet.Rows(z).Cells(s).Value <> Nothing Then DGVScoreZet.Rows(z).Cells(s).Value = Math.Round(DGVScoreZet.Rows(z).Cells(s).Value * 1, 1)
                     End If
                 End If
             Next
         Next
+        Finally
         ' Closing the writer also closes the file stream.
         Bw.Close()
+        End Try
     End Sub
 
     Sub NurTurnierdatenAuslesen()
