@@ -153,6 +153,9 @@ Partial Public Class frmScoren
             End If
         Next
         stringformat.Dispose()
+        fontB.Dispose()
+        fontR.Dispose()
+        fontBeNN.Dispose()
         TBScoNS.Focus()
     End Sub
 
