@@ -24,6 +24,9 @@ Public Class ArchivTests
             Aufrufen(f, "BtmListZeig_Click", f.BtmListZeig, EventArgs.Empty)
             f.LiBoSichListen.SelectedItem = "Turniersicherung2026"
             Aufrufen(f, "LiBoSichListen_Click", f.LiBoSichListen, EventArgs.Empty)
+            ' the year box emptied and left on the way does not change the archive picked above
+            f.TBTurSich.Text = ""
+            Aufrufen(f, "TBTurSich_Leave", f.TBTurSich, EventArgs.Empty)
             f.LiBoTurzurck.SelectedIndex = 0
             Aufrufen(f, "LiBoTurzurck_Click", f.LiBoTurzurck, EventArgs.Empty)
         End Using

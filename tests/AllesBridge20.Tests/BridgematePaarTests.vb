@@ -105,4 +105,24 @@ Public Class BridgematePaarTests
         Dim Zeile = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow).First(Function(z) CStr(z.Cells(1).Value) = Paar)
         Assert.Equal({"Herr Gast - Bernd Klein", "leer", "leer"}, {2, 8, 9}.Select(Function(i) CStr(Zeile.Cells(i).Value)))
     End Sub
+
+    ''' <summary>The score the form's own evaluation gives for a Bridgemate result on a board.</summary>
+    Private Function Wert(f As frmBridgematePaar, board As Integer, erklaerer As String, kontrakt As String, ergebnis As String) As String
+        Dim fl = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Dim t = GetType(frmBridgematePaar)
+        t.GetField("bbx", fl).SetValue(f, board) : t.GetField("erg", fl).SetValue(f, erklaerer)
+        t.GetField("erge", fl).SetValue(f, kontrakt) : t.GetField("erge1", fl).SetValue(f, ergebnis)
+        f.DasErgebnisAuswerten()
+        Return Replace(CStr(t.GetField("ScNS", fl).GetValue(f)), " ", "")
+    End Function
+
+    <Fact>
+    Sub Kontrierte_Teilkontrakte_mit_Ueberstichen_je_nach_Gefahrenlage()
+        Using f As New frmBridgematePaar()
+            Assert.Equal("230", Wert(f, 1, "N", "1 C xx", "="))
+            Assert.Equal("630", Wert(f, 4, "N", "1 C xx", "+1"))
+            Assert.Equal("380", Wert(f, 2, "N", "2 D x", "+1"))
+            Assert.Equal("-380", Wert(f, 3, "E", "2 D x", "+1"))
+        End Using
+    End Sub
 End Class

@@ -95,4 +95,16 @@ Public Class IndiTischlaufTests
             Assert.Equal(1, Pausen)
         End Using
     End Sub
+
+    <Fact>
+    Sub Knoepfe_der_Laufkarten_bei_zweitem_Enter_nicht_doppelt()
+        Using f As New frmIndiLaufkarten()
+            f.Show()
+            f.CBTurAuswahl.SelectedItem = "9 Spieler, 9 Runden"
+            Aufrufen(f, "CBTurAuswahl_DropDownClosed", f.CBTurAuswahl, EventArgs.Empty)
+            Aufrufen(f, "TBAnzBoRu_KeyDown", f.TBAnzBoRu, New KeyEventArgs(Keys.Enter))
+            Aufrufen(f, "TBAnzBoRu_KeyDown", f.TBAnzBoRu, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(9, f.PanLauKa.Controls.Count)
+        End Using
+    End Sub
 End Class

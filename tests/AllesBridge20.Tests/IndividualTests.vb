@@ -110,4 +110,49 @@ Public Class IndividualTests
             Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Sub Gleichstand_an_der_Spitze_bei_zwei_Tischen_teilt_keine_Clubpunkte()
+        Dim s = Eingerichtet()
+        Try
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.TBxFach.Text = "1"
+            Aufrufen(s, "CPEinfügen")
+            Aufrufen(s, "GleichePunkte")
+            Assert.Equal("keine", s.DGVSiegliste.Rows(0).Cells(7).Value)
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Prozentscore_aus_der_Liste_markiert_auch_Ost()
+        Dim s = Eingerichtet()
+        Try
+            s.Button_click(s.PanBoards.Controls(0), EventArgs.Empty)
+            Dim Ost = CInt(s.DGVScoreZet.Rows(0).Cells(4).Value)
+            s.CBProzent.SelectedItem = " 40 % 60"
+            Aufrufen(s, "CBProzent_DropDownClosed", s.CBProzent, EventArgs.Empty)
+            Assert.Equal("1", s.DGVSiegliste.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(1).Value) = Ost).Cells(11).Value)
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Turnierdaten_zweimal_auf_den_Stick()
+        Dim s = Eingerichtet()
+        Try
+            Directory.CreateDirectory(Datei("I:\"))
+            Dim Texte As New List(Of String)
+            For k = 1 To 2
+                Texte.AddRange(Meldungen.Beantworten(Sub() Aufrufen(s, "TurnierdatenAufDenStickToolStripMenuItem_Click", s, EventArgs.Empty)))
+            Next
+            Assert.Equal(2, Texte.Where(Function(t) t.Contains("erfolgreich")).Count())
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
 End Class

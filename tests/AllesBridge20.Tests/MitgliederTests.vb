@@ -33,4 +33,24 @@ Public Class MitgliederTests
             Assert.Equal("12345", f.DGVMitGlied.Rows(1).Cells(4).Value)
         End Using
     End Sub
+
+    <Fact>
+    Sub Erste_alte_Liste_wird_mit_ihrem_Namen_uebernommen()
+        NeuerDatenordner()
+        Startfenster()
+        Directory.CreateDirectory(Datei("C:\Alles Bridge\Listen\Mitglieder"))
+        Using w As New BinaryWriter(File.Create(Datei("C:\Alles Bridge\Listen\Mitglieder\Senioren.bri")))
+            w.Write(1) : w.Write("Herr") : w.Write("Meier") : w.Write("Hans") : w.Write("12345")
+        End Using
+        Using f As New frmMitglieder()
+            f.DieAktuelleMitgliederlisteEinlesen()
+            Aufrufen(f, "EineMigliederlisteAusAllesBridgeÜbernehmenToolStripMenuItem_Click", f, EventArgs.Empty)
+            Aufrufen(f, "EineMigliederlisteAusAllesBridgeÜbernehmenToolStripMenuItem_Click", f, EventArgs.Empty)
+            Assert.Equal(1, f.LiBoABList.Items.Count)
+            f.LiBoABList.SelectedIndex = 0
+            Aufrufen(f, "LiBoABList_Click", f.LiBoABList, EventArgs.Empty)
+            Assert.Equal("Meier", f.DGVMitGlied.Rows(0).Cells(2).Value)
+            Assert.Equal("Senioren", f.TBListNam.Text)
+        End Using
+    End Sub
 End Class

@@ -224,6 +224,52 @@ Public Class ScorenTests
             Dim zeile = Function(r As Integer) String.Join(" ", {0, 1, 4, 5, 6}.Select(Function(c) CStr(f.DGVSiegliste.Rows(r).Cells(c).Value)))
             ' pair 3: 53 points over 8 boards (top 64), raised to 10 boards: 66,2 of 80
             Assert.Equal({"1. 6  76,0 95,0", "2. 3 13,2 66,2 82,75"}, {zeile(0), zeile(1)})
+            ' club points of the separate ranking with factor 0,5: 13 pairs give 7 NS and 6 OW ranks
+            Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier.TBxFach.Text = "0,5"
+            Aufrufen(f, "BtmGetrSieglist_Click", f.BtmGetrSieglist, EventArgs.Empty)
+            Assert.Equal({"7", "5", "3", "7", "5", "3"}, {1, 2, 3, 9, 10, 11}.Select(Function(r) CStr(f.DGVGetrSiLI.Rows(r).Cells(7).Value)))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Paragraphen_Zeilen_bekommen_ihre_festen_Prozente_und_die_gespielte_60()
+        Using f = Scoring()
+            ' three § rows: the lowest number 50%70, the two tied above it 65%55
+            Assert.Equal({"5/7", "6,5/5,5", "6,5/5,5"}, Board(f, 1, "§100", 7, 2, "§200", 8, 3, "§200", 9, 4, "100", 10, 5, "200", 11, 6, "300", 12).Take(3))
+            ' first and third equal and above the second
+            Assert.Equal({"6,5/5,5", "5/7", "6,5/5,5"}, Board(f, 1, "§300", 7, 2, "§100", 8, 3, "§300", 9, 4, "100", 10, 5, "200", 11, 6, "300", 12).Take(3))
+            ' four § rows: the one played row gets 60% of the top of 8, not rescaled above it
+            Assert.Equal("4,8/4,8", Board(f, 1, "§620", 6, 2, "§610", 7, 3, "§600", 8, 4, "§590", 9, 5, "100", 10)(4))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Mitchell_mit_zwei_Abteilungen_bekommt_Knoepfe_fuer_die_groessere()
+        Mitchellturnier("", 4, 4)
+        Dim p = Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier
+        p.TBAnzAbtGes.Text = "2" : Aufrufen(p, "Turnierdatensichern")
+        p.TBAnzAbt.Text = "2" : p.TBAnzTisch.Text = "3" : p.TBAnzRu.Text = "3" : p.TBMiTiplNS.Text = "9" : p.TBMiTiPlOW.Text = "12"
+        Aufrufen(p, "Turnierdatensichern")
+        Using f As New frmScoren()
+            f.LW = "C:\"
+            Dim fl = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+            f.GetType().GetField("dfDat", fl).SetValue(f, "Mitchell")
+            f.GetType().GetField("anzAbtges", fl).SetValue(f, 2)
+            Aufrufen(f, "HowellMitchellBoardButtonsAuflisten")
+            Assert.Equal(8, f.GesBoard)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Doppelhowell_ohne_erste_Paarnummer_legt_die_Boards_an()
+        Mitchellturnier("", 3, 5)
+        Dim p = Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier
+        p.TBTurNam.Text = "Howell" : Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Howell"))
+        p.RBDoHowell.Checked = True : p.TBMiTiplNS.Text = "" : p.TBMiTiPlOW.Text = "" : p.TBErstPaNum.Text = ""
+        Aufrufen(p, "Turnierdatensichern")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Assert.True(File.Exists(Datei("C:\Alles Bridge 2.0\Turnier\Howell\Abt1\Board1.bri")))
         End Using
     End Sub
 End Class
