@@ -560,7 +560,7 @@ A_4:
                                     DGVScoreZet.Rows(Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                                     DGVScoreZet.Rows(y).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                                     DGVScoreZet.Rows(y).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
-                                    GoTo A_1
+                                    GoTo Abschluss
                                 End If
 
                                 If Val(Mid(DGVScoreZet.Rows(Reihe).Cells(2).Value, 2)) < Val(Mid(DGVScoreZet.Rows(y).Cells(2).Value, 2)) Then
@@ -568,7 +568,7 @@ A_4:
                                     DGVScoreZet.Rows(Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
                                     DGVScoreZet.Rows(y).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
                                     DGVScoreZet.Rows(y).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
-                                    GoTo A_1
+                                    GoTo Abschluss
                                 End If
 
                                 If Val(Mid(DGVScoreZet.Rows(Reihe).Cells(2).Value, 2)) = Val(Mid(DGVScoreZet.Rows(y).Cells(2).Value, 2)) Then
@@ -576,7 +576,7 @@ A_4:
                                     DGVScoreZet.Rows(Reihe).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                                     DGVScoreZet.Rows(y).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                                     DGVScoreZet.Rows(y).Cells(4).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
-                                    GoTo A_1
+                                    GoTo Abschluss
                                 End If
                             End If
                         Next

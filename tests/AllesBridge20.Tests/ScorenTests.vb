@@ -240,6 +240,8 @@ Public Class ScorenTests
             Assert.Equal({"6,5/5,5", "5/7", "6,5/5,5"}, Board(f, 1, "§300", 7, 2, "§100", 8, 3, "§300", 9, 4, "100", 10, 5, "200", 11, 6, "300", 12).Take(3))
             ' four § rows: the one played row gets 60% of the top of 8, not rescaled above it
             Assert.Equal("4,8/4,8", Board(f, 1, "§620", 6, 2, "§610", 7, 3, "§600", 8, 4, "§590", 9, 5, "100", 10)(4))
+            ' two played rows keep their fixed 65%55 against each other
+            Assert.Equal({"6,5/5,5", "5,5/6,5"}, Board(f, 1, "    200", 7, 2, "    100", 8, 3, "§150", 9, 4, "§50", 10, 5, "§120", 11, 6, "§80", 12).Take(2))
         End Using
     End Sub
 
