@@ -324,6 +324,14 @@ sieg:
                             DGVScoreZet.Rows(n3).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
                             DGVScoreZet.Rows(n3).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
                             GoTo prozi
+                        ElseIf Val(A) = Val(C) Then
+                            DGVScoreZet.Rows(n1).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                            DGVScoreZet.Rows(n1).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
+                            DGVScoreZet.Rows(n2).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
+                            DGVScoreZet.Rows(n2).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
+                            DGVScoreZet.Rows(n3).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                            DGVScoreZet.Rows(n3).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
+                            GoTo prozi
                         End If
                     ElseIf Val(B) = Val(C) Then
                         DGVScoreZet.Rows(n1).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
@@ -456,15 +464,15 @@ prozi:
                     End If
                 Next
             End If
-            ' A single unmarked row with a top of at least 8 gets 60% on both sides. korrektur
-            ' then rescales it as well, since that loop changes every unmarked row.
+            ' A single unmarked row with a top of at least 8 gets 60% on both sides and goes
+            ' straight to match, without the rescale at korrektur.
             If ests = 1 And (DGVScoreZet.RowCount - 2) * 2 >= 8 Then
                 For m = 0 To DGVScoreZet.RowCount - 1
                     If InStr(DGVScoreZet.Rows(m).Cells(3).Value, "§") Then
                     Else
                         DGVScoreZet.Rows(m).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                         DGVScoreZet.Rows(m).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
-                        GoTo korrektur
+                        GoTo match
                     End If
                 Next
             End If
@@ -501,31 +509,31 @@ prozi:
                 Next
             End If
             If ests = 2 Then
-                ' The first unmarked row is compared with the row right after it. One of the three
-                ' outcomes always holds, so the jump to korrektur comes at that first unmarked
-                ' row.
+                ' The first unmarked row is compared with the next unmarked row. One of the three
+                ' outcomes always holds, so the jump to match, without the rescale at korrektur,
+                ' comes at that first pair.
                 For m = 0 To DGVScoreZet.RowCount - 1
                     For n = m + 1 To DGVScoreZet.RowCount - 1
-                        If InStr(DGVScoreZet.Rows(m).Cells(3).Value, "§") Then
+                        If InStr(DGVScoreZet.Rows(m).Cells(3).Value, "§") Or InStr(DGVScoreZet.Rows(n).Cells(3).Value, "§") Then
                         Else
                             If Val(Mid(DGVScoreZet.Rows(m).Cells(3).Value, 2)) > Val(Mid(DGVScoreZet.Rows(n).Cells(3).Value, 2)) Then
                                 DGVScoreZet.Rows(m).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
                                 DGVScoreZet.Rows(m).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                                 DGVScoreZet.Rows(n).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                                 DGVScoreZet.Rows(n).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
-                                GoTo korrektur
+                                GoTo match
                             ElseIf Val(Mid(DGVScoreZet.Rows(m).Cells(3).Value, 2)) < Val(Mid(DGVScoreZet.Rows(n).Cells(3).Value, 2)) Then
                                 DGVScoreZet.Rows(m).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                                 DGVScoreZet.Rows(m).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
                                 DGVScoreZet.Rows(n).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
                                 DGVScoreZet.Rows(n).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
-                                GoTo korrektur
+                                GoTo match
                             ElseIf Val(Mid(DGVScoreZet.Rows(m).Cells(3).Value, 2)) = Val(Mid(DGVScoreZet.Rows(n).Cells(3).Value, 2)) Then
                                 DGVScoreZet.Rows(m).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                                 DGVScoreZet.Rows(m).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                                 DGVScoreZet.Rows(n).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
                                 DGVScoreZet.Rows(n).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 60) / 100, 1)
-                                GoTo korrektur
+                                GoTo match
                             End If
                         End If
                     Next
@@ -590,6 +598,14 @@ vergleich:
                             DGVScoreZet.Rows(n2).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
                             DGVScoreZet.Rows(n3).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
                             DGVScoreZet.Rows(n3).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
+                            GoTo korrektur
+                        ElseIf Val(A) = Val(C) Then
+                            DGVScoreZet.Rows(n1).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                            DGVScoreZet.Rows(n1).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
+                            DGVScoreZet.Rows(n2).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 50) / 100, 1)
+                            DGVScoreZet.Rows(n2).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 70) / 100, 1)
+                            DGVScoreZet.Rows(n3).Cells(0).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 65) / 100, 1)
+                            DGVScoreZet.Rows(n3).Cells(6).Value = Math.Round(((DGVScoreZet.RowCount - 2) * 2 * 55) / 100, 1)
                             GoTo korrektur
                         End If
                     ElseIf Val(B) = Val(C) Then
