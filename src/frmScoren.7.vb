@@ -63,6 +63,7 @@ Partial Public Class frmScoren
             ' in cell 1, the part after it to the EW pair in cell 3. For "60%40", the NS pair gets
             ' "1" in ranking column 12 and the EW pair gets "1" in column 13.
             If InStr(TBScoNS.Text, "%") Then
+                ProzentFlagsZuruecksetzen()
                 Dim a() As String
                 a = Split(TBScoNS.Text, "%")
                 If (a(0)) = CInt("60") Then

@@ -274,4 +274,20 @@ Public Class ScorenTests
             Assert.True(File.Exists(Datei("C:\Alles Bridge 2.0\Turnier\Howell\Abt1\Board1.bri")))
         End Using
     End Sub
+
+    <Fact>
+    Sub Korrigierter_Prozentscore_nimmt_die_alten_Markierungen_zurueck()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            Aufrufen(f, "Button_click", f.PanBoards.Controls(0), EventArgs.Empty)
+            Dim NS = f.DGVSiegliste.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = CStr(f.DGVScoreZet.Rows(0).Cells(1).Value))
+            For Each Wahl In {" 60 % 40", " 40 % 60"}
+                Aufrufen(f, "DGVScoreZet_CellMouseClick", f.DGVScoreZet, New DataGridViewCellMouseEventArgs(2, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+                f.CBProzent.SelectedItem = Wahl
+                Aufrufen(f, "CBProzent_DropDownClosed", f.CBProzent, EventArgs.Empty)
+            Next
+            Assert.Equal(":1", CStr(NS.Cells(12).Value) & ":" & CStr(NS.Cells(13).Value))
+        End Using
+    End Sub
 End Class
