@@ -124,7 +124,7 @@ Partial Public Class frmIndiScoren
             If InStr(TBScoNS.Text, "%") <> 0 Then
                 Dim s() As String
                 s = Split(TBScoNS.Text, "%")
-                If s(0) = CInt("60") Then
+                If s(0) = 60 Then
                     For i As Integer = 0 To DGVSiegliste.RowCount - 2
                         If DGVScoreZet.Rows(ZN).Cells(1).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
                             DGVSiegliste.Rows(i).Cells(11).Value = "1"
@@ -141,7 +141,7 @@ Partial Public Class frmIndiScoren
                     Next
 
                 End If
-                If s(0) = CInt("40") Then
+                If s(0) = 40 Then
                     For i As Integer = 0 To DGVSiegliste.RowCount - 2
                         If DGVScoreZet.Rows(ZN).Cells(1).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
                             DGVSiegliste.Rows(i).Cells(12).Value = "1"
@@ -157,7 +157,7 @@ Partial Public Class frmIndiScoren
                         End If
                     Next
                 End If
-                If s(1) = CInt("60") Then
+                If s(1) = 60 Then
                     For i As Integer = 0 To DGVSiegliste.RowCount - 2
                         If DGVScoreZet.Rows(ZN).Cells(4).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
                             DGVSiegliste.Rows(i).Cells(11).Value = "1"
@@ -174,7 +174,7 @@ Partial Public Class frmIndiScoren
                     Next
                 End If
 
-                If s(1) = CInt("40") Then
+                If s(1) = 40 Then
                     For i As Integer = 0 To DGVSiegliste.RowCount - 2
                         If DGVScoreZet.Rows(ZN).Cells(4).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
                             DGVSiegliste.Rows(i).Cells(12).Value = "1"

@@ -24,7 +24,7 @@ Partial Public Class frmIndiScoren
 
             ' The text part is compared with a number, so non-numeric text before the "%" throws
             ' instead of simply not matching.
-            If Splitter(0) = CInt("60") Then
+            If Splitter(0) = 60 Then
                 ' Only the first player with the matching number is marked. Column 11 records a 60
                 ' share and column 12 a 40 share.
                 For i = 0 To DGVSiegliste.RowCount - 2
@@ -34,7 +34,7 @@ Partial Public Class frmIndiScoren
                     End If
                 Next
             End If
-            If Splitter(0) = CInt("40") Then
+            If Splitter(0) = 40 Then
                 For j = 0 To DGVSiegliste.RowCount - 2
                     If DGVScoreZet.Rows(ZN).Cells(1).Value = DGVSiegliste.Rows(j).Cells(1).Value Then
                         DGVSiegliste.Rows(j).Cells(12).Value = "1"
@@ -43,7 +43,7 @@ Partial Public Class frmIndiScoren
                 Next
             End If
             'NS
-            If Splitter(1) = CInt("60") Then
+            If Splitter(1) = 60 Then
                 For i = 0 To DGVSiegliste.RowCount - 2
                     If DGVScoreZet.Rows(ZN).Cells(4).Value = DGVSiegliste.Rows(i).Cells(1).Value Then
                         DGVSiegliste.Rows(i).Cells(11).Value = "1"
@@ -51,7 +51,7 @@ Partial Public Class frmIndiScoren
                     End If
                 Next
             End If
-            If Splitter(1) = CInt("40") Then
+            If Splitter(1) = 40 Then
                 For j = 0 To DGVSiegliste.RowCount - 2
                     If DGVScoreZet.Rows(ZN).Cells(4).Value = DGVSiegliste.Rows(j).Cells(1).Value Then
                         DGVSiegliste.Rows(j).Cells(12).Value = "1"

@@ -39,7 +39,7 @@ Partial Public Class frmScoren
             ' Only the pair in Cells(1) is checked against the first part of the item, and only a
             ' first part of 60 or 40 sets a flag. An item such as "50%50" marks neither pair but
             ' is still scored below.
-            If Zeich(0) = CInt("60") Then
+            If Zeich(0) = 60 Then
                 ' The last row of DGVSiegliste is never searched.
                 For i = 0 To DGVSiegliste.RowCount - 2
                     ' Exit For marks only the first ranking row whose Cells(1) equals this pair,
@@ -53,7 +53,7 @@ Partial Public Class frmScoren
                 Next i
             End If
 
-            If Zeich(0) = CInt("40") Then
+            If Zeich(0) = 40 Then
                 For x = 0 To DGVSiegliste.RowCount - 2
                     If DGVScoreZet.Rows(ZN).Cells(1).Value = DGVSiegliste.Rows(x).Cells(1).Value Then
                         DGVSiegliste.Rows(x).Cells(13).Value = "1"
@@ -64,7 +64,7 @@ Partial Public Class frmScoren
 
             ' Zeich(1) exists only when the item contains a "%". An item without one throws here,
             ' after the first pair may already have been flagged.
-            If Zeich(1) = CInt("60") Then
+            If Zeich(1) = 60 Then
                 For x1 = 0 To DGVSiegliste.RowCount - 2
                     ' The second part belongs to the pair in Cells(3), matched against the same
                     ' ranking column as the first pair. A 60 sets column 12 and a 40 sets column
@@ -76,7 +76,7 @@ Partial Public Class frmScoren
                 Next x1
             End If
 
-            If Zeich(1) = CInt("40") Then
+            If Zeich(1) = 40 Then
                 For x2 = 0 To DGVSiegliste.RowCount - 2
                     If DGVScoreZet.Rows(ZN).Cells(3).Value = DGVSiegliste.Rows(x2).Cells(1).Value Then
                         DGVSiegliste.Rows(x2).Cells(13).Value = "1"

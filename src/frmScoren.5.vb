@@ -26,7 +26,7 @@ Partial Public Class frmScoren
     End Sub
     '#################################################################################################################
     Sub PruefenObAufgewertetWird()
-        If pruf2(2) = True And CDbl(pruf3(1)) * CDbl(2) - 1 = CDbl(pruf3(2)) Then
+        If pruf2(2) = True And CDbl(pruf3(1)) * 2 - 1 = CDbl(pruf3(2)) Then
         ElseIf pruf2(3) = True And CDbl(pruf3(1)) - 1 = CDbl(pruf3(2)) Then
 
 

@@ -66,7 +66,7 @@ Partial Public Class frmScoren
                 ProzentFlagsZuruecksetzen()
                 Dim a() As String
                 a = Split(TBScoNS.Text, "%")
-                If (a(0)) = CInt("60") Then
+                If (a(0)) = 60 Then
                     ROWCOUNT = DGVSiegliste.RowCount - 2
                     For c = 0 To ROWCOUNT
 
@@ -79,7 +79,7 @@ Partial Public Class frmScoren
                     Next
                 End If
 
-                If (a(0)) = CInt("40") Then
+                If (a(0)) = 40 Then
                     ROWCOUNT2 = DGVSiegliste.RowCount - 2
                     For c2 = 0 To ROWCOUNT2
                         If DGVScoreZet.Rows(ZN).Cells(1).Value = DGVSiegliste.Rows(c2).Cells(1).Value Then
@@ -90,7 +90,7 @@ Partial Public Class frmScoren
 
                 End If
 
-                If (a(1)) = CInt("60") Then
+                If (a(1)) = 60 Then
                     ROWCOUNT3 = DGVSiegliste.RowCount - 2
                     For c3 = 0 To ROWCOUNT3
                         If DGVScoreZet.Rows(ZN).Cells(3).Value = DGVSiegliste.Rows(c3).Cells(1).Value Then
@@ -100,7 +100,7 @@ Partial Public Class frmScoren
                     Next
 
                 End If
-                If (a(1)) = CInt("40") Then
+                If (a(1)) = 40 Then
                     ROWCOUNT4 = DGVSiegliste.RowCount - 2
                     For c4 = 0 To ROWCOUNT4
                         If DGVScoreZet.Rows(ZN).Cells(3).Value = DGVSiegliste.Rows(c4).Cells(1).Value Then
