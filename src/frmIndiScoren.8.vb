@@ -218,25 +218,6 @@ match:
 ' score is high enough.
 sieg:
                 GoTo prozi
-                'Siegliste für die Boards ohne Score
-                For m = 0 To DGVScoreZet.RowCount - 2
-                    If InStr(DGVScoreZet.Rows(m).Cells(3).Value, "§") Then
-                        For siegi = 0 To DGVSiegliste.RowCount - 2
-                            ' Math.Round(4.8) is 5, so the test is whether the score rounds to 5
-                            ' or more: 4.8 and 5.2 count, 4.4 does not. Default rounding goes to
-                            ' even, so 4.5 becomes 4 and does not count.
-                            If DGVSiegliste.Rows(siegi).Cells(1).Value = DGVScoreZet.Rows(m).Cells(1).Value And Math.Round(DGVScoreZet.Rows(m).Cells(0).Value) >= Math.Round(4.8) Then
-                                DGVSiegliste.Rows(siegi).Cells(11).Value = DGVSiegliste.Rows(siegi).Cells(11).Value + 1
-                            End If
-                            If DGVSiegliste.Rows(siegi).Cells(1).Value = DGVScoreZet.Rows(m).Cells(4).Value And Math.Round(DGVScoreZet.Rows(m).Cells(6).Value) >= Math.Round(4.8) Then
-                                DGVSiegliste.Rows(siegi).Cells(11).Value = DGVSiegliste.Rows(siegi).Cells(11).Value + 1
-                            End If
-                        Next
-                    End If
-                Next
-                ' prozi rescales the unmarked rows and runs the winners-list credit loop
-                ' before match.
-                GoTo prozi
             End If
             If anz = 3 And (DGVScoreZet.RowCount - 2) * 2 = 6 Then
                 ' Three marked rows among four rows (top 6): one point more for every row, with no
