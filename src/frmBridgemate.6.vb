@@ -8,28 +8,28 @@ Partial Public Class frmBridgemate
         st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & frmPaarturnier.TBTurNam.Text & "\Board" & SichBo & ".bri", FileMode.OpenOrCreate, FileAccess.Write)
         Bw = New BinaryWriter(st)
         Try
-        Bw.Write(DGVScoreZet.RowCount - 1)
-        For i As Integer = 0 To DGVScoreZet.RowCount - 2
-            For j As Integer = 0 To 4
-                If j = 1 Or j = 3 Then
-                    Bw.Write(DGVScoreZet.Rows(i).Cells(j).Value)
-                Else
-                    ' Empty cells are written as "leer" so every non-score column yields a string
-                    ' in the file.
-                    If DGVScoreZet.Rows(i).Cells(j).Value = Nothing Then DGVScoreZet.Rows(i).Cells(j).Value = "leer"
-                    Bw.Write(CStr(DGVScoreZet.Rows(i).Cells(j).Value))
-                    If j = 0 Or j = 4 Then
-                        ' After writing, matchpoint columns 0 and 4 get "leer" turned back into
-                        ' Nothing; "* 1" turns the cell text into a number before rounding to one
-                        ' decimal.
-                        If CStr(DGVScoreZet.Rows(i).Cells(j).Value) = "leer" Then DGVScoreZet.Rows(i).Cells(j).Value = Nothing
-                        If DGVScoreZet.Rows(i).Cells(j).Value <> Nothing Then DGVScoreZet.Rows(i).Cells(j).Value = Math.Round(DGVScoreZet.Rows(i).Cells(j).Value * 1, 1)
+            Bw.Write(DGVScoreZet.RowCount - 1)
+            For i As Integer = 0 To DGVScoreZet.RowCount - 2
+                For j As Integer = 0 To 4
+                    If j = 1 Or j = 3 Then
+                        Bw.Write(DGVScoreZet.Rows(i).Cells(j).Value)
+                    Else
+                        ' Empty cells are written as "leer" so every non-score column yields a string
+                        ' in the file.
+                        If DGVScoreZet.Rows(i).Cells(j).Value = Nothing Then DGVScoreZet.Rows(i).Cells(j).Value = "leer"
+                        Bw.Write(CStr(DGVScoreZet.Rows(i).Cells(j).Value))
+                        If j = 0 Or j = 4 Then
+                            ' After writing, matchpoint columns 0 and 4 get "leer" turned back into
+                            ' Nothing; "* 1" turns the cell text into a number before rounding to one
+                            ' decimal.
+                            If CStr(DGVScoreZet.Rows(i).Cells(j).Value) = "leer" Then DGVScoreZet.Rows(i).Cells(j).Value = Nothing
+                            If DGVScoreZet.Rows(i).Cells(j).Value <> Nothing Then DGVScoreZet.Rows(i).Cells(j).Value = Math.Round(DGVScoreZet.Rows(i).Cells(j).Value * 1, 1)
+                        End If
                     End If
-                End If
+                Next
             Next
-        Next
         Finally
-        Bw.Close()
+            Bw.Close()
         End Try
     End Sub
     Public Sub NullMPPruefen()

@@ -295,35 +295,35 @@ MinusAusgabe:
         st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TBTurNam.Text & "\Board" & SichBo & ".bri", IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
         Bw = New IO.BinaryWriter(st)
         Try
-        ' RowCount - 1 leaves out the grid's last row, which is not saved. Readers must take this
-        ' count first to know how many rows follow.
-        Bw.Write(DGVScoreZet.RowCount - 1)
+            ' RowCount - 1 leaves out the grid's last row, which is not saved. Readers must take this
+            ' count first to know how many rows follow.
+            Bw.Write(DGVScoreZet.RowCount - 1)
 
-        For z = 0 To DGVScoreZet.RowCount - 2
-            For s = 0 To 4
-                If s = 1 Or s = 3 Then
-                    ' Columns 1 and 3 are written by their runtime type, so the reader must read
-                    ' the same types in the same order.
-                    Bw.Write(DGVScoreZet.Rows(z).Cells(s).Value)
-                Else
-                    ' Empty text cells are written as the marker "leer" because a string must be
-                    ' written for each of these cells.
-                    If DGVScoreZet.Rows(z).Cells(s).Value = Nothing Then
-                        DGVScoreZet.Rows(z).Cells(s).Value = "leer"
+            For z = 0 To DGVScoreZet.RowCount - 2
+                For s = 0 To 4
+                    If s = 1 Or s = 3 Then
+                        ' Columns 1 and 3 are written by their runtime type, so the reader must read
+                        ' the same types in the same order.
+                        Bw.Write(DGVScoreZet.Rows(z).Cells(s).Value)
+                    Else
+                        ' Empty text cells are written as the marker "leer" because a string must be
+                        ' written for each of these cells.
+                        If DGVScoreZet.Rows(z).Cells(s).Value = Nothing Then
+                            DGVScoreZet.Rows(z).Cells(s).Value = "leer"
+                        End If
+                        Bw.Write(CStr(DGVScoreZet.Rows(z).Cells(s).Value))
+                        If s = 0 Or s = 4 Then
+                            ' After writing, columns 0 and 4 drop the marker again and are rounded to
+                            ' one decimal. An empty cell stays empty.
+                            If CStr(DGVScoreZet.Rows(z).Cells(s).Value) = "leer" Then DGVScoreZet.Rows(z).Cells(s).Value = Nothing
+                            If DGVScoreZet.Rows(z).Cells(s).Value <> Nothing Then DGVScoreZet.Rows(z).Cells(s).Value = Math.Round(DGVScoreZet.Rows(z).Cells(s).Value * 1, 1)
+                        End If
                     End If
-                    Bw.Write(CStr(DGVScoreZet.Rows(z).Cells(s).Value))
-                    If s = 0 Or s = 4 Then
-                        ' After writing, columns 0 and 4 drop the marker again and are rounded to
-                        ' one decimal. An empty cell stays empty.
-                        If CStr(DGVScoreZet.Rows(z).Cells(s).Value) = "leer" Then DGVScoreZet.Rows(z).Cells(s).Value = Nothing
-                        If DGVScoreZet.Rows(z).Cells(s).Value <> Nothing Then DGVScoreZet.Rows(z).Cells(s).Value = Math.Round(DGVScoreZet.Rows(z).Cells(s).Value * 1, 1)
-                    End If
-                End If
+                Next
             Next
-        Next
         Finally
-        ' Closing the writer also closes the file stream.
-        Bw.Close()
+            ' Closing the writer also closes the file stream.
+            Bw.Close()
         End Try
     End Sub
 

@@ -144,15 +144,15 @@ Partial Public Class frmBridgematePaar
                 st = New IO.FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\" & TurMitgliedList & ".bri", IO.FileMode.Open, IO.FileAccess.Read)
                 Br = New IO.BinaryReader(st)
                 Try
-                Dim Anz1 As Integer = Br.ReadInt32()
-                For q As Integer = 0 To Anz1 - 1
-                    DGVTurMGlied.Rows.Add(Br.ReadInt32(), Br.ReadString(), Br.ReadString(), Br.ReadString(), Br.ReadString())
-                    For k As Integer = 1 To 4
-                        If DGVTurMGlied.Rows.Item(q).Cells(k).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(k).Value = Nothing
-                    Next
-                Next q
+                    Dim Anz1 As Integer = Br.ReadInt32()
+                    For q As Integer = 0 To Anz1 - 1
+                        DGVTurMGlied.Rows.Add(Br.ReadInt32(), Br.ReadString(), Br.ReadString(), Br.ReadString(), Br.ReadString())
+                        For k As Integer = 1 To 4
+                            If DGVTurMGlied.Rows.Item(q).Cells(k).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(k).Value = Nothing
+                        Next
+                    Next q
                 Finally
-                Br.Close()
+                    Br.Close()
                 End Try
                 lblHinweisMitGlListe.Text = "Die Mitgliederliste >" & TurMitgliedList & "< steht zur Verfügung"
                 lblHinweisMitGlListe.Visible = True

@@ -41,16 +41,16 @@ Public Class frmIndividual
                 st = New System.IO.FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\" & TurMitgliedList & ".bri", IO.FileMode.Open, IO.FileAccess.Read)
                 Br = New System.IO.BinaryReader(st)
                 Try
-                Dim Anz1 As Integer = Br.ReadInt32()
-                For q As Integer = 0 To Anz1 - 1
-                    DGVTurMGlied.Rows.Add(Br.ReadInt32(), Br.ReadString(), Br.ReadString(), Br.ReadString(), Br.ReadString())
-                    If DGVTurMGlied.Rows.Item(q).Cells(1).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(1).Value = Nothing
-                    If DGVTurMGlied.Rows.Item(q).Cells(2).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(2).Value = Nothing
-                    If DGVTurMGlied.Rows.Item(q).Cells(3).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(3).Value = Nothing
-                    If DGVTurMGlied.Rows.Item(q).Cells(4).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(4).Value = Nothing
-                Next q
+                    Dim Anz1 As Integer = Br.ReadInt32()
+                    For q As Integer = 0 To Anz1 - 1
+                        DGVTurMGlied.Rows.Add(Br.ReadInt32(), Br.ReadString(), Br.ReadString(), Br.ReadString(), Br.ReadString())
+                        If DGVTurMGlied.Rows.Item(q).Cells(1).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(1).Value = Nothing
+                        If DGVTurMGlied.Rows.Item(q).Cells(2).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(2).Value = Nothing
+                        If DGVTurMGlied.Rows.Item(q).Cells(3).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(3).Value = Nothing
+                        If DGVTurMGlied.Rows.Item(q).Cells(4).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(4).Value = Nothing
+                    Next q
                 Finally
-                Br.Close()
+                    Br.Close()
                 End Try
                 lblHinweisMitGlListe.Text = "Die Mitgliederliste >" & TurMitgliedList & "< steht zur Verfügung"
                 lblHinweisMitGlListe.Visible = True

@@ -63,21 +63,21 @@ Partial Public Class frmPaarturnier
                 st = New System.IO.FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\" & TurMitgliedList & ".bri", IO.FileMode.Open, IO.FileAccess.Read)
                 Br = New System.IO.BinaryReader(st)
                 Try
-                ' The file holds an Int32 record count, then for each record one Int32 and four
-                ' length-prefixed strings, which fill grid columns 0 to 4 in that order.
-                Dim Anz1 As Integer = Br.ReadInt32()
-                For q As Integer = 0 To Anz1 - 1
-                    DGVTurMGlied.Rows.Add(Br.ReadInt32(), Br.ReadString(), Br.ReadString(), Br.ReadString(), Br.ReadString())
+                    ' The file holds an Int32 record count, then for each record one Int32 and four
+                    ' length-prefixed strings, which fill grid columns 0 to 4 in that order.
+                    Dim Anz1 As Integer = Br.ReadInt32()
+                    For q As Integer = 0 To Anz1 - 1
+                        DGVTurMGlied.Rows.Add(Br.ReadInt32(), Br.ReadString(), Br.ReadString(), Br.ReadString(), Br.ReadString())
 
-                    ' "leer" marks an empty field in the file; it becomes Nothing so that the
-                    ' later checks against Nothing see the field as empty.
-                    If DGVTurMGlied.Rows.Item(q).Cells(1).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(1).Value = Nothing
-                    If DGVTurMGlied.Rows.Item(q).Cells(2).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(2).Value = Nothing
-                    If DGVTurMGlied.Rows.Item(q).Cells(3).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(3).Value = Nothing
-                    If DGVTurMGlied.Rows.Item(q).Cells(4).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(4).Value = Nothing
-                Next q
+                        ' "leer" marks an empty field in the file; it becomes Nothing so that the
+                        ' later checks against Nothing see the field as empty.
+                        If DGVTurMGlied.Rows.Item(q).Cells(1).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(1).Value = Nothing
+                        If DGVTurMGlied.Rows.Item(q).Cells(2).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(2).Value = Nothing
+                        If DGVTurMGlied.Rows.Item(q).Cells(3).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(3).Value = Nothing
+                        If DGVTurMGlied.Rows.Item(q).Cells(4).Value = "leer" Then DGVTurMGlied.Rows.Item(q).Cells(4).Value = Nothing
+                    Next q
                 Finally
-                Br.Close()
+                    Br.Close()
                 End Try
                 lblHinweisMitGlListe.Text = "Die Mitgliederliste >" & TurMitgliedList & "< steht zur Verfügung"
                 lblHinweisMitGlListe.Visible = True

@@ -32,31 +32,31 @@ Partial Public Class frmScoren
                 st = New FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Turnierdaten" & ddd & ".bri", FileMode.Open, FileAccess.Read)
                 Br = New BinaryReader(st)
                 Try
-                ' The fields are read in the exact order the file holds them. BinaryReader can
-                ' only move forward, so these two strings and the four booleans below must be
-                ' read, in this order, to reach CPEFa and PTi. Dropping or reordering any read
-                ' shifts every later field. A file shorter than this layout throws
-                ' EndOfStreamException.
-                MPu1 = Br.ReadString
-                MPu2 = Br.ReadString
-                ' The four booleans go into one variable because only the position after them
-                ' matters here.
-                Dim CPE = Br.ReadBoolean
-                CPE = Br.ReadBoolean
-                CPE = Br.ReadBoolean
-                CPE = Br.ReadBoolean
-                ' The factor is kept as text and is converted to a number only when it is
-                ' multiplied below.
-                CPEFa = Br.ReadString
-                PTi = Br.ReadString
-                ' The total over all files picks the points table. For example, files with 6 and 5
-                ' tables give 11. A PTi that is not numeric makes CInt throw, and nothing is
-                ' written.
-                GesTisch += CInt(PTi)
+                    ' The fields are read in the exact order the file holds them. BinaryReader can
+                    ' only move forward, so these two strings and the four booleans below must be
+                    ' read, in this order, to reach CPEFa and PTi. Dropping or reordering any read
+                    ' shifts every later field. A file shorter than this layout throws
+                    ' EndOfStreamException.
+                    MPu1 = Br.ReadString
+                    MPu2 = Br.ReadString
+                    ' The four booleans go into one variable because only the position after them
+                    ' matters here.
+                    Dim CPE = Br.ReadBoolean
+                    CPE = Br.ReadBoolean
+                    CPE = Br.ReadBoolean
+                    CPE = Br.ReadBoolean
+                    ' The factor is kept as text and is converted to a number only when it is
+                    ' multiplied below.
+                    CPEFa = Br.ReadString
+                    PTi = Br.ReadString
+                    ' The total over all files picks the points table. For example, files with 6 and 5
+                    ' tables give 11. A PTi that is not numeric makes CInt throw, and nothing is
+                    ' written.
+                    GesTisch += CInt(PTi)
                 Finally
-                ' Closing the BinaryReader also closes the FileStream under it, so st needs no
-                ' close of its own.
-                Br.Close()
+                    ' Closing the BinaryReader also closes the FileStream under it, so st needs no
+                    ' close of its own.
+                    Br.Close()
                 End Try
                 ddd += 1
             Else

@@ -209,37 +209,37 @@ Partial Public Class frmScoren
         st = New System.IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & dfDat & "\Startpaare.bri", System.IO.FileMode.Open, System.IO.FileAccess.Read)
         Br = New System.IO.BinaryReader(st)
         Try
-        anzRow = Br.ReadInt32
-        For f = 0 To anzRow - 1
+            anzRow = Br.ReadInt32
+            For f = 0 To anzRow - 1
 
-            pruf = Br.ReadString
-            If pruf = "leer" Then
-                pruf = Nothing
-            End If
-            cel1 = pruf
+                pruf = Br.ReadString
+                If pruf = "leer" Then
+                    pruf = Nothing
+                End If
+                cel1 = pruf
 
-            pruf = Br.ReadString
-            If pruf = "leer" Then
-                pruf = Nothing
-            End If
-            cel2 = pruf
+                pruf = Br.ReadString
+                If pruf = "leer" Then
+                    pruf = Nothing
+                End If
+                cel2 = pruf
 
-            pruf = Br.ReadString
-            If pruf = "leer" Then
-                pruf = Nothing
-            End If
-            cel3 = pruf
+                pruf = Br.ReadString
+                If pruf = "leer" Then
+                    pruf = Nothing
+                End If
+                cel3 = pruf
 
-            pruf = Br.ReadString
-            If pruf = "leer" Then
-                pruf = Nothing
-            End If
-            cel4 = pruf
-            Me.DGVSiegliste.Rows.Add(New Object() {Nothing, cel1, cel2, Nothing, Nothing, Nothing, Nothing, Nothing, cel3, cel4, Nothing, Nothing, Nothing, Nothing})
+                pruf = Br.ReadString
+                If pruf = "leer" Then
+                    pruf = Nothing
+                End If
+                cel4 = pruf
+                Me.DGVSiegliste.Rows.Add(New Object() {Nothing, cel1, cel2, Nothing, Nothing, Nothing, Nothing, Nothing, cel3, cel4, Nothing, Nothing, Nothing, Nothing})
 
-        Next
+            Next
         Finally
-        Br.Close()
+            Br.Close()
         End Try
         ' When pruf2(2) is set, the button is hidden after the file has loaded.
         If pruf2(2) = True Then
