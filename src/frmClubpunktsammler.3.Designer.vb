@@ -1,4 +1,0 @@
-Partial Class frmClubpunktsammler
-    Inherits System.Windows.Forms.Form
-
-End Class
