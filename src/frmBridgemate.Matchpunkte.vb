@@ -33,21 +33,21 @@ Partial Public Class frmBridgemate
         End Try
     End Sub
     Public Sub NullMPPruefen()
-        Dim ichHuellsen As Integer
-        For ichHuellsen = 0 To DGVScoreZet.RowCount - 1
-            If CStr(DGVScoreZet.Rows(ichHuellsen).Cells(0).Value) = "leer" Then DGVScoreZet.Rows(ichHuellsen).Cells(0).Value = Nothing
-            If CStr(DGVScoreZet.Rows(ichHuellsen).Cells(4).Value) = "leer" Then DGVScoreZet.Rows(ichHuellsen).Cells(4).Value = Nothing
+        Dim Zeile As Integer
+        For Zeile = 0 To DGVScoreZet.RowCount - 1
+            If CStr(DGVScoreZet.Rows(Zeile).Cells(0).Value) = "leer" Then DGVScoreZet.Rows(Zeile).Cells(0).Value = Nothing
+            If CStr(DGVScoreZet.Rows(Zeile).Cells(4).Value) = "leer" Then DGVScoreZet.Rows(Zeile).Cells(4).Value = Nothing
             ' Both sides empty: the row is left empty.
-            If DGVScoreZet.Rows(ichHuellsen).Cells(0).Value = Nothing And DGVScoreZet.Rows(ichHuellsen).Cells(4).Value = Nothing Then
-            ElseIf DGVScoreZet.Rows(ichHuellsen).Cells(0).Value = Nothing And DGVScoreZet.Rows(ichHuellsen).Cells(4).Value <> Nothing Then
+            If DGVScoreZet.Rows(Zeile).Cells(0).Value = Nothing And DGVScoreZet.Rows(Zeile).Cells(4).Value = Nothing Then
+            ElseIf DGVScoreZet.Rows(Zeile).Cells(0).Value = Nothing And DGVScoreZet.Rows(Zeile).Cells(4).Value <> Nothing Then
                 ' Only one side scored: the other side gets "0,0", and the GoTo skips rounding for
                 ' this row.
-                DGVScoreZet.Rows(ichHuellsen).Cells(0).Value = "0,0" : GoTo IstGeschehen
-            ElseIf DGVScoreZet.Rows(ichHuellsen).Cells(4).Value = Nothing And DGVScoreZet.Rows(ichHuellsen).Cells(0).Value <> Nothing Then
-                DGVScoreZet.Rows(ichHuellsen).Cells(4).Value = "0,0" : GoTo IstGeschehen
+                DGVScoreZet.Rows(Zeile).Cells(0).Value = "0,0" : GoTo IstGeschehen
+            ElseIf DGVScoreZet.Rows(Zeile).Cells(4).Value = Nothing And DGVScoreZet.Rows(Zeile).Cells(0).Value <> Nothing Then
+                DGVScoreZet.Rows(Zeile).Cells(4).Value = "0,0" : GoTo IstGeschehen
             End If
-            If DGVScoreZet.Rows(ichHuellsen).Cells(0).Value <> Nothing Then DGVScoreZet.Rows(ichHuellsen).Cells(0).Value = Round(DGVScoreZet.Rows(ichHuellsen).Cells(0).Value * 1, 1)
-            If DGVScoreZet.Rows(ichHuellsen).Cells(4).Value <> Nothing Then DGVScoreZet.Rows(ichHuellsen).Cells(4).Value = Round(DGVScoreZet.Rows(ichHuellsen).Cells(4).Value * 1, 1)
+            If DGVScoreZet.Rows(Zeile).Cells(0).Value <> Nothing Then DGVScoreZet.Rows(Zeile).Cells(0).Value = Round(DGVScoreZet.Rows(Zeile).Cells(0).Value * 1, 1)
+            If DGVScoreZet.Rows(Zeile).Cells(4).Value <> Nothing Then DGVScoreZet.Rows(Zeile).Cells(4).Value = Round(DGVScoreZet.Rows(Zeile).Cells(4).Value * 1, 1)
 IstGeschehen:
         Next
     End Sub

@@ -213,7 +213,7 @@ Partial Public Class frmBridgematePaar
                 ' the boards to the next lower one, both wrapping around. With 7 tables, East-West
                 ' from 8 and 3 boards, table 2 plays EW 9 with boards 4–6, then EW 8 with 7–9,
                 ' then EW 14 with 10–12.
-                If gertiza = 1 Then
+                If TiZaUngerade = 1 Then
                     Dim sp_SaBw As Integer
                     Dim sabw As Integer
                     sp_SaBw = n_p
@@ -332,7 +332,7 @@ Partial Public Class frmBridgematePaar
                             sabw = ak
                         End If
                     Next k
-                ElseIf gertiza = 0 And CInt(pruf3(2)) < CInt(pruf3(1)) Then
+                ElseIf TiZaUngerade = 0 And CInt(pruf3(2)) < CInt(pruf3(1)) Then
                     Dim sp_SaBw As Integer
                     Dim sabw As Integer
                     Dim r2 As Integer

@@ -105,7 +105,7 @@ Partial Public Class frmBridgematePaar
         Next
         CheBo1RuAbt.Checked = pruf4(0)
         CBGetrAbt.Checked = pruf4(1)
-        If CInt(TBAnzTisch.Text) Mod 2 = 1 Then gertiza = 1 Else gertiza = 0
+        If CInt(TBAnzTisch.Text) Mod 2 = 1 Then TiZaUngerade = 1 Else TiZaUngerade = 0
         'wurde das Turnier schon an Bridgemate übergeben, können die Ergebnisse abgerufen werden
         If IO.File.Exists(LW & "Alles Bridge 2.0\Datenbank\" & TBTurNam.Text & ".bws") Then BtmScoreErgebnisse.BackColor = Color.Red
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class frmBridgematePaar
                 TBAnzTisch.Focus()
             Case "TBAnzTisch"
                 'ungerade Tischzahl: das Mitchell der Datenbank ohne Relaistisch
-                If CInt(TBAnzTisch.Text) Mod 2 = 1 Then gertiza = 1 Else gertiza = 0
+                If CInt(TBAnzTisch.Text) Mod 2 = 1 Then TiZaUngerade = 1 Else TiZaUngerade = 0
                 TBAnzRu.Focus()
             Case "TBAnzRu"
                 TBAnzBoRu.Focus()

@@ -21,7 +21,7 @@ Partial Public Class frmBridgematePaar
     Public Sub MitchellBoardsGemaeßAbteilungErstellenAlle() 'Karte Boards einteilen
 
 
-        Dim zateçhler As Integer
+        Dim Runde As Integer
         Dim A51, A52, BordNr, Zweitscore, PaareSP As Integer
         Dim A61, Agre, Agre2, Agre3 As Integer
         Dim A As Integer()
@@ -46,7 +46,7 @@ Partial Public Class frmBridgematePaar
             Zweitscore = pruf3(1)
         End If
 
-        For zateçhler = 0 To CInt(pruf3(1)) - 1
+        For Runde = 0 To CInt(pruf3(1)) - 1
 
             DGVScoreZet.Rows.Clear()
 
@@ -62,8 +62,8 @@ Partial Public Class frmBridgematePaar
                 Do
 
                     If DGVScoreZet.RowCount - 1 = 0 Then
-                        A61 = A61 + (zateçhler - 1)
-                        Agre2 = Agre2 + (zateçhler - 1)
+                        A61 = A61 + (Runde - 1)
+                        Agre2 = Agre2 + (Runde - 1)
                         If A61 = A52 + 1 Then
                             A61 = A61 - 1
                             If A61 < CInt(pruf3(6)) Then
@@ -151,8 +151,8 @@ Partial Public Class frmBridgematePaar
 
             Else
                 If ugerTiZa = 1 Then
-                    A61 = A61 + zateçhler
-                    Agre2 = Agre2 + zateçhler
+                    A61 = A61 + Runde
+                    Agre2 = Agre2 + Runde
                     DGVScoreZet.Rows.Add(Nothing, A61, Nothing, Agre2, Nothing)
                     Do While DGVScoreZet.RowCount - 1 < Zweitscore
                         A61 = A61 - 1
@@ -179,8 +179,8 @@ Partial Public Class frmBridgematePaar
 
                 Else
                     If ugerTiZa = 0 And CInt(pruf3(1)) > CInt(pruf3(2)) Then
-                        A61 = A61 + zateçhler
-                        Agre2 = Agre2 + zateçhler
+                        A61 = A61 + Runde
+                        Agre2 = Agre2 + Runde
                         DGVScoreZet.Rows.Add(Nothing, A61, Nothing, Agre2, Nothing)
                         Do While DGVScoreZet.RowCount - 1 < Zweitscore
                             ' At row index pruf3(8) Agre2 takes one extra step back; pruf3(8) must
@@ -239,14 +239,14 @@ Partial Public Class frmBridgematePaar
                 If IsNumeric(pruf3(4)) = True AndAlso pruf3(4) > 0 Then
                     ' When pruf3(1) equals pruf3(2), the row holding the missing pair pruf3(4) is
                     ' removed. The opponent, matched by pair number in column 1 of DGVSiegliste,
-                    ' gets 1 in column 10. GoTo Weirt ends the work on this row.
+                    ' gets 1 in column 10. GoTo Weiter ends the work on this row.
                     If CInt(pruf3(1)) = CInt(pruf3(2)) Then
                         If DGVScoreZet.Rows(BordNr).Cells(1).Value = pruf3(4) Then
                             For Spielers As Integer = 0 To DGVSiegliste.RowCount - 1
                                 If DGVScoreZet.Rows(BordNr).Cells(3).Value = CInt(DGVSiegliste.Rows(Spielers).Cells(1).Value) Then
                                     DGVScoreZet.Rows.Remove(DGVScoreZet.Rows(BordNr))
                                     DGVSiegliste.Rows(Spielers).Cells(10).Value = 1
-                                    GoTo Weirt
+                                    GoTo Weiter
                                 End If
                             Next
                         End If
@@ -256,7 +256,7 @@ Partial Public Class frmBridgematePaar
                                 If DGVScoreZet.Rows(BordNr).Cells(1).Value = CInt(DGVSiegliste.Rows(Spielers).Cells(1).Value) Then
                                     DGVScoreZet.Rows.Remove(DGVScoreZet.Rows(BordNr))
                                     DGVSiegliste.Rows(Spielers).Cells(10).Value = 1
-                                    GoTo Weirt
+                                    GoTo Weiter
                                 End If
                             Next
                         End If
@@ -270,7 +270,7 @@ Partial Public Class frmBridgematePaar
                                 For Spielers As Integer = 0 To DGVSiegliste.RowCount - 1
                                     If DGVScoreZet.Rows(BordNr).Cells(3).Value = CInt(DGVSiegliste.Rows(Spielers).Cells(1).Value) Then
                                         DGVSiegliste.Rows(Spielers).Cells(10).Value = 1
-                                        GoTo Weirt
+                                        GoTo Weiter
                                     End If
                                 Next
                             End If
@@ -278,18 +278,18 @@ Partial Public Class frmBridgematePaar
                                 For Spielers As Integer = 0 To DGVSiegliste.RowCount - 1
                                     If DGVScoreZet.Rows(BordNr).Cells(1).Value = CInt(DGVSiegliste.Rows(Spielers).Cells(1).Value) Then
                                         DGVSiegliste.Rows(Spielers).Cells(10).Value = 1
-                                        GoTo Weirt
+                                        GoTo Weiter
                                     End If
                                 Next
                             End If
                         End If
                     End If
                 End If
-Weirt:
+Weiter:
             Next
             ' The save routine reads Bod, so it must be set first. The save must also run before
             ' the next round clears the grid, which holds one round at a time.
-            Bod = zateçhler + 1
+            Bod = Runde + 1
             BoardsaetzeGemaeßAbteilungsichern()
         Next
     End Sub

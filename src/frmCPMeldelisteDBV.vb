@@ -18,7 +18,7 @@ Public Class frmCPMeldelisteDBV
     Dim ord As DirectoryInfo                'für die Info ob das Verzeichnis schon vorhanden ist um es evtl. anzulegen
     Dim antwort As MsgBoxResult
     Dim schliessenBestaetigt As Boolean     'True, wenn das Schließen im Menü schon bestätigt wurde
-    Dim kontr, seiten, atc As Integer       ' Variable für das Ausdrucken der Meldeliste notwendig
+    Dim kontr, seiten, DruckZeile As Integer       ' Variable für das Ausdrucken der Meldeliste notwendig
 
     Private Sub SchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchließenToolStripMenuItem.Click
         ' The close handlers treat a hidden save button as an unsaved list.
@@ -413,9 +413,9 @@ Public Class frmCPMeldelisteDBV
     Private Sub DruckenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DruckenToolStripMenuItem.Click
         'Neue Programmzeile zwecks ordnungsgemäßer Seitengröße----
         seiten = CInt(Math.Ceiling(Decimal.Divide(DGVMeldeListe.RowCount - 1, 50)))
-        ' atc keeps its value across PrintPage calls, so each page continues with the next row. It
+        ' DruckZeile keeps its value across PrintPage calls, so each page continues with the next row. It
         ' is reset here before every print run.
-        atc = 0
+        DruckZeile = 0
         PrintDocument1.DefaultPageSettings.Landscape = False
         PrintDocument1.Print()
     End Sub
@@ -443,7 +443,7 @@ Public Class frmCPMeldelisteDBV
         graph.DrawString("___________________________________________________", FontMeldeliste, Brushes.Black, 50, 112)
         YAxi = 130
         Dim kontk As Integer = 0
-        Do While atc < DGVMeldeListe.RowCount - 1                                           ' Vorbereitung wegen der Meldeliste zum mehrseitigen Ausdruck
+        Do While DruckZeile < DGVMeldeListe.RowCount - 1                                           ' Vorbereitung wegen der Meldeliste zum mehrseitigen Ausdruck
 
             kontk = 0                                       'Die Anzahl der Spalten soll immer bei 0 beginnen
             For kontj = 0 To 4                              'zählt die Anzahl der darzustellenden Spalten
@@ -453,16 +453,16 @@ Public Class frmCPMeldelisteDBV
                 If kontk = 3 Then XAxi = 308                           'YI-Achse wird nicht verschoben!
                 If kontk = 4 Then XAxi = 375
                 ' Values of 13 characters or more use the 8 pt font and are drawn 2 points lower.
-                If Len(DGVMeldeListe.Rows(atc).Cells(kontk).Value) >= 13 Then       'kleinere Schrift bei einem Wert über 12 !
-                    graph.DrawString(DGVMeldeListe.Rows(atc).Cells(kontk).Value, FontFirmensatz, Brushes.Black, XAxi, YAxi + 2)
+                If Len(DGVMeldeListe.Rows(DruckZeile).Cells(kontk).Value) >= 13 Then       'kleinere Schrift bei einem Wert über 12 !
+                    graph.DrawString(DGVMeldeListe.Rows(DruckZeile).Cells(kontk).Value, FontFirmensatz, Brushes.Black, XAxi, YAxi + 2)
                 Else
-                    graph.DrawString(DGVMeldeListe.Rows(atc).Cells(kontk).Value, FontFirmenwort, Brushes.Black, XAxi, YAxi)
+                    graph.DrawString(DGVMeldeListe.Rows(DruckZeile).Cells(kontk).Value, FontFirmenwort, Brushes.Black, XAxi, YAxi)
                 End If
                 kontk = kontk + 1
             Next kontj
 
             YAxi = YAxi + 20                                ' Um 20 Punkte die YI-Achse verschieben!
-            atc = atc + 1                                   ' Eine Zeile weiterschalten (wegen do while-schleife)
+            DruckZeile = DruckZeile + 1                                   ' Eine Zeile weiterschalten (wegen do while-schleife)
 
             ' A page holds 50 rows: Y starts at 130 and steps by 20, and 130 + 50 × 20 = 1130 is
             ' the first value past 1120.

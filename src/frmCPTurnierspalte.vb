@@ -29,7 +29,7 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Private Sub TBTurDat_KeyDown(sender As Object, e As KeyEventArgs) Handles TBTurDat.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' InStr gives a position, so any comma makes the test true and the date is rejected.
             ' "12.05." passes: it splits into two numeric parts and has exactly 6 characters.
             If TBTurDat.Text = Nothing Or InStr(TBTurDat.Text, ",") Then
@@ -47,7 +47,7 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Private Sub TBTurArtTi_KeyDown(sender As Object, e As KeyEventArgs) Handles TBTurArtTi.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If TBTurArtTi.Text = Nothing Then
             Else
                 pruf = Split(TBTurArtTi.Text, " ")
@@ -66,7 +66,7 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Private Sub TBxfach_KeyDown(sender As Object, e As KeyEventArgs) Handles TBxfach.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If TBxfach.Text = Nothing Then
             Else
                 ' "0,5" is accepted by name even where IsNumeric would reject it.
@@ -87,7 +87,7 @@ Public Class frmCPTurnierspalte
         End If
     End Sub
     Private Sub TBIDDBV_KeyDown(sender As Object, e As KeyEventArgs) Handles TBIDDBV.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If TBIDDBV.Text = Nothing Then
             Else
                 If IsNumeric(TBIDDBV.Text) Then
@@ -101,7 +101,7 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Private Sub TBPlatz_KeyDown(sender As Object, e As KeyEventArgs) Handles TBPlatz.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If TBPlatz.Text = Nothing Then
 
             Else
@@ -120,7 +120,7 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Private Sub TBCP_KeyDown(sender As Object, e As KeyEventArgs) Handles TBCP.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             If TBCP.Text = Nothing Then
             Else
                 If IsNumeric(TBCP.Text) Then
@@ -163,8 +163,8 @@ Public Class frmCPTurnierspalte
     End Sub
 
     Sub SpalteUndSelektierung()
-        For ross As Integer = 0 To DGVCPPunkte.RowCount - 1
-            DGVCPPunkte.Rows(ross).Selected = False
+        For z As Integer = 0 To DGVCPPunkte.RowCount - 1
+            DGVCPPunkte.Rows(z).Selected = False
         Next
         ' Adding a row clears the selection so that the edit and delete buttons act only on a row
         ' the user picks.
@@ -183,38 +183,38 @@ Public Class frmCPTurnierspalte
             frmClubpunktsammler.CPDateiUndNamenSichern()
         End If
 
-        ' The new column is always the last one, so cpclass and ColumnCount - 1 point to the same
+        ' The new column is always the last one, so TurSpalte and ColumnCount - 1 point to the same
         ' column below.
         frmClubpunktsammler.DGVCPList.Columns.Add("SpiTag", "Datum AnzTi x-fach")
-        Dim cpclass As Integer = frmClubpunktsammler.DGVCPList.ColumnCount - 1
-        frmClubpunktsammler.DGVCPList.Columns(cpclass).Width = 40
+        Dim TurSpalte As Integer = frmClubpunktsammler.DGVCPList.ColumnCount - 1
+        frmClubpunktsammler.DGVCPList.Columns(TurSpalte).Width = 40
         frmClubpunktsammler.DGVCPList.Rows(0).DefaultCellStyle.BackColor = Color.LightBlue
         frmClubpunktsammler.DGVCPList.Rows(1).DefaultCellStyle.BackColor = Color.LightBlue
         frmClubpunktsammler.DGVCPList.Rows(2).DefaultCellStyle.BackColor = Color.LightBlue
         frmClubpunktsammler.DGVCPList.ColumnHeadersDefaultCellStyle.WrapMode = DataGridViewTriState.True
         frmClubpunktsammler.DGVCPList.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        frmClubpunktsammler.DGVCPList.Columns(cpclass).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        frmClubpunktsammler.DGVCPList.Columns(cpclass).SortMode = DataGridViewColumnSortMode.Programmatic
+        frmClubpunktsammler.DGVCPList.Columns(TurSpalte).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        frmClubpunktsammler.DGVCPList.Columns(TurSpalte).SortMode = DataGridViewColumnSortMode.Programmatic
 
         ' Rows 0 to 2 of the tournament column hold the date, the type with table count, and the
         ' weighting.
-        frmClubpunktsammler.DGVCPList.Rows(0).Cells(cpclass).Value = TBTurDat.Text
-        frmClubpunktsammler.DGVCPList.Rows(1).Cells(cpclass).Value = TBTurArtTi.Text
-        frmClubpunktsammler.DGVCPList.Rows(2).Cells(cpclass).Value = TBxfach.Text
+        frmClubpunktsammler.DGVCPList.Rows(0).Cells(TurSpalte).Value = TBTurDat.Text
+        frmClubpunktsammler.DGVCPList.Rows(1).Cells(TurSpalte).Value = TBTurArtTi.Text
+        frmClubpunktsammler.DGVCPList.Rows(2).Cells(TurSpalte).Value = TBxfach.Text
 
-        For tllklfd As Integer = 0 To DGVCPPunkte.RowCount - 1 'Start des Punktevergleiches der neu eingewiesenen Tabelle 
+        For PunkteZeile As Integer = 0 To DGVCPPunkte.RowCount - 1 'Start des Punktevergleiches der neu eingewiesenen Tabelle 
             ' ID rows sit at even indexes from 4, and RowCount - 2 leaves out the new-entry row.
             ' The place goes in red into the row above the ID row, and the points go into the ID
             ' row. Exit For stops at the first match, and an ID not found in the list gets
             ' nothing.
             For Idvgl As Integer = 4 To frmClubpunktsammler.DGVCPList.RowCount - 2 Step 2
 
-                If frmClubpunktsammler.DGVCPList.Rows(Idvgl).Cells(3).Value = DGVCPPunkte.Rows(tllklfd).Cells(0).Value Then
+                If frmClubpunktsammler.DGVCPList.Rows(Idvgl).Cells(3).Value = DGVCPPunkte.Rows(PunkteZeile).Cells(0).Value Then
                     frmClubpunktsammler.DGVCPList.Rows(Idvgl - 1).Cells(frmClubpunktsammler.DGVCPList.ColumnCount - 1).
                         Style.ForeColor = Color.Red
                     frmClubpunktsammler.DGVCPList.Rows(Idvgl - 1).Cells(frmClubpunktsammler.DGVCPList.ColumnCount - 1).
-                        Value = DGVCPPunkte.Rows(tllklfd).Cells(1).Value
-                    frmClubpunktsammler.DGVCPList.Rows(Idvgl).Cells(frmClubpunktsammler.DGVCPList.ColumnCount - 1).Value = DGVCPPunkte.Rows(tllklfd).Cells(2).Value
+                        Value = DGVCPPunkte.Rows(PunkteZeile).Cells(1).Value
+                    frmClubpunktsammler.DGVCPList.Rows(Idvgl).Cells(frmClubpunktsammler.DGVCPList.ColumnCount - 1).Value = DGVCPPunkte.Rows(PunkteZeile).Cells(2).Value
                     Exit For
                 End If
             Next

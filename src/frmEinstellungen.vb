@@ -78,36 +78,36 @@ Public Class frmEinstellungen
 
     Private Sub LiBoLaufwerke_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LiBoLaufwerke.Click
         'Wechsel des Laufwerks
-        Dim fals As String
-        fals = TBLaufwerk.Text
+        Dim AltLW As String
+        AltLW = TBLaufwerk.Text
 
         TBLaufwerk.Text = LiBoLaufwerke.SelectedItem
         LW = LiBoLaufwerke.SelectedItem
 
-        If fals <> LW Then
+        If AltLW <> LW Then
             ' vbAbortRetryIgnore (2) Or vbOKCancel (1) gives 3, the Yes/No/Cancel buttons, so only
             ' vbYes, vbNo or vbCancel can come back here.
-            antwort = MsgBox("Alle Daten im Laufwerk: " & fals & " Alles Bridge 2.0 werden nach" & vbCrLf & _
+            antwort = MsgBox("Alle Daten im Laufwerk: " & AltLW & " Alles Bridge 2.0 werden nach" & vbCrLf & _
                              "Laufwerk: " & LW & " Alles Bridge 2.0 verschoben" & vbCrLf & _
                              "Danach muss > Alles Bridge 2.0 < neu gestartet werden!" & vbCrLf & vbLf & _
                              "Ist das in Ordnung?", _
                               vbAbortRetryIgnore Or vbOKCancel Or vbCritical)
             ' No or Cancel puts the old drive back into the box; nothing is moved or saved.
             If antwort = vbNo Or antwort = vbCancel Then
-                TBLaufwerk.Text = fals
-                LW = fals
+                TBLaufwerk.Text = AltLW
+                LW = AltLW
                 Exit Sub
             End If
             If antwort = vbYes Then
 
                 Dim dires() As String
-                dires = IO.Directory.GetDirectories(fals & "Alles Bridge 2.0")
+                dires = IO.Directory.GetDirectories(AltLW & "Alles Bridge 2.0")
                 IO.Directory.CreateDirectory(LW & "Alles Bridge 2.0")
-                My.Computer.FileSystem.CopyDirectory(fals & "Alles Bridge 2.0", LW & "Alles Bridge 2.0", True)
+                My.Computer.FileSystem.CopyDirectory(AltLW & "Alles Bridge 2.0", LW & "Alles Bridge 2.0", True)
                 IO.Directory.SetCurrentDirectory(LW & "Alles Bridge 2.0")
                 ' Removes the old folder with all its contents, so it runs only after the copy has
                 ' finished.
-                IO.Directory.Delete(fals & "Alles Bridge 2.0", True)
+                IO.Directory.Delete(AltLW & "Alles Bridge 2.0", True)
 
                 ' LW already holds the new drive, so this saves into the moved folder; End then
                 ' stops the program, which must be restarted.

@@ -49,8 +49,7 @@ Partial Public Class frmIndiLaufkarten
     End Sub
     Sub LaufkarteErstellen()
         Dim Anzahl As Integer = lblAnzRunden.Text
-        Dim zeile As Integer = 1
-        For Runde = zeile To Anzahl
+        For Runde = 1 To Anzahl
             ' SpiNum has seven columns per row (round, table, North, South, East, West, board
             ' set), so Length / 7 is the number of rows.
             For i As Integer = 0 To SpiNum.Length / 7 - 1
@@ -148,8 +147,7 @@ NaechsteRunde:
         ' DivRem returns players \ 4 and leaves the remainder in the shared field dx; a remainder
         ' of 1 to 3 means some players do not fill a table.
         Dim Mod1 As Integer = Math.DivRem(CInt(lblAnzSpieler.Text), 4, dx) 'Dx ergibt den Rest
-        test = dx 'test Variable mit Dx definieren d.h dx ist der Rest
-        If test = 1 Or test = 2 Or test = 3 Then
+        If dx = 1 Or dx = 2 Or dx = 3 Then
             AussetzenErstLetzt()
         End If
         TBAnzBoRu.Focus()
@@ -376,7 +374,7 @@ SeiteDrucken:
 #End Region
     Private Sub BtmAlleLauKTisch_Click(sender As Object, e As EventArgs) Handles BtmAlleLauKTisch.Click
 
-        Dim rest As Integer
+        Dim AnzTische As Integer
         Dim Rundenzahl As Integer
         Dim Zeile As Integer
         Dim Spalte As Integer
@@ -385,11 +383,11 @@ SeiteDrucken:
 
         ' DivRem returns the number of full tables and puts the leftover player count into dx,
         ' which the checks after the loop read.
-        rest = Math.DivRem(CInt(lblAnzSpieler.Text), 4, dx) 'dx + rest
+        AnzTische = Math.DivRem(CInt(lblAnzSpieler.Text), 4, dx) 'dx + rest
 
         Dim Anzahl As Integer 'Anzahl mit um 1 erhöhen aufdem wert von "1"
 
-        For Tischnr = 1 To rest 'damit der Wert das zaheln nicht verliert
+        For Tischnr = 1 To AnzTische 'damit der Wert das zaheln nicht verliert
             Dim Spieler() As Integer
             DGVLaufKart3.Rows.Clear()
             DGVLaufKart2.Rows.Clear()

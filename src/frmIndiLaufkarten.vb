@@ -121,7 +121,6 @@ Partial Public Class frmIndiLaufkarten
     Dim LK As String
     Dim prufo As String
     Dim bosa As String
-    Dim test As Integer
     Dim bod As Integer
     Dim dx As Integer
     Dim von As Integer

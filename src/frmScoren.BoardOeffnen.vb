@@ -15,25 +15,25 @@ Partial Public Class frmScoren
             ' values for columns 10 to 13.
             AnzZeil = Br.ReadInt32
             For z = 0 To AnzZeil - 1
-                Dim lng(4) As String
-                lng(0) = Br.ReadString
-                lng(1) = Br.ReadString
-                lng(2) = Br.ReadString
-                lng(3) = Br.ReadString
-                lng(4) = Br.ReadString
+                Dim Werte(4) As String
+                Werte(0) = Br.ReadString
+                Werte(1) = Br.ReadString
+                Werte(2) = Br.ReadString
+                Werte(3) = Br.ReadString
+                Werte(4) = Br.ReadString
                 ' "leer" in the file stands for an empty cell.
-                If lng(0) = "leer" Then lng(0) = Nothing
-                If lng(1) = "leer" Then lng(1) = Nothing
-                If lng(2) = "leer" Then lng(2) = Nothing
-                If lng(3) = "leer" Then lng(3) = Nothing
-                If lng(4) = "leer" Then lng(4) = Nothing
+                If Werte(0) = "leer" Then Werte(0) = Nothing
+                If Werte(1) = "leer" Then Werte(1) = Nothing
+                If Werte(2) = "leer" Then Werte(2) = Nothing
+                If Werte(3) = "leer" Then Werte(3) = Nothing
+                If Werte(4) = "leer" Then Werte(4) = Nothing
                 For x = 0 To DGVSiegliste.RowCount - 1
                     ' Rows are matched by column 1, and every matching row gets the values.
-                    If DGVSiegliste.Rows(x).Cells(1).Value = lng(0) Then
-                        DGVSiegliste.Rows(x).Cells(10).Value = lng(1)
-                        DGVSiegliste.Rows(x).Cells(11).Value = lng(2)
-                        DGVSiegliste.Rows(x).Cells(12).Value = lng(3)
-                        DGVSiegliste.Rows(x).Cells(13).Value = lng(4)
+                    If DGVSiegliste.Rows(x).Cells(1).Value = Werte(0) Then
+                        DGVSiegliste.Rows(x).Cells(10).Value = Werte(1)
+                        DGVSiegliste.Rows(x).Cells(11).Value = Werte(2)
+                        DGVSiegliste.Rows(x).Cells(12).Value = Werte(3)
+                        DGVSiegliste.Rows(x).Cells(13).Value = Werte(4)
                     End If
                 Next
             Next

@@ -355,8 +355,8 @@ Partial Public Class frmScoren
         Next
     End Sub
     Sub HowellMitchellBoardButtonsAuflisten()
-        Dim hoehe As Single
-        Dim Breite As Single
+        Dim Links As Single
+        Dim Oben As Single
         Dim sum As Integer
         For anzBo = 1 To anzAbtges
 
@@ -378,8 +378,8 @@ Partial Public Class frmScoren
             End If
         Next
         GesBoard = sum
-        hoehe = 20
-        Breite = 5
+        Links = 20
+        Oben = 5
         For i = 1 To GesBoard
 
             BoNr = New System.Windows.Forms.Button
@@ -390,9 +390,9 @@ Partial Public Class frmScoren
                 .Height = 40
                 ' Buttons sit in one row, 5 pixels from the top, each 40 pixels right of the
                 ' previous one. Board 3 therefore starts at Left 100.
-                .Top = Breite
-                .Left = hoehe
-                hoehe = hoehe + 40
+                .Top = Oben
+                .Left = Links
+                Links = Links + 40
             End With
             PanBoards.Controls.Add(BoNr)
 

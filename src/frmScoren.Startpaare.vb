@@ -166,7 +166,7 @@ Partial Public Class frmScoren
 
     Sub SiegerlistenErsterstellung()
         Dim anzRow As Integer
-        Dim anzbf As Integer
+        Dim FehlPaar As Integer
         Dim pg As Integer
         Dim f As Integer
         Dim pg1 As Integer
@@ -256,11 +256,11 @@ Weiter:
             ' For each section with a numeric pruf3(4), the first row whose column 1 equals it is
             ' removed. The last grid row is never checked.
             If IsNumeric(pruf3(4)) = True Then
-                anzbf = pruf3(4)
+                FehlPaar = pruf3(4)
 
                 For p1 = 0 To Me.DGVSiegliste.RowCount - 2
 
-                    If Me.DGVSiegliste.Rows(p1).Cells(1).Value = anzbf Then
+                    If Me.DGVSiegliste.Rows(p1).Cells(1).Value = FehlPaar Then
                         Me.DGVSiegliste.Rows.Remove(Me.DGVSiegliste.Rows(p1))
                         Exit For
                     End If

@@ -3,7 +3,7 @@ Partial Public Class frmlayout
 
     Public Sub DasErgebnisAuswerten()
 
-        Dim MatPkt As Integer
+        Dim UeberstichWert As Integer
         Dim Punkte As Integer
         Dim Vorhand As Integer
         Dim NSpunkte As Integer
@@ -140,13 +140,13 @@ Partial Public Class frmlayout
                     ' No trump scores 40 for the first trick and 30 for each later one, so 3NT
                     ' gives 3 * 30 + 10 = 100.
                     Punkte = (CDbl(Mid(erge, 1, 1)) * 30) + 10
-                    MatPkt = 30
+                    UeberstichWert = 30
                 ElseIf Mid(erge, 3, 1) = "S" Or Mid(erge, 3, 1) = "H" Then
                     Punkte = CDbl(Mid(erge, 1, 1)) * 30
-                    MatPkt = 30
+                    UeberstichWert = 30
                 ElseIf Mid(erge, 3, 1) = "D" Or Mid(erge, 3, 1) = "C" Then
                     Punkte = CDbl(Mid(erge, 1, 1)) * 20
-                    MatPkt = 20
+                    UeberstichWert = 20
                 Else
                 End If
                 ' Doubling is applied before the game test, so 2H doubled (60 * 2 = 120) counts as
@@ -166,7 +166,7 @@ Partial Public Class frmlayout
                     If Mid(erge, 5, 2) = "xx" Then
                         Punkte = Punkte + 150
                         If Mid(erge1, 1, 1) <> "=" Then Punkte = Punkte + (CInt(Mid(erge1, 2)) * 200 * Gefahr)
-                        MatPkt = 200
+                        UeberstichWert = 200
                     ElseIf Mid(erge, 5, 1) = "x" Then
                         Punkte = Punkte + 100
                         If Mid(erge1, 1, 1) = "=" Then
@@ -174,7 +174,7 @@ Partial Public Class frmlayout
                         Else
                             Punkte = Punkte + (CInt(Mid(erge1, 2)) * 100 * Gefahr)
                         End If
-                        MatPkt = 100
+                        UeberstichWert = 100
 
                     Else
                         If Mid(erge1, 1, 1) = "=" Then
@@ -182,22 +182,22 @@ Partial Public Class frmlayout
                         Else
                             Punkte = Punkte + 50
                             ' Undoubled overtricks score at the trick value of the strain held in
-                            ' MatPkt.
-                            Punkte = Punkte + (CInt(Mid(erge1, 2)) * MatPkt)
+                            ' UeberstichWert.
+                            Punkte = Punkte + (CInt(Mid(erge1, 2)) * UeberstichWert)
                         End If
                     End If
                     GoTo e1
                 ElseIf Punkte >= 100 Then
                     If (erg = "N" Or erg = "S") And (Vorhand = 1 Or Vorhand = 3 Or Vorhand = 6 Or Vorhand = 8 Or Vorhand = 9 Or Vorhand = 11 Or Vorhand = 14 Or Vorhand = 16) Then
                         If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 200
+                            UeberstichWert = 200
                             Punkte = Punkte + 100
                         ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 100
+                            UeberstichWert = 100
                             Punkte = Punkte + 50
                         End If
                         ' The game bonus is 300 when not vulnerable. A doubled or redoubled
-                        ' contract also gets its insult bonus, and MatPkt becomes the
+                        ' contract also gets its insult bonus, and UeberstichWert becomes the
                         ' per-overtrick value.
                         Punkte = Punkte + 300
                         If CDbl(Mid(erge, 1, 1)) = 6 Then
@@ -215,10 +215,10 @@ Partial Public Class frmlayout
 
                     ElseIf (erg = "E" Or erg = "W") And (Vorhand = 1 Or Vorhand = 2 Or Vorhand = 5 Or Vorhand = 8 Or Vorhand = 11 Or Vorhand = 12 Or Vorhand = 14 Or Vorhand = 15) Then
                         If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 200
+                            UeberstichWert = 200
                             Punkte = Punkte + 100
                         ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 100
+                            UeberstichWert = 100
                             Punkte = Punkte + 50
                         End If
                         Punkte = Punkte + 300
@@ -234,10 +234,10 @@ Partial Public Class frmlayout
                     ElseIf (erg = "N" Or erg = "S") And (Vorhand = 2 Or Vorhand = 4 Or Vorhand = 5 Or Vorhand = 7 Or Vorhand = 10 Or Vorhand = 12 Or Vorhand = 13 Or Vorhand = 15) Then
                         pruf = Mid(erge, 5, 2)
                         If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 400
+                            UeberstichWert = 400
                             Punkte = Punkte + 100
                         ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 200
+                            UeberstichWert = 200
                             Punkte = Punkte + 50
                         End If
                         ' The game bonus is 500 when vulnerable. The slam bonuses are 750 and
@@ -254,10 +254,10 @@ Partial Public Class frmlayout
                         End If
                     ElseIf (erg = "E" Or erg = "W") And (Vorhand = 3 Or Vorhand = 4 Or Vorhand = 6 Or Vorhand = 7 Or Vorhand = 9 Or Vorhand = 10 Or Vorhand = 13 Or Vorhand = 16) Then
                         If Mid(erge, 5, 2) = "xx" Then
-                            MatPkt = 400
+                            UeberstichWert = 400
                             Punkte = Punkte + 100
                         ElseIf Mid(erge, 5, 1) = "x" Then
-                            MatPkt = 200
+                            UeberstichWert = 200
                             Punkte = Punkte + 50
                         End If
                         Punkte = Punkte + 500
@@ -274,7 +274,7 @@ Partial Public Class frmlayout
                 ElseIf Punkte < 100 Then
                     If Mid(erge1, 1) = "=" Then
                     Else
-                        Punkte = Punkte + (CInt(Mid(erge1, 2)) * MatPkt)
+                        Punkte = Punkte + (CInt(Mid(erge1, 2)) * UeberstichWert)
                     End If
                     Punkte = Punkte + NSpunkte
                     GoTo e1
@@ -285,7 +285,7 @@ a:
                 If Mid(erge1, 1) = "=" Then
                     GoTo e1
                 Else
-                    Punkte = Punkte + (CInt(Mid(erge1, 2)) * MatPkt)
+                    Punkte = Punkte + (CInt(Mid(erge1, 2)) * UeberstichWert)
                 End If
             End If
 ' A made contract is shown from the N/S side. It is plain when N/S declared and carries the "   -

@@ -80,7 +80,7 @@ Partial Public Class frmBridgematePaar
     Private Pruf1() As String
     Public test As Integer
     Public StaPa As Integer
-    Public gertiza As Integer
+    Public TiZaUngerade As Integer
     Friend abx, bbx, cbx, Nrx As Integer
     Friend erg, erg1, erg2, erg3, erge, erge1, ScNS, ergeb2, ergeb3, ergeb4, ergeb5 As String
     Private spsc As String
