@@ -119,7 +119,7 @@ Partial Public Class frmBridgemate
                                 ' has five fields.
                                 If pruf = Nothing Then
                                     pruf = "leer"
-                                    Bw.Write(CStr(pruf))
+                                    Bw.Write(pruf)
                                 Else
                                     Bw.Write(CStr(DGVScoreZet.Rows(ii).Cells(i).Value)) 'Holt Daten aus dem Datagridview (z.B. STI) und schreibt die in eine .bri-Datei
                                 End If
@@ -417,7 +417,7 @@ eD:
 
                         If pruf = Nothing Then
                             pruf = "leer"
-                            Bw.Write(CStr(pruf))
+                            Bw.Write(pruf)
                         Else
                             Bw.Write(CStr(DGVScoreZet.Rows(ii).Cells(i).Value))
 

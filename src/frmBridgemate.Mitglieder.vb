@@ -71,7 +71,7 @@ Partial Public Class frmBridgemate
             For i As Integer = 0 To DGVMitglieder.RowCount - 2
                 DGVMitglieder.Rows(i).Cells(0).Value = i + 1
             Next i
-        Else : MsgBox("Es ist keine Mitgliederliste vorhanden", 16)
+        Else : MsgBox("Es ist keine Mitgliederliste vorhanden", MsgBoxStyle.Critical)
         End If
     End Sub
 

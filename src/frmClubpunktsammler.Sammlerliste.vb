@@ -359,7 +359,7 @@ Partial Public Class frmClubpunktsammler
             Br = New BinaryReader(st)
 
             'lesen der Anzahl der Reihen 
-            Dim gelRow As Integer = CInt(Br.ReadInt32)
+            Dim gelRow As Integer = Br.ReadInt32()
             ' Laden und einstellen der Rows 
             For i = 0 To gelRow - 1
                 ' Arguments are evaluated left to right, so each row reads two strings then three

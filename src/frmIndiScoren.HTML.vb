@@ -209,10 +209,8 @@ Partial Public Class frmIndiScoren
         gesmitscore = (n - 1) * 2
 
         TurniernamenUmsetzen()
-        ' feld is reused for every name, so the heading is kept here.
-        Dim Feldspeicher = feld
         RTBPrivatSco.Text = "<body>" 'begin body
-        RTBPrivatSco.Text = RTBPrivatSco.Text & "<caption align=" & Chr(Asc(""""c)) & "center" & Chr(34) & "style= " & Chr(Asc(""""c)) & "font-weight: bold; font-size: 1.5em" & Chr(Asc(""""c)) & "><h2>" & Feldspeicher & "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & lbl50Proz.Text & "</h2></caption>"
+        RTBPrivatSco.Text = RTBPrivatSco.Text & "<caption align=" & Chr(Asc(""""c)) & "center" & Chr(34) & "style= " & Chr(Asc(""""c)) & "font-weight: bold; font-size: 1.5em" & Chr(Asc(""""c)) & "><h2>" & feld & "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & lbl50Proz.Text & "</h2></caption>"
         ' Player numbers 1 to RowCount - 1 are looked up in column 1. A number with no matching
         ' row only gets the spacer row.
         For i As Integer = 1 To DGVSiegliste.RowCount - 1

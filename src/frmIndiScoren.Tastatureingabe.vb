@@ -237,7 +237,7 @@ Partial Public Class frmIndiScoren
                 ' Scores are typed in tens and a "0" is appended here: "42" is stored as "420" and
                 ' "-10" as "-100".
                 TBScoNS.Text = TBScoNS.Text & "0"
-                DGVScoreZet.Rows(ZN).Cells(3).Value = CType(TBScoNS.Text, String)
+                DGVScoreZet.Rows(ZN).Cells(3).Value = TBScoNS.Text
                 ScoreEintrag()
                 TBScoNS.Focus()
                 Exit Sub

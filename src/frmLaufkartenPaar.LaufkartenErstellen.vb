@@ -66,8 +66,8 @@ Partial Public Class frmLaufkartenPaar
             PanLauKa.Controls(0).Dispose()
         Loop
         PanLauKa.Controls.Clear()
-        Dim x As Single = CSng(10) ' X-Position eines Buttons
-        Dim y As Single = CSng(10) ' Y-Position eines Buttons
+        Dim x As Single = 10 ' X-Position eines Buttons
+        Dim y As Single = 10 ' Y-Position eines Buttons
         Dim i As Integer
 
         Dim LaufKartStart As Integer = 1 'Laufkartennummern sollen immer von 1 bis n gehen.
@@ -89,16 +89,16 @@ Partial Public Class frmLaufkartenPaar
                 'Wenn die Stelle erreicht wird, an der der Button nicht mehr reinpasst, soll
                 'er einfach atomatisch in die nächste Zeile wandern
                 If (x + .Width > PanLauKa.Width) Then
-                    x = CSng(10) 'Position wieder ganz links
+                    x = 10 'Position wieder ganz links
                     ' 38 is the 35-pixel button height plus a 3-pixel gap.
-                    y += CSng(38) 'Position unter die Reihe drunter höher
+                    y += 38 'Position unter die Reihe drunter höher
                 End If
 
                 .Top = y ' Y-Position eines Buttons
                 .Left = x ' X-Position eines Buttons
                 .Visible = True
                 ' 36 is the 35-pixel button width plus a 1-pixel gap.
-                x += CSng(36) 'Position nach rechts weiter
+                x += 36 'Position nach rechts weiter
                 'beim anklicken eines Buttons soll man ihn als aktion auswählen 
                 'können
             End With

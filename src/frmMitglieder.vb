@@ -35,8 +35,7 @@ Public Class frmMitglieder
             Exit Sub
         End If
         antwort = MsgBox("Soll die Liste aus >Alles Bridge< übernommen werden?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: Programm soll beendet werden!")
-        ' MsgBoxResult values: 6 = Yes, 7 = No, 2 = Cancel.
-        If antwort = 7 Or antwort = 2 Then
+        If antwort = MsgBoxResult.No Or antwort = MsgBoxResult.Cancel Then
             CBAnrede.Text = ""
             TBMitGliedName.Text = ""
             TBMitGliedVorname.Text = ""
@@ -45,7 +44,7 @@ Public Class frmMitglieder
             CBAnrede.Focus()
             Exit Sub
         End If
-        If antwort = 6 Then
+        If antwort = MsgBoxResult.Yes Then
             Dim h As Integer
             Dat = New FileInfo("C:\Alles Bridge\Listen\Mitglieder\Turniermitglieder.bri")
             If Dat.Exists = True Then
@@ -284,8 +283,8 @@ Public Class frmMitglieder
             For f = 0 To DGVMitGlied.RowCount - 2
                 If DGVMitGlied.Rows(f).Cells(2).Value = TBMitGliedName.Text And DGVMitGlied.Rows(f).Cells(3).Value = TBMitGliedVorname.Text Then
                     antwort = MsgBox("Der Name ist vorhanden!" & vbCrLf & vbLf & "Soll der Name überschrieben werden?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: ")
-                    If antwort = 7 Or antwort = 2 Then Exit Sub
-                    If antwort = 6 Then
+                    If antwort = MsgBoxResult.No Or antwort = MsgBoxResult.Cancel Then Exit Sub
+                    If antwort = MsgBoxResult.Yes Then
                         DGVMitGlied.Rows.Remove(DGVMitGlied.Rows(f))
                         Exit For
                     End If
@@ -324,8 +323,8 @@ Public Class frmMitglieder
         Dim pruf As String = DGVMitGlied.Rows(f).Cells(1).Value + " " _
         + DGVMitGlied.Rows(f).Cells(2).Value
         antwort = MsgBox("Soll die Zeile >" & pruf & " < wirklich gelöscht werden?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Achtung,denn: ")
-        If antwort = 7 Or antwort = 2 Then Exit Sub
-        If antwort = 6 Then
+        If antwort = MsgBoxResult.No Or antwort = MsgBoxResult.Cancel Then Exit Sub
+        If antwort = MsgBoxResult.Yes Then
             DGVMitGlied.Rows.Remove(DGVMitGlied.Rows(f))
             For zeile = 0 To DGVMitGlied.RowCount - 2
                 DGVMitGlied.Rows(zeile).Cells(0).Value = zeile + 1
@@ -514,7 +513,7 @@ Public Class frmMitglieder
         ' shows.
         If TBListNam.Text = pruf Then
             antwort = MsgBox("Die gewählte Liste ist geöffnet" & vbCrLf & vbLf & "Soll die vorhandene Liste überschrieben werden?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: ")
-            If antwort = 7 Or antwort = 2 Then
+            If antwort = MsgBoxResult.No Or antwort = MsgBoxResult.Cancel Then
                 LiBoVorhList.Visible = False
                 CBAnrede.Focus()
                 Exit Sub
@@ -554,9 +553,9 @@ Public Class frmMitglieder
 
         ' Yes makes this list the default that is loaded when the form opens.
         antwort = MsgBox("Soll diese Liste als Standardliste festgelegt werden?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Achtung,denn: ")
-        If antwort = 7 Then
+        If antwort = MsgBoxResult.No Then
 
-        ElseIf antwort = 6 Then
+        ElseIf antwort = MsgBoxResult.Yes Then
             st = New FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\Aktuell.bri", FileMode.OpenOrCreate, FileAccess.Write)
             Bw = New BinaryWriter(st)
             Bw.Write(TBListNam.Text)
@@ -590,7 +589,7 @@ Public Class frmMitglieder
     Private Sub TBListNam_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TBListNam.KeyDown
         If e.KeyCode = Keys.Enter Then
             antwort = MsgBox("Soll die neue Liste als aktuelle Liste übernommen werden", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: ")
-            If antwort = 6 Then
+            If antwort = MsgBoxResult.Yes Then
                 st = New FileStream(LW & "Alles Bridge 2.0\Listen\Mitglieder\Aktuell.bri", FileMode.OpenOrCreate, FileAccess.Write)
                 Bw = New BinaryWriter(st)
                 Bw.Write(TBListNam.Text)
@@ -598,7 +597,7 @@ Public Class frmMitglieder
                 Dat = New FileInfo(LW & "Alles Bridge 2.0\Listen\Mitglieder\" & TBListNam.Text & ".bri")
                 If Dat.Exists = True Then
                     antwort = MsgBox("Die Mitgliederliste ist vorhanden" & vbCrLf & vbLf & "Soll die Mitgliederliste überschrieben werden?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: ")
-                    If antwort = 7 Or antwort = 2 Then
+                    If antwort = MsgBoxResult.No Or antwort = MsgBoxResult.Cancel Then
                         CBAnrede.Focus()
                         Exit Sub
                     Else
@@ -722,7 +721,7 @@ Public Class frmMitglieder
         If LiBoLösch.SelectedIndex < 0 Then Exit Sub
 
         antwort = MsgBox("Soll die Liste " + LiBoLösch.SelectedItem + " wirklich gelöscht werden?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Critical, "Achtung,denn: ")
-        If antwort = 6 Then
+        If antwort = MsgBoxResult.Yes Then
             ' Aktuell.bri is not changed. If it names the deleted list, the next load finds no
             ' list file and offers the import.
             File.Delete(LW & "Alles Bridge 2.0\Listen\Mitglieder\" + LiBoLösch.SelectedItem + ".bri")

@@ -398,9 +398,7 @@ Partial Public Class frmPaarturnier
 
                     ' Speicher explizit freigeben
 
-                    Dim d As IDisposable = Befehl
-
-                    d.Dispose()
+                    Befehl.Dispose()
 
                 End If
 

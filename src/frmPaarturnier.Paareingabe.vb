@@ -247,7 +247,7 @@ Partial Public Class frmPaarturnier
     Private Sub TBTurNam_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TBTurNam.KeyDown
         ' Key code 13 is Enter; Enter moves focus from pair number to first name, then to second
         ' name, then back to pair number.
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call FocusFürRBStellung()
         End If
     End Sub
@@ -290,7 +290,7 @@ Partial Public Class frmPaarturnier
     End Sub
 
     Private Sub TBPaarNr_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TBPaarNr.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             CBNam1.Focus()
         End If
     End Sub
@@ -333,7 +333,7 @@ Partial Public Class frmPaarturnier
 
 
     Private Sub CBNam1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CBNam1.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             CBNam2.Focus()
         End If
     End Sub
@@ -439,7 +439,7 @@ Partial Public Class frmPaarturnier
     End Sub
 
     Private Sub CBNam2_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles CBNam2.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             ' A pair can only be finished once a tournament name exists; focus then returns to the
             ' pair number for the next pair.
             If TBTurNam.Text = Nothing Then

@@ -21,9 +21,7 @@ Public Class frmStart
         If Dat.Exists = True Then
             st = New System.IO.FileStream("C:\Alles Bridge 2.0\Einstellungen.bri", IO.FileMode.Open, IO.FileAccess.Read)
             Br = New System.IO.BinaryReader(st)
-            Dim Clu As String
-            Clu = Br.ReadString()
-            TBClubname.Text = Clu
+            TBClubname.Text = Br.ReadString()
             ClubNum = Br.ReadString()
             Dim An As Boolean
             An = Br.ReadBoolean()
