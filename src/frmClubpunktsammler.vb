@@ -4,7 +4,7 @@ Imports System.Convert
 Partial Public Class frmClubpunktsammler
     'Deklarations of variables
     'neu ZW=Zweiterwettbewerb!!
-    Public LW As String 'LW=Lizenzierungswettbewerb
+    Public LW As String 'LW = Laufwerk
 
 
     ''' <summary>

@@ -21,7 +21,7 @@ Partial Public Class frmJahresdurchschnitt
     Friend WithEvents Column34 As System.Windows.Forms.DataGridViewTextBoxColumn
 
     'diverse globale Variable
-    Dim LW As String 'LW=Für das Litauische Windows
+    Dim LW As String 'LW = Laufwerk
     ''' <summary>
     ''' These stream fields live as long as the form. Dispose above releases only components and the
     ''' base form, so a stream or reader kept here stays open until it is closed explicitly.
