@@ -149,7 +149,7 @@ Partial Public Class frmBridgematePaar
                 ' + 30 = 140.
                 If bb < 100 Then
                     Dim vf As Integer = 1
-                    If ((erg = "N" Or erg = "S") And (bc = 2 Or bc = 4 Or bc = 5 Or bc = 7 Or bc = 10 Or bc = 12 Or bc = 13 Or bc = 15)) Or ((erg = "E" Or erg = "W") And (bc = 3 Or bc = 4 Or bc = 6 Or bc = 7 Or bc = 9 Or bc = 10 Or bc = 13 Or bc = 16)) Then vf = 2
+                    If AlleinspielerInGefahr(erg, bc) Then vf = 2
                     If Mid(erge, 5, 2) = "xx" Then
                         bb += 150
                         If Mid(erge1, 1, 1) = "=" Then

@@ -339,7 +339,7 @@ fehler:
                 ' Partscore: plus 50 for the partscore and 50 or 100 for making doubled or
                 ' redoubled. Example: 1Nx= gives 80 + 100 = 180. Doubled overtricks here are
                 ' 100 or 200, twice that when the declarer is vulnerable.
-                Dim vul As Boolean = ((erg = "N" Or erg = "S") And (EArr = 2 Or EArr = 4 Or EArr = 5 Or EArr = 7 Or EArr = 10 Or EArr = 12 Or EArr = 13 Or EArr = 15)) Or ((erg = "E" Or erg = "W") And (EArr = 3 Or EArr = 4 Or EArr = 6 Or EArr = 7 Or EArr = 9 Or EArr = 10 Or EArr = 13 Or EArr = 16))
+                Dim vul As Boolean = AlleinspielerInGefahr(erg, EArr)
                 If Mid(erge, 5, 2) = "xx" Then
                     SArr = SArr + 150
                     If Mid(erge1, 1, 1) = "=" Then

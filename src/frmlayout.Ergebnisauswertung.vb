@@ -162,7 +162,7 @@ Partial Public Class frmlayout
                 ' together with the insult bonus when the contract was doubled or redoubled.
                 ' Doubled and redoubled overtricks count twice when the declarer is vulnerable.
                 If Punkte < 100 Then
-                    If (erg = "N" Or erg = "S") And (Vorhand = 2 Or Vorhand = 4 Or Vorhand = 5 Or Vorhand = 7 Or Vorhand = 10 Or Vorhand = 12 Or Vorhand = 13 Or Vorhand = 15) Or (erg = "E" Or erg = "W") And (Vorhand = 3 Or Vorhand = 4 Or Vorhand = 6 Or Vorhand = 7 Or Vorhand = 9 Or Vorhand = 10 Or Vorhand = 13 Or Vorhand = 16) Then Gefahr = 2
+                    If AlleinspielerInGefahr(erg, Vorhand) Then Gefahr = 2
                     If Mid(erge, 5, 2) = "xx" Then
                         Punkte = Punkte + 150
                         If Mid(erge1, 1, 1) <> "=" Then Punkte = Punkte + (CInt(Mid(erge1, 2)) * 200 * Gefahr)
