@@ -198,8 +198,7 @@ Partial Public Class frmScoren
                             ' The removal only runs when pruf3(4) holds a number, so "leer" skips
                             ' it.
                             If IsNumeric(pruf3(4)) = True Then
-                                For i = 0 To DGVScoreZet.RowCount - 1
-                                    If i > DGVScoreZet.RowCount - 1 Then Exit For
+                                For i = DGVScoreZet.RowCount - 1 To 0 Step -1
 
                                     If DGVScoreZet.Rows(i).Cells(1).Value = pruf3(4) Then
 
