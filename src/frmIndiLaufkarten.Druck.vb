@@ -10,10 +10,9 @@ Partial Public Class frmIndiLaufkarten
         ' Lays out one 30 by 30 button per player, 30 pixels apart, starting a new row 34 pixels
         ' lower when the next button would pass the panel's right edge.
         Dim AnzButt As Integer = lblAnzSpieler.Text
-        For Each alt As Button In PanLauKa.Controls.OfType(Of Button)().ToList()
-            RemoveHandler alt.Click, AddressOf Button_click
-            alt.Dispose()
-        Next
+        Do While PanLauKa.Controls.Count > 0
+            PanLauKa.Controls(0).Dispose()
+        Loop
         For i = Zeile To AnzButt
             LaKa = New Button
             With LaKa

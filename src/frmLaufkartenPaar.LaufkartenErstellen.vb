@@ -65,7 +65,6 @@ Partial Public Class frmLaufkartenPaar
         Do While PanLauKa.Controls.Count > 0
             PanLauKa.Controls(0).Dispose()
         Loop
-        PanLauKa.Controls.Clear()
         Dim x As Single = 10 ' X-Position eines Buttons
         Dim y As Single = 10 ' Y-Position eines Buttons
         Dim i As Integer
