@@ -146,32 +146,16 @@ Partial Public Class frmScoren
             ' The last grid row is shrunk to a height of 1 pixel.
             Me.DGVSiegliste.Rows(Me.DGVSiegliste.RowCount - 1).Height = 1
 
-            ' For each section with a numeric pruf3(4), the first row whose column 1 equals it is
-            ' removed.
-            For pg As Integer = 1 To anzAbtges
-                bf = pg
-                NurTurnierdatenAuslesen()
-                If IsNumeric(pruf3(4)) = True Then
-                    For f = 0 To Me.DGVSiegliste.RowCount - 1
-                        If Convert.ToString(Me.DGVSiegliste.Rows(f).Cells(1).Value) <> Convert.ToString(pruf3(4)) Then
-                        Else
-                            Me.DGVSiegliste.Rows.Remove(Me.DGVSiegliste.Rows(f))
-                            Exit For
-                        End If
-                    Next
-                End If
-            Next
+            FehlendePaareEntfernen(anzAbtges)
         End If
     End Sub
 
     Sub SiegerlistenErsterstellung()
         Dim anzRow As Integer
-        Dim FehlPaar As Integer
         Dim pg As Integer
         Dim f As Integer
         Dim pg1 As Integer
         Dim p As Integer
-        Dim p1 As Integer
         bf = 1
         NurTurnierdatenAuslesen()
 
@@ -248,13 +232,25 @@ Partial Public Class frmScoren
 
 Weiter:
 
-        For pg1 = 1 To pruf1(1)
+        FehlendePaareEntfernen(pruf1(1))
+
+        ' The selection is cleared so that no row starts out highlighted.
+        For pg = 0 To Me.DGVSiegliste.RowCount - 1
+            Me.DGVSiegliste.Rows(pg).Selected = False
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' For each of the sections 1 to AnzAbt with a numeric pruf3(4), the first row whose column 1
+    ''' equals it is removed. The last grid row is never checked.
+    ''' </summary>
+    Sub FehlendePaareEntfernen(AnzAbt As Integer)
+        Dim FehlPaar As Integer
+        For pg1 = 1 To AnzAbt
             bf = pg1
 
             NurTurnierdatenAuslesen()
 
-            ' For each section with a numeric pruf3(4), the first row whose column 1 equals it is
-            ' removed. The last grid row is never checked.
             If IsNumeric(pruf3(4)) = True Then
                 FehlPaar = pruf3(4)
 
@@ -266,11 +262,6 @@ Weiter:
                     End If
                 Next
             End If
-        Next
-
-        ' The selection is cleared so that no row starts out highlighted.
-        For pg = 0 To Me.DGVSiegliste.RowCount - 1
-            Me.DGVSiegliste.Rows(pg).Selected = False
         Next
     End Sub
 
