@@ -130,7 +130,7 @@ Partial Public Class frmJahresdurchschnitt
                     Exit Sub
                 End If
             End If
-            If IsInputChar(TBMinTur.Text) Then
+            If Not IsNumeric(TBMinTur.Text) Then
                 MsgBox("Es sind nur Zahlen zulässig", MsgBoxStyle.Critical)
                 TBMinTur.Focus()
                 Exit Sub
@@ -189,9 +189,9 @@ Partial Public Class frmJahresdurchschnitt
         Dim bm As Integer = DGVMitGliNam.CurrentCellAddress.Y
         Dim cm, dm As Integer
 
-        ' A click on the top row (the event dates) in column 5 or later offers to delete that
+        ' A click on the top row (the event dates) in column 6 or later offers to delete that
         ' event.
-        If bm = 0 And am >= 5 Then
+        If bm = 0 And am >= 6 Then
             pruf1 = DGVMitGliNam.Rows(0).Cells(am).Value
             ' Critical plus OkCancel plus AbortRetryIgnore adds up to Critical with YesNoCancel,
             ' so the answer is Yes, No or Cancel.

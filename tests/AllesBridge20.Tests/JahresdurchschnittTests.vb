@@ -60,6 +60,8 @@ Public Class JahresdurchschnittTests
             Assert.Equal("1. Schulz | 1. Kurz", Zeilen(f.DGVLimit, 1, 0, 2))
             f.TBMinTur.Text = "3"
             Assert.Equal("Bitte geben Sie eine Zahl zwischen 1 und 2 ein.", Meldungen.Beantworten(Sub() Aufrufen(f, "TBMinTur_KeyDown", f.TBMinTur, New KeyEventArgs(Keys.Enter))).Single().Trim())
+            f.TBMinTur.Text = "zwei"
+            Assert.Equal("Es sind nur Zahlen zulässig", Meldungen.Beantworten(Sub() Aufrufen(f, "TBMinTur_KeyDown", f.TBMinTur, New KeyEventArgs(Keys.Enter))).Single().Trim())
         End Using
     End Sub
 
@@ -83,6 +85,21 @@ Public Class JahresdurchschnittTests
             Dim vorher = {f.DGVMitGliNam.ColumnCount, f.DGVMitGliNam.RowCount, f.DGVPlätze.ColumnCount, f.DGVPlätze.RowCount}
             Aufrufen(f, "TBJahr_KeyDown", f.TBJahr, New KeyEventArgs(Keys.Enter))
             Assert.Equal(vorher, {f.DGVMitGliNam.ColumnCount, f.DGVMitGliNam.RowCount, f.DGVPlätze.ColumnCount, f.DGVPlätze.RowCount})
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Klick_auf_ein_Datum_loescht_das_Turnier_der_Kopf_der_Anzahl_nicht()
+        NeuerDatenordner()
+        Siegerliste("Paar 2026.03.12. - Do", {"1.", "Frau Meier - Herr Müller", "60"}, {"2.", "Herr Schulz - Frau Kurz", "40"})
+        Siegerliste("Paar 2026.03.19. - Do", {"1.", "Herr Schulz - Frau Kurz", "55"}, {"2.", "Herr Lang - Frau Berg", "45"})
+        Using f = Jahresliste("Paar 2026.03.12. - Do", "Paar 2026.03.19. - Do")
+            For Each Spalte In {5, 6}
+                f.DGVMitGliNam.CurrentCell = f.DGVMitGliNam.Rows(0).Cells(Spalte)
+                Meldungen.Beantworten(Sub() Aufrufen(f, "DGVMitGliNam_Click", f.DGVMitGliNam, EventArgs.Empty))
+            Next
+            Assert.Equal("19.03.", CStr(f.DGVMitGliNam.Rows(0).Cells(6).Value))
+            Assert.Equal("1. Schulz 55 1 | 1. Kurz 55 1 | 3. Lang 45 1 | 3. Berg 45 1", Zeilen(f.DGVMitGliNam, 1, 0, 2, 4, 5))
         End Using
     End Sub
 End Class
