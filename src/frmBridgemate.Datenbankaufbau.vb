@@ -10,6 +10,8 @@ Partial Public Class frmBridgemate
         Dim Zaehler, Zaehler2, Zeile, Sektion As Integer
         bf = 1                                                                  'zuerst auszulesende Datei festlegen
         NurTurnierdatenAuslesen()
+        ' Without tournament data the message has been shown, and nothing is written.
+        If Not Dat.Exists Then Exit Sub
         ' Pruf1 holds strings, which are converted to Integer implicitly; this throws if the file
         ' does not store a number there.
         sect = Pruf1(0)                                                         'Anzahl der Sektionen herausfinden
@@ -20,8 +22,9 @@ Partial Public Class frmBridgemate
         If conn.State = ConnectionState.Closed Then conn.Open()
         Using cmd As New OleDbCommand("INSERT INTO [Clients] (ID, Computer) VALUES (@param1, @param2)", conn)
             With cmd.Parameters
-                ' Always a single client row with ID 1, whatever the number of sections.
-                .Add("@param1", OleDbType.Integer).Value = 1        ' ID, nur Zähler zwischen 1 und Anzahl Sektionen
+                ' Always a single client row with ID 1, whatever the number of sections: this
+                ' computer serves the tables of all sections.
+                .Add("@param1", OleDbType.Integer).Value = 1        ' ID
                 .Add("@param2", OleDbType.VarChar).Value = Computer ' Computername
             End With
             cmd.ExecuteNonQuery()
@@ -45,6 +48,8 @@ Partial Public Class frmBridgemate
         For Sektion = 1 To Pruf1(1)                                             'Section kann auslesen
             bf = Sektion                                                        'die entsprechende Turnierdatei auslesen
             NurTurnierdatenAuslesen()
+            ' A section without data stops here; the scoring program is not started.
+            If Not Dat.Exists Then conn.Close() : Exit Sub
             zen = Sektion
             ' Only sections 1 to 3 get a letter; a higher section number keeps the letter of the
             ' previous pass.
@@ -68,7 +73,7 @@ Partial Public Class frmBridgemate
                     With cmd.Parameters
                         .Add("@par1", OleDbType.Integer).Value = Pruf1(0)   '`Section`
                         .Add("@par2", OleDbType.Integer).Value = Zaehler    '`Table`
-                        .Add("@par3", OleDbType.Integer).Value = zen        'ComputerID
+                        .Add("@par3", OleDbType.Integer).Value = 1          'ComputerID
                         .Add("@par4", OleDbType.Integer).Value = Pruf1(1)   '`Status`
                         .Add("@par5", OleDbType.Integer).Value = 2          'LogOnOff
                         .Add("@par6", OleDbType.Integer).Value = 0          'UpdateFromRound
@@ -328,7 +333,8 @@ Partial Public Class frmBridgemate
             If pruf3(9) = "leer" Then pruf3(9) = 0
         Else 'Datei nicht vorhanden
             ' If the file is missing, only this message is shown. The arrays keep the contents of
-            ' the last file read, or stay Nothing on the first call.
+            ' the last file read, or stay Nothing on the first call, so a caller that goes on
+            ' checks Dat.Exists first.
             MsgBox("Für das ausgewählte Turnier sind keine Daten vorhanden!", MsgBoxStyle.Critical)
         End If
     End Sub

@@ -142,7 +142,8 @@ Partial Public Class frmBridgematePaar
                     With tables.Parameters
                         .Add("@par1", OleDb.OleDbType.Integer).Value = ab
                         .Add("@par2", OleDb.OleDbType.Integer).Value = h
-                        .Add("@par3", OleDb.OleDbType.Integer).Value = ab
+                        ' The one client row, ID 1, is this computer; it serves every section.
+                        .Add("@par3", OleDb.OleDbType.Integer).Value = 1
                         .Add("@par4", OleDb.OleDbType.Integer).Value = 0
                         .Add("@par5", OleDb.OleDbType.Integer).Value = 2
                         .Add("@par6", OleDb.OleDbType.Integer).Value = 0

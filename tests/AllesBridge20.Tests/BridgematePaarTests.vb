@@ -2,8 +2,8 @@
 Public Class BridgematePaarTests
     Const Bws = "C:\Alles Bridge 2.0\Datenbank\Paar Test.bws"
 
-    ''' <summary>A Howell of 3 tables, 5 rounds and 2 boards a round, sent to the Bridgemates with the form's button.</summary>
-    Private Function HowellAnBridgemate() As frmBridgematePaar
+    ''' <summary>A Howell of 3 tables, 5 rounds and 2 boards a round in each section, sent to the Bridgemates with the form's button.</summary>
+    Private Function HowellAnBridgemate(Optional abteilungen As Integer = 1) As frmBridgematePaar
         NeuerDatenordner()
         Startfenster()
         Dim f As New frmBridgematePaar()
@@ -11,12 +11,16 @@ Public Class BridgematePaarTests
         f.TBTurNam.Text = "Paar Test"
         Directory.CreateDirectory(Datei("C:\Alles Bridge 2.0\Turnier\Paar Test"))
         f.TBAnzAbt.Text = "1"
-        f.TBAnzAbtGes.Text = "1"
+        f.TBAnzAbtGes.Text = abteilungen
         f.TBxFach.Text = "1"
         f.TBAnzTisch.Text = "3"
         f.TBAnzRu.Text = "5"
         f.TBAnzBoRu.Text = "2"
         f.RBAbtHowell.Checked = True
+        For a = 2 To abteilungen
+            Meldungen.Beantworten(Sub() Aufrufen(f, "BtmBridgemate_Click", f.BtmBridgemate, EventArgs.Empty))
+            f.TBErstPaNum.Text = (a - 1) * 6 + 1
+        Next
         Aufrufen(f, "BtmBridgemate_Click", f.BtmBridgemate, EventArgs.Empty)
         Return f
     End Function
@@ -39,6 +43,13 @@ Public Class BridgematePaarTests
         Assert.Equal("6", Sql("SELECT DISTINCT (SELECT count(*) FROM (SELECT NSPair FROM RoundData x WHERE x.Round = r.Round UNION SELECT EWPair FROM RoundData x WHERE x.Round = r.Round)) FROM RoundData r"))
         Assert.Equal("15", Sql("SELECT count(DISTINCT min(NSPair, EWPair) || '-' || max(NSPair, EWPair)) FROM RoundData"))
         Assert.Equal("1", Sql("SELECT DISTINCT HighBoard - LowBoard FROM RoundData"))
+    End Sub
+
+    <Fact>
+    Sub Zwei_Abteilungen_werden_beide_von_diesem_Rechner_bedient()
+        HowellAnBridgemate(2)
+        Assert.Equal("1|A 2|B", Sql("SELECT ID, Letter FROM Section ORDER BY ID").Replace(vbLf, " "))
+        Assert.Equal("1|1|3 1|2|3", Sql("SELECT c.ID, t.Section, count(*) FROM Tables t JOIN Clients c ON c.ID = t.ComputerID GROUP BY c.ID, t.Section").Replace(vbLf, " "))
     End Sub
 
     <Fact>

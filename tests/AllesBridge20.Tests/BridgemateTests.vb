@@ -78,4 +78,14 @@ Public Class BridgemateTests
             Next
         End Using
     End Sub
+
+    <Fact>
+    Sub Barometer_ohne_Turnierdaten_meldet_es_und_schreibt_nichts()
+        NeuerDatenordner()
+        Startfenster()
+        Alles_Bridge_2._0.My.MyProject.Forms.frmPaarturnier = Nothing
+        Using b As New frmBridgemate()
+            Assert.Contains("keine Daten vorhanden", Meldungen.Beantworten(Sub() Aufrufen(b, "frmBridgemate_Load", b, EventArgs.Empty)).Single())
+        End Using
+    End Sub
 End Class
