@@ -138,6 +138,7 @@ nn:
         ' Bn is kept because PrintDocument1 prints its Text as the board number.
         Bn = Sender
         BNr = "Board" & Bn.Text
+        DGVScoZet = DGVBoard1
         BoardAuslesenAusDatei()
         PrintDocument1.Print()
 
@@ -146,8 +147,8 @@ nn:
     Sub BoardAuslesenAusDatei()
 
         Dat = New IO.FileInfo(LW & "Alles Bridge 2.0\Turnier\" & TurNam & "\" & BNr & ".bri")
-        ' If the file is missing, the target grid and xy keep the values of the previously read
-        ' board.
+        ' If the file is missing, xy keeps the row count of the previously read board and the
+        ' target grid gets that many empty rows.
         If Dat.Exists Then
 
             st = New IO.FileStream(LW & "Alles Bridge 2.0\Turnier\" & TurNam & "\" & BNr & ".bri", IO.FileMode.Open, IO.FileAccess.Read)
@@ -172,6 +173,11 @@ nn:
                 DGVScoZet.Rows(n).Cells(6).Value = FormatNumber(CStr(DGVScoZet.Rows(n).Cells(6).Value), 1)
             Next
             Br.Close()
+        Else
+            DGVScoZet.Rows.Clear()
+            For n = 1 To xy
+                DGVScoZet.Rows.Add()
+            Next
         End If
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
@@ -219,7 +225,7 @@ nn:
     Private Sub TBBoVon_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TBBoVon.KeyDown
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
             ' The text is compared as a number. Only 1 to GesBoard is accepted.
-            If TBBoVon.Text > 0 And TBBoVon.Text <= GesBoard Then
+            If IsNumeric(TBBoVon.Text) AndAlso (TBBoVon.Text > 0 And TBBoVon.Text <= GesBoard) Then
 
                 TBBoBis.Focus()
             Else
@@ -229,7 +235,7 @@ nn:
     End Sub
     Private Sub TBBoBis_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TBBoBis.KeyDown
         If e.KeyCode = System.Windows.Forms.Keys.Enter Then
-            If CInt(TBBoVon.Text) > 0 And CInt(TBBoVon.Text) <= GesBoard Then
+            If IsNumeric(TBBoVon.Text) AndAlso (CInt(TBBoVon.Text) > 0 And CInt(TBBoVon.Text) <= GesBoard) Then
                 ' von may equal bis, which prints a single board.
                 If CInt(TBBoVon.Text) <= CInt(TBBoBis.Text) Then
                     TBBoBis.Focus()

@@ -155,4 +155,26 @@ Public Class IndividualTests
             Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Sub Boards_von_bis_gedruckt_dann_ein_Board_per_Knopf()
+        Dim s = Eingerichtet()
+        Dim d As New frmIndiBoarddruck()
+        Try
+            For Each p In {d.PrintDocument1, d.PrintDocument2}
+                p.PrintController = New Drawing.Printing.PreviewPrintController
+            Next
+            Aufrufen(d, "frmIndiBoarddruck_Load", d, EventArgs.Empty)
+            d.TBBoVon.Text = "x"
+            Assert.Contains("Ungültige Boardnummer!", Meldungen.Beantworten(Sub() Aufrufen(d, "TBBoVon_KeyDown", d.TBBoVon, New KeyEventArgs(Keys.Enter))).Single())
+            d.TBBoVon.Text = "1" : d.TBBoBis.Text = "2"
+            Aufrufen(d, "BtmStartDruck_Click", d, EventArgs.Empty)
+            d.Button_click(d.PanBoards.Controls(2), EventArgs.Empty)
+            Assert.NotNull(d.DGVBoard1.Rows(0).Cells(1).Value)
+        Finally
+            d.Dispose()
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
 End Class
