@@ -82,33 +82,33 @@ Partial Public Class frmBridgemate
 
         If spsc <> 0 Then
             Dim zweierg() As String
-            ' Each "a&b" row is scored twice, once with a and once with b. Column 0 is kept from
-            ' the first scoring and column 4 from the second.
+            ' The board is scored twice, first with every "a&b" row holding a, then with every
+            ' one holding b, so the split rows are measured against each other too. Column 0 is
+            ' kept from the first scoring and column 4 from the second. DGVScoErsZet keeps each
+            ' row's text in column 2 and, after the first scoring, its column 0, one row per
+            ' DGVScoreZet row in the same order.
+            DGVScoErsZet.Rows.Clear()
             For i = 0 To DGVScoreZet.RowCount - 1
+                DGVScoErsZet.Rows.Add(Nothing, Nothing, DGVScoreZet.Rows(i).Cells(2).Value, Nothing, Nothing)
                 If InStr(DGVScoreZet.Rows(i).Cells(2).Value, "&") <> 0 Then
                     zweierg = Split(DGVScoreZet.Rows(i).Cells(2).Value, "&")
-                    ' The cell must hold a single score while MatchPunktScoren runs, so the text
-                    ' is replaced temporarily. It is restored after the second scoring.
                     DGVScoreZet.Rows(i).Cells(2).Value = zweierg(0)
-                    MatchPunktScoren()
-                    DGVScoErsZet.Rows.Clear()
-                    For j = 0 To DGVScoreZet.RowCount - 1
-                        ' Columns 0 and 4 of every row are saved by index. The copy-back below
-                        ' depends on DGVScoErsZet having been filled in the same row order.
-                        DGVScoErsZet.Rows.Add(DGVScoreZet.Rows(j).Cells(0).Value, Nothing, Nothing, Nothing, DGVScoreZet.Rows(j).Cells(4).Value)
-                    Next
-                    DGVScoreZet.Rows(i).Cells(2).Value = zweierg(1)
-                    MatchPunktScoren()
-                    For j = 0 To DGVScoreZet.RowCount - 1
-                        ' Only column 0 is restored from the first scoring. Column 4 keeps the
-                        ' value from the scoring with b.
-                        DGVScoreZet.Rows(j).Cells(0).Value = DGVScoErsZet.Rows(j).Cells(0).Value
-                    Next
-                    ' This restores the original "a&b" text. With several split rows, every pass
-                    ' rewrites columns 0 and 4 of all rows, so the values left come from the last
-                    ' split row's pass.
-                    DGVScoreZet.Rows(i).Cells(2).Value = zweierg(0) + "&" + zweierg(1)
                 End If
+            Next
+            MatchPunktScoren()
+            For j = 0 To DGVScoreZet.RowCount - 1
+                DGVScoErsZet.Rows(j).Cells(0).Value = DGVScoreZet.Rows(j).Cells(0).Value
+                If InStr(DGVScoErsZet.Rows(j).Cells(2).Value, "&") <> 0 Then
+                    zweierg = Split(DGVScoErsZet.Rows(j).Cells(2).Value, "&")
+                    DGVScoreZet.Rows(j).Cells(2).Value = zweierg(1)
+                End If
+            Next
+            MatchPunktScoren()
+            ' Column 4 keeps the value from the scoring with b; column 0 and the "a&b" texts come
+            ' back.
+            For j = 0 To DGVScoreZet.RowCount - 1
+                DGVScoreZet.Rows(j).Cells(0).Value = DGVScoErsZet.Rows(j).Cells(0).Value
+                DGVScoreZet.Rows(j).Cells(2).Value = DGVScoErsZet.Rows(j).Cells(2).Value
             Next
             NullMPPruefen()
             Exit Sub

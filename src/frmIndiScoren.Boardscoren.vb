@@ -77,34 +77,27 @@ match:
         ' Reached only when no row has "%".
         If spsc <> 0 Then
             'Teil-Spitzen-Score
+            ' The board is scored twice, the first time with every split row "X&Y" holding X and
+            ' the second time with every split row holding Y, so the split rows are measured
+            ' against each other too. DGVErsScoIndi keeps each row's text in column 3 and, after
+            ' the first scoring, its column 0, one row per DGVScoreZet row in the same order.
+            DGVErsScoIndi.Rows.Clear()
             For n = 0 To DGVScoreZet.RowCount - 1
-                ' For a split row "X&Y" the cell is given one part at a time, and the whole board
-                ' is scored after each part.
-                If InStr(DGVScoreZet.Rows(n).Cells(3).Value, "&") Then
-                    Dim ers() As String = Split(DGVScoreZet.Rows(n).Cells(3).Value, "&")
-                    DGVScoreZet.Rows(n).Cells(3).Value = ers(0)
-                    MatchPunktScoren()
-                    ' Cleared for every split row, because the copy-back below reads DGVErsScoIndi
-                    ' by row index and leftover rows would hand back an earlier pass's values.
-                    DGVErsScoIndi.Rows.Clear()
-                    For j = 0 To DGVScoreZet.RowCount - 1
-                        ' Column 4 receives the column 6 value, but only column 0 is copied back
-                        ' below.
-                        DGVErsScoIndi.Rows.Add(DGVScoreZet.Rows(j).Cells(0).Value, Nothing, Nothing, Nothing, DGVScoreZet.Rows(j).Cells(6).Value) 'Ziel für Ersatzscore
-                    Next
-                    DGVScoreZet.Rows(n).Cells(3).Value = ers(1)
-                    ' Second pass with the other part; the column 6 values it produces stay in
-                    ' place.
-                    MatchPunktScoren()
-                    ' The result for every row, not only the split one: column 0 comes from the
-                    ' first part's scoring and column 6 from the second part's.
-                    For j = 0 To DGVScoreZet.RowCount - 1
-                        DGVScoreZet.Rows(j).Cells(0).Value = DGVErsScoIndi.Rows(j).Cells(0).Value
-                    Next
-                    ' The full "X&Y" text is put back so that the saved board still shows the
-                    ' split.
-                    DGVScoreZet.Rows(n).Cells(3).Value = ers(0) & "&" & ers(1)
-                End If
+                DGVErsScoIndi.Rows.Add(Nothing, Nothing, Nothing, DGVScoreZet.Rows(n).Cells(3).Value, Nothing)
+                If InStr(DGVScoreZet.Rows(n).Cells(3).Value, "&") Then DGVScoreZet.Rows(n).Cells(3).Value = Split(DGVScoreZet.Rows(n).Cells(3).Value, "&")(0)
+            Next
+            MatchPunktScoren()
+            For j = 0 To DGVScoreZet.RowCount - 1
+                DGVErsScoIndi.Rows(j).Cells(0).Value = DGVScoreZet.Rows(j).Cells(0).Value
+                If InStr(DGVErsScoIndi.Rows(j).Cells(3).Value, "&") Then DGVScoreZet.Rows(j).Cells(3).Value = Split(DGVErsScoIndi.Rows(j).Cells(3).Value, "&")(1)
+            Next
+            MatchPunktScoren()
+            ' The result for every row: column 0 comes from the first scoring and column 6 from
+            ' the second. The full "X&Y" texts are put back so that the saved board still shows
+            ' the split.
+            For j = 0 To DGVScoreZet.RowCount - 1
+                DGVScoreZet.Rows(j).Cells(0).Value = DGVErsScoIndi.Rows(j).Cells(0).Value
+                DGVScoreZet.Rows(j).Cells(3).Value = DGVErsScoIndi.Rows(j).Cells(3).Value
             Next
             GoTo match
         End If

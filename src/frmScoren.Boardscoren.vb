@@ -85,42 +85,40 @@ Partial Public Class frmScoren
 
             End If
 
-            ' Each split row rescores the whole board twice, so with several split rows the
-            ' values left at the end come from the last one processed.
+            ' The board is scored twice, the first time with every split row holding its first
+            ' variant and the second time with every split row holding its second, so the split
+            ' rows are measured against each other too.
             If spsc <> 0 Then
+                ' DGVScoErsZet keeps each row's text in column 2 and, after the first scoring, its
+                ' column 0. One row is added per DGVScoreZet row, in the same order.
+                DGVScoErsZet.Rows.Clear()
                 For Reihe = 0 To DGVScoreZet.RowCount - 1
+                    DGVScoErsZet.Rows.Add(Nothing, Nothing, DGVScoreZet.Rows(Reihe).Cells(2).Value, Nothing, Nothing)
                     If InStr(DGVScoreZet.Rows(Reihe).Cells(2).Value, "&") Then
                         Split6 = Split(DGVScoreZet.Rows(Reihe).Cells(2).Value, "&")
-                        ' The cell temporarily holds only the first variant, so that
-                        ' MatchPunktScoren scores the board as if that result had been played.
                         DGVScoreZet.Rows(Reihe).Cells(2).Value = Split6(0)
-
-                        MatchPunktScoren()
-
-                        ' DGVScoErsZet serves here only as a snapshot of both score columns
-                        ' from the first variant, so it is cleared for every split row.
-                        DGVScoErsZet.Rows.Clear()
-
-                        For y = 0 To DGVScoreZet.RowCount - 1
-                            ' One snapshot row is added per DGVScoreZet row, in the same
-                            ' order, so row y maps straight back at the restore step.
-                            DGVScoErsZet.Rows.Add(DGVScoreZet.Rows(y).Cells(0).Value, Nothing, Nothing, Nothing, DGVScoreZet.Rows(y).Cells(4).Value)
-                        Next
-
-                        DGVScoreZet.Rows(Reihe).Cells(2).Value = Split6(1)
-
-                        MatchPunktScoren()
-
-                        ' Only column 0 is restored from the snapshot. The first side
-                        ' therefore keeps its scores from the first variant and the second
-                        ' side keeps its scores from the second variant.
-                        For y = 0 To DGVScoreZet.RowCount - 1
-                            DGVScoreZet.Rows(y).Cells(0).Value = DGVScoErsZet.Rows(y).Cells(0).Value
-                        Next
-                        ' Puts the original "first&second" text back so the marker is still
-                        ' there the next time the board is scored.
-                        DGVScoreZet.Rows(Reihe).Cells(2).Value = Split6(0) & "&" & Split6(1)
                     End If
+                Next
+
+                MatchPunktScoren()
+
+                For y = 0 To DGVScoreZet.RowCount - 1
+                    DGVScoErsZet.Rows(y).Cells(0).Value = DGVScoreZet.Rows(y).Cells(0).Value
+                    If InStr(DGVScoErsZet.Rows(y).Cells(2).Value, "&") Then
+                        Split6 = Split(DGVScoErsZet.Rows(y).Cells(2).Value, "&")
+                        DGVScoreZet.Rows(y).Cells(2).Value = Split6(1)
+                    End If
+                Next
+
+                MatchPunktScoren()
+
+                ' Column 0 is restored from the first scoring, so the first side keeps its scores
+                ' from the first variants and the second side its scores from the second. The
+                ' "first&second" texts go back so the markers are still there the next time the
+                ' board is scored.
+                For y = 0 To DGVScoreZet.RowCount - 1
+                    DGVScoreZet.Rows(y).Cells(0).Value = DGVScoErsZet.Rows(y).Cells(0).Value
+                    DGVScoreZet.Rows(y).Cells(2).Value = DGVScoErsZet.Rows(y).Cells(2).Value
                 Next
                 GoTo Abschluss
             End If

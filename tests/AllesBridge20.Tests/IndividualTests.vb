@@ -177,4 +177,22 @@ Public Class IndividualTests
             Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Sub Zwei_Splitscores_eines_Boards_werden_aneinander_gemessen()
+        Dim s = Eingerichtet()
+        Try
+            s.Button_click(s.PanBoards.Controls(0), EventArgs.Empty)
+            For Each Score In {"100&-100", "200&50"}
+                s.TBScoNS.Text = Score
+                Aufrufen(s, "TBScoNS_KeyDown", s.TBScoNS, New KeyEventArgs(Keys.Enter))
+            Next
+            ' NS against 100 and 200, OW against -100 and 50
+            Assert.Equal({"0,0/2", "2/0,0"}, Enumerable.Range(0, 2).Select(Function(r) CStr(s.DGVScoreZet.Rows(r).Cells(0).Value) & "/" & CStr(s.DGVScoreZet.Rows(r).Cells(6).Value)).ToArray())
+            Assert.Equal("200&50", s.DGVScoreZet.Rows(1).Cells(3).Value)
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
 End Class

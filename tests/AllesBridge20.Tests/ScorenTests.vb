@@ -49,6 +49,8 @@ Public Class ScorenTests
         Using f = Scoring()
             Assert.Equal({"4/4", "6/0,0", "2/2", "0,0/6"}, Board(f, 1, "100&-100", 6, 2, "200", 7, 3, "50", 8, 4, "-200", 9))
             Assert.Equal("100&-100", f.DGVScoreZet.Rows(0).Cells(2).Value)
+            ' two split rows: NS against the first variants, OW against the second ones
+            Assert.Equal({"4/4", "6/1", "2/1", "0,0/6"}, Board(f, 1, "100&-100", 6, 2, "200&50", 7, 3, "50", 8, 4, "-200", 9))
         End Using
     End Sub
     ''' <summary>Writes Board(nr).bri in the layout frmScoren reads: count, then NS-MP, NS pair, score, OW pair, OW-MP.</summary>
