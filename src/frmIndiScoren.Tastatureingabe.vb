@@ -118,10 +118,15 @@ Partial Public Class frmIndiScoren
 #Region "Eingabeoption Split Score"
             ' Split scores look like "60%40". The first part applies to North/South (columns 1 and
             ' 2), the second to East/West (columns 4 and 5). A 60 sets column 11 and a 40 sets
-            ' column 12 of each player's ranking row. Each part is compared with an Integer, so an
-            ' empty or non-numeric part throws. Other numbers mark nothing, but ScoreEintrag still
-            ' runs.
+            ' column 12 of each player's ranking row. Other numbers mark nothing, but ScoreEintrag
+            ' still runs.
             If InStr(TBScoNS.Text, "%") <> 0 Then
+                ' A part that is not a number is refused with a beep, before anything is marked.
+                If Not IsNumeric(Split(TBScoNS.Text, "%")(0)) Or Not IsNumeric(Split(TBScoNS.Text, "%")(1)) Then
+                    Beep()
+                    TBScoNS.Focus()
+                    Exit Sub
+                End If
                 Dim s() As String
                 s = Split(TBScoNS.Text, "%")
                 If s(0) = 60 Then
@@ -235,8 +240,9 @@ Partial Public Class frmIndiScoren
             End If
             If TBScoNS.Text <> Nothing Then
                 ' Scores are typed in tens and a "0" is appended here: "42" is stored as "420" and
-                ' "-10" as "-100".
-                TBScoNS.Text = TBScoNS.Text & "0"
+                ' "-10" as "-100". The row's own stored score, which the arrow keys put into the
+                ' box, is taken as it stands.
+                If Trim(TBScoNS.Text) <> Trim(DGVScoreZet.Rows(ZN).Cells(3).Value) Then TBScoNS.Text = TBScoNS.Text & "0"
                 DGVScoreZet.Rows(ZN).Cells(3).Value = TBScoNS.Text
                 ScoreEintrag()
                 TBScoNS.Focus()

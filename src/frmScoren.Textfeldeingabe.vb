@@ -63,6 +63,12 @@ Partial Public Class frmScoren
             ' in cell 1, the part after it to the EW pair in cell 3. For "60%40", the NS pair gets
             ' "1" in ranking column 12 and the EW pair gets "1" in column 13.
             If InStr(TBScoNS.Text, "%") Then
+                ' A part that is not a number is refused with a beep, before anything is marked.
+                If Not IsNumeric(Split(TBScoNS.Text, "%")(0)) Or Not IsNumeric(Split(TBScoNS.Text, "%")(1)) Then
+                    Beep()
+                    TBScoNS.Focus()
+                    Exit Sub
+                End If
                 ProzentFlagsZuruecksetzen()
                 Dim a() As String
                 a = Split(TBScoNS.Text, "%")
@@ -157,8 +163,9 @@ Partial Public Class frmScoren
 
             If Not TBScoNS.Text = Nothing Then
                 ' Scores are typed without their last zero, so "42" is stored and passed on as
-                ' "420".
-                TBScoNS.Text = TBScoNS.Text & "0"
+                ' "420". The row's own stored score, which a click or the arrow keys put into the
+                ' box, is taken as it stands.
+                If Trim(TBScoNS.Text) <> Trim(DGVScoreZet.Rows(ZN).Cells(2).Value) Then TBScoNS.Text = TBScoNS.Text & "0"
                 DGVScoreZet.Rows(ZN).Cells(2).Value = TBScoNS.Text
                 ScoreEintrag()
                 TBScoNS.Focus()

@@ -157,6 +157,24 @@ Public Class IndividualTests
     End Sub
 
     <Fact>
+    Sub Enter_auf_gespeichertem_Score_laesst_ihn_stehen_und_Prozent_ohne_Zahl_wird_abgewiesen()
+        Dim s = Eingerichtet()
+        Try
+            s.Button_click(s.PanBoards.Controls(0), EventArgs.Empty)
+            Aufrufen(s.Btm50, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            For Each Taste In {Keys.Down, Keys.Up, Keys.Enter}
+                Aufrufen(s, "TBScoNS_KeyDown", s.TBScoNS, New KeyEventArgs(Taste))
+            Next
+            s.TBScoNS.Text = "60%x"
+            Aufrufen(s, "TBScoNS_KeyDown", s.TBScoNS, New KeyEventArgs(Keys.Enter))
+            Assert.Equal("50", Trim(s.DGVScoreZet.Rows(0).Cells(3).Value))
+        Finally
+            s.Dispose()
+            Alles_Bridge_2._0.My.MyProject.Forms.frmIndividual.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
     Sub Boards_von_bis_gedruckt_dann_ein_Board_per_Knopf()
         Dim s = Eingerichtet()
         Dim d As New frmIndiBoarddruck()

@@ -292,4 +292,18 @@ Public Class ScorenTests
             Assert.Equal(":1", CStr(NS.Cells(12).Value) & ":" & CStr(NS.Cells(13).Value))
         End Using
     End Sub
+
+    <Fact>
+    Sub Enter_auf_gespeichertem_Score_laesst_ihn_stehen_und_Prozent_ohne_Zahl_wird_abgewiesen()
+        Mitchellturnier("")
+        Using f As New frmScoren()
+            Aufrufen(f, "frmScoren_Load", f, EventArgs.Empty)
+            BoardEingeben(f, 1, "42", "45", "-5")
+            Aufrufen(f, "DGVScoreZet_CellMouseClick", f.DGVScoreZet, New DataGridViewCellMouseEventArgs(2, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+            Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
+            f.TBScoNS.Text = "60%"
+            Aufrufen(f, "TBScoNS_KeyDown", f.TBScoNS, New KeyEventArgs(Keys.Enter))
+            Assert.Equal({"420", "450", "-50"}, Enumerable.Range(0, 3).Select(Function(r) CStr(f.DGVScoreZet.Rows(r).Cells(2).Value).Trim()).ToArray())
+        End Using
+    End Sub
 End Class
