@@ -121,14 +121,14 @@ Partial Public Class frmIndiScoren
             ' column 12 of each player's ranking row. Other numbers mark nothing, but ScoreEintrag
             ' still runs.
             If InStr(TBScoNS.Text, "%") <> 0 Then
+                Dim s() As String
+                s = Split(TBScoNS.Text, "%")
                 ' A part that is not a number is refused with a beep, before anything is marked.
-                If Not IsNumeric(Split(TBScoNS.Text, "%")(0)) Or Not IsNumeric(Split(TBScoNS.Text, "%")(1)) Then
+                If Not IsNumeric(s(0)) Or Not IsNumeric(s(1)) Then
                     Beep()
                     TBScoNS.Focus()
                     Exit Sub
                 End If
-                Dim s() As String
-                s = Split(TBScoNS.Text, "%")
                 If s(0) = 60 Then
                     For i As Integer = 0 To DGVSiegliste.RowCount - 2
                         If DGVScoreZet.Rows(ZN).Cells(1).Value = DGVSiegliste.Rows(i).Cells(1).Value Then

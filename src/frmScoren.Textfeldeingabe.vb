@@ -63,15 +63,15 @@ Partial Public Class frmScoren
             ' in cell 1, the part after it to the EW pair in cell 3. For "60%40", the NS pair gets
             ' "1" in ranking column 12 and the EW pair gets "1" in column 13.
             If InStr(TBScoNS.Text, "%") Then
+                Dim a() As String
+                a = Split(TBScoNS.Text, "%")
                 ' A part that is not a number is refused with a beep, before anything is marked.
-                If Not IsNumeric(Split(TBScoNS.Text, "%")(0)) Or Not IsNumeric(Split(TBScoNS.Text, "%")(1)) Then
+                If Not IsNumeric(a(0)) Or Not IsNumeric(a(1)) Then
                     Beep()
                     TBScoNS.Focus()
                     Exit Sub
                 End If
                 ProzentFlagsZuruecksetzen()
-                Dim a() As String
-                a = Split(TBScoNS.Text, "%")
                 If (a(0)) = 60 Then
                     ROWCOUNT = DGVSiegliste.RowCount - 2
                     For c = 0 To ROWCOUNT
